@@ -1,0 +1,57 @@
+Partial Class FormE5
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBoxUseSolarniDobiciStaklenik As System.Windows.Forms.CheckBox
+    Friend WithEvents PanelDD As System.Windows.Forms.Panel
+    Friend WithEvents PanelSol1 As System.Windows.Forms.Panel
+    Friend WithEvents PanelInterni1 As System.Windows.Forms.Panel
+    Friend WithEvents PanelTabela11 As System.Windows.Forms.Panel
+    Friend WithEvents TabControlVentilacioni As System.Windows.Forms.TabControl
+    Friend WithEvents TabPageVentilacioniPodesavanja As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageVentilacioniSingleZone As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageVentilacioniMultyZone As System.Windows.Forms.TabPage
+    Friend WithEvents PanelEnRazred1 As System.Windows.Forms.Panel
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ButtonTransmisioniText As System.Windows.Forms.Button
+    Friend WithEvents LabelTransmisioniUpozorenje As System.Windows.Forms.Label
+    Friend WithEvents TabControlTransmisoni As System.Windows.Forms.TabControl
+    Friend WithEvents TabPageTransmisioniRezultat As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageTransmisioniPodesavanja As System.Windows.Forms.TabPage
+    Friend WithEvents PropertyGridTransmisioni As System.Windows.Forms.PropertyGrid
+    Friend WithEvents PropertyGridSTV1 As System.Windows.Forms.PropertyGrid
+    Friend WithEvents PropertyGridPrimarnaEnergijaGrejanje As System.Windows.Forms.PropertyGrid
+    Friend WithEvents LabelPrimarnaOld As System.Windows.Forms.Label
+    Friend WithEvents TabControlGrejanje As System.Windows.Forms.TabControl
+    Friend WithEvents TabPageEnergent As System.Windows.Forms.TabPage
+    Friend WithEvents ComboBoxEnergent As System.Windows.Forms.ComboBox
+    Friend WithEvents TabPageSistemGrejanja As System.Windows.Forms.TabPage
+    Friend WithEvents LabFaktorPretvaranja As System.Windows.Forms.Label
+    Friend WithEvents LabEnergent As System.Windows.Forms.Label
+    Friend WithEvents LabelKoef As System.Windows.Forms.Label
+    Friend WithEvents LabelEnergent As System.Windows.Forms.Label
+    Friend WithEvents PanelSTVenergent As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxEnergentSTV As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TabControlPrimarnaEnergija As System.Windows.Forms.TabControl
+    Friend WithEvents TabPagePrimarnaEnergijaGrejanje As System.Windows.Forms.TabPage
+    Friend WithEvents TabPagePrimarnaEnergijaSTV As System.Windows.Forms.TabPage
+    Friend WithEvents TabPagePrimarnaEnergijaSuma As System.Windows.Forms.TabPage
+    Friend WithEvents PropertyGridPrimarnaEnergijaSTV As System.Windows.Forms.PropertyGrid
+    Friend WithEvents PropertyGridPrimarnaEnergijaSuma As System.Windows.Forms.PropertyGrid
+    Friend WithEvents PropertyGridVentilacioniGubiciSingleZone As System.Windows.Forms.PropertyGrid
+    Friend WithEvents RTBventilacioniGubiciSingleZone As System.Windows.Forms.RichTextBox
+    Friend WithEvents PictureBoxTransmisioni As System.Windows.Forms.PictureBox
+    Friend WithEvents PanelControls As System.Windows.Forms.Panel
+    Friend WithEvents ButtonMaxWidth As System.Windows.Forms.Button
+    Friend WithEvents ButtonNormalWidth As System.Windows.Forms.Button
+    Friend WithEvents ButtonNormal As System.Windows.Forms.Button
+    Friend WithEvents LabelHead As System.Windows.Forms.Label
+    Friend WithEvents ButtonMax As System.Windows.Forms.Button
+    Friend WithEvents ButtonNormalHeight As System.Windows.Forms.Button
+    Friend WithEvents ButtonMaxHeight As System.Windows.Forms.Button
+    Friend WithEvents ButtonHelp As System.Windows.Forms.Button
+    Friend WithEvents PictureBoxPrimarnaEnergijaSuma As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxPrimarnaEnergijaSTV As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxPrimarnaEnergijaGrejanje As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPageEnergijaZaGrejanje As System.Windows.Forms.TabPage
+End Class

@@ -1,0 +1,49 @@
+Partial Class FormEN13788
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ColB3Ti As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColB3fRsi As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColB3Tsi As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColB3OK As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabPageLayers As System.Windows.Forms.TabPage
+    Friend WithEvents DataGridViewSlojevi As System.Windows.Forms.DataGridView
+    Friend WithEvents ComboBoxMesec As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBoxDif As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelMesec As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxDif2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxDif1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxDif4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxDif3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxDif12 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxDif11 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxDif10 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxDif9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxDif8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxDif7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxDif6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxDif5 As System.Windows.Forms.PictureBox
+    Friend WithEvents ButtonMesec2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonMesec1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonMesec12 As System.Windows.Forms.Button
+    Friend WithEvents ButtonMesec11 As System.Windows.Forms.Button
+    Friend WithEvents ButtonMesec10 As System.Windows.Forms.Button
+    Friend WithEvents ButtonMesec9 As System.Windows.Forms.Button
+    Friend WithEvents ButtonMesec8 As System.Windows.Forms.Button
+    Friend WithEvents ButtonMesec7 As System.Windows.Forms.Button
+    Friend WithEvents ButtonMesec6 As System.Windows.Forms.Button
+    Friend WithEvents ButtonMesec5 As System.Windows.Forms.Button
+    Friend WithEvents ButtonMesec4 As System.Windows.Forms.Button
+    Friend WithEvents ButtonMesec3 As System.Windows.Forms.Button
+    Friend WithEvents ComboBoxCase As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelG As System.Windows.Forms.Label
+    Friend WithEvents ColumnSymbol As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnQuantity As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnUnit As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnFurmula As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnDescr As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ButtonImportB1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonImportB2Data As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonResetData As System.Windows.Forms.Button
+    Friend WithEvents ButtonImportB3Data As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,54 @@
+Partial Class FormEnPasos
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxKatastarskaParcela As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxValVlasnikInvestitor As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxVlasnikInvestitor As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxGodinaIzgradnje As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxValIzvodjac As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxIzvodjac As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxValGodinaRekonstrukcije As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxGodinaRekonstrukcije As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxValGodinaIzgradnje As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxValNetoPovrsina As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNetoPovrsina As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxProracun As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridViewEnergetskiRazred As System.Windows.Forms.DataGridView
+    Friend WithEvents TextBoxPodaciOlicu As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxValBrojPasoša As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxBrojPasoša As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxValOdgovorniInzenjer As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxOdgovorniInzenjer As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxValOvlascenaOrganizacija As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxOvlascenaOrganizacija As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxValRokVazenja As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxValDatumIzdavanja As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxDatumIzdavanja As System.Windows.Forms.TextBox
+    Friend WithEvents ColumnEnergetskiRazred As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnColor As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents ColumnQh As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnQhNove As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnQhPostojece As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnMarker As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents DataGridPozicije As System.Windows.Forms.DataGridView
+    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PageSetupDialog1 As System.Windows.Forms.PageSetupDialog
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents ButtonPrint As System.Windows.Forms.Button
+    Friend WithEvents TextBoxEnergetskiPasos As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxPotpisOdgovornogLica As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxPotpis As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxMP As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxPotpisOdgovornogInzenjera As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNaslov As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBoxPrintPos As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPrintA As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPrintFx As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPrintNum As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxGodisnjaPrimarnaEnergija As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxGodisnjaIsporucenaEnergija As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxGodisnjaPotrebnaToplotaZaGrejanje As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxGodisnjaPotrebnaToplotaZaSTV As System.Windows.Forms.CheckBox
+    Friend WithEvents ButtonBrowse1 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,57 @@
+Partial Class FormInputCG
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridViewEnergijaCG As System.Windows.Forms.DataGridView
+    Friend WithEvents TabControlInputCG As System.Windows.Forms.TabControl
+    Friend WithEvents TabPageVrsteEnergije As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageObnovljiviIzvorEnergije As System.Windows.Forms.TabPage
+    Friend WithEvents TabPagePasivnaArhitektura As System.Windows.Forms.TabPage
+    Friend WithEvents TextBoxEnergijaCGcode As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridViewOIEcg As System.Windows.Forms.DataGridView
+    Friend WithEvents TextBoxOIEcgCode As System.Windows.Forms.TextBox
+    Friend WithEvents TabPageTermoTehnickeInstalacije As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageRezimRada As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageSistemRasvjete As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageOpremaUredjaji As System.Windows.Forms.TabPage
+    Friend WithEvents TabControlTermoTehnickeInstalacije As System.Windows.Forms.TabControl
+    Friend WithEvents TabPageGeneratorEnergije As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageRazvodRegulacija As System.Windows.Forms.TabPage
+    Friend WithEvents TextBoxEnergijaCGopis As System.Windows.Forms.TextBox
+    Friend WithEvents TabPageVentilacijaInfiltracija As System.Windows.Forms.TabPage
+    Friend WithEvents TextBoxOIEcgOpis As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridViewPasivnaCG As System.Windows.Forms.DataGridView
+    Friend WithEvents TextBoxPasivnaCgCode As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxPasivnaCgOpis As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridViewGeneratorEnergijeCG As System.Windows.Forms.DataGridView
+    Friend WithEvents TextBoxGeneratorEnergijeCgCode As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxGeneratorEnergijeCgOpis As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridViewRazvodRegulacijaCG As System.Windows.Forms.DataGridView
+    Friend WithEvents TextBoxRazvodRegulacijaCgOpis As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxRazvodRegulacijaCgCode As System.Windows.Forms.TextBox
+    Friend WithEvents ColumnNaziv As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnGrijanje As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnVentilacijaGrijanje As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnHladjenje As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnVentilacijaHladjenje As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTV As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnPasivnaNaziv As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnPasivnaNema As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnPasivnaRoletne As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnPasivnaVenecijaneri As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnPasivnaZaluzine As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnPasivnaZavjese As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnPasivnaDrugo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnRazvodRegulacijaNaziv As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnRazvodRegulacijaTipEfikasnost As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnRazvodRegulacijaRazvod As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnRazvodRegulacijaRegulacija As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnRazvodRegulacijaTUZ As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents LabelPasivnaArhitektura As System.Windows.Forms.Label
+    Friend WithEvents ColumnGeneratorEnergijeNaziv As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnGeneratorEnergijeTip As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnGeneratorEnergijeEfikasnost As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnColumnGeneratorEnergijeKlasa As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnColumnGeneratorEnergijeGrejnaSnaga As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnColumnGeneratorEnergijeRashladnaSnaga As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,52 @@
+Partial Class FormInputCG
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ColumnColumnGeneratorEnergijeElektricnaSnaga As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewVentilacijaInfiltracijaCG As System.Windows.Forms.DataGridView
+    Friend WithEvents TextBoxVentilacijaInfiltracijaCgCode As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxVentilacijaInfiltracijaCgOpis As System.Windows.Forms.TextBox
+    Friend WithEvents LabelKratakOpis1 As System.Windows.Forms.Label
+    Friend WithEvents LabelKratakOpis2 As System.Windows.Forms.Label
+    Friend WithEvents LabelKratakOpis3 As System.Windows.Forms.Label
+    Friend WithEvents LabelKratakOpis4 As System.Windows.Forms.Label
+    Friend WithEvents LabelKratakOpis5 As System.Windows.Forms.Label
+    Friend WithEvents LabelKratakOpis7 As System.Windows.Forms.Label
+    Friend WithEvents ColumnVentilacijaInfiltracijaNaziv As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnVentilacijaInfiltracijaInfiltracija As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnVentilacijaInfiltracijaPrirodnaVentilacija As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnVentilacijaInfiltracijaMasinskaVentilacija As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnVentilacijaInfiltracijaProtok As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnVentilacijaInfiltracijaRekuperacija As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewRezimRadaCG As System.Windows.Forms.DataGridView
+    Friend WithEvents LabelKratakOpis8 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxRezimRadaCgOpis As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxRezimRadaCgCode As System.Windows.Forms.TextBox
+    Friend WithEvents ColumnRezimRadaNaziv As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnRezimRadaCasovaDnevno As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnRezimRadaDanaSedmicno As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnRezimRadaCasovaSedmicno As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewSistemRasvjeteCG As System.Windows.Forms.DataGridView
+    Friend WithEvents TextBoxSistemRasvjeteCgOpis As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSistemRasvjeteCgCode As System.Windows.Forms.TextBox
+    Friend WithEvents LabelKratakOpis9 As System.Windows.Forms.Label
+    Friend WithEvents ColumnSistemRasvjeteNaziv As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSistemRasvjeteTipoviSvjetiljki As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSistemRasvjeteSrednjaInstalisanaSnaga As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSistemRasvjeteSrednjaJednovremenaSnaga As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSistemRasvjeteRezimON As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSistemRasvjeteEfikasnost As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSistemRasvjeteRegulacija As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ComboBoxTipoviSvjetiljki As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxSistemRasvjeteRegulacija As System.Windows.Forms.ComboBox
+    Friend WithEvents ButtonSistemRasvjeteTipoviSvjetiljkiOK As System.Windows.Forms.Button
+    Friend WithEvents ButtonSistemRasvjeteRegulacijaOK As System.Windows.Forms.Button
+    Friend WithEvents DataGridViewOpremaUredjajiCG As System.Windows.Forms.DataGridView
+    Friend WithEvents LabelKratakOpis10 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxOpremaUredjajiCgOpis As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxOpremaUredjajiCgCode As System.Windows.Forms.TextBox
+    Friend WithEvents ColumnOpremaUredjajiNaziv As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnOpremaUredjajiInstalisanaSnaga As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnOpremaUredjaji As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabPageOpstiPodaciZone As System.Windows.Forms.TabPage
+    Friend WithEvents DataGridViewOpstiPodaciZoneCG As System.Windows.Forms.DataGridView
+End Class

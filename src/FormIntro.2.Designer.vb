@@ -1,0 +1,55 @@
+Partial Class FormIntro
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButtonCancel As System.Windows.Forms.Button
+    Friend WithEvents LabelAutor As System.Windows.Forms.Label
+    Friend WithEvents LabelPath As System.Windows.Forms.Label
+    Friend WithEvents RichTextBoxPro As System.Windows.Forms.RichTextBox
+    Friend WithEvents ButtonNoviProjekat As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ButtonOtvoriProjekat As System.Windows.Forms.Button
+    Friend WithEvents ButtonHelpProjekat As System.Windows.Forms.Button
+    Friend WithEvents LabelProgram As System.Windows.Forms.Label
+    Friend WithEvents LabelVlasnik As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxEvdaRen As System.Windows.Forms.PictureBox
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents PictureBoxAE As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelArhitektonskeInzenjerskeKonstultacije As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxLicenceType As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelDate As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxAiE As System.Windows.Forms.GroupBox
+    Friend WithEvents LinkLabel5 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LabelEvdefen As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxObvivelInsulation As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxEvdefen As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBoxFree As System.Windows.Forms.RichTextBox
+    Friend WithEvents TextBoxKey As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxObvivelInsulationKey As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBoxJezikPismo As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxPropisi As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPropisiSelected As System.Windows.Forms.Label
+    Friend WithEvents LabelJezikSelected As System.Windows.Forms.Label
+    Friend WithEvents LabelRegulativa As System.Windows.Forms.Label
+    Friend WithEvents LabelJezik As System.Windows.Forms.Label
+    Friend WithEvents LabelDrzava As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxDrzava As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelDrzavaSelected As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxSrbijaJezikPismo As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxVerzija As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelWelcome As System.Windows.Forms.Label
+    Friend WithEvents LabelDecSeparator As System.Windows.Forms.Label
+    Friend WithEvents PanelSetup As System.Windows.Forms.Panel
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents ComboBoxAlbaniaSolarData As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxALpropisi As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxALJezikPismo As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBoxToolTipOnEnglish As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelPro As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxAMF As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxObvivelGips As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxKI As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxSytemex As System.Windows.Forms.PictureBox
+End Class

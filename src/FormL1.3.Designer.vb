@@ -1,0 +1,54 @@
+Partial Class FormL1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButtonBrowse2 As System.Windows.Forms.Button
+    Friend WithEvents TextBoxPutanja As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonBrowseSituacija As System.Windows.Forms.Button
+    Friend WithEvents TextBoxSituacija As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonSituacija As System.Windows.Forms.Button
+    Friend WithEvents TabPageTehnickiOpis As System.Windows.Forms.TabPage
+    Friend WithEvents ButtonPaste As System.Windows.Forms.Button
+    Friend WithEvents ButtonCopy As System.Windows.Forms.Button
+    Friend WithEvents RichTextBoxTehnickiOpis As System.Windows.Forms.RichTextBox
+    Friend WithEvents ButtonCut As System.Windows.Forms.Button
+    Friend WithEvents ButtonUndo As System.Windows.Forms.Button
+    Friend WithEvents TextBoxFileName As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBoxUsePutanja As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxUseFileFolder As System.Windows.Forms.CheckBox
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents StatusStrip2 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents LabIzlozenostVetru As System.Windows.Forms.Label
+    Friend WithEvents ButtonTemperature As System.Windows.Forms.Button
+    Friend WithEvents TreeViewLokacija As System.Windows.Forms.TreeView
+    Friend WithEvents PictureBoxTipZgrade As System.Windows.Forms.PictureBox
+    Friend WithEvents ImageList2 As System.Windows.Forms.ImageList
+    Friend WithEvents PictureBoxNamenaZgrade As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxVrstaZgrade As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPagePrekidiGrejanja As System.Windows.Forms.TabPage
+    Friend WithEvents LabelFaktorIskoriscenjaDobitakaToplote As System.Windows.Forms.Label
+    Friend WithEvents LabelVremenskaKonstanta As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxTipGradnje As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelTipGradnje As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxBrojSatiGrejanjaDnevno As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxBrojaDanaGrejanjaNedeljno As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelOdnosBrojaSatiGrejanja As System.Windows.Forms.Label
+    Friend WithEvents LabelRedukcioniFaktorGrejanja As System.Windows.Forms.Label
+    Friend WithEvents RTBprekidGrejanja As System.Windows.Forms.RichTextBox
+    Friend WithEvents ComboBoxFormulaTauH0krozTau As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelBrojSatiGrejanjaDnevno As System.Windows.Forms.Label
+    Friend WithEvents LabelBrojDanaGrejanjaNedeljno As System.Windows.Forms.Label
+    Friend WithEvents LabelFormulaTau As System.Windows.Forms.Label
+    Friend WithEvents LabelQhInterm As System.Windows.Forms.Label
+    Friend WithEvents LabelQhIntermSpec As System.Windows.Forms.Label
+    Friend WithEvents TreeView2 As System.Windows.Forms.TreeView
+    Friend WithEvents CheckBoxManualSolar As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelTi As System.Windows.Forms.Label
+    Friend WithEvents ButtonTi As System.Windows.Forms.Button
+    Friend WithEvents ButtonOpstiPodaciCG As System.Windows.Forms.Button
+    Friend WithEvents TabControlProjekat As System.Windows.Forms.TabControl
+    Friend WithEvents TabPageBuildingType As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageBuildingData As System.Windows.Forms.TabPage
+End Class

@@ -1,0 +1,50 @@
+Partial Class FormM1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxMatID As System.Windows.Forms.TextBox
+    Friend WithEvents LabelColor As System.Windows.Forms.Label
+    Friend WithEvents TextBoxMatCol1 As System.Windows.Forms.TextBox
+    Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
+    Friend WithEvents LabelTag As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxAutoFind As System.Windows.Forms.CheckBox
+    Friend WithEvents ButtonTransfer As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBoxMat As System.Windows.Forms.ComboBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents LabelMaterijal As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ButtonColapse As System.Windows.Forms.Button
+    Friend WithEvents ButtonExpand As System.Windows.Forms.Button
+    Friend WithEvents ComboBoxCol1ID As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelColor1 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxMatDeb As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBoxSloj As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelSlojBr As System.Windows.Forms.Label
+    Friend WithEvents ButtonHelp As System.Windows.Forms.Button
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxDefaultDebljina As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents TreeView3 As System.Windows.Forms.TreeView
+    Friend WithEvents ComboBoxBiblioteka As System.Windows.Forms.ComboBox
+    Friend WithEvents TreeView2 As System.Windows.Forms.TreeView
+    Friend WithEvents LabelBiblioteka As System.Windows.Forms.Label
+    Friend WithEvents TreeView0 As System.Windows.Forms.TreeView
+    Friend WithEvents TreeView6 As System.Windows.Forms.TreeView
+    Friend WithEvents TreeView5 As System.Windows.Forms.TreeView
+    Friend WithEvents TreeView7 As System.Windows.Forms.TreeView
+    Friend WithEvents TreeView4 As System.Windows.Forms.TreeView
+    Friend WithEvents PictureBoxLogo2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxLogo3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxLogo4 As System.Windows.Forms.PictureBox
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents TreeView8 As System.Windows.Forms.TreeView
+    Friend WithEvents TreeView9 As System.Windows.Forms.TreeView
+    Friend WithEvents PanelMaterijaliControls1 As System.Windows.Forms.Panel
+    Friend WithEvents PanelMaterijaliHead As System.Windows.Forms.Panel
+    Friend WithEvents PanelMaterijaliSpiskovi As System.Windows.Forms.Panel
+    Friend WithEvents TreeView10 As System.Windows.Forms.TreeView
+End Class

@@ -1,0 +1,55 @@
+Partial Class FormProzori
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents ComboBoxTipProzora As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelSelectedRow As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ButtonCopy As System.Windows.Forms.Button
+    Friend WithEvents ButtonPaste As System.Windows.Forms.Button
+    Friend WithEvents ButtonDelete As System.Windows.Forms.Button
+    Friend WithEvents ButtonMoveUp As System.Windows.Forms.Button
+    Friend WithEvents ButtonMoveDown As System.Windows.Forms.Button
+    Friend WithEvents TextBoxProzoriCode As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonVentCodeRead As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents TrackBarSc As System.Windows.Forms.TrackBar
+    Friend WithEvents DataGridViewPsi As System.Windows.Forms.DataGridView
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents LabelNaslovPsi As System.Windows.Forms.Label
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents LabelNaslovDrveniOkvir As System.Windows.Forms.Label
+    Friend WithEvents DataGridViewUfDrvo As System.Windows.Forms.DataGridView
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents DataGridViewUfPVC As System.Windows.Forms.DataGridView
+    Friend WithEvents LabelNaslovPVCokvir As System.Windows.Forms.Label
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents DataGridViewUfMetalni As System.Windows.Forms.DataGridView
+    Friend WithEvents LabelNaslovMetalniOkvir As System.Windows.Forms.Label
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents LabelNaslovUg As System.Windows.Forms.Label
+    Friend WithEvents DataGridViewUg As System.Windows.Forms.DataGridView
+    Friend WithEvents LabelSelectedCol As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxMaterijalOkvira As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelUgIzabrano As System.Windows.Forms.Label
+    Friend WithEvents ButtonUgOK As System.Windows.Forms.Button
+    Friend WithEvents ColumnTipStaklaIzabrano As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnUgIzabrano As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnGminIzabrano As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnGmaxIzabrano As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents LabelUfMetalIzabrano As System.Windows.Forms.Label
+    Friend WithEvents ColumnMetalniVrsta As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnMetalniUfMin As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnMetalniUfMax As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ButtonUfMetalOK As System.Windows.Forms.Button
+    Friend WithEvents LabelUfPVCIzabrano As System.Windows.Forms.Label
+    Friend WithEvents ButtonUfPVCok As System.Windows.Forms.Button
+    Friend WithEvents LabelUfDrvoIzabrano As System.Windows.Forms.Label
+    Friend WithEvents ButtonUfDrvoOK As System.Windows.Forms.Button
+    Friend WithEvents LabelPsiIzabrano As System.Windows.Forms.Label
+    Friend WithEvents ButtonPsiOK As System.Windows.Forms.Button
+    Friend WithEvents StatusStrip2 As System.Windows.Forms.StatusStrip
+End Class

@@ -1,0 +1,56 @@
+Partial Class FormS1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBoxDraw As System.Windows.Forms.ComboBox
+    Friend WithEvents ButtonCalc As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxKonstRazmera As System.Windows.Forms.CheckBox
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPageSlojevi As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageTabela As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageTemperature As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageDifuzija As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageLetnjiRezim As System.Windows.Forms.TabPage
+    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Friend WithEvents PictureBoxTemp As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBoxT As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxColor As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxOpis As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBoxOrijentacijaTemp As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxScaleTemp As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxXendTemp As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxXstartTemp As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBoxDif As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBoxDif As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBoxScaleDif As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxOrijentacijaDif As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBoxOpisDif As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxColorDif As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBoxTemp As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxDif As System.Windows.Forms.GroupBox
+    Friend WithEvents TabPageSklopovi As System.Windows.Forms.TabPage
+    Friend WithEvents ButtonDeleteSklop As System.Windows.Forms.Button
+    Friend WithEvents ButtonBiblioteka As System.Windows.Forms.Button
+    Friend WithEvents LabelSelCol As System.Windows.Forms.Label
+    Friend WithEvents LabelTipKonstrukcije As System.Windows.Forms.Label
+    Friend WithEvents LabelSelRow As System.Windows.Forms.Label
+    Friend WithEvents BNew As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PanelTemperature As System.Windows.Forms.Panel
+    Friend WithEvents PanelDifuzija As System.Windows.Forms.Panel
+    Friend WithEvents PanelLetnjiRezim As System.Windows.Forms.Panel
+    Friend WithEvents PanelSlojevi As System.Windows.Forms.Panel
+    Friend WithEvents LabelTempScale As System.Windows.Forms.Label
+    Friend WithEvents LabelDifScale As System.Windows.Forms.Label
+    Friend WithEvents LabelRsi As System.Windows.Forms.Label
+    Friend WithEvents LabelRse As System.Windows.Forms.Label
+    Friend WithEvents LabelMatSumaR As System.Windows.Forms.Label
+    Friend WithEvents LabelSumaR As System.Windows.Forms.Label
+    Friend WithEvents LabelU As System.Windows.Forms.Label
+    Friend WithEvents LabelKomentar As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxOperacijeSaSlojevima As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxOpisSlojevi As System.Windows.Forms.CheckBox
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents PictureBoxTipK As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelNi As System.Windows.Forms.Label
+    Friend WithEvents LabelEta As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,54 @@
+Partial Class FormS1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TrackBarDifXstart As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBarDifXend As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBarDeb As System.Windows.Forms.TrackBar
+    Friend WithEvents ButtonDecimalaMinus As System.Windows.Forms.Button
+    Friend WithEvents ButtonDecimalaPlus As System.Windows.Forms.Button
+    Friend WithEvents ImageList2 As System.Windows.Forms.ImageList
+    Friend WithEvents DataGridViewSklopovi As System.Windows.Forms.DataGridView
+    Friend WithEvents ButtonCopyToClipboard1 As System.Windows.Forms.Button
+    Friend WithEvents RTBleto As System.Windows.Forms.RichTextBox
+    Friend WithEvents LabelATAN As System.Windows.Forms.Label
+    Friend WithEvents TextBoxATANinput As System.Windows.Forms.TextBox
+    Friend WithEvents RTBdif As System.Windows.Forms.RichTextBox
+    Friend WithEvents ComboBoxNulaSezdeset As System.Windows.Forms.ComboBox
+    Friend WithEvents ToolStripStatusLabelSklopovi As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabelDif As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TabPageKorekcije As System.Windows.Forms.TabPage
+    Friend WithEvents LabelKorekcijaAirGap As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxKorekcijaAirGap As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelAirGapDescription As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxAirGapLevel0Images As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBoxAirGapImage As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxAirGapLevel1Images As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxAirGapLevel2Images As System.Windows.Forms.ComboBox
+    Friend WithEvents RtbAirGap As System.Windows.Forms.RichTextBox
+    Friend WithEvents TabPageKorekcijeSpone As System.Windows.Forms.TabPage
+    Friend WithEvents TextBoxSponeLambda As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSponeAlfa As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBoxSponeD As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxSponeA As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSponeN As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBoxSponeN As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxSponeLa As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxSponeAlfa As System.Windows.Forms.ComboBox
+    Friend WithEvents RtbSpone As System.Windows.Forms.RichTextBox
+    Friend WithEvents LabelSponeOpis2 As System.Windows.Forms.Label
+    Friend WithEvents LabSponeLa As System.Windows.Forms.Label
+    Friend WithEvents LabSponeN As System.Windows.Forms.Label
+    Friend WithEvents LabSponeA As System.Windows.Forms.Label
+    Friend WithEvents LabSponeAlfa As System.Windows.Forms.Label
+    Friend WithEvents LabelDeltaUg As System.Windows.Forms.Label
+    Friend WithEvents LabelDeltaUf As System.Windows.Forms.Label
+    Friend WithEvents LabelUc As System.Windows.Forms.Label
+    Friend WithEvents LabelDeltaU As System.Windows.Forms.Label
+    Friend WithEvents ButtonCopyToClipborad2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonCopyToClipborad3 As System.Windows.Forms.Button
+    Friend WithEvents RtbKorekcijeCode As System.Windows.Forms.RichTextBox
+    Friend WithEvents LabelSelectedSklopID As System.Windows.Forms.Label
+    Friend WithEvents ButtonMaxHeight As System.Windows.Forms.Button
+    Friend WithEvents PanelControls As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,67 @@
+Partial Class FormSistemi
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxHladjenjeTl As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxHladjenjeQint As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxHladjenjeFl As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxHladjenjeTm As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxHladjenjeFm As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxHladjenjeQsol As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBoxHladjenjeQsol As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxHladjenjeQgn As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBoxHladjenjeQgn As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxHladjenjeCDD As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents LabelHladjenjeHtr As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonHladjenjeQtr As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonHladjenjeQtr1 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelHladjenjeCDD As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxVentEnergent As System.Windows.Forms.ComboBox
+    Friend WithEvents ButtonVentilacijaOK As System.Windows.Forms.Button
+    Friend WithEvents LabelSTVspecificnaEmisijaCO2 As System.Windows.Forms.Label
+    Friend WithEvents LabelFotonaponskiNacinUgradnje As System.Windows.Forms.Label
+    Friend WithEvents LabelFotonaponskiTipCelije As System.Windows.Forms.Label
+    Friend WithEvents LabelFotonaponskiOrijentacija As System.Windows.Forms.Label
+    Friend WithEvents LabelFotonaponskiNagib As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxFotonaponskiOsobine As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelSTVtip As System.Windows.Forms.Label
+    Friend WithEvents LabelSTVnamena As System.Windows.Forms.Label
+    Friend WithEvents LabelSTVnacin As System.Windows.Forms.Label
+    Friend WithEvents LabelSTVenerg As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxSTVosobine As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelVentEnergent As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxVetrenjeOsobine As System.Windows.Forms.GroupBox
+    Friend WithEvents ColumnSTVnum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVzona As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVpovrsina As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVpotrebnaKolicina As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVtetaOut As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVtetaIn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVQwNd As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVinputPotrosnjaPom2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVtipSistemaCase As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVsistem As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVtipEnergentaCase As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVenergent As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVfaktorKonverzije As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVetaW As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVsysW As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVQw As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVnacinProracunaCase As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVNacinProracuna As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVnamenaProstoraCase As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVnamenaProstora As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVprimarnaEnergija As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVSpecificnaEmisijaCO2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTVEmisijaCO2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTV2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTV3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSTV4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GroupBoxOsvetljenjeOsobine As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelOsvetljenjeInstSnaga As System.Windows.Forms.Label
+    Friend WithEvents LabelOsvetljenje As System.Windows.Forms.Label
+    Friend WithEvents LabelOsvetljenjeNamena As System.Windows.Forms.Label
+    Friend WithEvents LabelOsvetljenjeCasovaN As System.Windows.Forms.Label
+    Friend WithEvents LabelOsvetljenjeCasovaD As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,72 @@
+Partial Class FormSistemi
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelOsvetljenjeFaktorDnevnogSvetla As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxOsvetljenjeAutoSlide As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelGrejanjeSelectedRow As System.Windows.Forms.Label
+    Friend WithEvents ColumnNum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnProc As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnQhNd As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnEnergent As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnEnergentID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnFaktorKonverzije As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnEta As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnQhSys As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnQh As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnQhPrim As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSpecificnaEmisijaCO2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnEmisijaCO2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnCodeEta As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnEtaK As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnEtaC As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnEtaR As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GroupBoxGrejanjeDozator As System.Windows.Forms.GroupBox
+
+    Friend WithEvents FotonaponskiColNum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColZona As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColA As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColCaseTipCelije As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColTipCelije As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColCaseNacinUgradnje As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColNacinUgradnje As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColCaseOrijentacija As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColOrijentacija As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColCaseNagib As System.Windows.Forms.DataGridViewTextBoxColumn
+
+    Friend WithEvents FotonaponskiColNagib As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColE1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColE2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColE3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColE4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColE5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColE6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColE7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColE8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColE9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColE10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColE11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FotonaponskiColE12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnFotonaponskiNd As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnFotonaponskiEta As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnFotonaponskiSys As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnFotonaponskiFin As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnFotonaponskiFc As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnFotonaponskiPrim As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnFotonaponskiSpecCO2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnFotonaponskiCO2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents LabelNacinProracunaGrejanje As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxNacinProracunaZapremina As System.Windows.Forms.ComboBox
+    Friend WithEvents PropertyGridSTV As System.Windows.Forms.PropertyGrid
+    Friend WithEvents LabelClickOnTableOsvetljenje As System.Windows.Forms.Label
+    Friend WithEvents LabelClickOnTableSTV As System.Windows.Forms.Label
+    Friend WithEvents LabelClickOnTableVentilacija As System.Windows.Forms.Label
+    Friend WithEvents LabelClickOnTableFotonaponski As System.Windows.Forms.Label
+    Friend WithEvents PropertyGridVentilacija As System.Windows.Forms.PropertyGrid
+    Friend WithEvents PanelControls As System.Windows.Forms.Panel
+    Friend WithEvents ButtonNormal As System.Windows.Forms.Button
+    Friend WithEvents LabelHead As System.Windows.Forms.Label
+    Friend WithEvents ButtonMax As System.Windows.Forms.Button
+    Friend WithEvents PanelGrejanje1 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonMaxWidth As System.Windows.Forms.Button
+    Friend WithEvents ButtonNormalWidth As System.Windows.Forms.Button
+End Class

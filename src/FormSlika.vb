@@ -1,0 +1,17 @@
+Partial Public Class FormSlika
+    Private Sub FormSlika_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.MdiParent = MDIParent1
+    End Sub
+    Sub SubSlikaLoad(ByVal s As String)
+        Dim sName As String
+        sName = s
+        On Error GoTo L0
+        ' Any failure, such as a missing or unreadable file, jumps to L0.
+        PictureBox1.Image = Image.FromFile(sName)
+        Me.Text = sName
+        Exit Sub
+L0:
+        PictureBox1.Image = Nothing
+        Me.Text = "Ne postoji fajl   " & sName
+    End Sub
+End Class

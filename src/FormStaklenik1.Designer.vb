@@ -1,0 +1,57 @@
+Partial Class FormStaklenik1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxIpm As System.Windows.Forms.TextBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents TextBoxGe As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxGw As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxAw As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxAlfaSp As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxAp As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxUp As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxRse As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxFiSd As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxOrientation As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Friend WithEvents ColMesec As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColDanaGrejanja As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColTe As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColTeHDD As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColHDD As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColSolHhdd As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColSolEhdd As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColSolShdd As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColSolWhdd As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColSolNhdd As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RTBstaklenik As System.Windows.Forms.RichTextBox
+    Friend WithEvents ComboBoxMesec As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxFs As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxFce As System.Windows.Forms.TextBox
+    Friend WithEvents LabelFcs As System.Windows.Forms.Label
+    Friend WithEvents TextBoxFfe As System.Windows.Forms.TextBox
+    Friend WithEvents LabelFfe As System.Windows.Forms.Label
+    Friend WithEvents LabelFaktor1 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxF1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxFcw As System.Windows.Forms.TextBox
+    Friend WithEvents LabelFcw As System.Windows.Forms.Label
+    Friend WithEvents TextBoxFfw As System.Windows.Forms.TextBox
+    Friend WithEvents LabelFfw As System.Windows.Forms.Label
+    Friend WithEvents TextBoxF2 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelF2 As System.Windows.Forms.Label
+    Friend WithEvents LabelGe As System.Windows.Forms.Label
+    Friend WithEvents LabelGw As System.Windows.Forms.Label
+    Friend WithEvents LabelAw As System.Windows.Forms.Label
+    Friend WithEvents LabelAp As System.Windows.Forms.Label
+    Friend WithEvents LabelUp As System.Windows.Forms.Label
+    Friend WithEvents LabelRse As System.Windows.Forms.Label
+    Friend WithEvents LabelIpm As System.Windows.Forms.Label
+    Friend WithEvents LabelIm_H As System.Windows.Forms.Label
+    Friend WithEvents LabelIm_E As System.Windows.Forms.Label
+    Friend WithEvents LabelIm_W As System.Windows.Forms.Label
+    Friend WithEvents LabelIm_S As System.Windows.Forms.Label
+    Friend WithEvents LabelIm_N As System.Windows.Forms.Label
+    Friend WithEvents TextBoxFu As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxAlfaSi As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxFiSi As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,62 @@
+Partial Class FormTlo
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents LabelBprim As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxVrsteTla As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelLambdaTla As System.Windows.Forms.Label
+    Friend WithEvents LabelDt As System.Windows.Forms.Label
+    Friend WithEvents LabelUo As System.Windows.Forms.Label
+    Friend WithEvents LabelLs As System.Windows.Forms.Label
+    Friend WithEvents LabelVrstaTla As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxIvicnaIzolacijaCase As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelIvicnaIzolacijaCase As System.Windows.Forms.Label
+    Friend WithEvents LabelDeltaPsiIvicneIzolacije As System.Windows.Forms.Label
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents ButtonOK As System.Windows.Forms.Button
+    Friend WithEvents ComboBoxPodnaIzolacijaCase As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPodnaIzolacijaCase As System.Windows.Forms.Label
+    Friend WithEvents LabelBprim2 As System.Windows.Forms.Label
+    Friend WithEvents LabelLambdaTla2 As System.Windows.Forms.Label
+    Friend WithEvents LabelVrstaTla2 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxVrsteTla2 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelDt2 As System.Windows.Forms.Label
+    Friend WithEvents LabelDw As System.Windows.Forms.Label
+    Friend WithEvents LabelKomentarDt2 As System.Windows.Forms.Label
+    Friend WithEvents LabelUbw As System.Windows.Forms.Label
+    Friend WithEvents ButtonOK2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonText1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonText2 As System.Windows.Forms.Button
+    Friend WithEvents LabelU As System.Windows.Forms.Label
+    Friend WithEvents LabelFormulaUo As System.Windows.Forms.Label
+    Friend WithEvents LabelFormulaDt As System.Windows.Forms.Label
+    Friend WithEvents LabelFormulaBprim As System.Windows.Forms.Label
+    Friend WithEvents LabelFormulaDeltaPsi As System.Windows.Forms.Label
+    Friend WithEvents LabelFormulaU As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxIvicna As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBoxPodaciZaZidUpodrumu As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxRezultat2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxPodaciZaPodUpodrumu As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxRezultat As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxRacunicaZaPod As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBoxPTcode As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxZTcode As System.Windows.Forms.TextBox
+    Friend WithEvents LabelUbf As System.Windows.Forms.Label
+    Friend WithEvents LabelFormulaUbf As System.Windows.Forms.Label
+    Friend WithEvents StatusStripPodNaTlu As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusPodNaTlu As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents PropertyGridPodNaTlu As System.Windows.Forms.PropertyGrid
+    Friend WithEvents PanelPodNaTlu1 As System.Windows.Forms.Panel
+    Friend WithEvents PropertyGridPNT2 As System.Windows.Forms.PropertyGrid
+    Friend WithEvents PropertyGridZT As System.Windows.Forms.PropertyGrid
+    Friend WithEvents PanelZT As System.Windows.Forms.Panel
+    Friend WithEvents PropertyGridPodnaIzolacija As System.Windows.Forms.PropertyGrid
+    Friend WithEvents PropertyGridIvicnaIzolacija As System.Windows.Forms.PropertyGrid
+
+End Class

@@ -1,0 +1,7 @@
+''' <summary>
+''' Shared by every form; both strings stay Nothing until assigned.
+''' </summary>
+Module ModulePic
+    Public ENtipVeze As String
+    Public ENoznakaVeze As String
+End Module
