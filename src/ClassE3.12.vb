@@ -104,7 +104,7 @@ Public Class ClassEnergijaZaGrejanje
 CategoryAttribute("1.  Qh.l")>
     Public ReadOnly Property PropQhT() As String
         Get
-            QhT = FormE5.EnergijaTransmisije()
+            QhT = FormE5.EnergijaTransmisije
             Return Format(QhT, "0.000")
         End Get
 
@@ -116,9 +116,9 @@ CategoryAttribute("1.  Qh.l")>
             ' Any index other than 0 or 1 leaves QhV at its previous value.
             Select Case FormE5.ComboBoxNacinProracunaZapremina.SelectedIndex
                 Case 0
-                    QhV = FormE5.Qv()
+                    QhV = FormE5.Qv
                 Case 1
-                    QhV = FormE5.EnergijaVentilacijaZona()
+                    QhV = FormE5.EnergijaVentilacijaZona
             End Select
             Return Format(QhV, "0.000")
         End Get

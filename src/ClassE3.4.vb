@@ -7,7 +7,7 @@ Partial Public Class ClassE3
     '#####################################################################################################################
     'tab5
 
-    <CategoryAttribute("05. Surface area"), HorizontalnaAttribute()> _
+    <CategoryAttribute("05. Surface area"), Horizontalna()> _
     Public Overloads Property PropA_H() As Decimal
         Get
             ' Every accessor reads the indices from the shared MDIParent1.PodaciAll.PodaciE3
@@ -48,7 +48,7 @@ Partial Public Class ClassE3
     '#####################################################################################################################
     'tab6
 
-    <CategoryAttribute("06. Images"), IstokAttribute()> _
+    <CategoryAttribute("06. Images"), Istok()> _
     Public Overloads Property PropSlika_E() As String
         Get
             Dim i, j As Integer
@@ -71,7 +71,7 @@ Partial Public Class ClassE3
     ''' The numeric prefixes make the PropertyGrid, which sorts categories alphabetically, show them
     ''' in tab order.
     ''' </summary>
-    <CategoryAttribute("06. Images"), JugAttribute()> _
+    <CategoryAttribute("06. Images"), Jug()> _
     Public Overloads Property PropSlika_S() As String
         Get
             Dim i, j As Integer
@@ -88,7 +88,7 @@ Partial Public Class ClassE3
         End Set
     End Property
 
-    <CategoryAttribute("06. Images"), ZapadAttribute()> _
+    <CategoryAttribute("06. Images"), Zapad()> _
     Public Overloads Property PropSlika_W() As String
         Get
             Dim i, j As Integer
@@ -105,7 +105,7 @@ Partial Public Class ClassE3
         End Set
     End Property
 
-    <CategoryAttribute("06. Images"), SeverAttribute()> _
+    <CategoryAttribute("06. Images"), Sever()> _
     Public Overloads Property PropSlika_N() As String
         Get
             Dim i, j As Integer
@@ -126,7 +126,7 @@ Partial Public Class ClassE3
     '#####################################################################################################################
     'tab7
 
-    <CategoryAttribute("07. Constant shade"), IstokPovrsinaAttribute()> _
+    <CategoryAttribute("07. Constant shade"), IstokPovrsina()> _
     Public Overloads Property PropAshadow_E() As String
         Get
             Dim i, j As Integer
@@ -156,7 +156,7 @@ Partial Public Class ClassE3
         End Set
     End Property
 
-    <CategoryAttribute("07. Constant shade"), JugPovrsinaAttribute()> _
+    <CategoryAttribute("07. Constant shade"), JugPovrsina()> _
     Public Overloads Property PropAshadow_S() As String
         Get
             Dim i, j As Integer
@@ -177,7 +177,7 @@ Partial Public Class ClassE3
         End Set
     End Property
 
-    <CategoryAttribute("07. Constant shade"), ZapadPovrsinaAttribute()> _
+    <CategoryAttribute("07. Constant shade"), ZapadPovrsina()> _
     Public Overloads Property PropAshadow_W() As String
         Get
             Dim i, j As Integer
@@ -197,7 +197,7 @@ Partial Public Class ClassE3
             SubCalcEnergijaAll()
         End Set
     End Property
-    <CategoryAttribute("07. Constant shade"), SeverPovrsinaAttribute()> _
+    <CategoryAttribute("07. Constant shade"), SeverPovrsina()> _
     Public Overloads Property PropAshadow_N() As String
         Get
             Dim i, j As Integer
@@ -222,7 +222,7 @@ Partial Public Class ClassE3
     '#####################################################################################################################
     'tab8
 
-    <CategoryAttribute("08. Shade angles Fhor"), IstokAttribute()> _
+    <CategoryAttribute("08. Shade angles Fhor"), Istok()> _
      Public Overloads Property PropFhor_E() As ugaoFhor
         Get
             ' The matrix holds the enum's underlying number, and the getter converts it back to
@@ -246,7 +246,7 @@ Partial Public Class ClassE3
         End Set
     End Property
 
-    <CategoryAttribute("08. Shade angles Fhor"), JugAttribute()> _
+    <CategoryAttribute("08. Shade angles Fhor"), Jug()> _
     Public Overloads Property PropFhor_S() As ugaoFhor
         Get
             Dim i, j As Integer
@@ -266,7 +266,7 @@ Partial Public Class ClassE3
         End Set
     End Property
 
-    <CategoryAttribute("08. Shade angles Fhor"), ZapadAttribute()> _
+    <CategoryAttribute("08. Shade angles Fhor"), Zapad()> _
     Public Overloads Property PropFhor_W() As ugaoFhor
         Get
             Dim i, j As Integer
@@ -286,7 +286,7 @@ Partial Public Class ClassE3
         End Set
     End Property
 
-    <CategoryAttribute("08. Shade angles Fhor"), SeverAttribute()> _
+    <CategoryAttribute("08. Shade angles Fhor"), Sever()> _
     Public Overloads Property PropFhor_N() As ugaoFhor
         Get
             Dim i, j As Integer
@@ -308,7 +308,7 @@ Partial Public Class ClassE3
     '#####################################################################################################################
     'tab9
 
-    <CategoryAttribute("09. Shade angles Fov"), IstokAttribute()> _
+    <CategoryAttribute("09. Shade angles Fov"), Istok()> _
     Public Overloads Property PropFov_E() As ugaoFov
         Get
             Dim i, j As Integer
@@ -329,7 +329,7 @@ Partial Public Class ClassE3
         End Set
     End Property
 
-    <CategoryAttribute("09. Shade angles Fov"), JugAttribute()> _
+    <CategoryAttribute("09. Shade angles Fov"), Jug()> _
     Public Overloads Property PropFov_S() As ugaoFov
         Get
             Dim i, j As Integer
@@ -349,7 +349,7 @@ Partial Public Class ClassE3
         End Set
     End Property
 
-    <CategoryAttribute("09. Shade angles Fov"), ZapadAttribute()> _
+    <CategoryAttribute("09. Shade angles Fov"), Zapad()> _
     Public Overloads Property PropFov_W() As ugaoFov
         Get
             Dim i, j As Integer
@@ -369,7 +369,7 @@ Partial Public Class ClassE3
         End Set
     End Property
 
-    <CategoryAttribute("09. Shade angles Fov"), SeverAttribute()> _
+    <CategoryAttribute("09. Shade angles Fov"), Sever()> _
     Public Overloads Property PropFov_N() As ugaoFov
         Get
             Dim i, j As Integer
@@ -391,7 +391,7 @@ Partial Public Class ClassE3
     '#####################################################################################################################
     'tab10
 
-    <CategoryAttribute("10. Shade angles Ffin"), IstokAttribute()> _
+    <CategoryAttribute("10. Shade angles Ffin"), Istok()> _
     Public Overloads Property PropFfin_E() As ugaoFfin
         Get
             Dim i, j As Integer
@@ -413,7 +413,7 @@ Partial Public Class ClassE3
         End Set
     End Property
 
-    <CategoryAttribute("10. Shade angles Ffin"), JugAttribute()> _
+    <CategoryAttribute("10. Shade angles Ffin"), Jug()> _
     Public Overloads Property PropFfin_S() As ugaoFfin
         Get
             Dim i, j As Integer

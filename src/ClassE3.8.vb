@@ -1,5 +1,155 @@
 Partial Public Class ClassE3
     ''' <summary>
+    ''' Rebuilds the table of the elements that form the thermal envelope (FormE5.DataGridView2: one
+    ''' row per element with an ID that belongs to the envelope, in type and row order) and the
+    ''' per-type sums SumaAUFmatrix (Σ A·U·Fx) and SumaAUplusFmatrix (Σ A·(U + ΔUtb)·Fx), which
+    ''' SubTransmisija and the FormE2 charts read. tip names the type whose element changed; every
+    ''' type is summed again, because Ht and the row numbers depend on all of them.
+    ''' U is Uc where the element uses Uc. ΔUtb follows NacinObracunaLinijskihGubitaka as
+    ''' SubTransmisija does: 0 none (0.05 under PropisiSelected 2), 1 0.10, 2 the chosen percentage
+    ''' of U, 3 Uc(ψ) - U from Rezerva6DecimalMatrix; for 1 (outside PropisiSelected 2) and 2 the
+    ''' types left out by FormE5.OmotacZaHtb get none.
+    ''' </summary>
+    Public Sub SubAUF2(ByVal tip As Integer)
+        On Error GoTo L0
+        Dim grid As DataGridView = FormE5.DataGridView2
+        Dim J As Integer = FormIntro.Jezik
+        Dim t, n, r, c As Integer
+        Dim A, U, Fx, Umax, AUF, dU, AUFplus, SumaAUFsve, SumaNetransparentne, SumaTransparentne As Decimal
+        Dim UkljucenUHtb As Boolean
+        Dim Procenat As Decimal = CDec(KorekcijaLinijskihGubitaka / 100)
+
+        ' The printouts hold at most 251 rows, so the table keeps its 200 rows (199 elements and
+        ' an empty row that ends it); the sums still take every element.
+        grid.Rows.Clear()
+        grid.RowCount = 200
+        For t = 1 To 25
+            SumaAUFmatrix(t) = 0
+            SumaAUplusFmatrix(t) = 0
+        Next
+        SumaAUFsve = 0
+        SumaNetransparentne = 0
+        SumaTransparentne = 0
+        r = 0
+
+        For t = 1 To 25
+            ' The same types FormE5.OmotacZaHtb leaves out of Htb in SubTransmisija.
+            Select Case FormE5.OmotacZaHtb
+                Case 0 : UkljucenUHtb = True
+                Case 1 : UkljucenUHtb = Not (t >= 10 And t <= 15)
+                Case 2 : UkljucenUHtb = Not ((t >= 10 And t <= 15) Or t = 21)
+                Case 3 : UkljucenUHtb = Not ((t >= 10 And t <= 15) Or (t >= 20 And t <= 22))
+                Case Else : UkljucenUHtb = False
+            End Select
+
+            For n = 1 To 50
+                If IDMatrix(t, n) <> "" And OmotacBooleanMatrix(t, n) Then
+                    A = AMatrix(t, n)
+                    Fx = FxMatrix(t, n)
+                    Umax = UmaxMatrix(t, n)
+                    If Rezerva4BooleanMatrix(t, n) And Rezerva4DecimalMatrix(t, n) > 0 Then
+                        U = Rezerva4DecimalMatrix(t, n)
+                    Else
+                        U = UMatrix(t, n)
+                    End If
+
+                    dU = 0
+                    Select Case NacinObracunaLinijskihGubitaka
+                        Case 0
+                            If FormIntro.PropisiSelected = 2 Then dU = 0.05D
+                        Case 1
+                            If FormIntro.PropisiSelected = 2 Or UkljucenUHtb Then dU = 0.1D
+                        Case 2
+                            If UkljucenUHtb Then dU = U * Procenat
+                        Case 3
+                            If Rezerva6DecimalMatrix(t, n) > U Then dU = Rezerva6DecimalMatrix(t, n) - U
+                    End Select
+
+                    ' Example: 20 m² with U 0.40 and Fx 1 gives 8 W/K, and with ΔUtb 0.10, 10 W/K.
+                    AUF = A * U * Fx
+                    AUFplus = A * (U + dU) * Fx
+                    SumaAUFmatrix(t) = SumaAUFmatrix(t) + AUF
+                    SumaAUplusFmatrix(t) = SumaAUplusFmatrix(t) + AUFplus
+                    SumaAUFsve = SumaAUFsve + AUF
+                    If (t >= 10 And t <= 15) Or t = 23 Then
+                        SumaTransparentne = SumaTransparentne + AUFplus
+                    Else
+                        SumaNetransparentne = SumaNetransparentne + AUFplus
+                    End If
+
+                    If r < grid.RowCount - 1 Then
+                        grid.Item("ColBr", r).Value = r + 1
+                        grid.Item("ColID", r).Value = IDMatrix(t, n)
+                        grid.Item("ColTip", r).Value = t
+                        grid.Item("ColNum", r).Value = n
+                        grid.Item("ColTipOpis", r).Value = ModuleFunkcije.TipSklopaMatrix(t, J)
+                        grid.Item("ColA", r).Value = A
+                        grid.Item("ColFx", r).Value = Fx
+                        grid.Item("ColUmax", r).Value = Umax
+                        grid.Item("ColU", r).Value = Math.Round(U, 3)
+                        grid.Item("ColAUF", r).Value = Math.Round(AUF, 3)
+                        grid.Item("ColAUFplus", r).Value = Math.Round(AUFplus, 3)
+                        grid.Item("ColUtb", r).Value = Math.Round(U + dU, 3)
+                        ' An equal U passes, as in SubProveraU.
+                        If U <= Umax Then
+                            grid.Item("ColZadovoljava", r).Value = FormE5.ZadovoljavaDa(J)
+                        Else
+                            grid.Item("ColZadovoljava", r).Value = FormE5.ZadovoljavaNe(J)
+                        End If
+                        grid.Item("ColAeast", r).Value = AMatrix_E(t, n)
+                        grid.Item("ColAsouth", r).Value = AMatrix_S(t, n)
+                        grid.Item("ColAwest", r).Value = AMatrix_W(t, n)
+                        grid.Item("ColAnorth", r).Value = AMatrix_N(t, n)
+                        ' A factor the element has no use for (0) stays empty and prints as "-".
+                        grid.Item("ColG", r).Value = IIf(FaktorGMatrix(t, n) = 0, "", FaktorGMatrix(t, n))
+                        grid.Item("ColFactorFrame", r).Value = IIf(FaktorFrameMatrix(t, n) = 0, "", FaktorFrameMatrix(t, n))
+                        grid.Item("ColFactorAlfa", r).Value = IIf(FaktorAlfaMatrix(t, n) = 0, "", FaktorAlfaMatrix(t, n))
+                        ' Condensation and summer stability status: 0 not checked, 1 satisfies, 2 does not.
+                        grid.Item("ColumnDifuzija", r).Value = CInt(Rezerva8DecimalMatrix(t, n))
+                        grid.Item("ColumnDifuzijaKomentar", r).Value = StatusProvereTekst(CInt(Rezerva8DecimalMatrix(t, n)), J)
+                        grid.Item("ColumnLetnjaStabilnost", r).Value = CInt(Rezerva9DecimalMatrix(t, n))
+                        grid.Item("ColumnLetnjaStabilnostKomentar", r).Value = StatusProvereTekst(CInt(Rezerva9DecimalMatrix(t, n)), J)
+                        r = r + 1
+                    End If
+                End If
+            Next
+        Next
+
+        ' The share of each element in Σ A·U·Fx, in percent.
+        For c = 0 To r - 1
+            If SumaAUFsve > 0 Then
+                grid.Item("ColProcenat", c).Value = Math.Round(100 * CDec(grid.Item("ColAUF", c).Value) / SumaAUFsve, 2)
+            Else
+                grid.Item("ColProcenat", c).Value = 0
+            End If
+        Next
+        ' Rows after the last element hold empty text, so every reader sees "" rather than Nothing.
+        For n = r To grid.RowCount - 1
+            For c = 0 To grid.ColumnCount - 1
+                grid.Item(c, n).Value = ""
+            Next
+        Next
+
+        FormE5.Hts = SumaAUFsve
+        FormE5.SumaAUFplusNetransparentnihPozicija = SumaNetransparentne
+        FormE5.SumaAUFplusTransparentnihPozicija = SumaTransparentne
+        Exit Sub
+L0:
+        MsgBox("ErrorSubAUF2  " & Err.Number)
+    End Sub
+
+    ''' <summary>
+    ''' Text for a check status of the element table: 1 satisfies, 2 does not, anything else none.
+    ''' </summary>
+    Private Function StatusProvereTekst(ByVal status As Integer, ByVal J As Integer) As String
+        Select Case status
+            Case 1 : Return FormE5.ZadovoljavaDa(J)
+            Case 2 : Return FormE5.ZadovoljavaNe(J)
+            Case Else : Return ""
+        End Select
+    End Function
+
+    ''' <summary>
     ''' Computes Ht, Htb and H from the grid on FormE5 and the stored E3 and L1 data. It then writes
     ''' Qt, energy per m² and Ht' back to FormE5, FormSistemi and the E3 data, and shows FormE5.
     ''' </summary>
@@ -56,14 +206,14 @@ Partial Public Class ClassE3
                     For i = 1 To 100
                         ' Reading stops at the first row with an empty colBr, so any rows after a
                         ' gap are never counted. At most 100 rows are read.
-                        Code = CStr(FormE5.DataGridView2.Item("colBr", i - 1).Value)
+                        Code = CStr(FormE5.DataGridView2.Item("ColBr", i - 1).Value)
                         If Code <> "" Then
                             tipID = Val(FormE5.DataGridView2.Item("ColTip", i - 1).Value)
                             Num1 = CInt(Val(FormE5.DataGridView2.Item("ColNum", i - 1).Value))
 
                             ' Thermal bridges here are 0.05 W/m²K times each row's area. Example:
                             ' rows totalling 400 m² give Htb = 20 W/K.
-                            Htb_NoviDeo = CDec(Htb_NoviDeo + 0.05 * Val(FormE5.DataGridView2.Item("colA", i - 1).Value))
+                            Htb_NoviDeo = CDec(Htb_NoviDeo + 0.05 * Val(FormE5.DataGridView2.Item("ColA", i - 1).Value))
                         Else
                             Exit For
                         End If
@@ -82,14 +232,14 @@ Partial Public Class ClassE3
                 If FormIntro.PropisiSelected = 2 Then
                     For i = 1 To 100
 
-                        Code = CStr(FormE5.DataGridView2.Item("colBr", i - 1).Value)
+                        Code = CStr(FormE5.DataGridView2.Item("ColBr", i - 1).Value)
                         If Code <> "" Then
                             tipID = Val(FormE5.DataGridView2.Item("ColTip", i - 1).Value)
                             Num1 = CInt(Val(FormE5.DataGridView2.Item("ColNum", i - 1).Value))
 
                             ' Same rule as method 0 but with 0.1. Example: 400 m² gives Htb = 40
                             ' W/K.
-                            Htb_NoviDeo = CDec(Htb_NoviDeo + 0.1 * Val(FormE5.DataGridView2.Item("colA", i - 1).Value))
+                            Htb_NoviDeo = CDec(Htb_NoviDeo + 0.1 * Val(FormE5.DataGridView2.Item("ColA", i - 1).Value))
                         Else
                             Exit For
                         End If
@@ -100,7 +250,7 @@ Partial Public Class ClassE3
 
                 Else
                     For i = 1 To 100
-                        Code = CStr(FormE5.DataGridView2.Item("colBr", i - 1).Value)
+                        Code = CStr(FormE5.DataGridView2.Item("ColBr", i - 1).Value)
                         If Code <> "" Then
                             tipID = Val(FormE5.DataGridView2.Item("ColTip", i - 1).Value)
                             Num1 = CInt(Val(FormE5.DataGridView2.Item("ColNum", i - 1).Value))
@@ -110,12 +260,12 @@ Partial Public Class ClassE3
                             ' other value adds nothing, so Htb stays 0.
                             Select Case FormE5.OmotacZaHtb
                                 Case 0
-                                    Htb_NoviDeo = CDec(Htb_NoviDeo + 0.1 * Val(FormE5.DataGridView2.Item("colA", i - 1).Value))
+                                    Htb_NoviDeo = CDec(Htb_NoviDeo + 0.1 * Val(FormE5.DataGridView2.Item("ColA", i - 1).Value))
                                 Case 1
                                     'iskljucuje  se stepenicno pros. odnosno susedna pros, i polupod. pros
                                     If tipID >= 10 And tipID <= 15 Then
                                     Else
-                                        Htb_NoviDeo = CDec(Htb_NoviDeo + 0.1 * Val(FormE5.DataGridView2.Item("colA", i - 1).Value))
+                                        Htb_NoviDeo = CDec(Htb_NoviDeo + 0.1 * Val(FormE5.DataGridView2.Item("ColA", i - 1).Value))
                                     End If
                                 Case 2
                                     'iskljucuje  se: 8. polupod. pros, stepenicno pros, susedna, superponirana, dodatni gub. (odrziva gradj.)
@@ -123,7 +273,7 @@ Partial Public Class ClassE3
                                     Else
                                         If tipID = 21 Then
                                         Else
-                                            Htb_NoviDeo = CDec(Htb_NoviDeo + 0.1 * Val(FormE5.DataGridView2.Item("colA", i - 1).Value))
+                                            Htb_NoviDeo = CDec(Htb_NoviDeo + 0.1 * Val(FormE5.DataGridView2.Item("ColA", i - 1).Value))
                                         End If
                                     End If
                                 Case 3
@@ -132,7 +282,7 @@ Partial Public Class ClassE3
                                     Else
                                         If tipID = 20 Or tipID = 21 Or tipID = 22 Then
                                         Else
-                                            Htb_NoviDeo = CDec(Htb_NoviDeo + 0.1 * Val(FormE5.DataGridView2.Item("colA", i - 1).Value))
+                                            Htb_NoviDeo = CDec(Htb_NoviDeo + 0.1 * Val(FormE5.DataGridView2.Item("ColA", i - 1).Value))
                                         End If
                                     End If
                             End Select
@@ -156,13 +306,13 @@ Partial Public Class ClassE3
                 ' KorekcijaLinijskihGubitaka is a percentage. Example: 10 becomes 0.1.
                 ProcetakOmotaca = CDec(MDIParent1.PodaciAll.PodaciE3.KorekcijaLinijskihGubitaka / 100)
                 For i = 1 To 100
-                    If FormE5.DataGridView2.Item("colBr", i - 1).Value <> "" Then
+                    If FormE5.DataGridView2.Item("ColBr", i - 1).Value <> "" Then
                         tipID = CInt(Val(FormE5.DataGridView2.Item("ColTip", i - 1).Value))
                         Num1 = CInt(Val(FormE5.DataGridView2.Item("ColNum", i - 1).Value))
 
-                        A = Val(FormE5.DataGridView2.Item("colA", i - 1).Value)
-                        U = Val(FormE5.DataGridView2.Item("colU", i - 1).Value)
-                        Fx = CDec(Val(FormE5.DataGridView2.Item("colFx", i - 1).Value))
+                        A = Val(FormE5.DataGridView2.Item("ColA", i - 1).Value)
+                        U = Val(FormE5.DataGridView2.Item("ColU", i - 1).Value)
+                        Fx = CDec(Val(FormE5.DataGridView2.Item("ColFx", i - 1).Value))
                         Select Case FormE5.OmotacZaHtb
                             Case 0
                                 ' Each row adds A * U * share * Fx. Example: 50 m² * 0.3 W/m²K *

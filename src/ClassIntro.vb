@@ -12,7 +12,7 @@ Public Class ClassIntro
             FormIntro.Jezik = Value
             FormIntro.PropertyGrid1.Refresh()
             FormIntro.SubJezik(FormIntro.Jezik)
-            MDIParent1.SubJezik()
+            FormIntro.SubJezikOtvorenihFormi()
             ' The language is saved as its enum number in slot (1, 12).
             MDIParent1.PodaciAll.PodaciE3.Rezerva1DecimalMatrix(1, 12) = FormIntro.Jezik
             FormIntro.LabelJezikSelected.Text = FormIntro.Jezik

@@ -42,7 +42,7 @@ Public Class ClassStaklenik1
     Public Ffw As Decimal
 
     '1.General properties
-    <CategoryAttribute("1. General"), OznakaAttribute()> _
+    <CategoryAttribute("1. General"), Oznaka()> _
 Property PropOznaka() As String
         Get
             PropOznaka = MDIParent1.PodaciNew.PodaciStaklenik1.Oznaka
@@ -60,7 +60,7 @@ Property PropOznaka() As String
     ''' The numeric prefixes on the categories set their order, because PropertyGrid sorts
     ''' categories alphabetically by name.
     ''' </summary>
-    <CategoryAttribute("1. General"), BrojKomadaAttribute()> _
+    <CategoryAttribute("1. General"), BrojKomada()> _
 Property PropBrојKomada() As Integer
         Get
             PropBrојKomada = MDIParent1.PodaciNew.PodaciStaklenik1.BrојKomada
@@ -76,7 +76,7 @@ Property PropBrојKomada() As Integer
         End Set
     End Property
 
-    <CategoryAttribute("1. General"), NacinProracunaAttribute()> _
+    <CategoryAttribute("1. General"), NacinProracuna()> _
     Property PropNacinProracuna() As NacinProracunaID
         Get
             PropNacinProracuna = MDIParent1.PodaciNew.PodaciStaklenik1.NacinProracuna
@@ -115,7 +115,7 @@ Property PropBrојKomada() As Integer
         complex
     End Enum
 
-    <CategoryAttribute("1. General"), OrijentacijaAttribute()> _
+    <CategoryAttribute("1. General"), Orijentacija()> _
     Property PropOrijentacija() As OrijentacijaID
         Get
             PropOrijentacija = MDIParent1.PodaciNew.PodaciStaklenik1.Orijentacija
@@ -147,7 +147,7 @@ Property PropBrојKomada() As Integer
         W = 270
     End Enum
 
-    <CategoryAttribute("1. General"), SlikaAttribute()> _
+    <CategoryAttribute("1. General"), Slika()> _
 Property PropSlika() As String
         Get
             PropSlika = MDIParent1.PodaciNew.PodaciStaklenik1.Slika
@@ -164,7 +164,7 @@ Property PropSlika() As String
     End Property
 
     '2. exterior parts properties
-    <CategoryAttribute("2. exterior parts"), HorizontalnaAttribute()> _
+    <CategoryAttribute("2. exterior parts"), Horizontalna()> _
 Property PropAi_H() As Decimal
         Get
             PropAi_H = MDIParent1.PodaciNew.PodaciStaklenik1.Ai_H
@@ -181,7 +181,7 @@ Property PropAi_H() As Decimal
         End Set
     End Property
 
-    <CategoryAttribute("2. exterior parts"), IstokAttribute()> _
+    <CategoryAttribute("2. exterior parts"), Istok()> _
 Property PropAi_E() As Decimal
         Get
             PropAi_E = MDIParent1.PodaciNew.PodaciStaklenik1.Ai_E
@@ -198,7 +198,7 @@ Property PropAi_E() As Decimal
         End Set
     End Property
 
-    <CategoryAttribute("2. exterior parts"), JugAttribute()> _
+    <CategoryAttribute("2. exterior parts"), Jug()> _
 Property PropAi_S() As Decimal
         Get
             PropAi_S = MDIParent1.PodaciNew.PodaciStaklenik1.Ai_S
@@ -215,7 +215,7 @@ Property PropAi_S() As Decimal
         End Set
     End Property
 
-    <CategoryAttribute("2. exterior parts"), ZapadAttribute()> _
+    <CategoryAttribute("2. exterior parts"), Zapad()> _
 Property PropAi_W() As Decimal
         Get
             PropAi_W = MDIParent1.PodaciNew.PodaciStaklenik1.Ai_W
@@ -232,7 +232,7 @@ Property PropAi_W() As Decimal
         End Set
     End Property
 
-    <CategoryAttribute("2. exterior parts"), SeverAttribute()> _
+    <CategoryAttribute("2. exterior parts"), Sever()> _
 Property PropAi_N() As Decimal
         Get
             PropAi_N = MDIParent1.PodaciNew.PodaciStaklenik1.Ai_N
@@ -248,7 +248,7 @@ Property PropAi_N() As Decimal
         End Set
     End Property
 
-    <CategoryAttribute("2. exterior parts"), GeAttribute()> _
+    <CategoryAttribute("2. exterior parts"), Ge()> _
 Property PropGe() As Decimal
         Get
             PropGe = MDIParent1.PodaciNew.PodaciStaklenik1.Ge
@@ -286,7 +286,7 @@ Property PropGe() As Decimal
         End Set
     End Property
 
-    <CategoryAttribute("2. exterior parts"), AlfaSiAttribute()> _
+    <CategoryAttribute("2. exterior parts"), AlfaSi()> _
 Property PropAlfaSi() As Decimal
         Get
             PropAlfaSi = MDIParent1.PodaciNew.PodaciStaklenik1.AlfaSi
@@ -317,7 +317,7 @@ Property PropAlfaSi() As Decimal
     End Property
 
     '3. interior parts properties
-    <CategoryAttribute("3. interior parts"), GwAttribute()> _
+    <CategoryAttribute("3. interior parts"), Gw()> _
 Property PropGw() As Decimal
         Get
             PropGw = MDIParent1.PodaciNew.PodaciStaklenik1.Gw
@@ -348,7 +348,7 @@ Property PropGw() As Decimal
         End Set
     End Property
 
-    <CategoryAttribute("3. interior parts"), AwAttribute()> _
+    <CategoryAttribute("3. interior parts"), Aw()> _
 Property PropAw() As Decimal
         Get
             PropAw = MDIParent1.PodaciNew.PodaciStaklenik1.Aw
@@ -370,7 +370,7 @@ Property PropAw() As Decimal
         End Set
     End Property
 
-    <CategoryAttribute("3. interior parts"), ApAttribute()> _
+    <CategoryAttribute("3. interior parts"), Ap()> _
 Property PropAp() As Decimal
         Get
             PropAp = MDIParent1.PodaciNew.PodaciStaklenik1.Ap
@@ -391,7 +391,7 @@ Property PropAp() As Decimal
         End Set
     End Property
 
-    <CategoryAttribute("3. interior parts"), UpAttribute()> _
+    <CategoryAttribute("3. interior parts"), Up()> _
 Property PropUp() As Decimal
         Get
             PropUp = MDIParent1.PodaciNew.PodaciStaklenik1.Up
@@ -420,7 +420,7 @@ Property PropUp() As Decimal
         End Set
     End Property
 
-    <CategoryAttribute("3. interior parts"), RseAttribute()> _
+    <CategoryAttribute("3. interior parts"), Rse()> _
 Property PropRse() As Decimal
         Get
             PropRse = MDIParent1.PodaciNew.PodaciStaklenik1.Rse
@@ -449,7 +449,7 @@ Property PropRse() As Decimal
         End Set
     End Property
 
-    <CategoryAttribute("3. interior parts"), AlfaSpAttribute()> _
+    <CategoryAttribute("3. interior parts"), AlfaSp()> _
 Property PropAlfaSp() As Decimal
         Get
             PropAlfaSp = MDIParent1.PodaciNew.PodaciStaklenik1.AlfaSp
@@ -479,7 +479,7 @@ Property PropAlfaSp() As Decimal
         End Set
     End Property
 
-    <CategoryAttribute("4. complex calculation data"), FuAttribute()> _
+    <CategoryAttribute("4. complex calculation data"), Fu()> _
    Property PropFu() As Decimal
         Get
             PropFu = MDIParent1.PodaciNew.PodaciStaklenik1.Fu
@@ -511,14 +511,14 @@ Property PropAlfaSp() As Decimal
         End Set
     End Property
 
-    <CategoryAttribute("4. complex calculation data"), FsAttribute()> _
+    <CategoryAttribute("4. complex calculation data"), Fs()> _
     ReadOnly Property PropFs() As String
         Get
             PropFs = MDIParent1.PodaciNew.PodaciStaklenik1.Fs
         End Get
     End Property
 
-    <CategoryAttribute("4. complex calculation data"), FceAttribute()> _
+    <CategoryAttribute("4. complex calculation data"), Fce()> _
 Property PropFce() As Decimal
         Get
             PropFce = MDIParent1.PodaciNew.PodaciStaklenik1.Fce
@@ -552,7 +552,7 @@ Property PropFce() As Decimal
         End Set
     End Property
 
-    <CategoryAttribute("4. complex calculation data"), FfeAttribute()> _
+    <CategoryAttribute("4. complex calculation data"), Ffe()> _
 Property PropFfe() As Decimal
         Get
             PropFfe = MDIParent1.PodaciNew.PodaciStaklenik1.Ffe
@@ -581,7 +581,7 @@ Property PropFfe() As Decimal
         End Set
     End Property
 
-    <CategoryAttribute("4. complex calculation data"), FcwAttribute()> _
+    <CategoryAttribute("4. complex calculation data"), Fcw()> _
 Property PropFcw() As Decimal
         Get
             PropFcw = MDIParent1.PodaciNew.PodaciStaklenik1.Fcw
@@ -613,7 +613,7 @@ Property PropFcw() As Decimal
         End Set
     End Property
 
-    <CategoryAttribute("4. complex calculation data"), FfwAttribute()> _
+    <CategoryAttribute("4. complex calculation data"), Ffw()> _
     Property PropFfw() As Decimal
         Get
             PropFfw = MDIParent1.PodaciNew.PodaciStaklenik1.Ffw

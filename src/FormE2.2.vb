@@ -131,6 +131,13 @@ Partial Public Class FormE2
         Me.Width = 450
         Me.WindowState = FormWindowState.Normal
     End Sub
+    ''' <summary>
+    ''' Places the window for layout i of MDIParent1 (as FormL1.SubPosition does); every layout
+    ''' puts it in the lower half of the left column, below FormL1, which is what SubSize does.
+    ''' </summary>
+    Public Sub SubPosition(ByVal i As Integer)
+        SubSize()
+    End Sub
 
     Public Sub SubNewButtonCreate()
         Dim btn As Button
@@ -176,7 +183,7 @@ errLbl:
 
     Public Sub SubNewButton2Create()
         Dim btn As Button
-        For t = 1 To 25
+        For t As Integer = 1 To 25
             btn = New Button
             btn.CreateControl()
             btn.Width = 180

@@ -73,7 +73,7 @@ Partial Public Class FormE2
         Izraz = "Qw.fin  (" & ModuleJezik.FinalnaEnergijaZaSTV(Jezik) & ")"
         ToolTip1.SetToolTip(ButtonSistemiQw, Izraz)
         Izraz = "Qw.prim  (" & ModuleJezik.PrimarnaEnergijaZaSTV(Jezik) & ")"
-        ToolTip1.SetToolTip(ButtonSistemiQw, Izraz)
+        ToolTip1.SetToolTip(ButtonSistemiQwPrim, Izraz)
         Izraz = "Wl.fin  (" & ModuleJezik.FinalnaEnergijaZaOsvetljenje(Jezik) & ")"
         ToolTip1.SetToolTip(ButtonSistemiOsvetljenje, Izraz)
         Izraz = "Wl.prim  (" & ModuleJezik.PrimarnaEnergijaZaOsvetljenje(Jezik) & ")"
@@ -217,7 +217,7 @@ Partial Public Class FormE2
         PoljeObjekat(9) = BtQh9
         PoljeObjekat(10) = BtQh10
         PoljeObjekat(11) = BtQh11
-        PoljeObjekat(12) = BtQh2
+        PoljeObjekat(12) = BtQh12
 
         For i = 1 To 12
 
@@ -325,6 +325,155 @@ L0:
         SubClearSelectedDD()
         FormE5.DataGridDD.Rows(FormE5.DDredPotrebnaEnergija).Selected = True
         FormE5.TabControl1.SelectedTab = FormE5.TabPageHD
+    End Sub
+
+    ''' <summary>
+    ''' Like ButtonQh, for the row of the total heat gains Qgn.
+    ''' </summary>
+    Private Sub ButtonQgn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonQgn.Click
+        SubClearSelectedDD()
+        FormE5.DataGridDD.Rows(FormE5.DDredDobiciUkupni).Selected = True
+        FormE5.TabControl1.SelectedTab = FormE5.TabPageHD
+    End Sub
+
+    ''' <summary>
+    ''' Opens FormSistemi on the given tab, placed to the right of this window as the systems tab
+    ''' of this window does (TabControl1_Click).
+    ''' </summary>
+    Sub SubPrikaziSistemi(ByVal tab As TabPage)
+        Dim nl As Integer
+        If FormNavigatorNew.Visible = True Then nl = FormNavigatorNew.Width
+        FormSistemi.Show()
+        FormSistemi.WindowState = FormWindowState.Normal
+        MDIParent1.SistemiToolStripMenuItem.Checked = True
+        FormSistemi.Top = 0
+        FormSistemi.Left = Me.Left + Me.Width
+        FormSistemi.Height = MDIParent1.Height - MDIParent1.dY
+        FormSistemi.Width = MDIParent1.Width - Me.Width - nl - 25
+        FormSistemi.TabControl1.SelectedTab = tab
+        FormSistemi.BringToFront()
+    End Sub
+
+    ' Each bar of the systems chart opens the FormSistemi tab its energy comes from.
+    Private Sub ButtonSistemiQh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSistemiQh.Click, ButtonSistemiQhPrim.Click
+        SubPrikaziSistemi(FormSistemi.TabPageGrejanje)
+    End Sub
+
+    Private Sub ButtonSistemiQc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSistemiQc.Click
+        SubPrikaziSistemi(FormSistemi.TabPageHladjenje)
+    End Sub
+
+    Private Sub ButtonSistemiQve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSistemiQve.Click, ButtonSistemiQvePrim.Click
+        SubPrikaziSistemi(FormSistemi.TabPageVetrenje)
+    End Sub
+
+    Private Sub ButtonSistemiQw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSistemiQw.Click, ButtonSistemiQwPrim.Click
+        SubPrikaziSistemi(FormSistemi.TabPageToplaVoda)
+    End Sub
+
+    Private Sub ButtonSistemiOsvetljenje_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSistemiOsvetljenje.Click, ButtonSistemiOsvetljenjePrim.Click
+        SubPrikaziSistemi(FormSistemi.TabPageOsvetljenje)
+    End Sub
+
+    Private Sub ButtonSistemiPomocnaEnergija_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSistemiPomocnaEnergija.Click
+        SubPrikaziSistemi(FormSistemi.TabPagePomocna)
+    End Sub
+
+    ' Q.rvd is the energy the photovoltaic system gives back.
+    Private Sub ButtonSistemiPovratnaEnergija_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSistemiPovratnaEnergija.Click
+        SubPrikaziSistemi(FormSistemi.TabPageFotonaponski)
+    End Sub
+
+    Private Sub PictureBoxSistemi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxSistemi.Click
+        SubPrikaziSistemi(FormSistemi.TabPageBilans)
+    End Sub
+
+    Private Sub PictureBoxSistemi_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxSistemi.Paint
+        SubDrawSistemi(sender, e)
+    End Sub
+
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+        PictureBox1.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' The A/V method: 0 A(auto)/V(envelope), 1 A(auto)/V(heated), 2 A(manual)/V(envelope). The
+    ''' same index picks the area of Ht' (Rezerva1DecimalMatrix(1, 10), kept with the project).
+    ''' </summary>
+    Private Sub ComboBoxFaktorOblika_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxFaktorOblika.SelectedIndexChanged
+        If ComboBoxFaktorOblika.SelectedIndex < 0 Then Exit Sub
+        FormE5.FaktorOblikaNacinObracuna = ComboBoxFaktorOblika.SelectedIndex
+        MDIParent1.PodaciAll.PodaciE3.Rezerva1DecimalMatrix(1, 10) = ComboBoxFaktorOblika.SelectedIndex
+        FormE5.SubFaktorOblika(MDIParent1.PodaciAll.PodaciL1.NamenaZgrade)
+        MDIParent1.PodaciAll.PodaciE3.SubTransmisija()
+        PropertyGridGeometrija.Refresh()
+    End Sub
+
+    Private Sub LabelFaktorOblika_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelFaktorOblika.Click
+        FormText.Show()
+        FormText.RichTextBox1.Text = FormE5.TextFaktorOblika
+    End Sub
+
+    ' Window buttons, as on FormE5: full width or the width of the left column, full height or
+    ' the lower half.
+    Private Sub ButtonMax_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMax.Click
+        Dim nl As Integer
+        If FormNavigatorNew.Visible = True Then nl = FormNavigatorNew.Width
+        Me.Width = MDIParent1.Width - MDIParent1.dX - nl
+        Me.Left = nl
+        Me.BringToFront()
+    End Sub
+
+    Private Sub ButtonNormal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNormal.Click
+        Dim nl As Integer
+        If FormNavigatorNew.Visible = True Then nl = FormNavigatorNew.Width
+        Me.Width = 450
+        Me.Left = nl
+    End Sub
+
+    Private Sub ButtonMaxHeight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMaxHeight.Click
+        Me.Top = 0
+        Me.Height = MDIParent1.Height - MDIParent1.dY
+        Me.BringToFront()
+    End Sub
+
+    Private Sub ButtonNormalHeight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNormalHeight.Click
+        Me.Top = (MDIParent1.Height - MDIParent1.dY) / 2
+        Me.Height = (MDIParent1.Height - MDIParent1.dY) / 2
+    End Sub
+
+    ''' <summary>
+    ''' Help for the tab in view: the envelope structure and the transmission charts have pages.
+    ''' </summary>
+    Private Sub ButtonHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHelp.Click
+        Select Case TabControl1.SelectedIndex
+            Case 1
+                ButtonHelp1_Click(sender, e)
+            Case 2
+                ButtonHelp2_Click(sender, e)
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' ButtonInfo covers the energy chart when PropisiSelected is 4, where that chart is not part
+    ''' of the program.
+    ''' </summary>
+    Private Sub ButtonInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonInfo.Click
+        MsgBox(ModuleJezik.NijeDostupnoUovojVerzijiPrograma(FormIntro.Jezik))
+    End Sub
+
+    ''' <summary>
+    ''' The charts are drawn to the size of their boxes, so a new size draws them again; the info
+    ''' cover keeps the window's width.
+    ''' </summary>
+    Private Sub FormE2_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+        ' Also raised while the designer code sizes the window, before there is anything to draw.
+        If LoadFormE2 OrElse Not Me.IsHandleCreated Then Exit Sub
+        If ButtonInfo.Visible Then ButtonInfo.Width = Me.Width - 18
+        PictureBox1.Refresh()
+        PictureBox2.Refresh()
+        PictureBox3.Refresh()
+        PictureBoxSistemi.Refresh()
     End Sub
 
     ''' <summary>

@@ -272,6 +272,45 @@ Partial Public Class FormE2
     End Sub
 
 
+    ' The other bar buttons of the monthly chart go the same way as BtQsol1 and BtQlj1.
+    Private Sub BtQtv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+        BtQtv1.Click, BtQtv2.Click, BtQtv3.Click, BtQtv4.Click, BtQtv5.Click, BtQtv6.Click,
+        BtQtv7.Click, BtQtv8.Click, BtQtv9.Click, BtQtv10.Click, BtQtv11.Click, BtQtv12.Click
+        Call SubBtClick(sender.name, e)
+    End Sub
+
+    Private Sub BtQel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+        BtQel1.Click, BtQel2.Click, BtQel3.Click, BtQel4.Click, BtQel5.Click, BtQel6.Click,
+        BtQel7.Click, BtQel8.Click, BtQel9.Click, BtQel10.Click, BtQel11.Click, BtQel12.Click
+        Call SubBtClick(sender.name, e)
+    End Sub
+
+    Private Sub BtQh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+        BtQh1.Click, BtQh2.Click, BtQh3.Click, BtQh4.Click, BtQh5.Click, BtQh6.Click,
+        BtQh7.Click, BtQh8.Click, BtQh9.Click, BtQh10.Click, BtQh11.Click, BtQh12.Click
+        Call SubBtClick(sender.name, e)
+    End Sub
+
+    Private Sub BtQlj9to12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+        BtQlj9.Click, BtQlj10.Click, BtQlj11.Click, BtQlj12.Click
+        Call SubBtClick(sender.name, e)
+    End Sub
+
+    ''' <summary>
+    ''' A month button (BtMesec1 to BtMesec12, text I to XII) selects that month's column of
+    ''' FormE5.DataGridDD, month n being column n, and shows the grid's tab.
+    ''' </summary>
+    Private Sub BtMesec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+        BtMesec1.Click, BtMesec2.Click, BtMesec3.Click, BtMesec4.Click, BtMesec5.Click, BtMesec6.Click,
+        BtMesec7.Click, BtMesec8.Click, BtMesec9.Click, BtMesec10.Click, BtMesec11.Click, BtMesec12.Click
+        Dim mesec As Integer = CInt(Mid(sender.name, Len("BtMesec") + 1))
+        Call SubClearSelectedDD()
+        For r As Integer = 0 To FormE5.DataGridDD.RowCount - 1
+            FormE5.DataGridDD(mesec, r).Selected = True
+        Next
+        FormE5.TabControl1.SelectedTab = FormE5.TabPageHD
+    End Sub
+
 #End Region
 #End Region
 

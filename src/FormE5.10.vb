@@ -15,6 +15,114 @@ Partial Public Class FormE5
     Public DD_DobiciOdLjudi As Decimal
     Public DD_PrisutnostTokomDana As Decimal
 
+    ' Energies (kWh) of the balance, read by the property grids, charts and printouts.
+    Public EnergijaTransmisije As Decimal
+    Public EnergijaOdSolarnihDobitaka As Decimal
+    Public EnergijaOdLjudskihDobitaka As Decimal
+    Public EnergijaOdElektricnihUredjaja As Decimal
+    Public QhV As Decimal
+    Public QhL As Decimal
+    Public QhFin As Decimal
+    Public QhPrimarna As Decimal
+    Public CO2h As Decimal
+    Public Qw1 As Decimal
+    Public QwPrim1 As Decimal
+    Public QwTbl As Decimal
+    Public QwTblPrim As Decimal
+    Public QwFin As Decimal
+    Public QwPrimarna As Decimal
+    Public CO2w As Decimal
+    Public EnergyNd As Decimal
+    Public EnergySys As Decimal
+    Public EnergyFin As Decimal
+    Public EnergyPrimar As Decimal
+    Public EnergyCO2 As Decimal
+    ' Hot water: η.w follows the loss percentage (0 % gives 1), and the factors of its energy source.
+    Public EtaW As Decimal = New Decimal(1)
+    Public GubiciSistemaZaSTVprocenata As Decimal
+    Public GubiciSistemaSTVAutoTransferBoolean As Boolean = False
+    Public FcW As Decimal
+    Public Fco2w As Decimal
+    Public SelCO2STV As Decimal
+    ' Internal gains: the values used (user input or building-type default) and the user inputs.
+    Public PrisutnostReferentno As Decimal
+    Public DobiciOdLjudiReferentno As Decimal
+    Public DobiciOdElEnegrijePoJediniciPovrsineReferentno As Decimal
+    Public OdavanjeToploteLjudiZaZadatuPovrsinu As Decimal
+    Public InputDobiciOdavanjeToploteLjudiPoJediniciPovrsine As Decimal
+    Public InputDobiciGodisnjaPotrosnjaElEnegrijePoJediniciPovrsine As Decimal
+    Public InputToplotaPotrebnaZaPripremuSTVpoJediniciPovrsine As Decimal
+    ' Geometry and ventilation zones.
+    Public ZapreminaGrejanogProstoraMultyZone As Decimal
+    Public SumaZapreminaZona As Decimal
+    Public VentCode As String = ""
+    Public VentSelRow As Integer
+    Public VentSelCol As Integer
+    ' Selected rows (1-based) of DataGridViewLV and of the element table DataGridView2.
+    Public SelLV As Integer
+    Public SelectedSklopTip As Integer
+    Public SelectedSklopNum As Integer
+
+    ''' <summary>
+    ''' The names of the balance that stand for a value already kept under another name read and
+    ''' write that value, so each is set where the code computes it and read where the code reads it.
+    ''' </summary>
+    Public Property QhNd() As Decimal
+        Get
+            Return EnergijaPotrebnaZaGrejanje
+        End Get
+        Set(ByVal value As Decimal)
+            EnergijaPotrebnaZaGrejanje = value
+        End Set
+    End Property
+    Public Property QhSys() As Decimal
+        Get
+            Return GubiciSistemaZaGrejanje
+        End Get
+        Set(ByVal value As Decimal)
+            GubiciSistemaZaGrejanje = value
+        End Set
+    End Property
+    Public Property EtaH() As Decimal
+        Get
+            Return EtaGrejanja
+        End Get
+        Set(ByVal value As Decimal)
+            EtaGrejanja = value
+        End Set
+    End Property
+    Public Property QwNd() As Decimal
+        Get
+            Return GodisnjaPotrebnaToplotaZaPripremuSTV
+        End Get
+        Set(ByVal value As Decimal)
+            GodisnjaPotrebnaToplotaZaPripremuSTV = value
+        End Set
+    End Property
+    Public Property QwSys() As Decimal
+        Get
+            Return GubiciSistemaZaSTV
+        End Get
+        Set(ByVal value As Decimal)
+            GubiciSistemaZaSTV = value
+        End Set
+    End Property
+    ''' <summary>The heated volume of the single zone is the one the geometry grid keeps.</summary>
+    Public ReadOnly Property ZapreminaGrejanogProstoraSingleZone() As Decimal
+        Get
+            Return MDIParent1.PodaciAll.PodaciE3.ZapreminaGrejanogProstora
+        End Get
+    End Property
+    ''' <summary>The manually entered envelope area is kept in Rezerva1DecimalMatrix(1, 9).</summary>
+    Public Property PovrsinaOmotacaManualInput() As Decimal
+        Get
+            Return MDIParent1.PodaciAll.PodaciE3.Rezerva1DecimalMatrix(1, 9)
+        End Get
+        Set(ByVal value As Decimal)
+            MDIParent1.PodaciAll.PodaciE3.Rezerva1DecimalMatrix(1, 9) = value
+        End Set
+    End Property
+
     Private Sub TextBoxDD_Ti_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxDD_Ti.TextChanged
         ' The parsed value comes back in FormNumeric.NumberFromString, so it is read right after
         ' the call. Every edit recomputes the whole table.

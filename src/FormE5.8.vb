@@ -360,6 +360,51 @@ ErrorSubCevnaMreza:
 
 #Region "Tool Tip"
 
+    ''' <summary>
+    ''' Writes the window in the language chosen in FormIntro: the combo lists (each keeps its
+    ''' selected index), the tab captions and the tooltips. Any error shows one message and skips
+    ''' the steps after it.
+    ''' </summary>
+    Public Sub SubJezik()
+        On Error GoTo L0
+        Dim J As Integer = FormIntro.Jezik
+
+        SubWriteEnergent()
+        SubWriteEnergentSTV()
+        SubWriteKotloviGorivo()
+        SubWriteKotloviNaCvrstoGorivo()
+        SubWriteKotloviNaTecnoGorivo()
+        SubWriteKotloviNaGasovitoGorivo()
+        SubWriteCevnaMreza()
+        SubWriteNacinRegulacije()
+        SubWriteLin()
+        SubWriteLinMK()
+        SubWriteHtb()
+        SubWritePotrosnja()
+        SubWriteZaptivenostProzora()
+
+        Me.Text = ModuleJezik.ToplotniGubiciIdobici(J)
+        TabPageTransmisioniGubici.Text = ModuleJezik.Transmisioni(J)
+        TabPageVentilacioniGubici.Text = ModuleJezik.Ventilacioni(J)
+        TabPageSuncevoZracenje.Text = ModuleJezik.SolarniDobici(J)
+        TabPageDobiciOdLjudiIopreme.Text = ModuleJezik.InterniDobici(J)
+        TabPageSTV.Text = ModuleJezik.SanitarnaToplaVoda(J)
+        TabPageGubiciSistemaZaGrejanje.Text = ModuleJezik.Grejanje(J)
+        TabPageEnergent.Text = ModuleJezik.Energent(J)
+        TabPageEnergetskiRazred.Text = ModuleJezik.EnergetskiRazred(J)
+        TabPagePrimarnaEnergija.Text = ModuleJezik.PrimarnaEnergija(J)
+        TabPagePrimarnaEnergijaGrejanje.Text = ModuleJezik.Grejanje(J)
+        TabPagePrimarnaEnergijaSTV.Text = ModuleJezik.STV(J)
+        TabPagePrimarnaEnergijaSuma.Text = ModuleJezik.Suma(J)
+        TabPageTabelaTransmisionihGubitaka.Text = ModuleJezik.Tabela(J)
+        TabPageSolarniTabela.Text = ModuleJezik.Tabela(J)
+
+        SubJezikToolTip()
+        Exit Sub
+L0:
+        MsgBox("ErrorSubJezik  ", MsgBoxStyle.Critical)
+    End Sub
+
     Public Sub SubJezikToolTip()
         Dim J As Integer
         ' Index 3 is used when English tooltips are forced, otherwise the current language index.

@@ -33,6 +33,25 @@ Partial Public Class FormE5
 
 
     ''' <summary>
+    ''' Refills the heating energy source list like SubWriteEnergentSTV, with the same 7 sources and
+    ''' "-" last, because SubSelectEnergent takes SelectedIndex + 1 as the source code 1 to 7.
+    ''' </summary>
+    Sub SubWriteEnergent()
+        Dim ComboBox1 As Object = ComboBoxEnergent
+        Dim Index1 As Integer = ComboBox1.SelectedIndex
+        ComboBox1.Items.Clear()
+        ComboBox1.Items.Add(UljeZaLozenje(FormIntro.Jezik))
+        ComboBox1.Items.Add(Gas(FormIntro.Jezik))
+        ComboBox1.Items.Add(Ugalj(FormIntro.Jezik))
+        ComboBox1.Items.Add(DrvenaBiomasa(FormIntro.Jezik))
+        ComboBox1.Items.Add(ElektricnaEnergija(FormIntro.Jezik))
+        ComboBox1.Items.Add(DaljinskoGrejanjeNaFosilnaGoriva(FormIntro.Jezik))
+        ComboBox1.Items.Add(DaljinskoGrejanjeKogeneracijom(FormIntro.Jezik))
+        ComboBox1.Items.Add("-")
+        ComboBox1.SelectedIndex = Index1
+    End Sub
+
+    ''' <summary>
     ''' The boiler lists below follow the same pattern: save the index, refill, restore. "-" is
     ''' index 0, so the real choices start at 1.
     ''' </summary>

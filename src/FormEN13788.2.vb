@@ -24,6 +24,10 @@ Partial Public Class FormEN13788
 
         SubDays()
 
+        ' Shows the OnlyForHD default; set here rather than in InitializeComponent, so building the
+        ' form runs no calculation.
+        CheckBoxOnlyForHD.Checked = OnlyForHD
+
         For i = 1 To 12
             ComboBoxMesec.Items.Add(i)
         Next

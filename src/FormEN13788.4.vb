@@ -623,7 +623,7 @@ Partial Public Class FormEN13788
     Private Sub PictureBoxDif_Click(sender As System.Object, e As System.EventArgs) Handles PictureBoxDif.Click
     End Sub
     Private Sub PictureBoxDif_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxDif.Paint
-        SubDraw(sender, e, True, 3, False, False, 100, False, 0, 140, True, FormS1.OrijentacijaDif, False, 1, Mesec)
+        ModuleS1.SubDraw(sender, e, True, 3, False, False, 100, False, 0, 140, True, FormS1.OrijentacijaDif, False, 1, Mesec)
     End Sub
     Private Sub PictureBoxDif1_Click(sender As System.Object, e As System.EventArgs) Handles PictureBoxDif1.Click
         ' Selecting index n - 1 raises SelectedIndexChanged, which recalculates month n, provided
@@ -633,7 +633,7 @@ Partial Public Class FormEN13788
     Private Sub PictureBoxDif1_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxDif1.Paint
         ' This thumbnail always draws month 1, while PictureBoxDif draws the currently selected
         ' Mesec.
-        SubDraw(sender, e, True, 3, False, False, 100, False, 0, 50, True, FormS1.OrijentacijaDif, False, 1, 1)
+        ModuleS1.SubDraw(sender, e, True, 3, False, False, 100, False, 0, 50, True, FormS1.OrijentacijaDif, False, 1, 1)
     End Sub
 
     Private Sub PictureBoxDif2_Click(sender As System.Object, e As System.EventArgs) Handles PictureBoxDif2.Click
@@ -641,14 +641,14 @@ Partial Public Class FormEN13788
     End Sub
 
     Private Sub PictureBoxDif2_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxDif2.Paint
-        SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 2)
+        ModuleS1.SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 2)
     End Sub
 
     Private Sub PictureBoxDif3_Click(sender As System.Object, e As System.EventArgs) Handles PictureBoxDif3.Click
         ComboBoxMesec.SelectedIndex = 2
     End Sub
     Private Sub PictureBoxDif3_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxDif3.Paint
-        SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 3)
+        ModuleS1.SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 3)
     End Sub
 
     Private Sub PictureBoxDif4_Click(sender As System.Object, e As System.EventArgs) Handles PictureBoxDif4.Click

@@ -4,7 +4,7 @@ Partial Public Class FormEN13788
     Private Sub PictureBoxDif4_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxDif4.Paint
         ' sender is Object, so sender.width is late-bound and needs Option Strict Off. A box 300
         ' pixels wide gives 120 here.
-        SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 4)
+        ModuleS1.SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 4)
 
     End Sub
 
@@ -17,7 +17,7 @@ Partial Public Class FormEN13788
     End Sub
 
     Private Sub PictureBoxDif5_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxDif5.Paint
-        SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 5)
+        ModuleS1.SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 5)
 
     End Sub
 
@@ -26,7 +26,7 @@ Partial Public Class FormEN13788
     End Sub
 
     Private Sub PictureBoxDif6_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxDif6.Paint
-        SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 6)
+        ModuleS1.SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 6)
 
     End Sub
 
@@ -35,7 +35,7 @@ Partial Public Class FormEN13788
     End Sub
 
     Private Sub PictureBoxDif7_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxDif7.Paint
-        SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 7)
+        ModuleS1.SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 7)
 
     End Sub
 
@@ -44,7 +44,7 @@ Partial Public Class FormEN13788
     End Sub
 
     Private Sub PictureBoxDif8_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxDif8.Paint
-        SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 8)
+        ModuleS1.SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 8)
 
     End Sub
 
@@ -53,7 +53,7 @@ Partial Public Class FormEN13788
     End Sub
 
     Private Sub PictureBoxDif9_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxDif9.Paint
-        SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 9)
+        ModuleS1.SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 9)
 
     End Sub
 
@@ -62,7 +62,7 @@ Partial Public Class FormEN13788
     End Sub
 
     Private Sub PictureBoxDif10_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxDif10.Paint
-        SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 10)
+        ModuleS1.SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 10)
 
     End Sub
 
@@ -71,7 +71,7 @@ Partial Public Class FormEN13788
     End Sub
 
     Private Sub PictureBoxDif11_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxDif11.Paint
-        SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 11)
+        ModuleS1.SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 11)
 
     End Sub
 
@@ -81,7 +81,7 @@ Partial Public Class FormEN13788
     End Sub
 
     Private Sub PictureBoxDif12_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxDif12.Paint
-        SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 12)
+        ModuleS1.SubDraw(sender, e, True, 3, False, False, 100, False, 0, sender.width * 0.4, True, FormS1.OrijentacijaDif, False, 1, 12)
 
     End Sub
 
@@ -393,9 +393,9 @@ Partial Public Class FormEN13788
 
     ''' <summary>
     ''' Fills table B3 with the same twelve outdoor temperature and humidity values as B1, then sets
-    ''' the two floor text boxes. Assigning a Double to Text converts it with the current culture,
-    ''' so the thickness shows as "0,4" where the decimal separator is a comma. Whatever reads that
-    ''' box back has to parse it with the same culture.
+    ''' the moisture production rate G and the room volume V. Assigning a Double to Text converts it
+    ''' with the current culture, so G shows as "0,4" where the decimal separator is a comma, while
+    ''' the TextChanged handlers read the box back with Val, which takes only a period.
     ''' </summary>
     Public Sub SubImportB3Data()
         Dim red As Integer
@@ -435,9 +435,9 @@ Partial Public Class FormEN13788
             DataGridB3.Item("ColB3FiE", red).Value = B3MesecFiE(red)
         Next
 
-        'Thickness of the floor
+        'Moisture production rate G [kg/h]
         TextBoxB3G.Text = 0.4
-        'Area (perimeter length in the model)
+        'Room volume V [m³]
         TextBoxB3V.Text = 250
     End Sub
 

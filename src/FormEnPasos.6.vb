@@ -300,6 +300,8 @@ Partial Public Class FormEnPasos
     ''' from that run ends up in this message box.
     ''' </summary>
     Private Sub ButtonPrint_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonPrint.Click
+        ' The figures taken from the project are refreshed, so the pages show the current ones.
+        SubPodaciIzProjekta()
         Try
             PrintPreviewDialog1.Document = PrintDocument1
             PrintPreviewDialog1.ShowDialog()

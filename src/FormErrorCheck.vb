@@ -60,24 +60,24 @@ Public Class FormErrorCheck
         Tstr1 = "2. " & Geometrija(FormIntro.Jezik)
         Podnaslov = ""
         ' A value of 1 or less counts as missing, which covers zero and never-entered values.
-        If MDIParent1.PodaciAll.PodaciE3.AgrejanoKorisno <= 1 Then Podnaslov = Podnaslov & "   - " & KorisnaGrejanaPovrsinaPoda(FormIntro.Jezik) & "  Af <=1 " & Chr(13)
-        If MDIParent1.PodaciAll.PodaciE3.ZapreminaGrejanogProstora <= 1 Then Podnaslov = Podnaslov & "   - " & ZapreminaGrejanogProstora(FormIntro.Jezik) & "  V.netto <=1 " & Chr(13)
-        If MDIParent1.PodaciAll.PodaciE3.Rezerva1DecimalMatrix(1, 1) <= 1 Then Podnaslov = Podnaslov & "   - " & ZapreminaOmotaca(FormIntro.Jezik) & "  V.bruto <=1 " & Chr(13)
+        If MDIParent1.PodaciAll.PodaciE3.AgrejanoKorisno <= 1 Then Podnaslov = Podnaslov & "   - " & ModuleJezik.KorisnaGrejanaPovrsinaPoda(FormIntro.Jezik) & "  Af <=1 " & Chr(13)
+        If MDIParent1.PodaciAll.PodaciE3.ZapreminaGrejanogProstora <= 1 Then Podnaslov = Podnaslov & "   - " & ModuleJezik.ZapreminaGrejanogProstora(FormIntro.Jezik) & "  V.netto <=1 " & Chr(13)
+        If MDIParent1.PodaciAll.PodaciE3.Rezerva1DecimalMatrix(1, 1) <= 1 Then Podnaslov = Podnaslov & "   - " & ModuleJezik.ZapreminaOmotaca(FormIntro.Jezik) & "  V.bruto <=1 " & Chr(13)
         '
         If MDIParent1.PodaciAll.PodaciE3.AgrejanoKorisno >= MDIParent1.PodaciAll.PodaciE3.ZapreminaGrejanogProstora Then
-            Podnaslov = Podnaslov & "   - " & KorisnaGrejanaPovrsinaPoda(FormIntro.Jezik) & "  >=  " & ZapreminaGrejanogProstora(FormIntro.Jezik) & " ( Af >= V.netto )" & Chr(13)
+            Podnaslov = Podnaslov & "   - " & ModuleJezik.KorisnaGrejanaPovrsinaPoda(FormIntro.Jezik) & "  >=  " & ModuleJezik.ZapreminaGrejanogProstora(FormIntro.Jezik) & " ( Af >= V.netto )" & Chr(13)
         End If
         '
         If MDIParent1.PodaciAll.PodaciE3.AgrejanoKorisno >= MDIParent1.PodaciAll.PodaciE3.Rezerva1DecimalMatrix(1, 1) Then
-            Podnaslov = Podnaslov & "   - " & KorisnaGrejanaPovrsinaPoda(FormIntro.Jezik) & "  >=  " & ZapreminaOmotaca(FormIntro.Jezik) & " ( Af >= V.bruto )" & Chr(13)
+            Podnaslov = Podnaslov & "   - " & ModuleJezik.KorisnaGrejanaPovrsinaPoda(FormIntro.Jezik) & "  >=  " & ModuleJezik.ZapreminaOmotaca(FormIntro.Jezik) & " ( Af >= V.bruto )" & Chr(13)
         End If
         ' Net heated volume must be smaller than gross volume, so equal values are also reported.
         If MDIParent1.PodaciAll.PodaciE3.ZapreminaGrejanogProstora >= MDIParent1.PodaciAll.PodaciE3.Rezerva1DecimalMatrix(1, 1) Then
-            Podnaslov = Podnaslov & "   - " & ZapreminaGrejanogProstora(FormIntro.Jezik) & "  >=  " & ZapreminaOmotaca(FormIntro.Jezik) & " ( V.netto >= V.bruto )" & Chr(13)
+            Podnaslov = Podnaslov & "   - " & ModuleJezik.ZapreminaGrejanogProstora(FormIntro.Jezik) & "  >=  " & ModuleJezik.ZapreminaOmotaca(FormIntro.Jezik) & " ( V.netto >= V.bruto )" & Chr(13)
         End If
         '
         If MDIParent1.PodaciAll.PodaciE3.PovrsinaOmotaca <= 0 Then
-            Podnaslov = Podnaslov & "   - " & PovrsinaOmotacaAutoInput(FormIntro.Jezik) & "  <=  0 " & Chr(13)
+            Podnaslov = Podnaslov & "   - " & ModuleJezik.PovrsinaOmotacaAutoInput(FormIntro.Jezik) & "  <=  0 " & Chr(13)
         End If
         '
         If Podnaslov <> "" Then
@@ -140,13 +140,13 @@ Public Class FormErrorCheck
                     Case 0
                     Case 1
                     Case 2
-                        Competenice = Competenice & "   ; " & Difuzija(FormIntro.Jezik) & " " & NeZadovoljavaVelikaSlova(FormIntro.Jezik) : L = L + 1
+                        Competenice = Competenice & "   ; " & ModuleJezik.Difuzija(FormIntro.Jezik) & " " & NeZadovoljavaVelikaSlova(FormIntro.Jezik) : L = L + 1
                 End Select
                 Select Case NLetnje
                     Case 0
                     Case 1
                     Case 2
-                        Competenice = Competenice & "   ; " & LetnjaStabilnost(FormIntro.Jezik) & " " & NeZadovoljavaVelikaSlova(FormIntro.Jezik) : L = L + 1
+                        Competenice = Competenice & "   ; " & ModuleJezik.LetnjaStabilnost(FormIntro.Jezik) & " " & NeZadovoljavaVelikaSlova(FormIntro.Jezik) : L = L + 1
                 End Select
                 If L > 0 Then
                     Competenice = Competenice & Chr(13)

@@ -44,25 +44,25 @@ Partial Public Class FormInputCG
         ' RowCount or higher throws.
         X.RowCount = 9
 
-        X.item(n, 0).value = LozUlje(MDIParent1.FormIntro.Jezik)
+        X.item(n, 0).value = LozUlje(FormIntro.Jezik)
 
-        X.item(n, 1).value = Mazut(MDIParent1.FormIntro.Jezik)
+        X.item(n, 1).value = Mazut(FormIntro.Jezik)
 
-        X.item(n, 2).value = TNG(MDIParent1.FormIntro.Jezik)
+        X.item(n, 2).value = TNG(FormIntro.Jezik)
 
-        X.item(n, 3).value = Ugalj(MDIParent1.FormIntro.Jezik)
+        X.item(n, 3).value = Ugalj(FormIntro.Jezik)
 
-        X.item(n, 4).value = Drvo(MDIParent1.FormIntro.Jezik)
+        X.item(n, 4).value = Drvo(FormIntro.Jezik)
 
-        X.item(n, 5).value = ToplotnaPumpa(MDIParent1.FormIntro.Jezik)
+        X.item(n, 5).value = ToplotnaPumpa(FormIntro.Jezik)
 
         ' The label is built from two lookups joined as "A (B)". Rows 7 and 8 use the same pattern
         ' with a different second part.
-        X.item(n, 6).value = ElektricnaEnergija(MDIParent1.FormIntro.Jezik) & " (" & DirektnaUpotreba(MDIParent1.FormIntro.Jezik) & ")"
+        X.item(n, 6).value = ElektricnaEnergija(FormIntro.Jezik) & " (" & DirektnaUpotreba(FormIntro.Jezik) & ")"
 
-        X.item(n, 7).value = DaljinskoGrijanje(MDIParent1.FormIntro.Jezik) & " (" & Kogeneracija(MDIParent1.FormIntro.Jezik) & ")"
+        X.item(n, 7).value = DaljinskoGrijanje(FormIntro.Jezik) & " (" & Kogeneracija(FormIntro.Jezik) & ")"
 
-        X.item(n, 8).value = DaljinskoGrijanje(MDIParent1.FormIntro.Jezik) & " (" & Toplana(MDIParent1.FormIntro.Jezik) & ")"
+        X.item(n, 8).value = DaljinskoGrijanje(FormIntro.Jezik) & " (" & Toplana(FormIntro.Jezik) & ")"
 
         X = DataGridViewOIEcg
 
@@ -70,15 +70,15 @@ Partial Public Class FormInputCG
 
         n = "ColumnOIEnaziv"
 
-        X.item(n, 0).value = SolarnaTermalna(MDIParent1.FormIntro.Jezik)
+        X.item(n, 0).value = SolarnaTermalna(FormIntro.Jezik)
 
-        X.item(n, 1).value = Biomasa(MDIParent1.FormIntro.Jezik)
+        X.item(n, 1).value = Biomasa(FormIntro.Jezik)
 
-        X.item(n, 2).value = Geotermalna(MDIParent1.FormIntro.Jezik)
+        X.item(n, 2).value = Geotermalna(FormIntro.Jezik)
 
-        X.item(n, 3).value = Vjetar(MDIParent1.FormIntro.Jezik)
+        X.item(n, 3).value = Vjetar(FormIntro.Jezik)
 
-        X.item(n, 4).value = Fotonaponski(MDIParent1.FormIntro.Jezik) & " " & Sistemi(MDIParent1.FormIntro.Jezik)
+        X.item(n, 4).value = Fotonaponski(FormIntro.Jezik) & " " & Sistemi(FormIntro.Jezik)
 
         X = DataGridViewPasivnaCG
 
@@ -86,7 +86,7 @@ Partial Public Class FormInputCG
 
         n = "ColumnPasivnaNaziv"
 
-        X.item(n, 0).value = ZastitaOdSunca(MDIParent1.FormIntro.Jezik)
+        X.item(n, 0).value = ZastitaOdSunca(FormIntro.Jezik)
 
         X = DataGridViewGeneratorEnergijeCG
 
@@ -96,15 +96,15 @@ Partial Public Class FormInputCG
 
         ' Rows 1 and 3 both carry the Ventilacija label, so they are told apart only by their
         ' index.
-        X.item(n, 0).value = Grijanje(MDIParent1.FormIntro.Jezik)
+        X.item(n, 0).value = Grijanje(FormIntro.Jezik)
 
-        X.item(n, 1).value = Ventilacija(MDIParent1.FormIntro.Jezik)
+        X.item(n, 1).value = Ventilacija(FormIntro.Jezik)
 
-        X.item(n, 2).value = Hladjenje(MDIParent1.FormIntro.Jezik)
+        X.item(n, 2).value = Hladjenje(FormIntro.Jezik)
 
-        X.item(n, 3).value = Ventilacija(MDIParent1.FormIntro.Jezik)
+        X.item(n, 3).value = Ventilacija(FormIntro.Jezik)
 
-        X.item(n, 4).value = STV(MDIParent1.FormIntro.Jezik)
+        X.item(n, 4).value = STV(FormIntro.Jezik)
 
         X = DataGridViewRazvodRegulacijaCG
 
@@ -115,47 +115,47 @@ Partial Public Class FormInputCG
         ' Rows come in pairs. The even row names the system and is tagged Tip in the second
         ' column. The odd row after it has a blank name and is tagged Efikasnost. Adding a system
         ' means adding both rows and raising RowCount by 2.
-        X.item(n, 0).value = Grijanje(MDIParent1.FormIntro.Jezik)
+        X.item(n, 0).value = Grijanje(FormIntro.Jezik)
 
         X.item(n, 1).value = ""
 
-        X.item(n, 2).value = MasVentilacija(MDIParent1.FormIntro.Jezik)
+        X.item(n, 2).value = MasVentilacija(FormIntro.Jezik)
 
         X.item(n, 3).value = ""
 
-        X.item(n, 4).value = Hladjenje(MDIParent1.FormIntro.Jezik)
+        X.item(n, 4).value = Hladjenje(FormIntro.Jezik)
 
         X.item(n, 5).value = ""
 
-        X.item(n, 6).value = MasVentilacija(MDIParent1.FormIntro.Jezik)
+        X.item(n, 6).value = MasVentilacija(FormIntro.Jezik)
 
         X.item(n, 7).value = ""
 
-        X.item(n, 8).value = STV(MDIParent1.FormIntro.Jezik)
+        X.item(n, 8).value = STV(FormIntro.Jezik)
 
         X.item(n, 9).value = ""
 
         n = "ColumnRazvodRegulacijaTipEfikasnost"
 
-        X.item(n, 0).value = Tip(MDIParent1.FormIntro.Jezik)
+        X.item(n, 0).value = Tip(FormIntro.Jezik)
 
-        X.item(n, 1).value = Efikasnost(MDIParent1.FormIntro.Jezik)
+        X.item(n, 1).value = Efikasnost(FormIntro.Jezik)
 
-        X.item(n, 2).value = Tip(MDIParent1.FormIntro.Jezik)
+        X.item(n, 2).value = Tip(FormIntro.Jezik)
 
-        X.item(n, 3).value = Efikasnost(MDIParent1.FormIntro.Jezik)
+        X.item(n, 3).value = Efikasnost(FormIntro.Jezik)
 
-        X.item(n, 4).value = Tip(MDIParent1.FormIntro.Jezik)
+        X.item(n, 4).value = Tip(FormIntro.Jezik)
 
-        X.item(n, 5).value = Efikasnost(MDIParent1.FormIntro.Jezik)
+        X.item(n, 5).value = Efikasnost(FormIntro.Jezik)
 
-        X.item(n, 6).value = Tip(MDIParent1.FormIntro.Jezik)
+        X.item(n, 6).value = Tip(FormIntro.Jezik)
 
-        X.item(n, 7).value = Efikasnost(MDIParent1.FormIntro.Jezik)
+        X.item(n, 7).value = Efikasnost(FormIntro.Jezik)
 
-        X.item(n, 8).value = Tip(MDIParent1.FormIntro.Jezik)
+        X.item(n, 8).value = Tip(FormIntro.Jezik)
 
-        X.item(n, 9).value = Efikasnost(MDIParent1.FormIntro.Jezik)
+        X.item(n, 9).value = Efikasnost(FormIntro.Jezik)
 
         X = DataGridViewVentilacijaInfiltracijaCG
 
@@ -167,13 +167,13 @@ Partial Public Class FormInputCG
 
         n = "ColumnRezimRadaNaziv"
 
-        X.item(n, 0).value = Grijanje(MDIParent1.FormIntro.Jezik)
+        X.item(n, 0).value = Grijanje(FormIntro.Jezik)
 
-        X.item(n, 1).value = Ventilacija(MDIParent1.FormIntro.Jezik)
+        X.item(n, 1).value = Ventilacija(FormIntro.Jezik)
 
-        X.item(n, 2).value = Hladjenje(MDIParent1.FormIntro.Jezik)
+        X.item(n, 2).value = Hladjenje(FormIntro.Jezik)
 
-        X.item(n, 3).value = Ventilacija(MDIParent1.FormIntro.Jezik)
+        X.item(n, 3).value = Ventilacija(FormIntro.Jezik)
 
         X = DataGridViewSistemRasvjeteCG
 
@@ -181,9 +181,9 @@ Partial Public Class FormInputCG
 
         n = "ColumnSistemRasvjeteNaziv"
 
-        X.item(n, 0).value = Unutrasnja(MDIParent1.FormIntro.Jezik)
+        X.item(n, 0).value = Unutrasnja(FormIntro.Jezik)
 
-        X.item(n, 1).value = Spoljna(MDIParent1.FormIntro.Jezik)
+        X.item(n, 1).value = Spoljna(FormIntro.Jezik)
 
         X = DataGridViewOpremaUredjajiCG
 
@@ -191,9 +191,9 @@ Partial Public Class FormInputCG
 
         n = "ColumnOpremaUredjajiNaziv"
 
-        X.item(n, 0).value = OpremaUredjaji(MDIParent1.FormIntro.Jezik)
+        X.item(n, 0).value = OpremaUredjaji(FormIntro.Jezik)
 
-        X.item(n, 1).value = PumpeVentilatoriOstalo(MDIParent1.FormIntro.Jezik)
+        X.item(n, 1).value = PumpeVentilatoriOstalo(FormIntro.Jezik)
 
         X = DataGridViewGtotCG
 
@@ -432,23 +432,23 @@ Partial Public Class FormInputCG
 
         ' The text reads as the localized label, then "  fw = " and the raw FaktorZastakljenja
         ' value from FormE5. The comparison and the limit are appended below.
-        MyString = FaktorZastakljenja(MDIParent1.FormIntro.Jezik) & "  fw = " & MDIParent1.FormE5.FaktorZastakljenja
+        MyString = JezikNamespace.ModuleJezik.FaktorZastakljenja(FormIntro.Jezik) & "  fw = " & FormE5.FaktorZastakljenja
 
         ' CDbl converts with the current culture and throws if FaktorZastakljenja is not numeric.
         ' A value of exactly 0.4 takes the ≥ branch.
-        If CDbl(MDIParent1.FormE5.FaktorZastakljenja) < 0.4 Then
+        If CDbl(FormE5.FaktorZastakljenja) < 0.4 Then
 
             MyString = MyString & " < 0.4 "
 
             ' For example, fw = 0.35 in zone 1 gives "g.tot * fw < 0.20". Every zone other than 1
             ' gets the looser limits, e.g. fw = 0.5 in zone 2 gives "g.tot ≤ 0.6".
-            If MDIParent1.FormL1.CGzona = 1 Then GtotZahtjevCG = "g.tot * fw < 0.20" Else GtotZahtjevCG = "g.tot * fw < 0.25"
+            If FormL1.CGzona = 1 Then GtotZahtjevCG = "g.tot * fw < 0.20" Else GtotZahtjevCG = "g.tot * fw < 0.25"
 
         Else
 
             MyString = MyString & " ≥ 0.4 "
 
-            If MDIParent1.FormL1.CGzona = 1 Then GtotZahtjevCG = "g.tot ≤ 0.5" Else GtotZahtjevCG = "g.tot ≤ 0.6"
+            If FormL1.CGzona = 1 Then GtotZahtjevCG = "g.tot ≤ 0.5" Else GtotZahtjevCG = "g.tot ≤ 0.6"
 
         End If
 
@@ -456,7 +456,7 @@ Partial Public Class FormInputCG
 
         ' The requirement text gets the localized Zahtjev prefix only after the limit is chosen
         ' above. The label therefore shows prefix, colon, then the limit.
-        GtotZahtjevCG = Zahtjev(MDIParent1.FormIntro.Jezik) & ": " & GtotZahtjevCG
+        GtotZahtjevCG = Zahtjev(FormIntro.Jezik) & ": " & GtotZahtjevCG
 
         LabelGtotZahtjev.Text = GtotZahtjevCG
 
@@ -475,7 +475,7 @@ Partial Public Class FormInputCG
         SubCalculateGtot()
 
         ' The zone number is appended as-is after the localized label.
-        LabelKlimatskaZonaCG.Text = KlimatskaZona(MDIParent1.FormIntro.Jezik) & " " & MDIParent1.FormL1.CGzona
+        LabelKlimatskaZonaCG.Text = JezikNamespace.ModuleJezik.KlimatskaZona(FormIntro.Jezik) & " " & FormL1.CGzona
 
         ZahtjeviZaZastituOdSuncaCgOpis = MDIParent1.PodaciAll.PodaciE3.Rezerva1StringMatrix(13, 30)
 

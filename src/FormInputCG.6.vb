@@ -66,9 +66,17 @@ Partial Public Class FormInputCG
 
     Private Sub ButtonFc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFc.Click
         ' Uses the default form instance. BringToFront raises it when it was already open behind
-        ' other windows.
+        ' other windows. SourceForm tells its OK to write Fc back into this form's g.tot table.
+        FormNapraveZaZastituOdSunca.SourceForm = Me.Name
         FormNapraveZaZastituOdSunca.Show()
         FormNapraveZaZastituOdSunca.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' g┴ and Fw are explained by their tooltips; a click shows the same text.
+    ''' </summary>
+    Private Sub ButtonG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonG.Click, ButtonFw.Click
+        MsgBox(ToolTip1.GetToolTip(sender))
     End Sub
 
     Private Sub DataGridViewGtotCG_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewGtotCG.CellContentClick

@@ -49,6 +49,7 @@ Partial Class FormIntro
     Friend WithEvents LabelPro As System.Windows.Forms.Label
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents PictureBoxAMF As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxBRITEREX As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBoxObvivelGips As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBoxKI As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBoxSytemex As System.Windows.Forms.PictureBox

@@ -78,6 +78,7 @@ Partial Public Class FormIntro
 
         SubFooter(LicencaType)
 
+        OnLoadBoolean = False
     End Sub
 
     ''' <summary>

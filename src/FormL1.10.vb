@@ -8,14 +8,16 @@ Partial Public Class FormL1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Builds the exemption list for the regulation chosen in FormIntro.PropisiSelected and shows
-    ''' it in FormText. Any value other than 0, 1 or 2 leaves G empty, so FormText opens blank.
+    ''' Builds the exemption list for the regulation Propisi (by default the one chosen in
+    ''' FormIntro.PropisiSelected) and shows it in FormText. Any value other than 0, 1 or 2 leaves G
+    ''' empty, so FormText opens blank.
     ''' </summary>
-    Public Sub SubZgradeNaKojeSeNeOdnosiPravilnik()
+    Public Sub SubZgradeNaKojeSeNeOdnosiPravilnik(Optional ByVal Propisi As Integer = -1)
         Dim G As String = ""
         ' Each line is ended with a bare carriage return (Cr), not Cr+Lf.
         Dim R As String = ControlChars.Cr
-        Select Case FormIntro.PropisiSelected
+        If Propisi < 0 Then Propisi = FormIntro.PropisiSelected
+        Select Case Propisi
             Case Is = 0
                 G = "Odredbe pravilnika ne primenjuju se na:" & R
                 G = G & "-zgrade za koje se ne izdaje gradjevinska gozvola" & R

@@ -331,6 +331,9 @@ Partial Public Class FormL1
 
     Private Sub ComboBoxIzlozenostVetru_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxIzlozenostVetru.SelectedIndexChanged
 
+        ' Refilling the list (SubWriteIzlozenostVetru) clears the selection first; that keeps the
+        ' stored exposure.
+        If sender.SelectedIndex < 0 Then Exit Sub
 
         ' The stored exposure is the 1-based combo index.
         MDIParent1.PodaciAll.PodaciL1.SelectedIzlozenostVetru = sender.SelectedIndex + 1
@@ -370,6 +373,8 @@ Partial Public Class FormL1
     End Sub
 
     Private Sub ComboBoxTipZgrade_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxTipZgradeVetar.SelectedIndexChanged
+        ' Refilling the list (SubWriteTipZgrade) clears the selection first; that keeps the type.
+        If sender.SelectedIndex < 0 Then Exit Sub
         MDIParent1.PodaciAll.PodaciL1.SelectedTipZgrade = sender.SelectedIndex + 1
         sender.backcolor = boja0
 

@@ -393,7 +393,7 @@ Partial Public Class FormL1
             PropertyGrid1.Refresh()
 
             ' These three totals come from PodaciL1, not from FormSolMatrix.
-            BrojDanaGrejanja = MDIParent1.PodaciAll.PodaciL1.BrojDanaGrejanja
+            ModuleTemperature.BrojDanaGrejanja = MDIParent1.PodaciAll.PodaciL1.BrojDanaGrejanja
             ProsecnaSpoljnaTempGrejneSezone = MDIParent1.PodaciAll.PodaciL1.TprosecnaGrejnogPerioda
             BrojStepenDana = MDIParent1.PodaciAll.PodaciL1.BrojStepenDanaGrejanja
             For Mesec = 1 To 12
@@ -417,7 +417,7 @@ Partial Public Class FormL1
         End If
 
         FormGodisnjeTemperature.LabelMesto.Text = MDIParent1.PodaciAll.PodaciL1.Lokacija
-        FormGodisnjeTemperature.LabelBrojDanaGrejanja.Text = CStr(BrojDanaGrejanja)
+        FormGodisnjeTemperature.LabelBrojDanaGrejanja.Text = CStr(ModuleTemperature.BrojDanaGrejanja)
         FormGodisnjeTemperature.LabelProsecnaTemperaturaGrejnogPerioda.Text = CStr(ProsecnaSpoljnaTempGrejneSezone)
         FormGodisnjeTemperature.LabelBrojStepenDana.Text = CStr(BrojStepenDana)
         FormGodisnjeTemperature.TextBoxKrajGrejanja.Text = CStr(EndGrejanje)

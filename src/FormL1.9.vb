@@ -335,6 +335,9 @@ Partial Public Class FormL1
     Private Sub ComboBoxTipGradnje_SelectedIndexChanged_1(ByVal sender As Object _
          , ByVal e As System.EventArgs) Handles ComboBoxTipGradnje.SelectedIndexChanged
 
+        ' Refilling the list (SubWriteTipGradnje) clears the selection and then shows the stored
+        ' type again; neither changes TipGradnje. While the form loads nothing is recalculated.
+        If OnLoadBoolean Or sender.SelectedIndex < 0 Then Exit Sub
         ' sender is late-bound. The color reset clears any highlight on the combo once a
         ' construction type is chosen.
         TipGradnje = sender.SelectedIndex

@@ -163,6 +163,7 @@ Partial Public Class FormM1
         If FormIntro.PropisiSelected = 4 Then
             Dim X As Integer
             X = FormRumunijaSlojevi.SlojSelected
+            Korekcija = MatKorekcija
             If MatKorekcija <= 0 Then Korekcija = 1
             FormS1.DataGridView1.Item("ColumnKorekcija", X).Value = Korekcija
 
@@ -232,7 +233,7 @@ Partial Public Class FormM1
         End Select
 
     End Sub
-    Private Sub FormM1_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormM1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         MDIParent1.ToolStripStatusLabel1.Text = Me.Text
         ModuleM1.Jezik = FormIntro.Jezik
         ' Assumes TreeView1 to TreeView3 each have at least one root node; Nodes(0) throws on an
@@ -245,7 +246,7 @@ Partial Public Class FormM1
     Public Biblioteka As Integer
     Public SourceForm As String
 
-    Private Sub FormM1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormM1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         SubVisible(False)
@@ -363,10 +364,9 @@ Partial Public Class FormM1
 
     Private Sub ButtonExpand_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExpand.Click
         Dim x As Integer
-        ' The library entry maps to a tree by position only (entry 1 to TreeView1 and so on), so
-        ' the order in SubLicencaType decides which tree is expanded. Entries past the seventh do
-        ' nothing.
-        x = ComboBoxBiblioteka.SelectedIndex + 1
+        ' Biblioteka is the tree of the chosen library (TreeView1 to TreeView11), set from the
+        ' library name in ComboBoxBiblioteka_SelectedIndexChanged.
+        x = Biblioteka
         Select Case x
             Case 1
                 TreeView1.ExpandAll()
@@ -382,12 +382,20 @@ Partial Public Class FormM1
                 TreeView6.ExpandAll()
             Case 7
                 TreeView7.ExpandAll()
+            Case 8
+                TreeView8.ExpandAll()
+            Case 9
+                TreeView9.ExpandAll()
+            Case 10
+                TreeView10.ExpandAll()
+            Case 11
+                TreeView11.ExpandAll()
 
         End Select
     End Sub
     Private Sub ButtonColapse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonColapse.Click
         Dim x As Integer
-        x = ComboBoxBiblioteka.SelectedIndex + 1
+        x = Biblioteka
         Select Case x
             Case 1
                 TreeView1.CollapseAll()
@@ -403,6 +411,14 @@ Partial Public Class FormM1
                 TreeView6.CollapseAll()
             Case 7
                 TreeView7.CollapseAll()
+            Case 8
+                TreeView8.CollapseAll()
+            Case 9
+                TreeView9.CollapseAll()
+            Case 10
+                TreeView10.CollapseAll()
+            Case 11
+                TreeView11.CollapseAll()
 
         End Select
 

@@ -67,8 +67,8 @@ Public Class FormNapraveZaZastituOdSunca
     End Sub
 
     Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
-        ' SourceForm must be exactly "FormE5" or "FormFs"; any other value, including Nothing,
-        ' closes the dialog without sending Fc back.
+        ' SourceForm must be exactly "FormE5", "FormFs" or "FormInputCG"; any other value,
+        ' including Nothing, closes the dialog without sending Fc back.
         Select Case SourceForm
             Case "FormE5"
                 ' Fc becomes text using the current culture's decimal separator, so 0.75 may show
@@ -79,6 +79,14 @@ Public Class FormNapraveZaZastituOdSunca
                 FormE5.TextBoxFactorZastite.Text = Fc
             Case "FormFs"
                 FormFs.ComboBoxFactorZastite.Text = Fc
+            Case "FormInputCG"
+                ' Fc goes to the selected row of the g.tot table, which is then recomputed and
+                ' saved as that form's own cell edits are.
+                With FormInputCG.DataGridViewGtotCG
+                    If .CurrentRow IsNot Nothing Then .Item("ColumnFc", .CurrentRow.Index).Value = Fc
+                End With
+                FormInputCG.SubCalculateGtot()
+                FormInputCG.SubSaveGrid(FormInputCG.DataGridViewGtotCG, FormInputCG.TextBoxGtotCGcode, FormInputCG.GtotCGcode, 13, 25)
         End Select
 
         Me.Close()

@@ -12,7 +12,7 @@ Public Class FormPicSklop
 
     Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
         ' The height argument follows the box height: a 512-pixel box gives about 170.7.
-        SubDraw(sender, e, True, 4, True, True, sender.height / 3, False, 100, 100, False, OrijentacijaSklopa, True, 0, 1)
+        ModuleS1.SubDraw(sender, e, True, 4, True, True, sender.height / 3, False, 100, 100, False, OrijentacijaSklopa, True, 0, 1)
     End Sub
 
     Private Sub PictureBox1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.Resize

@@ -526,7 +526,7 @@ Partial Public Class FormPrint
         Else
             j2 = ""
         End If
-        j3 = j2 & " " & OznakaSklopa(FormIntro.Jezik)
+        j3 = j2 & " " & ModuleJezik.OznakaSklopa(FormIntro.Jezik)
         e.Graphics.DrawString(j3, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xpos, Ypos + CurrentYdistance * j, fmt)
 
         Xpos = 300

@@ -196,7 +196,7 @@ Partial Public Class FormPrint
 
         End If
 
-        text1 = line12 & " " & JezikNamespace.OznakaSklopa(FormIntro.Jezik)
+        text1 = line12 & " " & JezikNamespace.ModuleJezik.OznakaSklopa(FormIntro.Jezik)
         e.Graphics.DrawString(text1, _
                                New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), _
                                Brushes.Black, Xpos, Ypos + CurrentYdistance * i, StringFormat1)
@@ -218,10 +218,14 @@ Partial Public Class FormPrint
         text1 = JezikNamespace.SastavSklopa(FormIntro.Jezik)
 
 
-        ' Without a code the table and the SubDrawUcg block are skipped.
+        ' Without a code the caption, the table and the SubDrawUcg block are skipped.
         If MDIParent1.PodaciAll.PodaciE3.CodeMatrix(tip, num) = "" Then
             GoTo p310
         End If
+
+        e.Graphics.DrawString(text1, _
+                               New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), _
+                               Brushes.Black, Xpos, Ypos + CurrentYdistance * (i + 1), StringFormat1)
 
         ' The table is drawn 70 lower; Ypos is then restored so SubDrawUcg starts at the original
         ' height, 80 to the right.
@@ -529,10 +533,22 @@ cont1:
 
     End Sub
 
+    ''' <summary>
+    ''' Draws page strana of the thermal-bridge tables (10 bridges a page, as SubPrintLinijskeVeze
+    ''' lays them out: page 1 from bridge 1, page 2 from 11, ...) and asks for another page unless
+    ''' kraj is set.
+    ''' </summary>
     Public Sub SubPrepareForLinijskeVezePrint(ByVal sender As System.Object, _
               ByVal e As System.Drawing.Printing.PrintPageEventArgs, _
               ByVal strana As Integer, ByVal kraj As Boolean)
 
+        Call SubDrawTabelaLinijskeVeze(sender, e, 100, 50, FormLV.MereUsv, (strana - 1) * 10 + 1, 9)
+
+        SubDrawObvivelHeader(sender, e)
+
+        If PrintFooterBoolean Then SubDrawFooter2(sender, e)
+
+        e.HasMorePages = Not kraj
 
     End Sub
 

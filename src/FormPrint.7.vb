@@ -230,8 +230,24 @@ L0:
         Me.BringToFront()
     End Sub
 
+    ''' <summary>
+    ''' Lists the greenhouses ticked in DataGridViewStaklenici, by row of FormStaklenik1's grid, from
+    ''' index 0. BrojStaklenikaZaPrint ends up as their count.
+    ''' </summary>
     Sub SubKomoraBrojanjeSelektovanihStaklenika()
-
+        Dim rowCnt As Integer
+        Dim i As Integer = 0
+        For rowCnt = 0 To 99
+            StakleniciZaPrint(rowCnt) = 0
+        Next
+        For rowCnt = 0 To DataGridViewStaklenici.RowCount - 1
+            ' A cell left empty compares as not True, so that row is skipped.
+            If DataGridViewStaklenici.Item("StakleniciColumnPrint", rowCnt).Value = True Then
+                StakleniciZaPrint(i) = rowCnt
+                i += 1
+            End If
+        Next
+        BrojStaklenikaZaPrint = i
     End Sub
 
 
@@ -300,11 +316,14 @@ L0:
     Private Sub PrintDocument9_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument9.BeginPrint
         ' Page 1 is the first page drawn when this document starts.
         BooleanStrana(1) = True
+        GridNumPrePrinta = GridNum
 
     End Sub
 
     Private Sub PrintDocument9_EndPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument9.EndPrint
         KrajPrintSveSklopoveBoolean = False
+        ' The report walked the three grids; the user's grid choice comes back.
+        GridNum = GridNumPrePrinta
     End Sub
 
 

@@ -49,7 +49,7 @@ Partial Public Class FormPrint
     ''' them. The font is saved as the combo box text, so a typed name is kept even if it is not in
     ''' the list.
     ''' </summary>
-    Private Sub FormPrint_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FormPrint_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         MDIParent1.PrintFont = Me.ComboBoxFont.Text
         MDIParent1.PrintStyle = PrintStyle
         MDIParent1.PrintChapterNumberBoolean = PrintChapterNumberBoolean
@@ -58,14 +58,16 @@ Partial Public Class FormPrint
 
     End Sub
 
-    Private Sub FormPrint_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormPrint_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Top and Left of 0 put the window at the top-left corner of the parent's client area.
         MdiParent = MDIParent1
         Me.Top = 0
         Me.Left = 0
         ' Example: a GroupBox1 width of 400 gives FormSirina1 = 410.
         FormSirina1 = GroupBox1.Width + 10
-        ComboBoxFont.Text = MDIParent1.PrintFont
+        ' Until a font has been saved the designer's font stays; an empty name would give the CG
+        ' pages a font size of 0.
+        If MDIParent1.PrintFont <> "" Then ComboBoxFont.Text = MDIParent1.PrintFont
         ' The style list is rebuilt from the regulation set, so a saved index means a different
         ' style under different sets. For example, index 1 is "Komora style" in set 0 but "Chamber
         ' style" in set 3.

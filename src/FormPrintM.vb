@@ -136,7 +136,7 @@ Partial Public Class FormPrint
         Else
             StrOr03 = ""
         End If
-        TextPrint01 = StrOr03 & " " & OznakaSklopa(FormIntro.Jezik)
+        TextPrint01 = StrOr03 & " " & ModuleJezik.OznakaSklopa(FormIntro.Jezik)
         e.Graphics.DrawString(TextPrint01, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xpos, Ypos + CurrentYdistance * ySinch, NewFormat)
         Xpos = 300
         TextPrint01 = MDIParent1.PodaciAll.PodaciE3.IDMatrix(tip, num)
@@ -189,7 +189,7 @@ Partial Public Class FormPrint
             e.Graphics.DrawString(TextPrint01, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xpos, Ypos, NewFormat)
             Xpos = 300
             SirinaSlike = 450
-            SubDrawSklop(sender, e, tip, num, Xpos, Ypos, SirinaSlike, 2, True, False, 60, OrijentacijaSklopa)
+            ModulePrint.SubDrawSklop(sender, e, tip, num, Xpos, Ypos, SirinaSlike, 2, True, False, 60, OrijentacijaSklopa)
             SubDrawZnackeAntene(sender, e, tip, num, Xpos, Ypos - 100, 200, 1, 15, 3, 10)
 
         End If
@@ -224,10 +224,10 @@ Partial Public Class FormPrint
         e.Graphics.DrawString(TextPrint01, New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, Xpos, Ypos, NewFormat)
         Xpos = 100
         Ypos = 120
-        TextPrint01 = Orijentacija(FormIntro.Jezik)
+        TextPrint01 = ModuleJezik.Orijentacija(FormIntro.Jezik)
         e.Graphics.DrawString(TextPrint01, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xpos, Ypos, NewFormat)
         Xpos = 300
-        TextPrint01 = PovrsinaSklopa(FormIntro.Jezik)
+        TextPrint01 = ModuleJezik.PovrsinaSklopa(FormIntro.Jezik)
         e.Graphics.DrawString(TextPrint01, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xpos, Ypos, NewFormat)
         Xpos = 450
         TextPrint01 = Ilustracija(FormIntro.Jezik)
@@ -264,7 +264,7 @@ Partial Public Class FormPrint
         Xpos = 250
         Ypos = 650
         SirinaSlike = 450
-        SubDrawSklop(sender, e, tip, num, Xpos, Ypos, SirinaSlike, Skala, False, False, VisinaSlike, ModuleS1.OrijentacijaSklopa)
+        ModulePrint.SubDrawSklop(sender, e, tip, num, Xpos, Ypos, SirinaSlike, Skala, False, False, VisinaSlike, ModuleS1.OrijentacijaSklopa)
         SubDrawZnackeAntene(sender, e, tip, num, Xpos, Ypos - 20, 100, Skala, 15, 3, 6)
 
         ' The graph receives the same origin, width and scale as the sketch so its curves line up
@@ -322,7 +322,7 @@ Partial Public Class FormPrint
             End Select
 
             Ypos = 650
-            SubDrawSklop(sender, e, tip, num, Xpos, Ypos, SirinaSlike, Skala, False, True, VisinaSlike, ModuleS1.OrijentacijaSklopa)
+            ModulePrint.SubDrawSklop(sender, e, tip, num, Xpos, Ypos, SirinaSlike, Skala, False, True, VisinaSlike, ModuleS1.OrijentacijaSklopa)
             SubDrawZnackeAntene(sender, e, tip, num, Xpos, Ypos - 20, 100, Skala, 15, 3, 6)
 
             SubDrawGrafTemperaturaIdifuzije(sender, e, Xpos, Ypos, SirinaSlike, Skala, 6, VisinaSlike, False, True, ModuleS1.OrijentacijaSklopa)

@@ -32,6 +32,8 @@ Partial Class FormRumunijaLin
         Me.LabelNumSelected = New System.Windows.Forms.Label()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.ButtonProp = New System.Windows.Forms.Button()
+        Me.ButtonAdd = New System.Windows.Forms.Button()
+        Me.ButtonDeteteSelected = New System.Windows.Forms.Button()
         Me.LabelSumaPsiL = New System.Windows.Forms.Label()
         Me.ButtonWriteCode = New System.Windows.Forms.Button()
         Me.ButtonReadCode = New System.Windows.Forms.Button()
@@ -120,6 +122,42 @@ Partial Class FormRumunijaLin
         Me.ToolTip1.SetToolTip(Me.ButtonProp, "Properties")
         Me.ButtonProp.UseVisualStyleBackColor = False
         '
+        'ButtonAdd
+        '
+        Me.ButtonAdd.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.ButtonAdd.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ButtonAdd.Dock = System.Windows.Forms.DockStyle.Right
+        Me.ButtonAdd.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Orange
+        Me.ButtonAdd.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.ButtonAdd.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ButtonAdd.ForeColor = System.Drawing.Color.Black
+        Me.ButtonAdd.Location = New System.Drawing.Point(287, 4)
+        Me.ButtonAdd.Margin = New System.Windows.Forms.Padding(2, 4, 2, 4)
+        Me.ButtonAdd.Name = "ButtonAdd"
+        Me.ButtonAdd.Size = New System.Drawing.Size(73, 30)
+        Me.ButtonAdd.TabIndex = 179
+        Me.ButtonAdd.Text = "Add"
+        Me.ToolTip1.SetToolTip(Me.ButtonAdd, "Add")
+        Me.ButtonAdd.UseVisualStyleBackColor = False
+        '
+        'ButtonDeteteSelected
+        '
+        Me.ButtonDeteteSelected.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.ButtonDeteteSelected.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ButtonDeteteSelected.Dock = System.Windows.Forms.DockStyle.Right
+        Me.ButtonDeteteSelected.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Orange
+        Me.ButtonDeteteSelected.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.ButtonDeteteSelected.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ButtonDeteteSelected.ForeColor = System.Drawing.Color.Black
+        Me.ButtonDeteteSelected.Location = New System.Drawing.Point(360, 4)
+        Me.ButtonDeteteSelected.Margin = New System.Windows.Forms.Padding(2, 4, 2, 4)
+        Me.ButtonDeteteSelected.Name = "ButtonDeteteSelected"
+        Me.ButtonDeteteSelected.Size = New System.Drawing.Size(73, 30)
+        Me.ButtonDeteteSelected.TabIndex = 180
+        Me.ButtonDeteteSelected.Text = "Delete"
+        Me.ToolTip1.SetToolTip(Me.ButtonDeteteSelected, "Delete")
+        Me.ButtonDeteteSelected.UseVisualStyleBackColor = False
+        '
         'LabelSumaPsiL
         '
         Me.LabelSumaPsiL.AutoSize = True
@@ -181,6 +219,8 @@ Partial Class FormRumunijaLin
         'Panel1
         '
         Me.Panel1.Controls.Add(Me.LabelNumSelected)
+        Me.Panel1.Controls.Add(Me.ButtonAdd)
+        Me.Panel1.Controls.Add(Me.ButtonDeteteSelected)
         Me.Panel1.Controls.Add(Me.ButtonProp)
         Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel1.Location = New System.Drawing.Point(0, 0)
@@ -239,6 +279,8 @@ Partial Class FormRumunijaLin
     Friend WithEvents LabelNumSelected As System.Windows.Forms.Label
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents ButtonProp As System.Windows.Forms.Button
+    Friend WithEvents ButtonAdd As System.Windows.Forms.Button
+    Friend WithEvents ButtonDeteteSelected As System.Windows.Forms.Button
     Friend WithEvents LabelSumaPsiL As System.Windows.Forms.Label
     Friend WithEvents TextBoxCode As System.Windows.Forms.TextBox
     Friend WithEvents ButtonWriteCode As System.Windows.Forms.Button

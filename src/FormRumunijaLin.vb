@@ -79,7 +79,7 @@ Public Class FormRumunijaLin
 
     End Sub
 
-    Private Sub ButtonAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd.Click
         SubAddNew()
 
 
@@ -98,7 +98,7 @@ Public Class FormRumunijaLin
 
     End Sub
 
-    Private Sub ButtonDeteteSelected_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonDeteteSelected_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDeteteSelected.Click
         SubDeleteSelected()
 
     End Sub
@@ -121,37 +121,13 @@ Public Class FormRumunijaLin
 
         Dim Red, MaxRed, MinRed As Integer
 
-        'zbog proba
-        For Kol = 0 To DataGridView1.Columns.Count - 1
-            DataGridView1(Kol, NumSelected - 1).Value = ""
-        Next Kol
-
-        For Red = 0 To DataGridView1.RowCount - 1
-
-            If Red = RowNum - 1 Then
-
-
-                'zbog praznog reda
-
-                For Kol = 0 To DataGridView1.Columns.Count - 1
-                    DataGridView1(Kol, (NumSelected - 1)).Value = ""
-                Next Kol
-
-                DataGridView1.RowCount = RowNum - 1
-
-                GoTo Renumber
-            End If
-
-            If Red = NumSelected - 1 Then
-
-                For Kol = 0 To DataGridView1.Columns.Count - 1
-                    DataGridView1(Kol, Red).Value = DataGridView1(Kol, Red + 1).Value
-                Next Kol
-
-                Exit For
-            End If
+        ' Every row below the selected one moves up by one; the trailing blank row moves into the
+        ' last data row, and the grid then loses its last row.
+        For Red = NumSelected - 1 To RowNum - 2
+            For Kol = 0 To DataGridView1.Columns.Count - 1
+                DataGridView1(Kol, Red).Value = DataGridView1(Kol, Red + 1).Value
+            Next Kol
         Next Red
-
 
         DataGridView1.RowCount = RowNum - 1
 

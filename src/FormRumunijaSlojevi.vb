@@ -81,7 +81,7 @@ Public Class FormRumunijaSlojevi
         Rse = MDIParent1.PodaciAll.PodaciE3.RseMatrix(Tip, SponePozicija)
         LabelRsi.Text = "Rsi = " & Rsi & " m" & ChrW(178) & "K/W"
         LabelRse.Text = "Rse = " & Rse & " m" & ChrW(178) & "K/W"
-        DataGridView1.Columns("ColumnOpis").HeaderText = JezikNamespace.Opis(FormIntro.Jezik)
+        DataGridView1.Columns("ColumnOpis").HeaderText = JezikNamespace.ModuleJezik.Opis(FormIntro.Jezik)
         SubCalcR()
 
         ' Σ(ψ·l) and A must be loaded before SubCalcUprim. DeltaUf is not read here, so its

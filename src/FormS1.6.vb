@@ -287,7 +287,7 @@ Partial Public Class FormS1
         ' Pom slot a later paste reads.
         SslojSelectedPom = SslojSelected
         If SMatID(SslojSelected) = "" Then
-            MsgBox(PrazanSlojSeNeMozeKopirati(FormIntro.Jezik))
+            MsgBox(JezikNamespace.PrazanSlojSeNeMozeKopirati(FormIntro.Jezik))
             Return
         End If
         SubCopySloj(SslojSelected)

@@ -199,7 +199,7 @@ Partial Public Class FormS1
     End Sub
 
     Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxSklop.Paint
-        SubDraw(sender, e, True, sc, KonstRazmeraBoolean, True, sender.height / 3, False, 100, 100, False, Orijentacija, OpisSlojeviBoolaen, 0, 1) 'true je oznaka da je sklop(onako kako treba)
+        ModuleS1.SubDraw(sender, e, True, sc, KonstRazmeraBoolean, True, sender.height / 3, False, 100, 100, False, Orijentacija, OpisSlojeviBoolaen, 0, 1) 'true je oznaka da je sklop(onako kako treba)
     End Sub
 
     Private Sub TextBoxMatSir_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxMat1Sir.TextChanged

@@ -4,14 +4,17 @@ Partial Public Class FormSistemi
     ''' <summary>
     ''' The status bar shows the title of whichever window is active.
     ''' </summary>
-    Private Sub FormSistemi_Activated(sender As Object, e As EventArgs)
+    Private Sub FormSistemi_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         MDIParent1.ToolStripStatusLabel1.Text = Me.Text
     End Sub
 
-    Private Sub FormSistemi_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormSistemi_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The parent is set first so that the position and size below apply inside the main
         ' window's client area.
         MdiParent = MDIParent1
+        ' Set again here: under Mono, setting MdiParent runs this Load once more inside, and that
+        ' run ends by clearing the flag.
+        OnLoadBoolean = True
         Top = 0
         ' Left and Width split the parent's width less dX by the fraction w1, so this window fills
         ' the part to the right of the left share. For example, Width 1200, dX 20 and w1 0.3 give
@@ -30,6 +33,8 @@ Partial Public Class FormSistemi
         ' BilansRowSuma must be below 8 or the styling further down throws.
         DataGridViewBilans.RowCount = 8
 
+        ' The lookup tables come first: SubWriteCombo lists them.
+        SubTabele()
         SubJezik()
         '==================
         '  Grejanje

@@ -34,8 +34,8 @@ Partial Public Class FormSistemi
 
 
     ''' <summary>
-    ''' Only tretman 0 or 1 is handled. Any other value leaves demand and losses at 0, so QhNd,
-    ''' SumaQhNd and SumaQh become 0 while EnergijaPotrebnaZaGrejanje keeps its previous value.
+    ''' Only tretman 0 or 1 is handled. Any other value leaves demand and losses at 0, so QhNd
+    ''' (which is FormE5.EnergijaPotrebnaZaGrejanje), SumaQhNd and SumaQh become 0.
     ''' </summary>
     Public Sub SubAutoTransfer(ByVal tretman As Decimal)
         DataGridViewBilans.RowCount = 8
@@ -45,8 +45,8 @@ Partial Public Class FormSistemi
             Case 0
                 FormE5.EnergijaPotrebnaZaGrejanje = FormE5.DDenergijaPotrebnaZaGrejanje
                 ' Formatting to "0.00" and converting back to Decimal rounds to two places, e.g.
-                ' 1234.567 becomes 1234.57; EnergijaPotrebnaZaGrejanje on the line above keeps the
-                ' unrounded value.
+                ' 1234.567 becomes 1234.57; FormE5.QhNd, set from it below, is the same value as
+                ' EnergijaPotrebnaZaGrejanje, so that ends rounded too.
                 SobaQhNd = Format(FormE5.DDenergijaPotrebnaZaGrejanje, "0.00")
                 sistemGubiciGrejanje = Format(FormE5.GubiciSistemaZaGrejanje, "0.00")
             Case 1
@@ -115,13 +115,20 @@ Partial Public Class FormSistemi
 
     End Sub
     ''' <summary>
-    ''' Items are appended without clearing, so a second call duplicates every list. Each array must
-    ''' be filled up to the counts used below for the current language before this runs, and no
+    ''' The lists are cleared first, so a second call (Mono runs FormSistemi_Load again when it sets
+    ''' MdiParent) does not duplicate them; the selections start empty. Each array must be filled
+    ''' (SubTabele) up to the counts used below for the current language before this runs, and no
     ''' entry may be Nothing, since Items.Add rejects it.
     ''' </summary>
     Sub SubWriteCombo()
         Dim JJ, II As Integer
         JJ = FormIntro.Jezik
+        ComboBoxOsvetljenjeNamena.Items.Clear()
+        ComboBoxOsvetljenjeFd.Items.Clear()
+        ComboBoxFotonaponskiTipCelije.Items.Clear()
+        ComboBoxFotonaponskiNacinUgradnje.Items.Clear()
+        ComboBoxFotonaponskiOrijentacija.Items.Clear()
+        ComboBoxFotonaponskiNagib.Items.Clear()
         For II = 1 To 31
             ComboBoxOsvetljenjeNamena.Items.Add(OsvetljenjeNamena(II, JJ))
         Next II
@@ -151,6 +158,44 @@ Partial Public Class FormSistemi
         ' After Clear the index is -1, so selecting 0 always changes it and raises
         ' SelectedIndexChanged.
         ComboBoxNacinProracunaZapremina.SelectedIndex = 0
+    End Sub
+    ''' <summary>
+    ''' The calculation mode of the heating table changed: it is recalculated (not while the form
+    ''' loads, see SubCalculateDataGridViewGrejanje).
+    ''' </summary>
+    Private Sub ComboBoxNacinProracunaZapremina_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxNacinProracunaZapremina.SelectedIndexChanged
+        SubCalculateDataGridViewGrejanje()
+    End Sub
+    ''' <summary>
+    ''' Writes the window in the language chosen in FormIntro: the tab captions, the combo lists
+    ''' (each keeps its selected index; the zone list starts again at its first entry) and the
+    ''' tooltips. Any error shows one message and skips the steps after it.
+    ''' </summary>
+    Public Sub SubJezik()
+        On Error GoTo L0
+        Dim J As Integer = FormIntro.Jezik
+
+        Me.Text = ModuleJezik.Sistemi(J)
+        TabPageBilans.Text = ModuleJezik.Bilans(J)
+        TabPageGrejanje.Text = ModuleJezik.Grejanje(J)
+        TabPageHladjenje.Text = ModuleJezik.Hladjenje(J)
+        TabPageVetrenje.Text = ModuleJezik.Ventilacija(J)
+        TabPageToplaVoda.Text = ModuleJezik.SanitarnaToplaVoda(J)
+        TabPagePomocna.Text = ModuleJezik.PomocnaEnergija(J)
+        TabPageFotonaponski.Text = ModuleJezik.Fotonaponski(J)
+
+        SubWriteEnergent()
+        SubWriteVentEnergent()
+        SubWriteSTVnacinProracuna()
+        SubWriteSTVnamenaProstora()
+        SubWriteSTVtipSistema()
+        SubWriteSTVenergent()
+        SubWriteZoneGrejanja()
+
+        SubJezikToolTip()
+        Exit Sub
+L0:
+        MsgBox("ErrorSubJezik  ", MsgBoxStyle.Critical)
     End Sub
     Sub SubJezikToolTip()
         Dim jj As Integer

@@ -54,11 +54,11 @@ Partial Public Class FormSistemi
 
         ' Each choice is stored twice, as a case number for recalculation and as the combo's
         ' visible text for display.
-        DataGridViewSTV.Item("ColumnSTVNacinProracunaCase", IndexRed).Value = STVnacinProracuna
+        DataGridViewSTV.Item("ColumnSTVnacinProracunaCase", IndexRed).Value = STVnacinProracuna
         DataGridViewSTV.Item("ColumnSTVNacinProracuna", IndexRed).Value = ComboBoxSTVnacinProracuna.Text
 
         DataGridViewSTV.Item("ColumnSTVtipSistemaCase", IndexRed).Value = STVtipSistema
-        DataGridViewSTV.Item("ColumnSTVSistem", IndexRed).Value = ComboBoxSTVtipSistema.Text
+        DataGridViewSTV.Item("ColumnSTVsistem", IndexRed).Value = ComboBoxSTVtipSistema.Text
 
         DataGridViewSTV.Item("ColumnSTVtipEnergentaCase", IndexRed).Value = STVenergent
         DataGridViewSTV.Item("ColumnSTVenergent", IndexRed).Value = ComboBoxSTVenergent.Text
@@ -113,7 +113,7 @@ Partial Public Class FormSistemi
 
         If IndexRedSelected < 0 Then Exit Sub
 
-        STVnacinProracuna = Val(DataGridViewSTV.Item("ColumnSTVNacinProracunaCase", IndexRedSelected).Value)
+        STVnacinProracuna = Val(DataGridViewSTV.Item("ColumnSTVnacinProracunaCase", IndexRedSelected).Value)
         ' Unlike the photovoltaic table, hot-water cases are stored as the combo index itself,
         ' with no shift.
         ComboBoxSTVnacinProracuna.SelectedIndex = STVnacinProracuna

@@ -63,22 +63,24 @@ Partial Public Class FormSistemi
     ''' <summary>
     ''' The public fields below hold the window's state. Any code in the program can change them
     ''' without notification, and each starts at its type default (0, False or Nothing) until
-    ''' assigned.
+    ''' assigned, except where an initial value is given.
     ''' </summary>
-    Public OnLoadBoolean As Boolean
+    ''' <remarks>OnLoadBoolean stays True until FormSistemi_Load has sized and filled the tables, so
+    ''' the recalculations called before that (SubCalcEnergijaAll) leave the empty tables alone.</remarks>
+    Public OnLoadBoolean As Boolean = True
 
     ''' <summary>
-    ''' All of these row indexes start at 0. Until each is assigned, every one of them points at the
-    ''' first row of the balance grid, so writing through an unassigned one overwrites that row.
+    ''' Rows of the balance grid (8 rows), in the order SubWriteGridBilans writes them; the sum row
+    ''' is the last.
     ''' </summary>
-    Public BilansRowGrejanje As Integer
-    Public BilansRowHladjenje As Integer
-    Public BilansRowVentilacija As Integer
-    Public BilansRowSTV As Integer
-    Public BilansRowPomocna As Integer
-    Public BilansRowOsvetljenje As Integer
-    Public BilansRowPovratna As Integer
-    Public BilansRowSuma As Integer
+    Public BilansRowGrejanje As Integer = 0
+    Public BilansRowHladjenje As Integer = 1
+    Public BilansRowVentilacija As Integer = 2
+    Public BilansRowSTV As Integer = 3
+    Public BilansRowPomocna As Integer = 4
+    Public BilansRowOsvetljenje As Integer = 5
+    Public BilansRowPovratna As Integer = 6
+    Public BilansRowSuma As Integer = 7
 
     ''' <summary>
     ''' Decimal keeps base-ten fractions exact, so sums do not drift through binary rounding. Past
@@ -115,7 +117,8 @@ Partial Public Class FormSistemi
     ''' if the first row were selected.
     ''' </summary>
     Public GridOsvetljenjeSelectedRow As Integer
-    Public OsvetljenjeBrojZona As Integer
+    ' Zones of the lighting table, the same count as ZonesMaxDef.
+    Public OsvetljenjeBrojZona As Integer = 9
 
     Public OsvetljenjePanicnoValue As Decimal
     Public OsvetljenjeValue As Decimal
@@ -160,11 +163,11 @@ Partial Public Class FormSistemi
     Public FotonaponskiNagib() As Integer
     Public FotonaponskiNagibSelectedCase As Integer
     ''' <summary>
-    ''' Four dimensions, read with UBound(FotonaponskiEnergija, n) for n from 1 to 4. ReDim Preserve
-    ''' can change only the last dimension; resizing any other one needs a fresh ReDim, which
-    ''' discards the contents.
+    ''' Four dimensions (mounting 1-3, orientation 1-8, tilt 1-7, month 1-12), read with
+    ''' UBound(FotonaponskiEnergija, n) for n from 1 to 4. SubFotonaponskiData fills mounting 1 for
+    ''' orientations 1 and 2; every other entry stays 0.
     ''' </summary>
-    Public FotonaponskiEnergija(,,,) As Decimal
+    Public FotonaponskiEnergija(3, 8, 7, 12) As Decimal
     Public MesecRimski As String
     Public FotonaponskiUkupnaEnergija As Decimal
     ''' <summary>
@@ -300,7 +303,8 @@ Partial Public Class FormSistemi
     Public MyGridCode As String
 
     ''' <summary>
-    ''' Starts at 0. A loop written as For i = 1 To ZonesMaxDef runs zero times until it is set.
+    ''' Zones of the ventilation, hot-water, lighting and PV tables: rows 0 to 8 hold zones 1 to 9,
+    ''' row 9 the totals (SubCalculateDataGridViewFotonaponski uses 10 rows).
     ''' </summary>
-    Public ZonesMaxDef As Integer
+    Public ZonesMaxDef As Integer = 9
 End Class

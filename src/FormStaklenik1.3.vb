@@ -60,6 +60,9 @@ Partial Public Class FormStaklenik1
         OnLoadBoolean = True
         MDIParent1.FormStaklenik1LoadBoolean = True
         Me.MdiParent = MDIParent1
+        ' Set again: under Mono, setting MdiParent runs this Load once more inside, and that run
+        ' ends by clearing the flag.
+        OnLoadBoolean = True
         PropertyGridStaklenik1.SelectedObject = MDIParent1.PodaciNew.PodaciStaklenik1
         Staklenik1Code = MDIParent1.PodaciAll.PodaciE3.Rezerva1StringMatrix(13, 1)
         ' Rewrites the stored code to use the current decimal separator. For example, "1.5"
@@ -111,11 +114,11 @@ Partial Public Class FormStaklenik1
     Public Sub SubJezik()
         Me.Text = ProracunSolarnihDobitakaPrekoNegrejanogStaklenika(FormIntro.Jezik)
         TabPageSelektovaniStaklenikInput.Text = SelektovaniStaklenik(FormIntro.Jezik) + " INPUT"
-        DataGridView1.Columns("ColumnOznaka").HeaderText = Oznaka(FormIntro.Jezik)
+        DataGridView1.Columns("ColumnOznaka").HeaderText = JezikNamespace.ModuleJezik.Oznaka(FormIntro.Jezik)
         DataGridView1.Columns("ColumnBrojKomada").HeaderText = Komada(FormIntro.Jezik)
         DataGridView1.Columns("ColumnNacinProracuna").HeaderText = NacinRacuna(FormIntro.Jezik)
-        DataGridView1.Columns("ColumnOrijentacija").HeaderText = Orijentacija(FormIntro.Jezik)
-        DataGridView1.Columns("ColumnSlika").HeaderText = Slika(FormIntro.Jezik)
+        DataGridView1.Columns("ColumnOrijentacija").HeaderText = JezikNamespace.ModuleJezik.Orijentacija(FormIntro.Jezik)
+        DataGridView1.Columns("ColumnSlika").HeaderText = JezikNamespace.ModuleJezik.Slika(FormIntro.Jezik)
         TabPageGrejniPeriod.Text = GrejniPeriod(FormIntro.Jezik)
         TabPageCelaGodina.Text = CelaGodina(FormIntro.Jezik)
         DataGridView2.Columns("ColMesec").HeaderText = JezikNamespace.ModuleJezik.Mesec(FormIntro.Jezik)

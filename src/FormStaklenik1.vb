@@ -29,6 +29,13 @@ Partial Public Class FormStaklenik1
     Public Ffw As Decimal = 0.9D 'Clear glass 
     Public NacinProracunaF As Integer = 0
     Public Mesec As Integer = 1
+    ' Selected orientation: index 0 N, 1 E, 2 S, 3 W, and its column (6 to 9) in DataGridView2; the
+    ' year grid keeps the same orientation four columns to the left.
+    Public OrijentacijaIndex As Integer = 0
+    Public OrijentacijaColumn As Integer = 9
+    ' Solar radiation on the selected orientation in the selected month (heating period and year).
+    Public InsolacijaOrijentacijaMesec As Decimal
+    Public InsolacijaOrijentacijaMesecYear As Decimal
     Public Slika As String = ""
     Public Im_H(12) As Decimal
     Public Im_E(12) As Decimal

@@ -214,17 +214,17 @@ Partial Public Class FormTlo
             Exit Sub
         End If
         ' The basement floor adds half the depth z to dt. The test is strict <, unlike the ≤ used
-        ' for Uo.
+        ' for Uo. The soil is the basement's (λ2), the same one dt2 was computed with.
         If (Dt2 + 0.5 * Z2) < Bprim2 And Bprim2 > 0 Then
             Dim Prvi, Drugi As Decimal
             Prvi = 0
             Drugi = 0
-            Prvi = 2 * LambdaTla / (3.142 * Bprim2 + Dt2 + 0.5 * Z2)
+            Prvi = 2 * LambdaTla2 / (3.142 * Bprim2 + Dt2 + 0.5 * Z2)
             Drugi = Math.Log((3.142 * Bprim2) / (Dt2 + 0.5 * Z2) + 1)
             Ubf = Prvi * Drugi
             FormulaUbf = "Ubf = (2λ/(π*B'+ dt + 0.5*z)) * ln(((π*B')/(dt+0.5*z))+1)"
         Else
-            Ubf = LambdaTla / (0.457 * Bprim2 + Dt2 + 0.5 * Z2)
+            Ubf = LambdaTla2 / (0.457 * Bprim2 + Dt2 + 0.5 * Z2)
             FormulaUbf = "Ubf = λ/(0.457*B'+dt+0.5*z)"
         End If
 

@@ -285,13 +285,13 @@ Partial Public Class FormTlo
         i = 0
         PrintPodNaTlu(0) = PrenosToplotePrekoTla(FormIntro.Jezik)
         i = i + 1
-        PrintPodNaTlu(i) = OznakaSklopa(FormIntro.Jezik) & " : " & Sklop1
+        PrintPodNaTlu(i) = ModuleJezik.OznakaSklopa(FormIntro.Jezik) & " : " & Sklop1
 
         i = i + 1
         PrintPodNaTlu(i) = " "
 
         i = i + 1
-        PrintPodNaTlu(i) = PovrsinaPoda(FormIntro.Jezik) & " A = " & A & " m²"
+        PrintPodNaTlu(i) = ModuleJezik.PovrsinaPoda(FormIntro.Jezik) & " A = " & A & " m²"
 
         i = i + 1
         PrintPodNaTlu(i) = ObimPoda(FormIntro.Jezik) & " P = " & O & "m"
@@ -303,7 +303,7 @@ Partial Public Class FormTlo
         PrintPodNaTlu(i) = LabelBprim.Text
 
         i = i + 1
-        PrintPodNaTlu(i) = DebljinaZida(FormIntro.Jezik) & " w = " & w & " m"
+        PrintPodNaTlu(i) = ModuleJezik.DebljinaZida(FormIntro.Jezik) & " w = " & w & " m"
 
         i = i + 1
         PrintPodNaTlu(i) = Dubina(FormIntro.Jezik) & " z = " & Z & " m"
@@ -408,13 +408,13 @@ Partial Public Class FormTlo
         i = 0
         PrintZidUTlu(0) = PrenosToplotePrekoTla(FormIntro.Jezik)
         i = i + 1
-        PrintZidUTlu(i) = OznakaSklopa(FormIntro.Jezik) & " : " & Sklop1
+        PrintZidUTlu(i) = ModuleJezik.OznakaSklopa(FormIntro.Jezik) & " : " & Sklop1
 
         i = i + 1
         PrintZidUTlu(i) = " "
 
         i = i + 1
-        PrintZidUTlu(i) = PovrsinaPoda(FormIntro.Jezik) & " = " & A2 & " m²"
+        PrintZidUTlu(i) = ModuleJezik.PovrsinaPoda(FormIntro.Jezik) & " = " & A2 & " m²"
 
         i = i + 1
         PrintZidUTlu(i) = ObimPoda(FormIntro.Jezik) & " = " & O2 & "m"
@@ -434,7 +434,7 @@ Partial Public Class FormTlo
         If (Rf2) = 0 Then PrintZidUTlu(i) = ZanemarenToplotniOtporPodneKonstrukcije(FormIntro.Jezik) Else PrintZidUTlu(i) = " "
 
         i = i + 1
-        PrintZidUTlu(i) = DebljinaZida(FormIntro.Jezik) & w2 & " m"
+        PrintZidUTlu(i) = ModuleJezik.DebljinaZida(FormIntro.Jezik) & w2 & " m"
 
 
         i = i + 1

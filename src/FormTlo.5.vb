@@ -57,7 +57,7 @@ Partial Public Class FormTlo
 
         ' A non-positive A is reset to 0, and Bprim is shown as "0.000".
         If A <= 0 Then
-            If Not OnLoadBoolean Then MsgBox("Input " & Povrsina(FormIntro.Jezik) & " [m²]")
+            If Not OnLoadBoolean Then MsgBox("Input " & JezikNamespace.ModuleJezik.Povrsina(FormIntro.Jezik) & " [m²]")
             A = 0
             Bprim = 0
             LabelBprim.Text = Format(Bprim, "0.000")

@@ -370,7 +370,7 @@ Partial Public Class MDIParent1
         pozicija = Len(fName) - 3
 
         While pozicija >= 1
-            If Mid(fName, pozicija, 1) = "\" Then
+            If Mid(fName, pozicija, 1) = "\" Or Mid(fName, pozicija, 1) = "/" Then
                 str = Mid(fName, 1, pozicija)
                 FilePath = str
                 Exit Sub
@@ -460,6 +460,7 @@ Partial Public Class MDIParent1
         FormM1.Show()
         FormS1.Show()
         FormLV.Show()
+        FormLV.SubReadCodeLV()
         PodaciAll.PodaciE3.SubUdeoProzora()
         FormE5.Show()
         FormE2.Show()
@@ -473,7 +474,7 @@ Partial Public Class MDIParent1
         FormLV.Visible = False
         FormE2.SubSize()
         FormL1.SubSelectEnergetskiRazred()
-        FormL1.SubDanaUmesecu()
+        ModuleTemperature.SubDanaUmesecu()
 
         ModuleFunkcije.SubGridClear(FormE5.DataGridViewSolarniDobiciNew)
         FormE5.SubFillSolarParametars()
@@ -506,6 +507,64 @@ Partial Public Class MDIParent1
         LabelHead.Text = filesStr
         Me.Cursor = Cursors.Arrow
 
+    End Sub
+
+    ''' <summary>
+    ''' After a project file is opened: the property grids show the opened objects (not the ones of
+    ''' the project before) and FormL1's controls show the project and building data of PodaciL1 and
+    ''' the heating settings kept in PodaciE3.Rezerva1DecimalMatrix. OnLoadBoolean keeps FormL1 from
+    ''' writing the values back or recalculating while they are put in; the daily climate data of
+    ''' the stored location are loaded again.
+    ''' </summary>
+    Public Sub SubPopulate()
+        Dim L1 As ClassL1 = PodaciAll.PodaciL1
+        FormL1.PropertyGrid1.SelectedObject = L1
+        FormStructureProperties.PropertyGrid1.SelectedObject = PodaciAll.PodaciE3
+
+        FormL1.OnLoadBoolean = True
+
+        FormL1.TextBoxPutanja.Text = L1.Putanja
+        FormL1.TextBoxSlika1.Text = L1.Slika1
+        FormL1.TextBoxSlika2.Text = L1.Slika2
+        FormL1.TextBoxSituacija.Text = L1.Situacija
+        FormL1.RichTextBoxTehnickiOpis.Text = L1.TehnickiOpis
+        FormL1.CheckBoxUsePutanja.Checked = L1.UsePutanjaBoolean
+        FormL1.CheckBoxUseFileFolder.Checked = L1.UseFileFolderBoolean
+        FormL1.CheckBoxHladnjaca.Checked = L1.HlanjacaBoolean
+
+        SubIzaberi(FormL1.ComboBoxZgradaPostojecaNova, L1.TipObjekta)
+        SubIzaberi(FormL1.ComboBoxNamenaZgrade, L1.NamenaZgrade)
+        FormL1.LabelNamenaZgrade.Text = L1.NamenaZgrade
+        FormL1.SubWriteNameneZgradeZaEnergetskiRazred(L1.NamenaZgrade, L1.NamenaZgradeZaEnergetskiRazred)
+        FormL1.LabelNamenaZgradeZaEnergetskiRazred.Text = L1.NamenaZgradeZaEnergetskiRazred
+
+        If L1.Lokacija <> "" Then FormL1.ComboBoxLokacija.Text = L1.Lokacija
+        FormL1.LabelIndex.Text = L1.SelectedLokacija
+        FormL1.SubWriteTipZgrade()
+        FormL1.SubWriteIzlozenostVetru()
+        FormL1.ComboBoxBrojFasadaIzlozenihVetru.Text = L1.BrojFasadaIzlozenihVetru
+
+        ' Slots (1, 4) to (1, 8) hold the construction weight, the tau formula and the list indexes
+        ' of the heating days and hours; (4, 17) the manual solar data flag.
+        FormL1.TipGradnje = PodaciAll.PodaciE3.Rezerva1DecimalMatrix(1, 4)
+        FormL1.FormulaTauH0krozTau = PodaciAll.PodaciE3.Rezerva1DecimalMatrix(1, 6)
+        SubIzaberi(FormL1.ComboBoxTipGradnje, FormL1.TipGradnje)
+        SubIzaberi(FormL1.ComboBoxFormulaTauH0krozTau, FormL1.FormulaTauH0krozTau)
+        SubIzaberi(FormL1.ComboBoxBrojaDanaGrejanjaNedeljno, PodaciAll.PodaciE3.Rezerva1DecimalMatrix(1, 7))
+        SubIzaberi(FormL1.ComboBoxBrojSatiGrejanjaDnevno, PodaciAll.PodaciE3.Rezerva1DecimalMatrix(1, 8))
+        FormL1.CheckBoxManualSolar.Checked = PodaciAll.PodaciE3.Rezerva1BooleanMatrix(4, 17)
+
+        FormL1.OnLoadBoolean = False
+
+        FormL1.SubFaktorIskoriscenjaDobitakaToplote(FormL1.TipGradnje)
+        FormL1.SubGodisnjeTemperature(L1.SelectedLokacija)
+    End Sub
+
+    ''' <summary>
+    ''' Selects entry i of the list c when the list has it.
+    ''' </summary>
+    Private Sub SubIzaberi(ByVal c As ComboBox, ByVal i As Integer)
+        If i >= 0 And i < c.Items.Count Then c.SelectedIndex = i
     End Sub
 
 End Class

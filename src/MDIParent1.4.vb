@@ -36,7 +36,7 @@ Partial Public Class MDIParent1
                 Dim i As Integer
                 For i = leNa To 1 Step -1
                     Dim ch As String = Mid(fpatha, i, 1)
-                    If ch = "\" Then Exit For
+                    If ch = "\" Or ch = "/" Then Exit For
                 Next i
                     Dim fp As String = Mid(fpatha, 1, i)
                     FormL1.TextBoxPutanja.Text = fp
@@ -77,6 +77,7 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click
+        sfHelp.WebBrowser1.Navigate(My.Application.Info.DirectoryPath + "/Help/Oprogramu.htm")
         sfHelp.Show()
     End Sub
 
@@ -135,6 +136,17 @@ Partial Public Class MDIParent1
     Private Sub RazredToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RazredToolStripMenuItem.Click
         FormE5.TabControl1.SelectedIndex = 6
         FormE5.BringToFront()
+    End Sub
+
+    Private Sub QhndToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QhndToolStripMenuItem.Click
+        ' Tab 9 holds the annual heating need Qh,nd by the degree-day method.
+        FormE5.TabControl1.SelectedIndex = 9
+        FormE5.BringToFront()
+    End Sub
+
+    Private Sub MakedonijaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MakedonijaToolStripMenuItem.Click
+        ' The program holds no address of the Macedonian rules; it shows their text (Article 4).
+        FormL1.SubZgradeNaKojeSeNeOdnosiPravilnik(1)
     End Sub
 
     Private Sub PasošToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasošToolStripMenuItem.Click

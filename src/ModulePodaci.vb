@@ -11,10 +11,10 @@ Partial Module ModulePodaci
     Public WikipediaMatrix(100) As String
     Public GMapsMatrix(100) As String
     ''' <summary>
-    ''' Shared module-wide state for the chosen location. This file assigns none of these except
-    ''' Ycoord's initial 0.
+    ''' Shared module-wide state for the chosen location. This file assigns none of these;
+    ''' Ycoord, Xcoord and the design values stand in ModulePodaci.3.vb and ModulePodaci.6.vb.
     ''' </summary>
-    Public Lokacija As String, Ycoord = 0, Tprojektna As Decimal, BrojStepenDanaGrejanja As Integer, BrojDanaGrejanja As Integer, TprosecnaGrejnogPerioda As Decimal, TProjektnaUnutrasnja As Decimal, Xcoord As Integer, TprosecnaGodisnja As Decimal, KlimatskaZona As String
+    Public Lokacija As String, TprosecnaGodisnja As Decimal
     ''' <summary>
     ''' All six arrays have the same upper bound, 50, so an index valid in one is valid in all. They
     ''' are separate from LokacijeMatrix and are not filled here.

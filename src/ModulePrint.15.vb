@@ -217,7 +217,7 @@ Module ModulePrint
         rbr = rbr + 1
         e.Graphics.DrawString(("ID"), Myfont2, Brushes.Black, Xstart + Hx + Hy * rbr * 0.75, Ystart + HDy, Format2)
         rbr = rbr + 1
-        ONu = Opis(FormIntro.Jezik)
+        ONu = ModuleJezik.Opis(FormIntro.Jezik)
         e.Graphics.DrawString((ONu), Myfont2, Brushes.Black, Xstart + Hx + Hy * rbr, Ystart + HDy, Format2)
         ' The description takes five column slots.
         rbr = rbr + 5

@@ -179,7 +179,7 @@ Partial Module ModulePrint
         ' With nine grid rows br is 21.5 here, so the comment starts on row 22, below the last
         ' inner grid line.
         br = br + 1 / 2
-        ttt = KratakKomentar(FormIntro.Jezik)
+        ttt = ModuleJezik.KratakKomentar(FormIntro.Jezik)
         e.Graphics.DrawString(ttt, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(1), (Ystart + f * br))
 
 

@@ -158,7 +158,7 @@ Partial Module ModulePrint
 
         MergeLine += 2
 
-        ddd = KratakKomentar((FormIntro.Jezik))
+        ddd = ModuleJezik.KratakKomentar((FormIntro.Jezik))
         ' This label is at tabulator(1), and the description starts on the same row at
         ' tabulator(2).
         e.Graphics.DrawString(ddd, New Font(CurrentFont, ModulePrint.CurrentFontSize1, FontStyle.Regular), Brushes.Black, tabulator(1), (Ystart + f * MergeLine))

@@ -142,7 +142,7 @@ Partial Module ModulePrint
         Next i
         
         'Napomena
-        s = KratakKomentar(FormIntro.Jezik)
+        s = ModuleJezik.KratakKomentar(FormIntro.Jezik)
         e.Graphics.DrawString(s, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, xPos(1), Ystart + f * x)
         
         s = FormInputCG.RezimRadaCGopis

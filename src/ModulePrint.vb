@@ -109,10 +109,10 @@ Partial Module ModulePrint
         k = k + 2
 
         'field headers
-        j = Opstina(FormIntro.Jezik)
+        j = ModuleJezik.Opstina(FormIntro.Jezik)
         ' Field headers go at row 8 and their values at row 10.
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(2), CSng(Ystart + f * k))
-        j = Adresa(FormIntro.Jezik)
+        j = ModuleJezik.Adresa(FormIntro.Jezik)
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(3), CSng(Ystart + f * k))
         j = KlimatskaZona(FormIntro.Jezik)
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(4), CSng(Ystart + f * k))
@@ -131,11 +131,11 @@ Partial Module ModulePrint
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(1), CSng(Ystart + f * k))
 
         k = k + 1
-        j = KatastarskaParcela(FormIntro.Jezik)
+        j = ModuleJezik.KatastarskaParcela(FormIntro.Jezik)
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(2), CSng(Ystart + f * k))
-        j = Orijentacija(FormIntro.Jezik)
+        j = ModuleJezik.Orijentacija(FormIntro.Jezik)
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(3), CSng(Ystart + f * k))
-        j = TipNamjenaZgrade(FormIntro.Jezik)
+        j = ModuleJezik.TipNamjenaZgrade(FormIntro.Jezik)
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(4), CSng(Ystart + f * k))
         k = k + 2
 
@@ -155,11 +155,11 @@ Partial Module ModulePrint
 
 
         k = k + 1
-        j = KorisnaPovrsina(FormIntro.Jezik)
+        j = ModuleJezik.KorisnaPovrsina(FormIntro.Jezik)
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(2), CSng(Ystart + f * k))
-        j = KorisnaZapremina(FormIntro.Jezik)
+        j = ModuleJezik.KorisnaZapremina(FormIntro.Jezik)
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(3), CSng(Ystart + f * k))
-        j = PovrsinaOmotaca(FormIntro.Jezik)
+        j = ModuleJezik.PovrsinaOmotaca(FormIntro.Jezik)
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(4), CSng(Ystart + f * k))
         k = k + 1
         ' The unit symbols are fixed strings and stay the same in every language.
@@ -179,11 +179,11 @@ Partial Module ModulePrint
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, XstartCG(4), CSng(Ystart + f * k))
 
         k = k + 1.5
-        j = PovrsinaFasade(FormIntro.Jezik)
+        j = ModuleJezik.PovrsinaFasade(FormIntro.Jezik)
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(2), CSng(Ystart + f * k))
-        j = FaktorOblika(FormIntro.Jezik)
+        j = ModuleJezik.FaktorOblika(FormIntro.Jezik)
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(3), CSng(Ystart + f * k))
-        j = FaktorZastakljenja(FormIntro.Jezik)
+        j = ModuleJezik.FaktorZastakljenja(FormIntro.Jezik)
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(4), CSng(Ystart + f * k))
         k = k + 1
         j = "Af  [m²]"
@@ -216,7 +216,7 @@ Partial Module ModulePrint
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(2), CSng(Ystart + f * k))
         j = ZapreminaKondicioniranog(FormIntro.Jezik)
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(3), CSng(Ystart + f * k))
-        j = PovrsinaOmotaca(FormIntro.Jezik)
+        j = ModuleJezik.PovrsinaOmotaca(FormIntro.Jezik)
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(4), CSng(Ystart + f * k))
         k = k + 1
         j = DijelaZgrade(FormIntro.Jezik)
@@ -244,7 +244,7 @@ Partial Module ModulePrint
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, XstartCG(4), CSng(Ystart + f * k))
 
         k = k + 2
-        j = KratakKomentar(FormIntro.Jezik)
+        j = ModuleJezik.KratakKomentar(FormIntro.Jezik)
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(1), CSng(Ystart + f * k))
         k = k + 1
         'fields

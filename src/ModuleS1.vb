@@ -1548,8 +1548,8 @@ Module ModuleS1
 
 
     ''' <summary>
-    ''' Sets the shared MyBrush from a colour code, so it must be called right before each fill that
-    ''' uses MyBrush. Codes without a case (for example 9, 28, 42, 86, 118, or anything above 156)
+    ''' Sets the shared MyBrush, and ModuleM1.MatColor1 to its colour, from a colour code, so it must
+    ''' be called right before each fill that uses MyBrush. Codes without a case (for example 9, 28, 42, 86, 118, or anything above 156)
     ''' leave MyBrush as the previous call left it, so such a layer is filled in the previous
     ''' colour. Before any call sets it, MyBrush is Nothing. Several codes give the same brush; 0, 8
     ''' and 153 are all white. These are stock Brushes objects and must not be disposed.
@@ -1859,6 +1859,8 @@ Module ModuleS1
 
 
         End Select
+        ' The material colour follows the brush, so FormM1 shows the colour of the code it decodes.
+        If TypeOf MyBrush Is SolidBrush Then MatColor1 = CType(MyBrush, SolidBrush).Color
 
     End Sub
 

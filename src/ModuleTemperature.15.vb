@@ -27,7 +27,7 @@ Partial Module ModuleTemperature
         DanaGrajanjaPoMesecima(1) = 31 : DanaGrajanjaPoMesecima(2) = 28 : DanaGrajanjaPoMesecima(3) = 31 : DanaGrajanjaPoMesecima(4) = 23 : DanaGrajanjaPoMesecima(5) = 0 : DanaGrajanjaPoMesecima(6) = 0
         DanaGrajanjaPoMesecima(7) = 0 : DanaGrajanjaPoMesecima(8) = 0 : DanaGrajanjaPoMesecima(9) = 0 : DanaGrajanjaPoMesecima(10) = 17 : DanaGrajanjaPoMesecima(11) = 30 : DanaGrajanjaPoMesecima(12) = 31
         Tkor = 0.183
-        Call SubBulgariaZone7Tmatrix()
+        Call SubBugarskaZona7TMatrix()
     End Sub
     Public Sub SubTemperatureBugarskaZona8()
         Mesto = "Zone 8" : BrojDanaGrejanja = 161 : StartGrejanje = 301 : EndGrejanje = 96 : ProsecnaSpoljnaTempGrejneSezone = 4.7143 : BrojStepenDana = 2300

@@ -8,6 +8,8 @@ Public Class sfHelp
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        ' The home page is the first topic of the tree, "O programu".
+        WebBrowser1.Navigate(My.Application.Info.DirectoryPath + "/Help/Oprogramu.htm")
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
@@ -23,8 +25,8 @@ Public Class sfHelp
     Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
         ' Pages are chosen by the node's Name set in the designer, not by its visible Text, so
         ' renaming a node in the designer changes which page it opens. A node whose Name has no
-        ' branch below, such as the group nodes "Projekat" or "Sklopovi", loads nothing and leaves
-        ' the previous page on screen.
+        ' branch below, such as the group node "Projekat", loads nothing and leaves the previous
+        ' page on screen. The group node "Sklopovi" opens Sklopovi1.htm.
         Dim tip As String = TreeView1.SelectedNode.Name
         If tip = "Oprogramu" Then
             WebBrowser1.Navigate(My.Application.Info.DirectoryPath + "/Help/Oprogramu.htm")
@@ -73,7 +75,7 @@ Public Class sfHelp
             WebBrowser1.Navigate(My.Application.Info.DirectoryPath + "/Help/NoviSklop8.htm")
         ElseIf tip = "NoviSklop9" Then
             WebBrowser1.Navigate(My.Application.Info.DirectoryPath + "/Help/NoviSklop9.htm")
-        ElseIf tip = "Sklopovi1" Then
+        ElseIf tip = "Sklopovi" Then
             WebBrowser1.Navigate(My.Application.Info.DirectoryPath + "/Help/Sklopovi1.htm")
         ElseIf tip = "deleteSklop" Then
             ' The file name does not follow the node Name: "deleteSklop" opens NoviSklop10.htm.
