@@ -554,7 +554,9 @@ ErrorSubReadVentCode:
 
         End Select
 
-        ' Index 0 passes on the single-zone volume, otherwise the multi-zone one is used.
+        ' Index 0 passes on the single-zone volume, otherwise the multi-zone one is used. The row
+        ' count is fixed first, as ClassGeometrija does, so the named row exists.
+        FormMakPasos.DataGridViewOpstiPodaci.RowCount = 30
         If ComboBoxNacinProracunaZapremina.SelectedIndex = 0 Then
             FormMakPasos.DataGridViewOpstiPodaci.Item("ColumnVrednost", FormMakPasos.RowNetoGrejanVolumen).Value = ZapreminaGrejanogProstoraSingleZone
         Else

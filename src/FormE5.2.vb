@@ -178,6 +178,11 @@ Partial Public Class FormE5
         SubWriteZaptivenostProzora()
         SubWriteEnergent()
         SubWriteEnergentSTV()
+        ' The lists start on the sources SelEnergent and SelEnergentSTV name (1-based), so the
+        ' primary-energy and CO2 factors are set from the start; an opened project then selects
+        ' its own (MDIParent1.SubAfterOpen).
+        ComboBoxEnergent.SelectedIndex = SelEnergent - 1
+        ComboBoxEnergentSTV.SelectedIndex = SelEnergentSTV - 1
 
         LabelEnergent.Text = SelEnergent
         LabelKoef.Text = SelKoef
