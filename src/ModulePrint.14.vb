@@ -2,7 +2,8 @@ Imports System.Drawing.Printing
 Imports EvdaRen.JezikNamespace
 
 Partial Module ModulePrint
-    Private Myfont As Font
+    ' Title font of the KT2 style pages (10 pt bold, the style's CurrentFontSize2).
+    Private Myfont As Font = New Font("Arial narrow", 10, FontStyle.Bold)
 
 
     ''' <summary>

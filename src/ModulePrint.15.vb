@@ -12,8 +12,9 @@ Module ModulePrint
     Public CurrentYdistance As Integer
     Public CurrentYposCorrection As Integer
     Public CurrentY As Integer
-    Private Myfont2 As Font
-    Private Myfont2B As Font
+    ' Fonts of the KT2 style tables (8 pt, the style's CurrentFontSize1), ready before any page.
+    Private Myfont2 As Font = New Font("Arial narrow", 8, FontStyle.Regular)
+    Private Myfont2B As Font = New Font("Arial narrow", 8, FontStyle.Bold)
 
     Sub SubDrawLetnjaStabilnost(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal Xstart As Integer, ByVal Ystart As Integer)
         Dim TextLine As String = Chr(13)

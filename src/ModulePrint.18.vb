@@ -6,12 +6,13 @@ Imports System.Drawing.Imaging
 
 Partial Module ModulePrint
 
-    Dim Myfont3 As Font
+    ' Caption font of the thermal-bridge pictures.
+    Dim Myfont3 As Font = New Font("Arial narrow", 7, FontStyle.Regular)
 
     ''' <summary>
     ''' Draws one page of the linear thermal bridge list from FormLV's grid: entries OdBroja to
     ''' OdBroja + KolikoBrojeva, each in its own band, then the sum of this page's ψ products.
-    ''' Myfont2 and Myfont3 are not assigned here and must be set before this runs.
+    ''' Myfont2 and Myfont3 are the module's fonts, set where they are declared.
     ''' </summary>
     Public Sub SubDrawTabelaLinijskeVeze(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal Xstart As Integer, ByVal Ystart As Integer, ByVal OpcijaDuzine As Integer, ByVal OdBroja As Integer, ByVal KolikoBrojeva As Integer)
 

@@ -1,0 +1,29 @@
+Imports EvdaRen.My
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The program as its start joins it: FormIntro's default instance is shown and "Novi projekat" opens the
+''' main window and the input forms once for the whole test run. An exception in an event handler is thrown
+''' to the test instead of ending the program.
+''' </summary>
+Friend Module TestApp
+    Private started As Boolean
+
+    Public Sub NewProject()
+        If Not started Then
+            System.Windows.Forms.Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
+            MyProject.Forms.FormIntro.Show()
+            System.Windows.Forms.Application.DoEvents()
+            MyProject.Forms.FormIntro.ButtonNoviProjekat.PerformClick()
+            System.Windows.Forms.Application.DoEvents()
+            started = True
+        End If
+    End Sub
+
+    Public ReadOnly Property Forms As MyProject.MyForms
+        Get
+            Return MyProject.Forms
+        End Get
+    End Property
+End Module
