@@ -306,8 +306,8 @@ Partial Public Class FormE5
             ' Classes 1 to 7 show "<=" and class 8 shows ">", so class 8 needs the same limit as
             ' class 7. That is why every row of the tables repeats its class-7 value in column 8:
             ' for the first group of new buildings, G reads ">163" and F reads "<=163".
-            DataGridViewEnergetskiRazred("ColumnQhNove", t - 1).Value = OperQhMatrix(t) & QhNoveMatrix(t, t)
-            DataGridViewEnergetskiRazred("ColumnQhPostojece", t - 1).Value = OperQhMatrix(t) & QhPostojeceMatrix(t, t)
+            DataGridViewEnergetskiRazred("ColumnQhNove", t - 1).Value = OperQhMatrix(t) & QhNoveMatrix(FormL1.EnergetskiRazredTabela, t)
+            DataGridViewEnergetskiRazred("ColumnQhPostojece", t - 1).Value = OperQhMatrix(t) & QhPostojeceMatrix(FormL1.EnergetskiRazredTabela, t)
         Next
     End Sub
 

@@ -331,6 +331,10 @@ Partial Public Class FormIntro
 
         FormRumunijaListaSklopova.Show()
 
+        ' FormE5 is loaded before FormL1: FormL1's load writes the location's monthly degree-days
+        ' into FormE5.DataGridDD, whose rows FormE5's load makes.
+        FormE5.Show()
+
         FormL1.Show()
         FormL1.SubNew()
 

@@ -115,7 +115,7 @@ Partial Class FormNavigatorNew
         Me.Controls.Add(Me.ButtonMaterijali)
         Me.Controls.Add(Me.ButtonSklopovi)
         Me.Controls.Add(Me.ButtonProjekat)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Name = "FormNavigatorNew"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual

@@ -172,6 +172,9 @@ Partial Public Class FormPrint
         PodPoglavljeTemp3 = 1
 
         BrojacSklopovaZaPrint = 0
+        BrojacNetransparentnihSklopovaKontaktSaVazduhomZaPrint = 0
+        BrojacNetransparentnihSklopovaKontaktSaTlomZaPrint = 0
+        BrojacTransparentnihSklopovaZaPrint = 0
 
         For i = 1 To 100
 

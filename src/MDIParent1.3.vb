@@ -456,6 +456,8 @@ Partial Public Class MDIParent1
         FormIntro.Cursor = Cursors.WaitCursor
 
         SubOpenErrorHandler()
+        ' FormE5 is loaded before FormL1, whose load writes into FormE5.DataGridDD.
+        FormE5.Show()
         FormL1.Show()
         FormM1.Show()
         FormS1.Show()

@@ -144,7 +144,7 @@ Partial Module ModulePrint
         e.Graphics.DrawString("Ve = " & VB.Format(FormE5.ZapreminaOmotaca, "0.00") & " m³", fntBold, Brushes.Black, x2, Ystart + f * k)
         k = k + 1
         e.Graphics.DrawString(JezikNamespace.ModuleJezik.FaktorOblika(J), fnt, Brushes.Black, Xstart, Ystart + f * k)
-        e.Graphics.DrawString("fo = A/Ve = " & VB.Format(FormE5.FaktorOblika, "0.00") & " m⁻¹", fntBold, Brushes.Black, x2, Ystart + f * k)
+        e.Graphics.DrawString("fo = A/Ve = " & VB.Format(FormE5.FaktorOblika, "0.00") & " 1/m", fntBold, Brushes.Black, x2, Ystart + f * k)
         k = k + 1
         e.Graphics.DrawString(JezikNamespace.ModuleJezik.FaktorZastakljenja(J), fnt, Brushes.Black, Xstart, Ystart + f * k)
         e.Graphics.DrawString("fw = " & VB.Format(FormE5.FaktorZastakljenja, "0.00"), fntBold, Brushes.Black, x2, Ystart + f * k)
@@ -275,7 +275,7 @@ ErrorSubDrawKomoraKlimatskiPodaci:
         rbr = rbr + 1
         Call SubKomoraRed(e, Xstart, x2, Ystart + CurrentYdistance * rbr, JezikNamespace.ModuleJezik.ZapreminaTermickogOmotacaZgrade(J), "Ve = " & VB.Format(FormE5.ZapreminaOmotaca, "0.00") & " m³")
         rbr = rbr + 1
-        Call SubKomoraRed(e, Xstart, x2, Ystart + CurrentYdistance * rbr, JezikNamespace.ModuleJezik.FaktorOblika(J), "fo = " & VB.Format(FormE5.FaktorOblika, "0.00") & " m⁻¹")
+        Call SubKomoraRed(e, Xstart, x2, Ystart + CurrentYdistance * rbr, JezikNamespace.ModuleJezik.FaktorOblika(J), "fo = " & VB.Format(FormE5.FaktorOblika, "0.00") & " 1/m")
         rbr = rbr + 1
         Call SubKomoraRed(e, Xstart, x2, Ystart + CurrentYdistance * rbr, JezikNamespace.ModuleJezik.FaktorZastakljenja(J), "fw = " & VB.Format(FormE5.FaktorZastakljenja, "0.00"))
 
@@ -563,7 +563,7 @@ ErrorSubDrawKomoraPodaciOtermotehnickimSistemima:
         Dim k As Decimal = 0
         Dim s As String
 
-        Call SubDrawCGmreza(e, Xstart, 750, Ystart, f, 9, New Decimal() {2, 3, 4, 5, 6})
+        Call SubDrawCGmreza(e, Xstart, 750, Ystart, f, 9, New Decimal() {2, 6})
 
         e.Graphics.DrawString(JezikNamespace.ModuleJezik.KoeficijenatTransmisionihGubitakaZone(J), FntBold, Brushes.Black, CSng(Xstart), CSng(Ystart + f * k))
         k = k + 2
