@@ -226,9 +226,7 @@ Partial Class FormFx
         Me.ClientSize = New System.Drawing.Size(365, 280)
         Me.Controls.Add(Me.TabControlFx)
         Me.Font = New System.Drawing.Font("Arial Narrow", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        ' Not a tool window: under Mono a tool-window form cannot become an MDI child
-        ' (set_MdiParent throws InvalidCastException).
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.MaximizeBox = False
         Me.MinimizeBox = False

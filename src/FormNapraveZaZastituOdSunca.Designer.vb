@@ -163,9 +163,7 @@ Partial Class FormNapraveZaZastituOdSunca
         Me.Controls.Add(Me.RadioButton2)
         Me.Controls.Add(Me.RadioButton1)
         Me.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        ' Not a tool window: under Mono a tool-window form cannot become an MDI child
-        ' (set_MdiParent throws InvalidCastException).
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Name = "FormNapraveZaZastituOdSunca"
         Me.Text = "Naprave za zastitu od Sunca"

@@ -262,9 +262,7 @@ Partial Class FormOpstiPodaciCG
         Me.Controls.Add(Me.TabControlOpstiPodaciCG)
         Me.DoubleBuffered = True
         Me.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        ' Not a tool window: under Mono a tool-window form cannot become an MDI child
-        ' (set_MdiParent throws InvalidCastException).
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Name = "FormOpstiPodaciCG"
         Me.Opacity = 0.5

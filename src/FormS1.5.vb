@@ -39,7 +39,8 @@ Partial Public Class FormS1
             If i = 10 Then ColWidth = 50
             If i = 11 Then ColWidth = 50
             If i = 12 Then ColWidth = 50
-            DataGridView1.Columns(i).Width = ColWidth
+            ' Mono throws on a width under MinimumWidth where .NET raises it to MinimumWidth.
+            DataGridView1.Columns(i).Width = Math.Max(ColWidth, DataGridView1.Columns(i).MinimumWidth)
             If ColWidth = 0 Then
                 DataGridView1.Columns(i).Visible = False
             End If

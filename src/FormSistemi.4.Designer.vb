@@ -802,9 +802,7 @@ Partial Public Class FormSistemi
         Me.Controls.Add(Me.PanelControls)
         Me.DoubleBuffered = True
         Me.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        ' Not a tool window: under Mono a tool-window form cannot become an MDI child
-        ' (set_MdiParent throws InvalidCastException).
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.SizableToolWindow
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.MaximizeBox = False
         Me.Name = "FormSistemi"

@@ -2,7 +2,7 @@ Imports EvdaRen.My
 Public Class ClimateProbe
     Private Sub Pick(drzava As Integer, index As Integer)
         Dim L1 = Forms.FormL1
-        FormIntro.DrzavaSelectedCase = drzava
+        Forms.FormIntro.DrzavaSelectedCase = drzava
         Select Case drzava
             Case 0 : SubLokacijeSrbije()
             Case 1 : SubLokacijeCrneGore()
@@ -15,7 +15,7 @@ Public Class ClimateProbe
         L1.ComboBoxLokacija.SelectedIndex = -1
         L1.ComboBoxLokacija.SelectedIndex = index - 1
         System.Windows.Forms.Application.DoEvents()
-        Dim p = MDIParent1.PodaciAll.PodaciL1
+        Dim p = Forms.MDIParent1.PodaciAll.PodaciL1
         Console.WriteLine("=== D" & drzava & " i" & index & " items=" & L1.ComboBoxLokacija.Items.Count & " text=" & L1.ComboBoxLokacija.Text)
         Console.WriteLine("L1: Lok=" & p.Lokacija & " Tp=" & p.Tprojektna & " BD=" & p.BrojDanaGrejanja & " Tm=" & p.TprosecnaGrejnogPerioda & " SD=" & p.BrojStepenDanaGrejanja & " X=" & p.Xcoord & " Y=" & p.Ycoord & " Ti=" & p.TProjektnaUnutrasnja)
         Dim g = Forms.FormGodisnjeTemperature
@@ -31,7 +31,7 @@ Public Class ClimateProbe
     <Fact>
     Public Sub ClimateProbeAll()
         NewProject()
-        Console.WriteLine("Start: D=" & FormIntro.DrzavaSelectedCase & " J=" & FormIntro.Jezik & " V=" & FormIntro.Verzija & " idx=" & Forms.FormL1.ComboBoxLokacija.SelectedIndex & " sep=" & DecSeparator)
+        Console.WriteLine("Start: D=" & Forms.FormIntro.DrzavaSelectedCase & " J=" & Forms.FormIntro.Jezik & " V=" & Forms.FormIntro.Verzija & " idx=" & Forms.FormL1.ComboBoxLokacija.SelectedIndex & " sep=" & DecSeparator)
         For Each c In {New Integer() {0, 2}, New Integer() {1, 2}, New Integer() {2, 3}, New Integer() {2, 12}, New Integer() {3, 14}, New Integer() {4, 1}, New Integer() {5, 13}, New Integer() {5, 72}}
             Try
                 Pick(c(0), c(1))
