@@ -76,12 +76,12 @@ Err_Renamed:
 
     Public Sub SubClearSelectedDD()
 
-        For j As Integer = 0 To 12
+        For j As Integer = 0 To FormE5.DataGridDD.ColumnCount - 1
 
-            For i As Integer = 0 To 12
+            For i As Integer = 0 To FormE5.DataGridDD.RowCount - 1
 
-                ' Item takes column then row, so the grid needs at least 13 columns and 13 rows,
-                ' and this method has no error handler.
+                ' Item takes column then row. Every cell is cleared, the rows below the balance
+                ' (a month button selects the whole column) included.
                 FormE5.DataGridDD.Item(j, i).Selected = False
             Next
         Next

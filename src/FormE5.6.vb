@@ -98,6 +98,8 @@ Partial Public Class FormE5
         CheckBoxUseDobiciOdLjudi.Text = "Qp = " & Format(EnergijaOdLjudskihDobitaka, "0.000") & " kWh"
         CheckBoxUseDobiciOdElektricnihUredjaja.Text = "Qel = " & Format(EnergijaOdElektricnihUredjaja, "0.000") & " kWh"
         FormSistemi.SubAutoTransfer(TretmanQhZaEnergetskiRazred)
+        ' Qh,sys and Qh,fin follow the Qh,nd just transferred, not only when LabelEnergijaUkupna repaints.
+        SubGubiciSistemZaGrejanje()
 
         ' SubZbirEnergija runs first, so the primary and CO2 totals come from the final energies
         ' it leaves.

@@ -237,12 +237,10 @@ Partial Public Class FormS1
         MDIParent1.PodaciAll.PodaciE3.SelRow = red
         MDIParent1.PodaciAll.PodaciE3.IDMatrix(tip, red) = ID
         FormL1.TipKonstrukcije = tip
-        ' Umax, Fx, Rsi and Rse are read from FormL1 right after this call (as FormImportModel does).
+        ' As in SubCalcPovrsinskaMasa: FormL1.SubOK stores the Umax, Fx, Rsi and Rse that
+        ' SubUmaxDrzava found on the selected (new) row.
         FormL1.SubUmaxDrzava(FormIntro.PropisiSelected, MDIParent1.PodaciAll.PodaciL1.TipObjekta, tip, FormL1.TipVentilisanosti, FormL1.PanelnoGrejanje, 0, 0, 0, FormL1.IzmedjuStanova)
-        MDIParent1.PodaciAll.PodaciE3.UmaxMatrix(tip, red) = FormL1.Umax
-        MDIParent1.PodaciAll.PodaciE3.FxMatrix(tip, red) = FormL1.Fx
-        MDIParent1.PodaciAll.PodaciE3.RsiMatrix(tip, red) = FormL1.Rsi
-        MDIParent1.PodaciAll.PodaciE3.RseMatrix(tip, red) = FormL1.Rse
+        FormL1.SubOK()
         MDIParent1.PodaciAll.PodaciE3.OmotacBooleanMatrix(tip, red) = True
 
         DataGridViewSklopovi.RowCount = 50
@@ -443,12 +441,13 @@ Partial Public Class FormS1
     End Sub
 
     ''' <summary>
-    ''' Temperature diagram. Without layers there is nothing to draw (SubDraw scales by the total
-    ''' thickness).
+    ''' Temperature diagram. Without layers or a temperature difference there is nothing to draw
+    ''' (SubDraw scales by both).
     ''' </summary>
     Private Sub PictureBoxTemp_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxTemp.Paint
         SubDebljinaSklopa()
-        If debljinaSklopa <= 0 Then Exit Sub
+        ' The curve is scaled by the temperature difference Ti - Te (FormS2.SumaT).
+        If debljinaSklopa <= 0 Or FormS2.SumaT <= 0 Then Exit Sub
         ModuleS1.SubDraw(sender, e, TBoolean, SkalaTemp, KonstRazmeraBoolean, BojaBooleanTemp, sender.height / 3, True, XstartTemp, XendTemp, False, OrijentacijaTemp, OpisBooleanTemp, 0, 1)
     End Sub
 
@@ -457,7 +456,8 @@ Partial Public Class FormS1
     ''' </summary>
     Private Sub PictureBoxDif_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxDif.Paint
         SubDebljinaSklopa()
-        If debljinaSklopaDif <= 0 Then Exit Sub
+        ' The curves are scaled by the vapour pressures FormS2 computes (PinternoPrim + PexternoPrim).
+        If debljinaSklopaDif <= 0 Or FormS2.PinternoPrim + FormS2.PexternoPrim <= 0 Then Exit Sub
         ModuleS1.SubDraw(sender, e, DifBoolean, SkalaDif, KonstRazmeraBoolean, BojaBooleanDif, sender.height / 3, False, XstartDif, XendDif, True, OrijentacijaDif, OpisBooleanDif, 0, 1)
     End Sub
 

@@ -338,7 +338,11 @@ L0:
             bm = New Bitmap(Nx, Ny)
             gx = Graphics.FromImage(bm)
             gx.Clip = New Region(New Rectangle(0, 0, bm.Width, bm.Height))
-            bm.Save(Save1Dialog.FileName)
+            ' The sketch is drawn as PictureBoxSklop paints it, scaled four times.
+            gx.Clear(Color.White)
+            gx.ScaleTransform(4, 4)
+            ModuleS1.SubDraw(PictureBoxSklop, New PaintEventArgs(gx, New Rectangle(0, 0, PictureBoxSklop.Width, PictureBoxSklop.Height)), True, sc, KonstRazmeraBoolean, True, PictureBoxSklop.Height / 3, False, 100, 100, False, Orijentacija, OpisSlojeviBoolaen, 0, 1)
+            bm.Save(Save1Dialog.FileName, System.Drawing.Imaging.ImageFormat.Bmp)
         End If
 
     End Sub

@@ -530,13 +530,15 @@ Partial Public Class FormSolMatrix
 
         ' Days 1 to 365 only, so every daily array needs at least 366 elements and a day 366 is
         ' never read.
+        ' Lines end in vbCrLf: Mono's RichTextBox takes a lone vbCr for no line break and wraps the
+        ' whole 365-day text as one line, which takes minutes.
         For i = 1 To 365
-            SolHString = SolHString & "SolH(" & i & ") = " & SolH(i) & vbCr
-            SolEString = SolEString & "SolE(" & i & ") = " & SolE(i) & vbCr
-            SolSString = SolSString & "SolS(" & i & ") = " & SolS(i) & vbCr
-            SolWString = SolWString & "SolW(" & i & ") = " & SolW(i) & vbCr
-            SolNString = SolNString & "SolN(" & i & ") = " & SolN(i) & vbCr
-            TaString = TaString & "Ta(" & i & ") = " & Ta(i) & vbCr
+            SolHString = SolHString & "SolH(" & i & ") = " & SolH(i) & vbCrLf
+            SolEString = SolEString & "SolE(" & i & ") = " & SolE(i) & vbCrLf
+            SolSString = SolSString & "SolS(" & i & ") = " & SolS(i) & vbCrLf
+            SolWString = SolWString & "SolW(" & i & ") = " & SolW(i) & vbCrLf
+            SolNString = SolNString & "SolN(" & i & ") = " & SolN(i) & vbCrLf
+            TaString = TaString & "Ta(" & i & ") = " & Ta(i) & vbCrLf
 
             ' This 12 threshold must stay the same as in the heating end and start searches below,
             ' or the counted days and the reported season will disagree. HD counts every day below

@@ -8,8 +8,11 @@ Partial Class MDIParent1
     ''' tool-window manager, so activating the child fails (InvalidCastException in
     ''' MdiClient.ActivateChild). When a form joins the MDI client, its manager is replaced by the MDI
     ''' one before the activation. On .NET the type does not exist and nothing is done.
+    ''' Mono also lays the Fill-docked MDI client of an AutoSize form out at its preferred size (1 x 1),
+    ''' which hides every child window, so there the main window is not AutoSize.
     ''' </summary>
     Private Sub MDIParent1_HandleCreatedMono(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.HandleCreated
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then Me.AutoSize = False
         For Each klijent As MdiClient In Me.Controls.OfType(Of MdiClient)()
             RemoveHandler klijent.ControlAdded, AddressOf SubMdiChildAdded
             AddHandler klijent.ControlAdded, AddressOf SubMdiChildAdded
@@ -17,6 +20,15 @@ Partial Class MDIParent1
     End Sub
 
     Private Sub SubMdiChildAdded(ByVal sender As Object, ByVal e As ControlEventArgs)
+        ' Mono makes the handle of a form that joins the MDI client anew and so runs its Load once
+        ' more, inside the Load that sets MdiParent. .NET runs Load once: a form that has loaded
+        ' already loses its Load handlers before that.
+        Dim stvoren As FieldInfo = GetType(Control).GetField("is_created", BindingFlags.Instance Or BindingFlags.NonPublic)
+        If stvoren IsNot Nothing AndAlso CBool(stvoren.GetValue(e.Control)) Then
+            Dim kljuc As Object = GetType(Form).GetField("LoadEvent", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+            Dim dogadjaji As System.ComponentModel.EventHandlerList = GetType(System.ComponentModel.Component).GetProperty("Events", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(e.Control, Nothing)
+            dogadjaji.RemoveHandler(kljuc, dogadjaji(kljuc))
+        End If
         Dim tip As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.MdiWindowManager")
         Dim polje As FieldInfo = GetType(Form).GetField("window_manager", BindingFlags.Instance Or BindingFlags.NonPublic)
         If tip Is Nothing OrElse polje Is Nothing Then Exit Sub

@@ -105,9 +105,11 @@ Module ModuleS1
             If Difuzija Then
                 ' Fits the build-up to a sixth of the control height times the given skala.
                 ' Example: height 600, skala 3, thickness 30 give 600·3 / (6·30) = 10 px per unit,
-                ' so the build-up is drawn 300 px tall. Only the thickness branch below checks for
-                ' zero; this branch expects debljinaSklopaDif to be positive.
-                skala = (sender.height * skala) / (6 * debljinaSklopaDif)
+                ' so the build-up is drawn 300 px tall. With no diffusion thickness (an empty
+                ' build-up) the given skala stays, as in the thickness branch below.
+                If debljinaSklopaDif > 0 Then
+                    skala = (sender.height * skala) / (6 * debljinaSklopaDif)
+                End If
             Else
                 If debljinaSklopa > 0 Then
                     skala = (sender.height * skala) / (6 * debljinaSklopa)
