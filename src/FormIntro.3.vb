@@ -176,7 +176,12 @@ Partial Public Class FormIntro
         If ComboBoxVerzija.SelectedIndex < 0 Then Exit Sub
         Verzija = ComboBoxVerzija.Text
         ' The edition's defaults (rules, language, country) and the title follow the new edition.
+        ' The rules and country lists show them as FormIntro_Load sets them; SubJezik selects their
+        ' entries again, so a list left on the former edition's entry would bring its value back.
         SubVerzija()
+        ComboBoxALpropisi.SelectedIndex = -1
+        ComboBoxPropisi.SelectedIndex = PropisiSelected
+        ComboBoxDrzava.SelectedIndex = DrzavaSelectedCase
         SubVisible(LicencaType)
         SubJezik(Jezik)
         SubFooter(LicencaType)

@@ -283,8 +283,9 @@ Module ModuleS1
             End Select
             ' With Difuzija the scale becomes pixels per pressure unit over PPi and replaces the
             ' temperature scale. If both flags are set, the temperature curve is drawn on the
-            ' pressure scale. An Izvor other than 0 or 1 leaves PPi at 0.
-            stepT = (X2 - X1) / PPi
+            ' pressure scale. An Izvor other than 0 or 1, or no humidity data (a new project, or a
+            ' location with no FiE table), leaves PPi at 0 and stepT as it was.
+            If PPi <> 0 Then stepT = (X2 - X1) / PPi
         End If
         If orijentacija = 2 Then
             Dim slojStart As Decimal

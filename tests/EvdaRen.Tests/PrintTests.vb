@@ -1,78 +1,179 @@
 Imports System.Drawing.Printing
 Imports EvdaRen.My
-Public Class PrintProbe
-    Private Function Pages(d As PrintDocument) As Integer
+
+''' <summary>
+''' Renders report pages the way the preview window does, without the window: a PrintDocument of
+''' the program printed through a PreviewPrintController (page count), or to a PostScript file
+''' whose text Ghostscript reads back (what a page says).
+''' </summary>
+Friend Module PrintHelp
+    Public Function Pages(d As PrintDocument) As Integer
         Dim c As New PreviewPrintController()
         d.PrintController = c
         d.Print()
         Return c.GetPreviewPageInfo().Length
     End Function
-    Private Sub Rep(name As String, rb As RadioButton, style As Integer, d As PrintDocument)
-        Dim p = Forms.FormPrint
+
+    Public Function PageText(d As PrintDocument) As String
+        Dim ps As String = IO.Path.Combine(IO.Path.GetTempPath(), "evdaren_print_test.ps")
+        If IO.File.Exists(ps) Then IO.File.Delete(ps)
+        d.PrinterSettings.PrintToFile = True
+        d.PrinterSettings.PrintFileName = ps
+        d.PrintController = New StandardPrintController()
         Try
-            p.ComboBoxStyle.SelectedIndex = style
-            rb.Checked = True
-            p.TipForSelection = 1 : p.NumForSelection = 1 : p.BrojacCurrentSklop = 1 : p.PrintElaboratPageNumber = 1
-            Console.WriteLine("PROBE " & name & " style " & style & " pages=" & Pages(d))
-        Catch ex As Exception
-            Console.WriteLine("PROBE " & name & " style " & style & " EXC " & ex.ToString)
+            d.Print()
+        Finally
+            d.PrinterSettings.PrintToFile = False
         End Try
+        Dim si As New ProcessStartInfo("gs", "-q -dNOPAUSE -dBATCH -dSAFER -sDEVICE=txtwrite -sOutputFile=- """ & ps & """")
+        si.UseShellExecute = False
+        si.RedirectStandardOutput = True
+        si.StandardOutputEncoding = System.Text.Encoding.UTF8
+        Using p = Process.Start(si)
+            Dim t = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return t
+        End Using
+    End Function
+
+    ''' <summary>Rules as FormIntro's rules box of this edition sets them: 0 RS, 1 MK, 2 CG, 3 (rules 5) AL.</summary>
+    Public Sub Propisi(index As Integer)
+        Forms.FormIntro.ComboBoxALpropisi.SelectedIndex = index
     End Sub
-    <Fact>
-    Public Sub Probe()
+
+    ''' <summary>
+    ''' The new project with one outer wall "Z1" of 120 m² built from the assembly library (as FormS1's
+    ''' New and FormM2's OK leave it) and a heated area of 100 m² (FormE2's geometry grid).
+    ''' </summary>
+    Public Sub ProjekatSaZidom()
         NewProject()
         Dim e3 = Forms.MDIParent1.PodaciAll.PodaciE3
-        For tt As Integer = 1 To 25
-            For nn As Integer = 1 To 5
-                If e3.IDMatrix(tt, nn) <> "" Then Console.WriteLine("PROBE id(" & tt & "," & nn & ")=" & e3.IDMatrix(tt, nn) & " A=" & e3.AMatrix(tt, nn) & " U=" & e3.UMatrix(tt, nn))
-            Next
-        Next
-        Try
-            e3.TipKonstrukcije = 1 : e3.SelRow = 1 : e3.IDMatrix(1, 1) = "Z1"
+        If e3.IDMatrix(1, 1) <> "Z1" Then
+            e3.TipKonstrukcije = 1
+            e3.SelRow = 1
+            e3.IDMatrix(1, 1) = "Z1"
+            e3.OmotacBooleanMatrix(1, 1) = True
             Forms.FormM2.MyTag = 113
             Forms.FormM2.SubOK()
             e3.AMatrix(1, 1) = 120
-            e3.SubAUF2(1) : e3.SubTransmisija()
-            Console.WriteLine("PROBE asm U=" & e3.UMatrix(1, 1) & " code=" & e3.CodeMatrix(1, 1))
-        Catch ex As Exception
-            Console.WriteLine("PROBE asm EXC " & ex.ToString)
-        End Try
+            Forms.FormS1.SubButtonCalc()
+        End If
         Dim g As New ClassGeometrija()
         g.PropPovrsinaGrejana = 100
-        Console.WriteLine("PROBE A=" & e3.AgrejanoKorisno & " Qhnd=" & Forms.FormE5.LabelQHnd.Text & " razred=" & Forms.FormE5.LabelEnergetskiRazred.Text & " propisi=" & Forms.FormIntro.PropisiSelected & " pasos=" & Forms.FormL1.PasosType & " tab=" & Forms.FormL1.EnergetskiRazredTabela)
+    End Sub
+
+    ''' <summary>FormPrint as the main window's Print button opens it, built afresh so it lists the current assemblies.</summary>
+    Public Function OtvoriPrint() As FormPrint
+        Forms.MDIParent1.PrintStyle = 0
+        Forms.FormPrint.Close()
         Forms.MDIParent1.ButtonPrint.PerformClick()
-        Dim p = Forms.FormPrint
-        Console.WriteLine("PROBE styles=" & p.ComboBoxStyle.Items.Count & " vis=" & p.Visible)
-        Dim gg = Forms.FormE5.DataGridView2
-        For r = 0 To 2
-            Dim line = ""
-            For c = 0 To 14 : line &= "|" & Convert.ToString(gg.Item(c, r).Value) : Next
-            Console.WriteLine("PROBE row" & r & line)
-        Next
-        Rep("bilans", p.RadioButtonBilans, 1, p.PrintDocument2)
-        Rep("elab", p.RadioButtonElaborat, 0, p.PrintDocument6)
-        Forms.FormIntro.ComboBoxALpropisi.SelectedIndex = 2
-        p.Close()
-        Forms.MDIParent1.ButtonPrint.PerformClick()
-        p = Forms.FormPrint
-        Console.WriteLine("PROBE CG styles=" & p.ComboBoxStyle.Items.Count)
-        Rep("projekat", p.RadioButtonPrintOprojektu, 2, p.PrintDocument1)
-        Rep("cgopis", p.RadioButtonPrintTehnickiOpisZoneCG, 2, p.PrintDocument12)
-        Rep("selekt", p.RadioButtonSelektovanSklop, 2, p.PrintDocument11)
-        Forms.FormIntro.ComboBoxALpropisi.SelectedIndex = 0
+        Return Forms.FormPrint
+    End Function
+
+    ''' <summary>A report chosen as the user does (style, then report); the counters as ButtonPrint sets them.</summary>
+    Public Sub Izaberi(p As FormPrint, style As Integer, report As RadioButton)
+        p.ComboBoxStyle.SelectedIndex = style
+        report.Checked = True
+        p.TipForSelection = 1
+        p.NumForSelection = 1
+        p.BrojacCurrentSklop = 1
+        p.PrintElaboratPageNumber = 1
+    End Sub
+End Module
+
+Public Class PrintReportTests
+    <Fact>
+    Public Sub PrintProjectReportInKt2AndKomoraStyle()
+        ProjekatSaZidom()
+        Dim p = OtvoriPrint()
+        Assert.Equal(2, p.ComboBoxStyle.Items.Count)
+        Izaberi(p, 0, p.RadioButtonPrintOprojektu)
+        Assert.Equal(2, Pages(p.PrintDocument1))
+        Izaberi(p, 1, p.RadioButtonPrintOprojektu)
+        Assert.Equal(2, Pages(p.PrintDocument1))
+    End Sub
+
+    <Fact>
+    Public Sub PrintCgZoneDescriptionAndCgStyle()
+        ProjekatSaZidom()
         Try
-            Forms.FormE5.ButtonEnPasos.PerformClick()
-            Console.WriteLine("PROBE pasos=" & Pages(Forms.FormEnPasos.PrintDocument1))
-        Catch ex As Exception
-            Console.WriteLine("PROBE pasos EXC " & ex.ToString)
+            Propisi(2)
+            Dim p = OtvoriPrint()
+            Assert.Equal(3, p.ComboBoxStyle.Items.Count)
+            Forms.FormInputCG.Show()
+            Izaberi(p, 2, p.RadioButtonPrintTehnickiOpisZoneCG)
+            Assert.Equal(7, Pages(p.PrintDocument12))
+            Izaberi(p, 2, p.RadioButtonPrintOprojektu)
+            Assert.Equal(1, Pages(p.PrintDocument1))
+            Izaberi(p, 2, p.RadioButtonSelektovanSklop)
+            Assert.True(Pages(p.PrintDocument11) >= 1)
+            p.ComboBoxStyle.SelectedIndex = 0
+        Finally
+            Propisi(3)
         End Try
-        Forms.FormIntro.ComboBoxALpropisi.SelectedIndex = 1
-        Try
-            Forms.FormE5.ButtonEnPasos.PerformClick()
-            Console.WriteLine("PROBE mak=" & Pages(Forms.FormMakPasos.PrintDocument1))
-        Catch ex As Exception
-            Console.WriteLine("PROBE mak EXC " & ex.ToString)
-        End Try
-        Forms.FormIntro.ComboBoxALpropisi.SelectedIndex = 3
+    End Sub
+
+    <Fact>
+    Public Sub PrintSelectedAssemblyInKt2AndKomoraStyle()
+        ProjekatSaZidom()
+        Dim p = OtvoriPrint()
+        Izaberi(p, 0, p.RadioButtonSelektovanSklop)
+        Assert.True(Pages(p.PrintDocument3) >= 1)
+        Izaberi(p, 1, p.RadioButtonSelektovanSklop)
+        p.CheckBoxAllSklopovi1.Checked = True
+        Assert.True(Pages(p.PrintDocument8) >= 1)
+    End Sub
+
+    <Fact>
+    Public Sub PrintGroupOfAssemblies()
+        ProjekatSaZidom()
+        Dim p = OtvoriPrint()
+        Izaberi(p, 0, p.RadioButtonGrupaSklopova)
+        Assert.True(Pages(p.PrintDocument4) >= 1)
+    End Sub
+
+    <Fact>
+    Public Sub PrintAllAssembliesInKt2AndKomoraStyle()
+        ProjekatSaZidom()
+        Dim p = OtvoriPrint()
+        Assert.Equal(1, p.BrojacSklopovaZaPrint)
+        Izaberi(p, 0, p.RadioButtonSveSklopove)
+        Assert.Equal(1, Pages(p.PrintDocument5))
+        Izaberi(p, 1, p.RadioButtonSveSklopove)
+        Assert.True(Pages(p.PrintDocument9) >= 1)
+    End Sub
+
+    <Fact>
+    Public Sub PrintThermalBridges()
+        ProjekatSaZidom()
+        Dim p = OtvoriPrint()
+        Izaberi(p, 0, p.RadioButtonLinijskeVeze)
+        Assert.Equal(1, Pages(p.PrintDocument7))
+    End Sub
+
+    <Fact>
+    Public Sub PrintSunspacesInKomoraStyle()
+        ProjekatSaZidom()
+        Dim p = OtvoriPrint()
+        Izaberi(p, 1, p.RadioButtonStaklenici)
+        Assert.Equal(1, Pages(p.PrintDocument10))
+    End Sub
+
+    <Fact>
+    Public Sub PrintBalanceInKt2AndKomoraStyle()
+        ProjekatSaZidom()
+        Dim p = OtvoriPrint()
+        Izaberi(p, 0, p.RadioButtonBilans)
+        Assert.True(Pages(p.PrintDocument2) >= 1)
+        Izaberi(p, 1, p.RadioButtonBilans)
+        Assert.True(Pages(p.PrintDocument2) >= 1)
+    End Sub
+
+    <Fact>
+    Public Sub PrintElaborat()
+        ProjekatSaZidom()
+        Dim p = OtvoriPrint()
+        Izaberi(p, 0, p.RadioButtonElaborat)
+        Assert.True(Pages(p.PrintDocument6) >= 3)
     End Sub
 End Class

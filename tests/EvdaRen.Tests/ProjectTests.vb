@@ -26,12 +26,15 @@ Public Class ProjectIntroTests
             f.ComboBoxVerzija.SelectedIndex = -1
             f.Verzija = "AL"
             f.SubVerzija()
+            f.ComboBoxPropisi.SelectedIndex = -1
+            f.ComboBoxDrzava.SelectedIndex = f.DrzavaSelectedCase
             f.SubVisible(f.LicencaType)
             f.SubJezik(f.Jezik)
             f.SubFooter(f.LicencaType)
             f.SubJezikOtvorenihFormi()
         End Try
         Assert.Equal(5, f.PropisiSelected)
+        Assert.Equal(4, f.DrzavaSelectedCase)
         Assert.Equal(7, f.Jezik)
     End Sub
 
@@ -331,6 +334,7 @@ Public Class ProjectFormL1Tests
         Dim propisi As Integer = intro.PropisiSelected
         Dim tipObjekta As Integer = L1.ComboBoxZgradaPostojecaNova.SelectedIndex
         Try
+            L1.TabControl1.SelectedTab = L1.TabPageKonstrukcija
             intro.PropisiSelected = 0                       ' Serbia
             L1.TipVentilisanosti = 0
             L1.MalePovrsine = 0
@@ -383,12 +387,12 @@ Public Class ProjectFormL1Tests
             L1.SubOK()
             Assert.Equal(0.4D, e3.UmaxMatrix(tip, red))
             Assert.Equal(Color.Red, status.ForeColor)
-            Assert.Contains("> Umax", status.Text)
+            Assert.Equal("Stop.ico", Forms.FormS1.TabPageSlojevi.ImageKey)
 
             e3.UMatrix(tip, red) = 0.4D
             L1.SubOK()
             Assert.Equal(Color.Black, status.ForeColor)
-            Assert.Contains("<= Umax", status.Text)
+            Assert.True(String.IsNullOrEmpty(Forms.FormS1.TabPageSlojevi.ImageKey))
 
             ' Fx is filled in only where the assembly has none.
             e3.FxMatrix(tip, red) = 0.7D
@@ -483,7 +487,8 @@ Public Class ProjectFormL1Tests
             Assert.Equal(p.BrojStepenDanaGrejanja, ModulePodaci.BrojStepenDanaGrejanja)
             Assert.Equal(22D, ModulePodaci.TProjektnaUnutrasnja)
             Assert.Equal(22D, Forms.FormE5.DD_Ti)
-            Console.WriteLine("PROBE hdd20=" & hdd20 & " hdd22=" & CStr(dd(1, 1).Value) & " days=" & CStr(dd(1, 2).Value) & " SD=" & p.BrojStepenDanaGrejanja)
+            ' January's HDD rises by 2 K for each of its heating days.
+            Assert.Equal(hdd20 + 2D * CDec(dd(1, 2).Value), CDec(dd(1, 1).Value))
         Finally
             p.PropTProjektnaUnutrasnja = ti
         End Try
@@ -507,7 +512,7 @@ Public Class ProjectFormL1Tests
             L1.ButtonCut.PerformClick()
             Assert.Equal("", p.TehnickiOpis)
             L1.ButtonPaste.PerformClick()
-            Assert.Equal("Zgrada od opeke", p.TehnickiOpis)
+            Assert.Equal("Zgrada od opeke", p.TehnickiOpis.TrimEnd())   ' Mono's RichTextBox adds the line end
         Finally
             t.Text = ""
         End Try
