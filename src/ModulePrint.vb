@@ -114,7 +114,7 @@ Partial Module ModulePrint
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(2), CSng(Ystart + f * k))
         j = ModuleJezik.Adresa(FormIntro.Jezik)
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(3), CSng(Ystart + f * k))
-        j = KlimatskaZona(FormIntro.Jezik)
+        j = ModuleJezik.KlimatskaZona(FormIntro.Jezik)
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(4), CSng(Ystart + f * k))
         k = k + 2
         'fields
@@ -127,7 +127,7 @@ Partial Module ModulePrint
 
         k = k + 1
         ' The caption sits at row 11, midway between the row 10 values and the row 12 labels.
-        j = Lokacija(FormIntro.Jezik)
+        j = ModuleJezik.Lokacija(FormIntro.Jezik)
         e.Graphics.DrawString(j, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XstartCG(1), CSng(Ystart + f * k))
 
         k = k + 1

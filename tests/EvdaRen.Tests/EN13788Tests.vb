@@ -362,9 +362,9 @@ Public Class TloTests
         Try
             Slab()                                         ' the slab's soil is λ 2, the basement's λ 1.5
             Dim t = Forms.FormTlo
+            t.A2 = 100 : t.O2 = 40               ' as for the slab: either alone is refused
             t.ComboBoxVrsteTla2.SelectedIndex = 1
             t.ComboBoxVrsteTla2.SelectedIndex = 0
-            t.O2 = 40
             Forms.MDIParent1.PodaciNew.PodaciPNTuPodrumu.PropPovrsinaPodaNaTlu = 100
             Forms.MDIParent1.PodaciNew.PodaciPNTuPodrumu.PropDubinaPoda = 2
             Dim zt = Forms.MDIParent1.PodaciNew.PodaciZTuPodrumu

@@ -478,6 +478,8 @@ Public Class EnergyTests
         Dim e2 = Forms.FormE2
         Dim dd = Forms.FormE5.DataGridDD
         e2.TabControl1.SelectedIndex = 3
+        ' The grid has been on screen once (Mono selects its current cell alone the first time it shows).
+        Forms.FormE5.TabControl1.SelectedTab = Forms.FormE5.TabPageHD
         Forms.FormE5.TabControl1.SelectedIndex = 0
         Klik(e2.BtMesec3)                                ' the whole month column
         Assert.True(dd(3, 0).Selected)

@@ -72,6 +72,7 @@ Friend Module PrintHelp
 
     ''' <summary>A report chosen as the user does (style, then report); the counters as ButtonPrint sets them.</summary>
     Public Sub Izaberi(p As FormPrint, style As Integer, report As RadioButton)
+        Console.WriteLine("PRINTTEST " & report.Name & " " & style)
         p.ComboBoxStyle.SelectedIndex = style
         report.Checked = True
         p.TipForSelection = 1
