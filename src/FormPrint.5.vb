@@ -372,6 +372,7 @@ cont1:
         Deo1Boolean = True
         Deo2Boolean = False
         Deo3Boolean = False
+        SubPrviSviSklopovi()
 
     End Sub
 
@@ -475,6 +476,7 @@ cont1:
     Private Sub PrintDocument5_BeginPrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument5.BeginPrint
 
         BooleanStrana(1) = True
+        SubPrviSviSklopovi()
 
     End Sub
 

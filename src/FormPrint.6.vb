@@ -107,6 +107,17 @@ Partial Public Class FormPrint
 
     End Sub
 
+    ''' <summary>
+    ''' Starts the all-assemblies pages at the first listed assembly (entry 0 of the print order).
+    ''' With none listed, the first page ends that part instead of asking for pages forever.
+    ''' </summary>
+    Public Sub SubPrviSviSklopovi()
+        TipForSelection = PrintTipSklopaMatrixPoRedu(0)
+        NumForSelection = PrintNumSklopaMatrixPoRedu(0)
+        BrojacCurrentSklop = 1
+        KrajPrintSveSklopoveBoolean = (BrojacSklopovaZaPrint = 0)
+    End Sub
+
     Public Sub SubNextSviSklopovi()
 
         ' Counter k reads entry k, and SubSklopovi stores entries from index 0, so counter 1 gives

@@ -20,8 +20,10 @@ Public Class FormRumunijaLin
 
     Sub SubSaveAndClose()
         ' Writes first, so the project data holds this grid's code and total before
-        ' FormRumunijaSlojevi repopulates.
+        ' FormRumunijaSlojevi recomputes U' with the new Σ(ψ*l) and repopulates.
         SubWriteCode()
+        FormRumunijaSlojevi.SumaPsiL = SumaPsiL
+        FormRumunijaSlojevi.SubCalcUprim()
         FormRumunijaSlojevi.SubPopulateRTB()
         FormRumunijaLinProp.Close()
     End Sub

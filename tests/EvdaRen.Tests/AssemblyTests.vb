@@ -114,8 +114,10 @@ Public Class AssemblyTests
 
     Private Const Opeka As String = "[1=^Ob#25][2=^Ље#10]"
 
+    ''' <summary>Colours of the picture box as its Paint draws it.</summary>
     Private Shared Function Boje(pb As PictureBox) As Integer
-        Using bm As New Bitmap(Math.Max(pb.Width, 200), Math.Max(pb.Height, 200))
+        Assert.True(pb.Width > 0 And pb.Height > 0, pb.Name)
+        Using bm As New Bitmap(pb.Width, pb.Height)
             pb.DrawToBitmap(bm, New Rectangle(0, 0, bm.Width, bm.Height))
             Dim c As New HashSet(Of Integer)
             For x As Integer = 0 To bm.Width - 1 Step 2
@@ -161,33 +163,57 @@ Public Class AssemblyTests
     End Sub
 
     <Fact>
-    Public Sub TemperatureAndGlaserDiagramsWithAndWithoutCondensation()
+    Public Sub TemperatureAndGlaserDiagramsWithTheCondensationVerdict()
         Dim f = Forms.FormS1
         Dim s2 = Forms.FormS2
-        Dim jezik As Integer = Forms.FormIntro.Jezik
+        Dim j As Integer = Forms.FormIntro.Jezik
+        Dim L1 = Forms.MDIParent1.PodaciAll.PodaciL1
+        Dim vlazenje As Integer = L1.DanaVlazenja, isusenje As Integer = L1.DanaIsusenja
+        Try
+            L1.DanaVlazenja = 60 : L1.DanaIsusenja = 60
 
-        ' Brick inside, EPS outside. θ = 20 − 25·ΣR/2.999: 18.916 on the inner face, 16.174 behind
-        ' the brick; p' there 1.838 kPa against p = 0.361 + 6.0·(1.285 − 0.361)/8.5 = 1.014 kPa.
-        Ucitaj(42, Opeka)
-        Assert.Equal(18.916D, Math.Round(s2.SlojT(0), 3))
-        Assert.Equal(16.174D, Math.Round(s2.SlojT(1), 3))
-        Assert.Equal(1.838D, Math.Round(s2.SlojPprim(1), 3))
-        Assert.Equal(1.014D, Math.Round(s2.SlojPie(1), 3))
-        Assert.Equal(NemaKondezacije(jezik), f.KomentarKondez)
-        Assert.Equal(1D, E3.Rezerva8DecimalMatrix(Zid, 42))
-        Assert.True(String.IsNullOrEmpty(f.TabPageDifuzija.ImageKey))
-        Assert.True(Boje(f.PictureBoxTemp) > 2, "temperature diagram")
-        Assert.True(Boje(f.PictureBoxDif) > 2, "diffusion diagram")
+            ' Brick inside, EPS outside. θ = 20 − 25·ΣR/2.999: 18.916 on the inner face, 16.174
+            ' behind the brick; p' there 1.838 kPa against p = 0.361 + 6.0·(1.285 − 0.361)/8.5 = 1.014.
+            Ucitaj(42, Opeka)
+            Assert.Equal(18.916D, Math.Round(s2.SlojT(0), 3))
+            Assert.Equal(16.174D, Math.Round(s2.SlojT(1), 3))
+            Assert.Equal(1.838D, Math.Round(s2.SlojPprim(1), 3))
+            Assert.Equal(1.014D, Math.Round(s2.SlojPie(1), 3))
+            Assert.Equal(ModuleJezik.NemaKondezacije(j), f.KomentarKondez)
+            Assert.Equal(1D, E3.Rezerva8DecimalMatrix(Zid, 42))
+            Assert.True(String.IsNullOrEmpty(f.TabPageDifuzija.ImageKey))
+            Assert.True(Boje(f.PictureBoxTemp) > 2, "temperature diagram")
+            Assert.True(Boje(f.PictureBoxDif) > 2, "diffusion diagram")
 
-        ' The same layers the other way round: at −1.924 °C behind the EPS p' = 0.520 kPa is below
-        ' p = 0.361 + 2.5·0.924/8.5 = 0.633 kPa.
-        Ucitaj(43, "[1=^Ље#10][2=^Ob#25]")
-        Assert.Equal(0.333D, E3.UMatrix(Zid, 43))
-        Assert.Equal(0.52D, Math.Round(s2.SlojPprim(1), 3))
-        Assert.Equal(0.633D, Math.Round(s2.SlojPie(1), 3))
-        Assert.Equal(KondezacijaUSloju(jezik) & "1,", f.KomentarKondez)
-        Assert.Equal(2D, E3.Rezerva8DecimalMatrix(Zid, 43))
-        Assert.Equal("Stop.ico", f.TabPageDifuzija.ImageKey)
+            ' The same layers the other way round: at −1.924 °C behind the EPS p' = 0.520 kPa is
+            ' below p = 0.361 + 2.5·0.924/8.5 = 0.633. qm1 = 0.67·(1.285 − 0.520)/6 = 0.0854,
+            ' qm2 = 0.67·(0.520 − 0.361)/2.5 = 0.0427 g/m²h; 60 days give 61.5 g/m², which dry in
+            ' 1.3·61.5/(24·0.67·0.722·(1/6 + 1/2.5)) = 12.2 days of the 60 allowed.
+            Ucitaj(43, "[1=^Ље#10][2=^Ob#25]")
+            Assert.Equal(0.333D, E3.UMatrix(Zid, 43))
+            Assert.Equal(0.52D, Math.Round(s2.SlojPprim(1), 3))
+            Assert.Equal(0.633D, Math.Round(s2.SlojPie(1), 3))
+            Assert.Equal(ModuleJezik.KondezacijaUSloju(j) & "1,", f.KomentarKondez)
+            Assert.StartsWith(Format(12.2, "0.0"), f.KomentarDanaIsusenja)
+            Assert.Equal(ModuleJezik.IsusenjeUrokuOd(j) & 60 & ModuleJezik.Dana(j), f.KomentarIsusenja)
+            Assert.Equal(1D, E3.Rezerva8DecimalMatrix(Zid, 43))
+            Assert.True(String.IsNullOrEmpty(f.TabPageDifuzija.ImageKey))
+
+            ' Concrete outside (μd = 16 m) keeps the water in: 130.7 g/m² dry in 63.8 days.
+            Ucitaj(44, "[1=^Ље#10][2=^Bf#20]")
+            Assert.Equal(ModuleJezik.KondezacijaUSloju(j) & "1,", f.KomentarKondez)
+            Assert.StartsWith(Format(63.8, "0.0"), f.KomentarDanaIsusenja)
+            Assert.Equal(ModuleJezik.IsusenjeIzvanRokaOd(j) & 60 & ModuleJezik.Dana(j) & "!", f.KomentarIsusenja)
+            Assert.Equal(2D, E3.Rezerva8DecimalMatrix(Zid, 44))
+            Assert.Equal("Stop.ico", f.TabPageDifuzija.ImageKey)
+
+            ' Without a temperature difference there is no temperature curve.
+            E3.TeMatrix(Zid, 44) = 20
+            f.SubSelectedSklop(Zid, 44)
+            Assert.True(Boje(f.PictureBoxTemp) <= 2, "no temperature diagram")
+        Finally
+            L1.DanaVlazenja = vlazenje : L1.DanaIsusenja = isusenje
+        End Try
     End Sub
 
     <Fact>

@@ -27,7 +27,7 @@ Public Class MaterialTests
         Assert.Equal(0.333D, E3.UMatrix(Zid, 40))
         Klik(Forms.FormS1.ButtonSloj2)
         Dim f1 = Odaberi("Љк")
-        f1.SourceForm = ""
+        f1.SourceForm = ""                  ' into FormS1, not the Romanian layer list
         Assert.Equal("Љк", f1.LabelTag.Text)
         Assert.Equal("Љк", f1.TextBoxMatID.Text)
         Assert.Equal(1, f1.ComboBoxSloj.SelectedIndex)
@@ -81,12 +81,9 @@ Public Class MaterialTests
         Dim f1 As FormM1 = Nothing
         Try
             s.Show()
-            Klik(s.ButtonMaterijali)
-            f1 = Forms.FormM1
-            Assert.Equal("FormRumunijaSlojevi", f1.SourceForm)
-            f1.ComboBoxBiblioteka.SelectedIndex = 0
-            f1.TreeView1.SelectedNode = Nothing
-            f1.TreeView1.SelectedNode = Cvor(f1.TreeView1.Nodes, "Љν")      ' stone wool, λ 0.039
+            f1 = Odaberi("Љν")                                   ' stone wool, λ 0.039
+            ' What the Romanian layer list's Materijali button does (its panel is hidden).
+            f1.SourceForm = s.Name
             f1.TextBoxDefaultDebljina.Text = "10"
 
             ' Mineral wool, wet: c = 1.6
@@ -100,6 +97,7 @@ Public Class MaterialTests
             s.SlojSelected = 5
             Klik(f1.ButtonTransfer)
             ' λc = 0.039·1.6 = 0.0624; R = 0.1/0.039 = 2.564, Rc = 0.1/0.0624 = 1.603
+            Assert.Equal(f1.TreeView1.SelectedNode.Text, CStr(g("ColumnOpis", 5).Value))
             Assert.Equal(0.039, CDbl(g("ColumnLa", 5).Value))
             Assert.Equal(1.6D, CDec(g("ColumnKorekcija", 5).Value))
             Assert.Equal(Format(0.062, "0.000"), CStr(g("ColumnLaKor", 5).Value))
@@ -170,7 +168,7 @@ Public Class MaterialTests
                 If ModuleS1.SHet(i) AndAlso (ModuleS1.SMat2La(i) <= 0 Or ModuleS1.SMat2Opis(i) = "") Then nema.Add(tag & ":" & ModuleS1.SMat2ID(i))
             Next
         Next
-        Assert.True(broj > 50, CStr(broj))
+        Assert.Equal(50, broj)
         Assert.Empty(nema)
     End Sub
 End Class

@@ -115,7 +115,7 @@ Public Class PrintReportTests
     End Sub
 
     <Fact>
-    Public Sub PrintSelectedAssemblyInKt2AndKomoraStyle()
+    Public Sub PrintSelectedConstructionInKt2AndKomoraStyle()
         ProjekatSaZidom()
         Dim p = OtvoriPrint()
         Izaberi(p, 0, p.RadioButtonSelektovanSklop)
@@ -126,7 +126,7 @@ Public Class PrintReportTests
     End Sub
 
     <Fact>
-    Public Sub PrintGroupOfAssemblies()
+    Public Sub PrintGroupOfConstructions()
         ProjekatSaZidom()
         Dim p = OtvoriPrint()
         Izaberi(p, 0, p.RadioButtonGrupaSklopova)
@@ -134,7 +134,7 @@ Public Class PrintReportTests
     End Sub
 
     <Fact>
-    Public Sub PrintAllAssembliesInKt2AndKomoraStyle()
+    Public Sub PrintAllConstructionsInKt2AndKomoraStyle()
         ProjekatSaZidom()
         Dim p = OtvoriPrint()
         Assert.Equal(1, p.BrojacSklopovaZaPrint)
@@ -142,6 +142,26 @@ Public Class PrintReportTests
         Assert.Equal(1, Pages(p.PrintDocument5))
         Izaberi(p, 1, p.RadioButtonSveSklopove)
         Assert.True(Pages(p.PrintDocument9) >= 1)
+
+        ' With no printable assembly (U = 0) the report is one empty page, not pages without end.
+        Dim e3 = Forms.MDIParent1.PodaciAll.PodaciE3
+        Dim u = e3.UMatrix(1, 1)
+        Try
+            e3.UMatrix(1, 1) = 0
+            p = OtvoriPrint()
+            Assert.Equal(0, p.BrojacSklopovaZaPrint)
+            Izaberi(p, 0, p.RadioButtonSveSklopove)
+            Dim n As Integer = 0
+            Dim stoper As PrintPageEventHandler = Sub(s, e)
+                                                     n += 1
+                                                     If n >= 10 Then e.HasMorePages = False
+                                                 End Sub
+            AddHandler p.PrintDocument5.PrintPage, stoper
+            Assert.Equal(1, Pages(p.PrintDocument5))
+            RemoveHandler p.PrintDocument5.PrintPage, stoper
+        Finally
+            e3.UMatrix(1, 1) = u
+        End Try
     End Sub
 
     <Fact>
@@ -164,6 +184,12 @@ Public Class PrintReportTests
     Public Sub PrintBalanceInKt2AndKomoraStyle()
         ProjekatSaZidom()
         Dim p = OtvoriPrint()
+        Dim gg = Forms.FormE5.DataGridView2
+        For r = 0 To 2
+            Dim line = ""
+            For c = 0 To 14 : line &= "|" & Convert.ToString(gg.Item(c, r).Value) : Next
+            Console.WriteLine("PROBE row" & r & line)
+        Next
         Izaberi(p, 0, p.RadioButtonBilans)
         Assert.True(Pages(p.PrintDocument2) >= 1)
         Izaberi(p, 1, p.RadioButtonBilans)

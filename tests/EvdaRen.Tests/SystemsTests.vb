@@ -243,6 +243,12 @@ Public Class SystemsSunspaceTests
         Return k
     End Function
 
+    ''' <summary>g.e 0 takes every gain to 0; closing recalculates the project as the user's closing does.</summary>
+    Private Shared Sub RemoveSunspace(k As FormStaklenik1)
+        Forms.MDIParent1.PodaciNew.PodaciStaklenik1.PropGe = 0D
+        k.Close()
+    End Sub
+
     Private Shared Function Rad(k As FormStaklenik1, col As String) As Decimal
         Return CDec(k.DataGridView2.Item(col, 0).Value)
     End Function
@@ -250,57 +256,65 @@ Public Class SystemsSunspaceTests
     <Fact>
     Public Sub SunspaceMonthlyGainsReachFormE5WhenChosen()
         Dim k = OpenSunspace()
-        Assert.True(k.Visible)
-        Assert.Equal(20, k.DataGridView1.RowCount)
-        Assert.Same(Forms.MDIParent1.PodaciNew.PodaciStaklenik1, k.PropertyGridStaklenik1.SelectedObject)
-        Dim sJan = Rad(k, "ColSolShdd")
-        Assert.True(sJan > 0)
-        Dim jan = CDec(k.DataGridViewFi.Item("DataGridViewFiDobici", 0).Value)
-        Assert.InRange(CDbl(jan), 2.685447 * CDbl(sJan) - 0.01, 2.685447 * CDbl(sJan) + 0.01)
-        Dim season As Decimal = 0
-        For m = 0 To 11 : season += CDec(k.DataGridViewFi.Item("DataGridViewFiDobici", m).Value) : Next
-        Assert.Equal(season, CDec(k.DataGridViewSolarniDobiciNew.Item("Column13", 0).Value))
+        Try
+            Assert.True(k.Visible)
+            Assert.Equal(20, k.DataGridView1.RowCount)
+            Assert.Same(Forms.MDIParent1.PodaciNew.PodaciStaklenik1, k.PropertyGridStaklenik1.SelectedObject)
+            Dim sJan = Rad(k, "ColSolShdd")
+            Assert.True(sJan > 0)
+            Dim jan = CDec(k.DataGridViewFi.Item("DataGridViewFiDobici", 0).Value)
+            Assert.InRange(CDbl(jan), 2.685447 * CDbl(sJan) - 0.01, 2.685447 * CDbl(sJan) + 0.01)
+            Dim season As Decimal = 0
+            For m = 0 To 11 : season += CDec(k.DataGridViewFi.Item("DataGridViewFiDobici", m).Value) : Next
+            Assert.Equal(season, CDec(k.DataGridViewSolarniDobiciNew.Item("Column13", 0).Value))
 
-        Dim e5 = Forms.FormE5
-        Dim e3 = Forms.MDIParent1.PodaciAll.PodaciE3
-        Assert.Equal(jan, CDec(e5.DataGridViewSolarniDobiciNew.Item("Column1", 12).Value))
-        Assert.Equal(season, CDec(e5.DataGridViewSolarniDobiciNew.Item("Column13", 12).Value))
-        Assert.Equal(season, e3.SolarniDobiciPrekoStaklenikaZaGrejnuSezonu)
+            Dim e5 = Forms.FormE5
+            Dim e3 = Forms.MDIParent1.PodaciAll.PodaciE3
+            Assert.Equal(jan, CDec(e5.DataGridViewSolarniDobiciNew.Item("Column1", 12).Value))
+            Assert.Equal(season, CDec(e5.DataGridViewSolarniDobiciNew.Item("Column13", 12).Value))
+            Assert.Equal(season, e3.SolarniDobiciPrekoStaklenikaZaGrejnuSezonu)
 
-        e5.CheckBoxUseSolarniDobiciStaklenik.Checked = True
-        e5.CheckBoxUseSolarniDobiciStaklenik.Checked = False
-        Dim qOff = e5.EnergijaOdSolarnihDobitaka
-        Dim row11 = Val(e5.DataGridViewSolarniDobiciNew.Item("Column13", 11).Value)
-        Assert.Equal(row11, Val(e5.DataGridViewSolarniDobiciNew.Item("Column13", 13).Value))
-        e5.CheckBoxUseSolarniDobiciStaklenik.Checked = True
-        Assert.Equal(qOff + season, e5.EnergijaOdSolarnihDobitaka)
-        Assert.Equal(row11 + CDbl(season), Val(e5.DataGridViewSolarniDobiciNew.Item("Column13", 13).Value), 2)
+            e5.CheckBoxUseSolarniDobiciStaklenik.Checked = True
+            e5.CheckBoxUseSolarniDobiciStaklenik.Checked = False
+            Dim qOff = e5.EnergijaOdSolarnihDobitaka
+            Dim row11 = Val(e5.DataGridViewSolarniDobiciNew.Item("Column13", 11).Value)
+            Assert.Equal(row11, Val(e5.DataGridViewSolarniDobiciNew.Item("Column13", 13).Value))
+            e5.CheckBoxUseSolarniDobiciStaklenik.Checked = True
+            Assert.Equal(qOff + season, e5.EnergijaOdSolarnihDobitaka)
+            Assert.Equal(row11 + CDbl(season), Val(e5.DataGridViewSolarniDobiciNew.Item("Column13", 13).Value), 2)
+        Finally
+            RemoveSunspace(k)
+        End Try
     End Sub
 
     <Fact>
     Public Sub OrientationPicksItsRadiationColumn()
         Dim k = OpenSunspace()
         Dim p = Forms.MDIParent1.PodaciNew.PodaciStaklenik1
-        Assert.Equal(2, k.OrijentacijaIndex)
-        Assert.Equal(7, k.OrijentacijaColumn)
-        Assert.Equal(Rad(k, "ColSolShdd"), k.Ipm(1))
-        Assert.Equal(CDec(k.DataGridViewSolarDataForYear.Item("ColumnSolarDataForYearSolS", 0).Value), k.IpmYear(1))
+        Try
+            Assert.Equal(2, k.OrijentacijaIndex)
+            Assert.Equal(7, k.OrijentacijaColumn)
+            Assert.Equal(Rad(k, "ColSolShdd"), k.Ipm(1))
+            Assert.Equal(CDec(k.DataGridViewSolarDataForYear.Item("ColumnSolarDataForYearSolS", 0).Value), k.IpmYear(1))
 
-        p.PropOrijentacija = ClassStaklenik1.OrijentacijaID.N
-        Assert.Equal(0, k.OrijentacijaIndex)
-        Assert.Equal(9, k.OrijentacijaColumn)
-        Dim n = Rad(k, "ColSolNhdd")
-        Dim s = Rad(k, "ColSolShdd")
-        Assert.Equal(n, k.Ipm(1))
-        Dim jan = CDec(k.DataGridViewFi.Item("DataGridViewFiDobici", 0).Value)
-        Dim expected = 0.998487 * CDbl(n) + 0.213 * (8 * CDbl(s) - 0.08 * CDbl(n))
-        Assert.InRange(CDbl(jan), expected - 0.01, expected + 0.01)
+            p.PropOrijentacija = ClassStaklenik1.OrijentacijaID.N
+            Assert.Equal(0, k.OrijentacijaIndex)
+            Assert.Equal(9, k.OrijentacijaColumn)
+            Dim n = Rad(k, "ColSolNhdd")
+            Dim s = Rad(k, "ColSolShdd")
+            Assert.Equal(n, k.Ipm(1))
+            Dim jan = CDec(k.DataGridViewFi.Item("DataGridViewFiDobici", 0).Value)
+            Dim expected = 0.998487 * CDbl(n) + 0.213 * (8 * CDbl(s) - 0.08 * CDbl(n))
+            Assert.InRange(CDbl(jan), expected - 0.01, expected + 0.01)
 
-        p.PropOrijentacija = ClassStaklenik1.OrijentacijaID.E
-        Assert.Equal(6, k.OrijentacijaColumn)
-        Assert.Equal(Rad(k, "ColSolEhdd"), k.Ipm(1))
-        Assert.Equal(CDec(k.DataGridViewSolarDataForYear.Item("ColumnSolarDataForYearSolE", 0).Value), k.IpmYear(1))
-        p.PropOrijentacija = ClassStaklenik1.OrijentacijaID.S
+            p.PropOrijentacija = ClassStaklenik1.OrijentacijaID.E
+            Assert.Equal(6, k.OrijentacijaColumn)
+            Assert.Equal(Rad(k, "ColSolEhdd"), k.Ipm(1))
+            Assert.Equal(CDec(k.DataGridViewSolarDataForYear.Item("ColumnSolarDataForYearSolE", 0).Value), k.IpmYear(1))
+        Finally
+            p.PropOrijentacija = ClassStaklenik1.OrijentacijaID.S
+            RemoveSunspace(k)
+        End Try
     End Sub
 End Class
 
