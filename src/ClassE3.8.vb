@@ -8,14 +8,14 @@ Partial Public Class ClassE3
     ''' U is Uc where the element uses Uc. ΔUtb follows NacinObracunaLinijskihGubitaka as
     ''' SubTransmisija does: 0 none (0.05 under PropisiSelected 2), 1 0.10, 2 the chosen percentage
     ''' of U, 3 Uc(ψ) - U from Rezerva6DecimalMatrix; for 1 (outside PropisiSelected 2) and 2 the
-    ''' types left out by FormE5.OmotacZaHtb get none.
+    ''' types left out by FormE5.OmotacZaHtb get none. The labels above the table show the totals.
     ''' </summary>
     Public Sub SubAUF2(ByVal tip As Integer)
         On Error GoTo L0
         Dim grid As DataGridView = FormE5.DataGridView2
         Dim J As Integer = FormIntro.Jezik
         Dim t, n, r, c As Integer
-        Dim A, U, Fx, Umax, AUF, dU, AUFplus, SumaAUFsve, SumaNetransparentne, SumaTransparentne As Decimal
+        Dim A, U, Fx, Umax, AUF, dU, AUFplus, SumaAUFsve, SumaNetransparentne, SumaTransparentne, SumaAUFtransparentne As Decimal
         Dim UkljucenUHtb As Boolean
         Dim Procenat As Decimal = CDec(KorekcijaLinijskihGubitaka / 100)
 
@@ -73,6 +73,7 @@ Partial Public Class ClassE3
                     SumaAUFsve = SumaAUFsve + AUF
                     If (t >= 10 And t <= 15) Or t = 23 Then
                         SumaTransparentne = SumaTransparentne + AUFplus
+                        SumaAUFtransparentne = SumaAUFtransparentne + AUF
                     Else
                         SumaNetransparentne = SumaNetransparentne + AUFplus
                     End If
@@ -133,6 +134,11 @@ Partial Public Class ClassE3
         FormE5.Hts = SumaAUFsve
         FormE5.SumaAUFplusNetransparentnihPozicija = SumaNetransparentne
         FormE5.SumaAUFplusTransparentnihPozicija = SumaTransparentne
+        ' The sums above the table (the printed balance reads LabelAUF back as a number).
+        FormE5.LabelAUF.Text = Format(SumaAUFsve, "0.00")
+        FormE5.LabelAUFtransparentnih.Text = Format(SumaAUFtransparentne, "0.00")
+        FormE5.LabelAUFplus.Text = Format(SumaNetransparentne + SumaTransparentne, "0.00")
+        FormE5.LabelAUFplusTransparentnih.Text = Format(SumaTransparentne, "0.00")
         Exit Sub
 L0:
         MsgBox("ErrorSubAUF2  " & Err.Number)

@@ -58,7 +58,7 @@ Partial Public Class FormL1
                 SubLokacijeAlbanije()
                 SubWriteLokacije()
                 n = 35
-                ComboBoxLokacija.SelectedIndex = n
+                ComboBoxLokacija.SelectedIndex = n - 1
                 SubLokacijeAlbanijaData(n)
                 SubGodisnjeTemperature(n)
                 i = True
@@ -66,7 +66,7 @@ Partial Public Class FormL1
                 SubLokacijeRumunija()
                 SubWriteLokacije()
                 n = 13
-                ComboBoxLokacija.SelectedIndex = n
+                ComboBoxLokacija.SelectedIndex = n - 1
                 SubLokacijeRumunijaData(n)
                 SubGodisnjeTemperature(n)
                 i = True

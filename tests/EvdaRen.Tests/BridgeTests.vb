@@ -51,6 +51,7 @@ Public Class BridgeTests
             ' January's transmission loss of the energy need: 24 · Ht · HDD / 1000 kWh.
             Dim dd As DataGridView = Forms.FormE5.DataGridDD
             Dim hdd As Decimal = CDec(dd(1, 1).Value)
+            Assert.True(hdd > 0)
             Assert.Equal(Format(24 * ht * hdd / 1000, "0.00"), CStr(dd(1, Forms.FormE5.DDredGubiciTransmisioni).Value))
         Finally
             Forms.FormE5.ComboBoxLin.SelectedIndex = nacin

@@ -183,6 +183,8 @@ Public Class EnergyTests
         Assert.Equal(e5.ZadovoljavaNe(J), g("ColZadovoljava", 1).Value)
         Assert.Equal({40D, 30D, 15D}, {E3.SumaAUFmatrix(1), E3.SumaAUFmatrix(10), E3.SumaAUFmatrix(21)})
         Assert.Equal(85.0, E3.SumaAUF, 6)
+        ' The totals above the table: A·U·Fx, of it the transparent parts, and with ΔUtb 0.10 (68 + 32).
+        Assert.Equal({"85.00", "30.00", "100.00", "32.00"}, {e5.LabelAUF.Text, e5.LabelAUFtransparentnih.Text, e5.LabelAUFplus.Text, e5.LabelAUFplusTransparentnih.Text})
         Assert.Equal(180.0, E3.PovrsinaOmotaca, 6)
         Assert.Equal(18D, e5.Htb)                                  ' 0.10 · 180 m²
         Assert.Equal(103D, e5.KoeficijenatTransmisionogGubitkaUkupni)

@@ -13,8 +13,7 @@ Public Class LanguageTests
         intro.Verzija = "AL"
         intro.CheckBoxEnglish.Checked = False
         intro.CheckBoxToolTipOnEnglish.Checked = False
-        If intro.ComboBoxALJezikPismo.SelectedIndex <> 0 Then intro.ComboBoxALJezikPismo.SelectedIndex = 0
-        Forms.MDIParent1.PodaciNew.PodaciIntro.PropJezik = ClassIntro.IntroJezik.Shqip
+        Choose(intro.ComboBoxALJezikPismo, 0)
     End Sub
 
     ''' <summary>Chooses entry i of a language list, so that its handler runs.</summary>
