@@ -22,7 +22,6 @@ Public Class EN13788Tests
                 Assert.Contains(CStr(f.DataGridB1("ColB1OK", r).Value), {"Yes", "No"})
             Next
             Assert.Equal(12, f.ComboBoxMesec.Items.Count)
-            Assert.NotNull(f.PictureBoxDif12)
         Next
     End Sub
 
@@ -101,7 +100,7 @@ Public Class RomaniaTests
         Assert.Equal(3170D, CDec(f.DataGridView1(3, 12).Value))
         Assert.Equal(190D, CDec(f.DataGridView1(4, 12).Value))
         Assert.Contains("N₁₂,θi", f.RichTextBox2.Text)
-        Assert.NotEqual("", f.RichTextBox1.Rtf)
+        Assert.Contains("C107", f.RichTextBox1.Text)
     End Sub
 
     <Fact>

@@ -122,7 +122,10 @@ Public Class EnergyTests
         Dim e5 = Forms.FormE5
         SetIndex(e5.ComboBoxPodelaNaZone, 1)
         SetIndex(e5.ComboBoxNacinRegulacije, 1)
+        e5.SubSistemRegulacije(1, 1)                               ' η.r = 1, as the two lists give it
+        e5.TextBoxEtaCevneMreze.Text = ""
         e5.TextBoxEtaCevneMreze.Text = "1"
+        e5.TextBoxEtaKotla.Text = ""
         e5.TextBoxEtaKotla.Text = "0.8"
     End Sub
 
@@ -333,11 +336,19 @@ Public Class EnergyTests
         ' A negative loss share is ignored.
         Forms.MDIParent1.PodaciNew.PodaciSTV1.PropGubiciSistemaSTVprocenata = -1D
         Assert.Equal(10D, e5.GubiciSistemaZaSTVprocenata)
-        ' By the table: kWh/m² times the heated area.
-        Forms.MDIParent1.PodaciNew.PodaciSTV1.PropNacinProracuna = ClassSTV1.NacinProracuna.type2
-        Assert.Equal(e5.ToplotaPotrebnaZaPripremuSTVpoJediniciPovrsine * 200D, e5.QwNd)
-        Assert.Equal(e5.QwNd * 1.1D, e5.QwFin)
-        Forms.MDIParent1.PodaciNew.PodaciSTV1.PropNacinProracuna = ClassSTV1.NacinProracuna.type1
+        ' By the table: 15 kWh/m² entered in the gains grid times the heated area = 3000, losses 300.
+        Dim g = e5.DataGridViewInterniDobici
+        g("ColumnInput", 9).Value = 15D
+        g("ColumnUseInput", 9).Value = True
+        e5.SubGridDobiciInput()
+        Try
+            Forms.MDIParent1.PodaciNew.PodaciSTV1.PropNacinProracuna = ClassSTV1.NacinProracuna.type2
+            Assert.Equal(3000D, e5.QwNd)
+            Assert.Equal(3300D, e5.QwFin)
+        Finally
+            g("ColumnUseInput", 9).Value = False
+            Forms.MDIParent1.PodaciNew.PodaciSTV1.PropNacinProracuna = ClassSTV1.NacinProracuna.type1
+        End Try
     End Sub
 
     <Fact>

@@ -81,7 +81,6 @@ Friend Module PrintHelp
 
     ''' <summary>A report chosen as the user does (style, then report); the counters as ButtonPrint sets them.</summary>
     Public Sub Izaberi(p As FormPrint, style As Integer, report As RadioButton)
-        Console.WriteLine("PRINTTEST " & report.Name & " " & style)
         p.ComboBoxStyle.SelectedIndex = style
         report.Checked = True
         p.TipForSelection = 1
@@ -185,8 +184,15 @@ Public Class PrintReportTests
     Public Sub PrintSunspacesInKomoraStyle()
         ProjekatSaZidom()
         Dim p = OtvoriPrint()
+        ' Licence type 4 keeps the choice disabled; the document itself prints one page per ticked sunspace.
+        Assert.False(p.RadioButtonStaklenici.Enabled)
         Izaberi(p, 1, p.RadioButtonStaklenici)
-        Assert.Equal(1, Pages(p.PrintDocument10))
+        Dim redova = p.DataGridViewStaklenici.RowCount
+        For r = 0 To redova - 1
+            p.DataGridViewStaklenici.Item("StakleniciColumnPrint", r).Value = True
+        Next
+        Assert.Equal(Math.Max(1, redova), Pages(p.PrintDocument10))
+        Assert.Equal(redova, p.BrojStaklenikaZaPrint)
     End Sub
 
     <Fact(Skip:="FormE5.DataGridViewInterniDobici column ColumnNaziv is never filled (energy area): SubDrawInterni throws and its error handler opens a MsgBox")>
@@ -206,4 +212,74 @@ Public Class PrintReportTests
         Izaberi(p, 0, p.RadioButtonElaborat)
         Assert.True(Pages(p.PrintDocument6) >= 3)
     End Sub
+End Class
+
+Public Class PrintOptionTests
+    ''' <summary>Page numbers: only the ELABORAT offers them; every page that draws a number advances the counter.</summary>
+    <Fact>
+    Public Sub PrintPageNumberOption()
+        ProjekatSaZidom()
+        Dim p = OtvoriPrint()
+        Izaberi(p, 0, p.RadioButtonElaborat)
+        Assert.True(p.CheckBoxPageNumber.Enabled)
+        Dim brojevi As New List(Of Integer)
+        ' The first two pages (the project part) are rendered; the counter is read after each.
+        Dim stoper As PrintPageEventHandler = Sub(s, e)
+                                                 brojevi.Add(p.PrintElaboratPageNumber)
+                                                 If brojevi.Count >= 2 Then e.HasMorePages = False
+                                             End Sub
+        AddHandler p.PrintDocument6.PrintPage, stoper
+        Try
+            p.CheckBoxPageNumber.Checked = True
+            Assert.True(p.PrintPageNumberBoolean)
+            Pages(p.PrintDocument6)
+            ' KT2 page 1 has no number; page 2 prints "1" and moves the counter to 2.
+            Assert.Equal(New Integer() {1, 2}, brojevi.ToArray())
+            Assert.Equal(1, p.PrintElaboratPageNumber)
+
+            brojevi.Clear()
+            p.CheckBoxPageNumber.Checked = False
+            Pages(p.PrintDocument6)
+            Assert.Equal(New Integer() {1, 1}, brojevi.ToArray())
+        Finally
+            RemoveHandler p.PrintDocument6.PrintPage, stoper
+        End Try
+
+        ' Any other report turns numbering off and locks the box.
+        p.CheckBoxPageNumber.Checked = True
+        Izaberi(p, 0, p.RadioButtonPrintOprojektu)
+        Assert.False(p.CheckBoxPageNumber.Checked)
+        Assert.False(p.CheckBoxPageNumber.Enabled)
+        Assert.False(p.PrintPageNumberBoolean)
+    End Sub
+
+    ''' <summary>Chapter numbers: the Komora "O projektu" heading carries "1." only while the box is ticked; the choice outlives the window.</summary>
+    <Fact>
+    Public Sub PrintChapterNumberOption()
+        ProjekatSaZidom()
+        Dim p = OtvoriPrint()
+        Izaberi(p, 1, p.RadioButtonPrintOprojektu)
+        Dim naslov = JezikNamespace.ModuleJezik.OpstiPodaciOzgradiVELIKAslova(Forms.FormIntro.Jezik)
+
+        p.CheckBoxPrintChapterNumber.Checked = True
+        Dim sa = Sazmi(PageText(p.PrintDocument1))
+        Assert.Contains("1. " & naslov, sa)
+
+        p.CheckBoxPrintChapterNumber.Checked = False
+        Dim bez = Sazmi(PageText(p.PrintDocument1))
+        Assert.Contains(naslov, bez)
+        Assert.DoesNotContain("1. " & naslov, bez)
+
+        ' FormClosing keeps the choice in MDIParent1 and the next opening ticks the box from it.
+        p = OtvoriPrint()
+        Assert.False(p.CheckBoxPrintChapterNumber.Checked)
+        p.CheckBoxPrintChapterNumber.Checked = True
+        p = OtvoriPrint()
+        Assert.True(p.CheckBoxPrintChapterNumber.Checked)
+        Assert.True(p.PrintChapterNumberBoolean)
+    End Sub
+
+    Private Shared Function Sazmi(t As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(t, "\s+", " ")
+    End Function
 End Class

@@ -1,0 +1,106 @@
+Imports System.Runtime.Serialization.Formatters.Binary
+Imports EvdaRen.My
+
+''' <summary>
+''' The energy certificate as FormE5's "Pasoš" button opens it: FormEnPasos under the Serbian rules,
+''' FormMakPasos under the Macedonian ones; pages rendered as in PrintTests.
+''' </summary>
+Public Class CertificateTests
+    Private Shared Function Sazmi(t As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(t, "\s+", " ")
+    End Function
+
+    ''' <summary>Save as MDIParent1.SubSave does, then open as SubOpen does after its file dialog.</summary>
+    Private Shared Sub SnimiIOtvori()
+        Dim m = Forms.MDIParent1
+        m.FileName = IO.Path.Combine(IO.Path.GetTempPath(), "evdaren_certificate_test.kt2")
+        m.SubSave()
+        Using fs As New IO.FileStream(m.FileName, IO.FileMode.Open)
+            m.PodaciAll = CType(New BinaryFormatter().Deserialize(fs), ClassAll)
+        End Using
+        m.SubAfterOpen()
+    End Sub
+
+    <Fact>
+    Public Sub CertificateSerbianPreviewHoldsTheClassAndQhnd()
+        ProjekatSaZidom()
+        Try
+            Propisi(0)
+            Forms.FormE5.ButtonEnPasos.PerformClick()
+            Dim f = Forms.FormEnPasos
+            Assert.True(f.Visible)
+            Dim qh = Forms.FormE5.LabelQHnd.Text
+            Assert.Equal(qh, f.TextBoxValQh.Text)
+            Assert.Equal(5, Pages(f.PrintDocument1))
+
+            ' Page 1 holds Qh,nd and the class scale of the project's table; the class is the first
+            ' row whose limit (new building: ColumnQhNove) Qh,nd does not exceed.
+            Dim t = Sazmi(PageText(f.PrintDocument1))
+            Assert.Contains(qh, t)
+            Dim razred = f.DataGridViewEnergetskiRazred
+            Assert.Equal(8, razred.RowCount)
+            Dim klasa As Integer = 7
+            For r = 7 To 0 Step -1
+                Dim granica = CStr(razred.Item("ColumnQhNove", r).Value)
+                Assert.Contains(granica, t)
+                If CDec(qh) <= CDec(System.Text.RegularExpressions.Regex.Match(granica, "[\d.]+").Value) Then klasa = r
+            Next
+            Dim slovo = CStr(razred.Item("ColumnEnergetskiRazred", klasa).Value)
+            Assert.StartsWith(slovo & " ", Forms.FormE5.LabelEnergetskiRazred.Text)
+
+            ' Other buildings (PasosType 3) print pages 1, 2 and 5.
+            Forms.FormL1.PasosType = 3
+            Assert.Equal(3, Pages(f.PrintDocument1))
+        Finally
+            Forms.FormL1.PasosType = 1
+            Propisi(3)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CertificateSerbianFieldsComeBackAfterSaveAndOpen()
+        ProjekatSaZidom()
+        Try
+            Propisi(0)
+            Forms.FormE5.ButtonEnPasos.PerformClick()
+            Forms.FormEnPasos.TextBoxValIzvodjac.Text = "Gradnja doo"
+            Forms.FormEnPasos.CheckBoxCentralnaRegulacijaToplotnogUcinka.Checked = True
+            Assert.Contains("Gradnja doo", PageText(Forms.FormEnPasos.PrintDocument1))
+
+            SnimiIOtvori()
+            Forms.FormEnPasos.Close()
+            Forms.FormE5.ButtonEnPasos.PerformClick()
+            Assert.Equal("Gradnja doo", Forms.FormEnPasos.TextBoxValIzvodjac.Text)
+            Assert.True(Forms.FormEnPasos.CheckBoxCentralnaRegulacijaToplotnogUcinka.Checked)
+        Finally
+            Propisi(3)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CertificateMacedonianPreviewAndFieldsAfterSaveAndOpen()
+        ProjekatSaZidom()
+        Try
+            Propisi(1)
+            Forms.FormE5.ButtonEnPasos.PerformClick()
+            Dim f = Forms.FormMakPasos
+            Assert.True(f.Visible)
+            ' The grid shows the project's area; an entry is kept as DataGridViewOpstiPodaci_CellEndEdit keeps it.
+            Assert.Equal("100", CStr(f.DataGridViewOpstiPodaci.Item("ColumnVrednost", f.RowNetoKorisnaPovrsinaPoda).Value))
+            f.DataGridViewOpstiPodaci.Item("ColumnVrednost", f.RowImeIzvrsitelja).Value = "Ana Petrova"
+            f.SubWriteCodeStr1()
+            Assert.Equal(4, Pages(f.PrintDocument1))
+            Dim t = Sazmi(PageText(f.PrintDocument1))
+            Assert.Contains(Forms.FormE5.LabelQHnd.Text, t)
+            Assert.Contains("Ana Petrova", t)
+
+            SnimiIOtvori()
+            Forms.FormMakPasos.Close()
+            Forms.FormE5.ButtonEnPasos.PerformClick()
+            f = Forms.FormMakPasos
+            Assert.Equal("Ana Petrova", CStr(f.DataGridViewOpstiPodaci.Item("ColumnVrednost", f.RowImeIzvrsitelja).Value))
+        Finally
+            Propisi(3)
+        End Try
+    End Sub
+End Class
