@@ -25,7 +25,11 @@ Public MustInherit Class AssemblyFixture
         Forms.MDIParent1.PodaciAll.PodaciL1.TipObjekta = 0
         Forms.FormL1.TipVentilisanosti = 0
         Forms.FormL1.SubSelectTipKonstrukcije(Zid, "")
+        For t = 1 To 25 : For r = 1 To 50
+                snap(t, r) = E3.IDMatrix(t, r) & "|" & E3.CodeMatrix(t, r) & "|" & E3.UMatrix(t, r) & "|" & E3.RsiMatrix(t, r)
+            Next : Next
     End Sub
+    Private snap(25, 50) As String
 
     Protected ReadOnly Property E3 As ClassE3
         Get
@@ -82,6 +86,11 @@ Public MustInherit Class AssemblyFixture
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        For t = 1 To 25 : For r = 1 To 50
+                If t = Zid AndAlso redovi.Contains(r) Then Continue For
+                Dim v = E3.IDMatrix(t, r) & "|" & E3.CodeMatrix(t, r) & "|" & E3.UMatrix(t, r) & "|" & E3.RsiMatrix(t, r)
+                If v <> snap(t, r) Then Console.WriteLine("DIAG " & Me.GetType().Name & " " & t & "," & r & ": " & snap(t, r) & " -> " & v)
+            Next : Next
         If Application.OpenForms.OfType(Of FormM2)().Any() Then Forms.FormM2.Close()
         For Each red As Integer In redovi
             E3.IDMatrix(Zid, red) = "" : E3.CodeMatrix(Zid, red) = "" : E3.OpisMatrix(Zid, red) = ""

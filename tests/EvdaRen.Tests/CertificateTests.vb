@@ -26,7 +26,7 @@ Public Class CertificateTests
         ProjekatSaZidom()
         Try
             Propisi(0)
-            Forms.FormE5.ButtonEnPasos.PerformClick()
+            Forms.MDIParent1.PasošToolStripMenuItem.PerformClick()
             Dim f = Forms.FormEnPasos
             Assert.True(f.Visible)
             Dim qh = Forms.FormE5.LabelQHnd.Text
@@ -62,14 +62,14 @@ Public Class CertificateTests
         ProjekatSaZidom()
         Try
             Propisi(0)
-            Forms.FormE5.ButtonEnPasos.PerformClick()
+            Forms.MDIParent1.PasošToolStripMenuItem.PerformClick()
             Forms.FormEnPasos.TextBoxValIzvodjac.Text = "Gradnja doo"
             Forms.FormEnPasos.CheckBoxCentralnaRegulacijaToplotnogUcinka.Checked = True
             Assert.Contains("Gradnja doo", PageText(Forms.FormEnPasos.PrintDocument1))
 
             SnimiIOtvori()
             Forms.FormEnPasos.Close()
-            Forms.FormE5.ButtonEnPasos.PerformClick()
+            Forms.MDIParent1.PasošToolStripMenuItem.PerformClick()
             Assert.Equal("Gradnja doo", Forms.FormEnPasos.TextBoxValIzvodjac.Text)
             Assert.True(Forms.FormEnPasos.CheckBoxCentralnaRegulacijaToplotnogUcinka.Checked)
         Finally
@@ -82,7 +82,7 @@ Public Class CertificateTests
         ProjekatSaZidom()
         Try
             Propisi(1)
-            Forms.FormE5.ButtonEnPasos.PerformClick()
+            Forms.MDIParent1.PasošToolStripMenuItem.PerformClick()
             Dim f = Forms.FormMakPasos
             Assert.True(f.Visible)
             ' The grid shows the project's area; an entry is kept as DataGridViewOpstiPodaci_CellEndEdit keeps it.
@@ -96,7 +96,7 @@ Public Class CertificateTests
 
             SnimiIOtvori()
             Forms.FormMakPasos.Close()
-            Forms.FormE5.ButtonEnPasos.PerformClick()
+            Forms.MDIParent1.PasošToolStripMenuItem.PerformClick()
             f = Forms.FormMakPasos
             Assert.Equal("Ana Petrova", CStr(f.DataGridViewOpstiPodaci.Item("ColumnVrednost", f.RowImeIzvrsitelja).Value))
         Finally

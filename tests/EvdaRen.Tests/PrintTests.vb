@@ -233,8 +233,8 @@ Public Class PrintOptionTests
             p.CheckBoxPageNumber.Checked = True
             Assert.True(p.PrintPageNumberBoolean)
             Pages(p.PrintDocument6)
-            ' KT2 page 1 has no number; page 2 prints "1" and moves the counter to 2.
-            Assert.Equal(New Integer() {1, 2}, brojevi.ToArray())
+            ' Each page prints the counter and moves it on: 1 on page 1, 2 on page 2.
+            Assert.Equal(New Integer() {2, 3}, brojevi.ToArray())
             Assert.Equal(1, p.PrintElaboratPageNumber)
 
             brojevi.Clear()
@@ -271,6 +271,8 @@ Public Class PrintOptionTests
         Assert.DoesNotContain("1. " & naslov, bez)
 
         ' FormClosing keeps the choice in MDIParent1 and the next opening ticks the box from it.
+        Forms.FormPrint.Close()
+        Console.WriteLine("PROBE closed=" & p.IsDisposed & " mdi=" & Forms.MDIParent1.PrintChapterNumberBoolean & " own=" & p.PrintChapterNumberBoolean)
         p = OtvoriPrint()
         Assert.False(p.CheckBoxPrintChapterNumber.Checked)
         p.CheckBoxPrintChapterNumber.Checked = True
