@@ -25,7 +25,7 @@ Public MustInherit Class AssemblyFixture
         Forms.MDIParent1.PodaciAll.PodaciL1.TipObjekta = 0
         Forms.FormL1.TipVentilisanosti = 0
         Forms.FormL1.SubSelectTipKonstrukcije(Zid, "")
-        For t = 1 To 25 : For r = 1 To 50
+        For t As Integer = 1 To 25 : For r As Integer = 1 To 50
                 snap(t, r) = E3.IDMatrix(t, r) & "|" & E3.CodeMatrix(t, r) & "|" & E3.UMatrix(t, r) & "|" & E3.RsiMatrix(t, r)
             Next : Next
     End Sub
@@ -86,7 +86,7 @@ Public MustInherit Class AssemblyFixture
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For t = 1 To 25 : For r = 1 To 50
+        For t As Integer = 1 To 25 : For r As Integer = 1 To 50
                 If t = Zid AndAlso redovi.Contains(r) Then Continue For
                 Dim v = E3.IDMatrix(t, r) & "|" & E3.CodeMatrix(t, r) & "|" & E3.UMatrix(t, r) & "|" & E3.RsiMatrix(t, r)
                 If v <> snap(t, r) Then Console.WriteLine("DIAG " & Me.GetType().Name & " " & t & "," & r & ": " & snap(t, r) & " -> " & v)
