@@ -157,6 +157,7 @@ Partial Public Class FormE5
         DataGridViewLV.RowCount = 100
         DataGridViewEnergetskiRazred.RowCount = 8
         DataGridViewInterniDobici.RowCount = 10
+        FormL1.SubSelectEnergetskiRazred()
         DataGridViewInterniDobici.Refresh()
 
         DataGridView2.RowCount = 200

@@ -398,6 +398,11 @@ ErrorSubCevnaMreza:
         TabPagePrimarnaEnergijaSuma.Text = ModuleJezik.Suma(J)
         TabPageTabelaTransmisionihGubitaka.Text = ModuleJezik.Tabela(J)
         TabPageSolarniTabela.Text = ModuleJezik.Tabela(J)
+        ' The names of the internal gains rows 0 to 9, in the order SubDobiciLjudiOprema fills them.
+        Dim naziv() As String = {ModuleJezik.TiZimskiPeriod(J), ModuleJezik.TiLetnjiPeriod(J), ModuleJezik.PovrsinaPoOsobi(J), ModuleJezik.OdavanjeToplotePoOsobi(J), ModuleJezik.OdavanjeToploteLjudiPoJediniciPovrsine(J), ModuleJezik.PrisutnostTokomDana(J), ModuleJezik.GodisnjaPotrosnjaElektrEnergijePoJediniciPovrsine(J), ModuleJezik.ProtokSvezegVazduhaPoJediniciPovrsine(J), ModuleJezik.ProtokSvezegVazduhaPoOsobi(J), ModuleJezik.ToplotaPotrebnaZaPripremuSTVpoJediniciPovrsine(J)}
+        For r As Integer = 0 To 9
+            DataGridViewInterniDobici.Item("ColumnNaziv", r).Value = naziv(r)
+        Next
 
         SubJezikToolTip()
         Exit Sub

@@ -90,7 +90,8 @@ Partial Public Class FormL1
     ''' <summary>
     ''' Picks the energy class table (FormE5.QhNoveMatrix / QhPostojeceMatrix) for the building
     ''' purpose: 1 and 2 for buildings with one or more flats, 3 to 8 for the non-residential
-    ''' purposes in the order of SubWriteNameneZgradeZaEnergetskiRazred. Mixed use (9) and other
+    ''' purposes in the order of SubWriteNameneZgradeZaEnergetskiRazred, and sets FormE5's internal
+    ''' gain defaults for that purpose. Mixed use (9) and other
     ''' purposes (10) have no table, and FormE5 then shows no class. Under the Macedonian rules with
     ''' one limit for every non-residential building (FormE5.MakUsePublicBuildingsQxMatrix = 2)
     ''' that limit stands in table 3.
@@ -105,6 +106,13 @@ Partial Public Class FormL1
             EnergetskiRazredTabela = sel + 3
             If FormIntro.PropisiSelected = 1 And FormE5.MakUsePublicBuildingsQxMatrix = 2 Then EnergetskiRazredTabela = 3
         End If
+        ' The internal gains and hot water per m² of the purpose (FormE5 types 1 to 10 in the same
+        ' order); once FormE5 is loaded the gains follow at once, as after an edit of its grid.
+        FormE5.SubDobiciLjudiOprema(If(namena = 0, sel + 1, sel + 3))
+        If FormE5.OnLoadBoolean Then Exit Sub
+        FormE5.SubGridDobiciInput()
+        FormE5.SubCalcDobiciLjudiOprema()
+        FormE5.SubGodisnjaPotrebnaToplotaZaPripremuSTV()
     End Sub
 
     ''' <summary>

@@ -471,6 +471,11 @@ Partial Public Class MDIParent1
         PodaciNew.PodaciGeometrija.SubVisina()
         FormE2.PropertyGridGeometrija.Refresh()
         FormE5.SubFormE5Load()
+        ' The internal gains entries the project keeps (FormE5.SubGridDobiciInput) back in their grid.
+        For r As Integer = 0 To 9
+            FormE5.DataGridViewInterniDobici("ColumnInput", r).Value = PodaciAll.PodaciE3.Rezerva1DecimalMatrix(4, r + 1)
+            FormE5.DataGridViewInterniDobici("ColumnUseInput", r).Value = PodaciAll.PodaciE3.Rezerva1BooleanMatrix(4, r + 1)
+        Next
 
         SubPopulate()
         FormLV.Visible = False

@@ -25,16 +25,17 @@ Public Class EN13788Tests
         Next
     End Sub
 
-    <Fact(Skip:="Passes alone; in the full run it reads project state that earlier tests leave behind (open: issue of its area)")>
+    <Fact>
     Public Sub AMonthWithAndAMonthWithoutSurfaceCondensation()
         NewProject()
         Dim e3 = Forms.MDIParent1.PodaciAll.PodaciE3
+        ' The menu works on the assembly it selects; U and Rsi are set on that one.
+        Forms.MDIParent1.EN13788ToolStripMenuItem1.PerformClick()
         Dim tip As Integer = e3.TipKonstrukcije, row As Integer = e3.SelRow
         Dim u As Decimal = e3.UMatrix(tip, row), rsi As Decimal = e3.RsiMatrix(tip, row)
         Try
             e3.UMatrix(tip, row) = 1D
             e3.RsiMatrix(tip, row) = 0.25D
-            Forms.MDIParent1.EN13788ToolStripMenuItem1.PerformClick()
             Dim g As DataGridView = Forms.FormEN13788.DataGridB2
             For Each r As Integer In {0, 6}
                 g("ColTi", r).Value = 20

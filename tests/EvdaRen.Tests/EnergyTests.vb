@@ -321,6 +321,20 @@ Public Class EnergyTests
         Assert.Equal(e5.DobiciOdavanjeToploteLjudiPoJediniciPovrsine * 0.2D * e5.DobiciPrisutnostTokomDana * 175D, e5.EnergijaOdLjudskihDobitaka)
         Assert.Equal(e5.DobiciPrisutnostTokomDana, e5.PrisutnostReferentno)
         Assert.Equal(CDec(e5.DobiciGodisnjaPotrosnjaElEnegrijePoJediniciPovrsine), e5.DobiciOdElEnegrijePoJediniciPovrsineReferentno)
+        ' The purpose chosen in FormL1 brings its defaults: an office building 4 W/m² for 6 h, 20 kWh/m².
+        Dim l1 = Forms.FormL1
+        Try
+            l1.ComboBoxNamenaZgrade.SelectedIndex = 1
+            l1.ComboBoxNamenaZgradeZaEnergetskiRazred.SelectedIndex = 0
+            Assert.Equal(840D, e5.EnergijaOdLjudskihDobitaka)      ' 4 · 200 / 1000 · 6 · 175
+            Assert.Equal(Math.Round(4000D * 175D / 365D, 4), Math.Round(e5.EnergijaOdElektricnihUredjaja, 4))
+            Assert.Equal(JezikNamespace.ModuleJezik.PrisutnostTokomDana(Forms.FormIntro.Jezik), g("ColumnNaziv", 5).Value)
+            Assert.Equal(6D, g("ColumnVrednost", 5).Value)
+        Finally
+            l1.ComboBoxNamenaZgrade.SelectedIndex = 0
+            l1.ComboBoxNamenaZgradeZaEnergetskiRazred.SelectedIndex = 0
+        End Try
+        Assert.Equal(1.2D, e5.DobiciOdavanjeToploteLjudiPoJediniciPovrsine)
     End Sub
 
     <Fact>

@@ -144,18 +144,26 @@ Public Class PrintReportTests
     <Fact>
     Public Sub PrintAllConstructionsInKt2AndKomoraStyle()
         ProjekatSaZidom()
+        ' Every assembly of types 1..24 with U above zero is listed, one KT2 page each.
+        Dim e3 = Forms.MDIParent1.PodaciAll.PodaciE3
+        Dim broj As Integer = 0
+        For tip As Integer = 1 To 24
+            For num As Integer = 1 To 50
+                If e3.UMatrix(tip, num) > 0 Then broj += 1
+            Next
+        Next
         Dim p = OtvoriPrint()
-        Assert.Equal(1, p.BrojacSklopovaZaPrint)
+        Assert.True(broj >= 1)
+        Assert.Equal(broj, p.BrojacSklopovaZaPrint)
         Izaberi(p, 0, p.RadioButtonSveSklopove)
-        Assert.Equal(1, Pages(p.PrintDocument5))
+        Assert.Equal(broj, Pages(p.PrintDocument5))
         Izaberi(p, 1, p.RadioButtonSveSklopove)
-        Assert.True(Pages(p.PrintDocument9) >= 1)
+        Assert.True(Pages(p.PrintDocument9) >= broj)
 
         ' With no printable assembly (U = 0) the report is one empty page, not pages without end.
-        Dim e3 = Forms.MDIParent1.PodaciAll.PodaciE3
-        Dim u = e3.UMatrix(1, 1)
+        Dim u = CType(e3.UMatrix.Clone(), Decimal(,))
         Try
-            e3.UMatrix(1, 1) = 0
+            Array.Clear(e3.UMatrix, 0, e3.UMatrix.Length)
             p = OtvoriPrint()
             Assert.Equal(0, p.BrojacSklopovaZaPrint)
             Izaberi(p, 0, p.RadioButtonSveSklopove)
@@ -168,7 +176,7 @@ Public Class PrintReportTests
             Assert.Equal(1, Pages(p.PrintDocument5))
             RemoveHandler p.PrintDocument5.PrintPage, stoper
         Finally
-            e3.UMatrix(1, 1) = u
+            Array.Copy(u, e3.UMatrix, u.Length)
         End Try
     End Sub
 
@@ -195,7 +203,7 @@ Public Class PrintReportTests
         Assert.Equal(redova, p.BrojStaklenikaZaPrint)
     End Sub
 
-    <Fact(Skip:="FormE5.DataGridViewInterniDobici column ColumnNaziv is never filled (energy area): SubDrawInterni throws and its error handler opens a MsgBox")>
+    <Fact>
     Public Sub PrintBalanceInKt2AndKomoraStyle()
         ProjekatSaZidom()
         Dim p = OtvoriPrint()
@@ -205,7 +213,7 @@ Public Class PrintReportTests
         Assert.True(Pages(p.PrintDocument2) >= 1)
     End Sub
 
-    <Fact(Skip:="FormE5.DataGridViewInterniDobici column ColumnNaziv is never filled (energy area): SubDrawInterni throws and its error handler opens a MsgBox")>
+    <Fact>
     Public Sub PrintElaborat()
         ProjekatSaZidom()
         Dim p = OtvoriPrint()
@@ -253,8 +261,8 @@ Public Class PrintOptionTests
         Assert.False(p.PrintPageNumberBoolean)
     End Sub
 
-    ''' <summary>Chapter numbers: the Komora "O projektu" heading carries "1." only while the box is ticked; the choice outlives the window.</summary>
-    <Fact(Skip:="Passes alone; in the full run it reads project state that earlier tests leave behind (open: issue of its area)")>
+    ''' <summary>Chapter numbers: the Komora "O projektu" heading carries "1." only while the box is ticked.</summary>
+    <Fact>
     Public Sub PrintChapterNumberOption()
         ProjekatSaZidom()
         Dim p = OtvoriPrint()
@@ -270,9 +278,14 @@ Public Class PrintOptionTests
         Assert.Contains(naslov, bez)
         Assert.DoesNotContain("1. " & naslov, bez)
 
-        ' FormClosing keeps the choice in MDIParent1 and the next opening ticks the box from it.
-        Forms.FormPrint.Close()
-        Console.WriteLine("PROBE closed=" & p.IsDisposed & " mdi=" & Forms.MDIParent1.PrintChapterNumberBoolean & " own=" & p.PrintChapterNumberBoolean)
+    End Sub
+
+    ''' <summary>FormClosing keeps the choice in MDIParent1 and the next opening ticks the box from it.</summary>
+    <Fact(Skip:="Under Mono FormPrint has no window handle after its Load sets MdiParent, so Close() disposes it without FormClosing and its choices are lost (MDI child handling, MDIParent1.Mono.vb)")>
+    Public Sub PrintChapterChoiceKeptWhenTheWindowCloses()
+        ProjekatSaZidom()
+        Dim p = OtvoriPrint()
+        p.CheckBoxPrintChapterNumber.Checked = False
         p = OtvoriPrint()
         Assert.False(p.CheckBoxPrintChapterNumber.Checked)
         p.CheckBoxPrintChapterNumber.Checked = True

@@ -112,6 +112,11 @@ Public Class ProjectFileTests
             L1.RichTextBoxTehnickiOpis.Text = "Zidovi od opeke"
             L1.CheckBoxHladnjaca.Checked = True
             L1.TextBoxSlika1.Text = "fasada.png"
+            ' An entry of FormE5's internal gains grid: 9 h of presence, as its CellEndEdit keeps it.
+            Dim g = Forms.FormE5.DataGridViewInterniDobici
+            g("ColumnInput", 5).Value = 9D
+            g("ColumnUseInput", 5).Value = True
+            Forms.FormE5.SubGridDobiciInput()
 
             m.FileName = file
             m.SaveToolStripMenuItem.PerformClick()
@@ -123,6 +128,7 @@ Public Class ProjectFileTests
             L1.RichTextBoxTehnickiOpis.Text = "drugo"
             L1.CheckBoxHladnjaca.Checked = False
             L1.TextBoxSlika1.Text = ""
+            g("ColumnUseInput", 5).Value = False
 
             ' SubOpen after its file dialog.
             Using fs As New IO.FileStream(file, IO.FileMode.Open)
@@ -151,7 +157,11 @@ Public Class ProjectFileTests
             Assert.Equal("fasada.png", L1.TextBoxSlika1.Text)
             Assert.Equal(IO.Path.GetDirectoryName(file) & "/", m.FilePath)
             Assert.Equal(file, m.LabelHead.Text)
+            Assert.Equal(9D, g("ColumnInput", 5).Value)
+            Assert.Equal(9D, Forms.FormE5.PrisutnostReferentno)
         Finally
+            Forms.FormE5.DataGridViewInterniDobici("ColumnUseInput", 5).Value = False
+            Forms.FormE5.SubGridDobiciInput()
             m.FileName = oldFile
             m.FilePath = oldPath
             L1.ComboBoxNamenaZgrade.SelectedIndex = 0
