@@ -29,6 +29,8 @@ Partial Class MDIParent1
             Dim dogadjaji As System.ComponentModel.EventHandlerList = GetType(System.ComponentModel.Component).GetProperty("Events", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(e.Control, Nothing)
             dogadjaji.RemoveHandler(kljuc, dogadjaji(kljuc))
         End If
+        RemoveHandler e.Control.Disposed, AddressOf SubMdiChildDisposed
+        AddHandler e.Control.Disposed, AddressOf SubMdiChildDisposed
         Dim tip As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.MdiWindowManager")
         Dim polje As FieldInfo = GetType(Form).GetField("window_manager", BindingFlags.Instance Or BindingFlags.NonPublic)
         If tip Is Nothing OrElse polje Is Nothing Then Exit Sub
@@ -36,6 +38,23 @@ Partial Class MDIParent1
         If menadzer IsNot Nothing AndAlso Not tip.IsInstanceOfType(menadzer) Then
             polje.SetValue(e.Control, Activator.CreateInstance(tip, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic, Nothing, New Object() {e.Control, sender}, Nothing))
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Mono keeps the window a child had before it joined the MDI client in its window table. A late paint
+    ''' of that window reaches the closed child, throws and ends the program, so the table forgets every
+    ''' window of a disposed child.
+    ''' </summary>
+    Private Sub SubMdiChildDisposed(ByVal sender As Object, ByVal e As EventArgs)
+        Dim tabela As Hashtable = TryCast(GetType(NativeWindow).GetField("window_collection", BindingFlags.Static Or BindingFlags.NonPublic)?.GetValue(Nothing), Hashtable)
+        Dim prozor As Object = GetType(Control).GetField("window", BindingFlags.Instance Or BindingFlags.NonPublic)?.GetValue(sender)
+        If tabela Is Nothing OrElse prozor Is Nothing Then Exit Sub
+        SyncLock tabela
+            For Each kljuc As Object In New ArrayList(tabela.Keys)
+                Dim v As Object = tabela(kljuc)
+                If v Is prozor OrElse (TypeOf v Is ArrayList AndAlso DirectCast(v, ArrayList).Contains(prozor)) Then tabela.Remove(kljuc)
+            Next
+        End SyncLock
     End Sub
 
 End Class

@@ -48,7 +48,15 @@ Friend Module PrintHelp
     Public Sub ProjekatSaZidom()
         NewProject()
         Dim e3 = Forms.MDIParent1.PodaciAll.PodaciE3
-        If e3.IDMatrix(1, 1) <> "Z1" Then
+        ' Only this wall: elements other tests leave behind go (a floor on the ground without its FormTlo
+        ' data would ask for its area in a MsgBox), and a "Z1" without layers is built anew.
+        For t As Integer = 0 To 25
+            For n As Integer = 0 To 50
+                If t = 1 And n = 1 Then Continue For
+                e3.IDMatrix(t, n) = "" : e3.AMatrix(t, n) = 0 : e3.UMatrix(t, n) = 0
+            Next
+        Next
+        If e3.IDMatrix(1, 1) <> "Z1" OrElse String.IsNullOrEmpty(e3.CodeMatrix(1, 1)) Then
             ' FormS1.SubNewSklop after its name dialog: the row, its Umax and Fx, the envelope flag.
             Dim L1 = Forms.FormL1
             e3.TipKonstrukcije = 1
@@ -281,7 +289,7 @@ Public Class PrintOptionTests
     End Sub
 
     ''' <summary>FormClosing keeps the choice in MDIParent1 and the next opening ticks the box from it.</summary>
-    <Fact(Skip:="Under Mono FormPrint has no window handle after its Load sets MdiParent, so Close() disposes it without FormClosing and its choices are lost (MDI child handling, MDIParent1.Mono.vb)")>
+    <Fact(Skip:="Under Mono and without a message loop FormPrint has no window handle after its Load sets MdiParent, so Close() from a test disposes it without FormClosing; closed with its own button in the running program the choice is kept")>
     Public Sub PrintChapterChoiceKeptWhenTheWindowCloses()
         ProjekatSaZidom()
         Dim p = OtvoriPrint()
