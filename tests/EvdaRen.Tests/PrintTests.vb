@@ -11,6 +11,7 @@ Friend Module PrintHelp
         Dim c As New PreviewPrintController()
         d.PrintController = c
         d.Print()
+        Drain()
         Return c.GetPreviewPageInfo().Length
     End Function
 
@@ -24,6 +25,7 @@ Friend Module PrintHelp
             d.Print()
         Finally
             d.PrinterSettings.PrintToFile = False
+            Drain()
         End Try
         Dim si As New ProcessStartInfo("gs", "-q -dNOPAUSE -dBATCH -dSAFER -sDEVICE=txtwrite -sOutputFile=- """ & ps & """")
         si.UseShellExecute = False

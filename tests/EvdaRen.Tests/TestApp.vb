@@ -11,6 +11,7 @@ Friend Module TestApp
     Private started As Boolean
 
     Public Sub NewProject()
+        Drain()
         If Not started Then
             System.Windows.Forms.Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
             MyProject.Forms.FormIntro.Show()
@@ -19,6 +20,16 @@ Friend Module TestApp
             System.Windows.Forms.Application.DoEvents()
             started = True
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Finalizes now, while nothing draws, the fonts and images the program leaves to the garbage collector:
+    ''' under Mono, libgdiplus frees a font family unsafely when the finalizer thread does it beside drawing
+    ''' (a double free that hangs the test host).
+    ''' </summary>
+    Public Sub Drain()
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
     Public ReadOnly Property Forms As MyProject.MyForms
