@@ -425,13 +425,14 @@ Partial Public Class FormIntro
         FormS1.WindowState = FormWindowState.Minimized
         FormM1.WindowState = FormWindowState.Minimized
 
+        ' The main window is shown first: the opened project's forms join it (as in SubNewProjekat).
+        MDIParent1.Show()
         MDIParent1.SubOpen()
 
         If MDIParent1.FileOpened = False Then
             SubNewProjekat()
             FormE5.Visible = True
         Else
-            MDIParent1.Show()
             FormRumunijaListaSklopova.Visible = True
 
             FormL1.SubPosition(1)

@@ -178,7 +178,10 @@ Partial Public Class FormIntro
         ' The edition's defaults (rules, language, country) and the title follow the new edition.
         ' The rules and country lists show them as FormIntro_Load sets them; SubJezik selects their
         ' entries again, so a list left on the former edition's entry would bring its value back.
+        ' The language list SubVerzija selects only shows its choice, as in FormIntro_Load.
+        OnLoadBoolean = True
         SubVerzija()
+        OnLoadBoolean = False
         ComboBoxALpropisi.SelectedIndex = -1
         ComboBoxPropisi.SelectedIndex = PropisiSelected
         ComboBoxDrzava.SelectedIndex = DrzavaSelectedCase
@@ -218,7 +221,7 @@ Partial Public Class FormIntro
     ''' The studio's button and logo lead to the author's address, the only one the program holds
     ''' for them.
     ''' </summary>
-    Private Sub ButtonAE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAE.Click, PictureBoxAMF.Click
+    Private Sub ButtonAE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAE.Click, PictureBoxAE.Click
         SubOtvoriAdresu("mailto:" & LinkLabel5.Text)
     End Sub
 

@@ -40,18 +40,15 @@ Partial Public Class MDIParent1
                     Kraj = True
                     Call SubSaveAs()
                     Me.Close()
-                    FormIntro.Close()
                 Else
                     Kraj = True
                     Call SubSave()
                     Me.Close()
-                    FormIntro.Close()
 
                 End If
             Case MsgBoxResult.No
                 Kraj = True
                 Me.Close()
-                FormIntro.Close()
 
             Case MsgBoxResult.Cancel
                 Kraj = False
@@ -139,8 +136,12 @@ Partial Public Class MDIParent1
 
     End Sub
 
+    ''' <summary>
+    ''' The intro, the program's main form, is closed last, which ends the program: the closing
+    ''' child forms still read its language.
+    ''' </summary>
     Private Sub MDIParent1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-
+        FormIntro.Close()
     End Sub
 
     Private Sub MDIParent1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -157,22 +158,13 @@ Partial Public Class MDIParent1
                     If FileName = "" Then
                         Kraj = True
                         Call SubSaveAs()
-                        Me.Close()
-                        FormIntro.Close()
                     Else
                         Kraj = True
                         Call SubSave()
-                        Me.Close()
-                        FormIntro.Close()
                     End If
                 Case MsgBoxResult.No
 
-                    FormIntro.Close()
-
             End Select
-        Else
-            FormIntro.Close()
-
         End If
     End Sub
 

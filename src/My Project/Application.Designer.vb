@@ -1,6 +1,6 @@
 '------------------------------------------------------------------------------
 ' The program's start: FormIntro (the My.Forms default instance) is the main form, and the program
-' shuts down when it closes (every exit path of MDIParent1 ends with FormIntro.Close()).
+' shuts down when it closes (MDIParent1_FormClosed closes it once the main window and its forms are closed).
 '------------------------------------------------------------------------------
 
 Option Strict On

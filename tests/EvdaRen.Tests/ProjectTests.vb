@@ -13,14 +13,20 @@ Public Class ProjectIntroTests
         NewProject()
         Dim f = Forms.FormIntro
         Try
-            f.ComboBoxVerzija.SelectedIndex = 1     ' "M"
-            Assert.Equal("M", f.Verzija)
-            Assert.Equal(1, f.PropisiSelected)
-            Assert.Equal(5, f.Jezik)
-            Assert.Equal(3, f.DrzavaSelectedCase)
-            Assert.Equal("EvdaRenM v.3.8", f.Text)
-            Assert.Equal(f.Text, f.Futer)
-            Assert.Equal(4, f.LicencaType)
+            ' S, M and CG: each edition's rules, language, country and title.
+            Dim propisi() As Integer = {0, 1, 2}, jezik() As Integer = {1, 5, 1}, drzava() As Integer = {0, 3, 1}
+            Dim naslov() As String = {"EvdaRenS v.27.29", "EvdaRenM v.3.8", "EvdaRenCG v.2.6"}
+            For i As Integer = 0 To 2
+                f.ComboBoxVerzija.SelectedIndex = i
+                Assert.Equal(CStr(f.ComboBoxVerzija.Items(i)), f.Verzija)
+                Assert.Equal(propisi(i), f.PropisiSelected)
+                Assert.Equal(propisi(i), f.ComboBoxPropisi.SelectedIndex)
+                Assert.Equal(jezik(i), f.Jezik)
+                Assert.Equal(drzava(i), f.DrzavaSelectedCase)
+                Assert.Equal(naslov(i), f.Text)
+                Assert.Equal(f.Text, f.Futer)
+                Assert.Equal(4, f.LicencaType)
+            Next
         Finally
             ' Back to the edition the run started with, as the handler does it.
             f.ComboBoxVerzija.SelectedIndex = -1
