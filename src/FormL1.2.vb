@@ -35,6 +35,7 @@ Partial Public Class FormL1
                 SubLokacijeCrneGore()
                 SubWriteLokacije()
                 n = 1
+                ComboBoxLokacija.SelectedIndex = n - 1
                 SubLokacijeCrneGoreData(n)
                 i = True
             Case 2 'BG
@@ -51,6 +52,7 @@ Partial Public Class FormL1
                 SubLokacijeMakedonija()
                 SubWriteLokacije()
                 n = 14
+                ComboBoxLokacija.SelectedIndex = n - 1
                 SubLokacijeMakedonijaData(n)
                 FormMakPasos.DataGridViewOpstiPodaci.RowCount = 30
                 i = True
@@ -59,8 +61,9 @@ Partial Public Class FormL1
                 SubWriteLokacije()
                 n = 35
                 ComboBoxLokacija.SelectedIndex = n - 1
-                SubLokacijeAlbanijaData(n)
+                ' The monthly heating days first: SubLokacijeAlbanijaData derives the shares from them.
                 SubGodisnjeTemperature(n)
+                SubLokacijeAlbanijaData(n)
                 i = True
             Case 5 'RL
                 SubLokacijeRumunija()
@@ -107,10 +110,13 @@ Partial Public Class FormL1
 
         ComboBoxBrojFasadaIzlozenihVetru.Text = MDIParent1.PodaciAll.PodaciL1.BrojFasadaIzlozenihVetru
 
-        ' An empty stored location keeps the text that SubWriteLokacije already set from
-        ' SelectedLokacija.
+        ' An empty stored location (a new project) takes the number and name of the town shown,
+        ' whose data the country block above loaded.
         If MDIParent1.PodaciAll.PodaciL1.Lokacija <> "" Then
             ComboBoxLokacija.Text = MDIParent1.PodaciAll.PodaciL1.Lokacija
+        Else
+            MDIParent1.PodaciAll.PodaciL1.Lokacija = ComboBoxLokacija.Text
+            MDIParent1.PodaciAll.PodaciL1.SelectedLokacija = ComboBoxLokacija.SelectedIndex + 1
         End If
 
         ' Combo indices start at 0 but LokacijeMatrix rows start at 1, so the third item (index 2)

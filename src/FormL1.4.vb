@@ -208,10 +208,11 @@ Partial Public Class FormL1
 
             Case Is = 4 ' Albania
 
-                SubLokacijeAlbanijaData(sender.SelectedIndex + 1)
-
-
+                ' The monthly heating days first: SubLokacijeAlbanijaData derives the shares from them.
                 SubGodisnjeTemperature(sender.SelectedIndex + 1)
+
+
+                SubLokacijeAlbanijaData(sender.SelectedIndex + 1)
 
                 If ManualSolarData = False Then
                     FormE5.ComboBoxSolarTabela.SelectedIndex = 13

@@ -88,6 +88,49 @@ Public Class ClimateTests
     End Sub
 
     ''' <summary>
+    ''' A new project's start: FormL1_Load, run for country drzava as the program runs it at its start
+    ''' (no town list and no heating days loaded yet, PodaciL1's location fields as a new project has
+    ''' them), shows in the list the town whose figures it loads and stores its number and name (the
+    ''' certificate, FormEnPasos, names LokacijeMatrix(SelectedLokacija)); its figures, monthly table
+    ''' and monthly heating shares (which weight the solar gains) are those that choosing the town
+    ''' again gives: Podgorica 183 days, Skopje 169, Tirane 230, none with a January share of 0.
+    ''' </summary>
+    <Theory>
+    <InlineData(1, 1, "Podgorica", 183)>
+    <InlineData(3, 14, "Skopje", 169)>
+    <InlineData(4, 35, "Tirane", 230)>
+    Public Sub ANewProjectStartsOnTheTownItShows(ByVal drzava As Integer, ByVal id As Integer, ByVal lokacija As String, ByVal dana As Integer)
+        NewProject()
+        Dim L1 = Forms.MDIParent1.PodaciAll.PodaciL1
+        Try
+            L1.TProjektnaUnutrasnja = 20
+            Forms.FormIntro.DrzavaSelectedCase = drzava
+            L1.Lokacija = ""
+            L1.SelectedLokacija = 2
+            Array.Clear(LokacijeMatrix, 0, LokacijeMatrix.Length)
+            Array.Clear(ModuleTemperature.DanaGrajanjaPoMesecima, 0, 13)
+            GetType(FormL1).GetMethod("FormL1_Load", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.FormL1, {Forms.FormL1, EventArgs.Empty})
+            Dim udeo() As Decimal = CType(Forms.FormL1.GrejanjePoMesecimaMatrix.Clone(), Decimal())
+            Assert.NotEqual(0D, udeo(1))
+            Assert.Equal({lokacija, lokacija}, {Forms.FormL1.ComboBoxLokacija.Text, L1.Lokacija})
+            Assert.Equal(id, L1.SelectedLokacija)
+            Assert.Equal(dana, L1.BrojDanaGrejanja)
+            Dim hd As Object = Forms.FormE5.DataGridDD.Item(0, 2).Value
+
+            ChooseLocation(drzava, id)
+            Assert.Equal(dana, L1.BrojDanaGrejanja)
+            Assert.Equal(hd, Forms.FormE5.DataGridDD.Item(0, 2).Value)
+            Assert.Equal(Forms.FormL1.GrejanjePoMesecimaMatrix, udeo)
+        Finally
+            ' The load adds the lists of heating days (7 to 1) and hours (24 to 1) again.
+            For Each c As ComboBox In {Forms.FormL1.ComboBoxBrojaDanaGrejanjaNedeljno, Forms.FormL1.ComboBoxBrojSatiGrejanjaDnevno}
+                While c.Items.Count > CInt(c.Items(0)) : c.Items.RemoveAt(c.Items.Count - 1) : End While
+            Next
+            RestoreStart()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' FormL1's climate button and map button, FormE5's degree-day chart, and Albania's climate
     ''' grid and solar chart. The AL edition, which the program starts in, disables the first two
     ''' (FormL1.SubVerzija); the other editions leave them on, as here. Aleksinac's map point is
