@@ -506,8 +506,7 @@ ErrorSubTransmisija:
     Sub SubDeleteSklop(ByVal i As Integer)
         Dim Jezik As Integer
         Dim TipKonstrukcije As Integer
-        ' Jezik must be between 1 and 10. Slots 6, 7, 9 and 10 have no text and give an empty
-        ' prompt.
+        ' Jezik must be between 1 and 10. Slots 6, 9 and 10 have no text and give an empty prompt.
         Dim Title(2, 10) As String
         TipKonstrukcije = MDIParent1.PodaciAll.PodaciE3.TipKonstrukcije
         Title(1, 1) = "Da li želite da obrišete ovaj zapis?"
@@ -520,6 +519,8 @@ ErrorSubTransmisija:
         Title(2, 4) = "Brisanje"
         Title(1, 5) = "Дали сакате да го избришете записот?"
         Title(2, 5) = "Брисање"
+        Title(1, 7) = "Dëshironi ta fshini këtë regjistrim?"
+        Title(2, 7) = "Fshirja"
         Title(1, 8) = "Do you want to delete this record?"
         Title(2, 8) = "Deleting"
         Jezik = FormIntro.Jezik

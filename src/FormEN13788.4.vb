@@ -391,7 +391,7 @@ Partial Public Class FormEN13788
     Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelB1.LinkClicked
         ' The link text is handed to the shell, which opens it with the default handler for that
         ' kind of address.
-        System.Diagnostics.Process.Start(sender.text)
+        FormIntro.SubOtvoriAdresu(sender.text)
     End Sub
 
     Private Sub DataGridB2_CellEndEdit(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridB2.CellEndEdit

@@ -191,6 +191,6 @@ Public Class FormErrorCheck
         ErrorText = ErrorText & Competenice & Chr(13)
         ErrorText = ErrorText & GubiciSistema & Chr(13)
         ErrorText = ErrorText & vEr & Chr(13)
-        RichTextBox1.Text = ErrorText
+        RichTextBox1.Text = ErrorText.Replace(Chr(13), vbCrLf)
     End Sub
 End Class

@@ -25,8 +25,8 @@ Public Class FormImportModel
             If myDataGridView.Rows.Count > 0 Then myDataGridView.Rows.Clear()
             If myDataGridView.Columns.Count > 0 Then myDataGridView.Columns.Clear()
             Dim Copy As String = oDataObj.GetData(DataFormats.Text).ToString
-            ' Trailing CR and LF are trimmed so a final line break adds no empty row.
-            Dim r() As String = System.Text.RegularExpressions.Regex.Split(Copy.TrimEnd(("" + vbCr + New String(vbLf) + "").ToCharArray), vbCrLf)
+            ' Rows end in CR+LF or LF; trailing CR and LF are trimmed so a last line break adds no row.
+            Dim r() As String = System.Text.RegularExpressions.Regex.Split(Copy.TrimEnd(("" + vbCr + New String(vbLf) + "").ToCharArray), "\r?\n")
             Dim z As Boolean = False
             Dim u As String
             Dim s() As String

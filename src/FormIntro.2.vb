@@ -34,7 +34,7 @@ Partial Public Class FormIntro
                 Addres = "http://www.knaufinsulation.rs"
         End Select
 
-        System.Diagnostics.Process.Start(Addres)
+        SubOtvoriAdresu(Addres)
     End Sub
 
     Private Sub FormIntro_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

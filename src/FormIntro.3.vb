@@ -199,12 +199,13 @@ Partial Public Class FormIntro
     End Sub
 
     ''' <summary>
-    ''' The address is handed to the desktop. Without a program that opens it the call fails, and
-    ''' the message says so instead of stopping the program.
+    ''' The address is handed to the desktop; under Mono to xdg-open, since Mono's own start of an
+    ''' address finds no opener. Without a program that opens it the call fails, and the message
+    ''' says so instead of stopping the program.
     ''' </summary>
-    Private Sub SubOtvoriAdresu(ByVal adresa As String)
+    Public Sub SubOtvoriAdresu(ByVal adresa As String)
         Try
-            System.Diagnostics.Process.Start(adresa)
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then System.Diagnostics.Process.Start("xdg-open", adresa) Else System.Diagnostics.Process.Start(adresa)
         Catch ex As Exception
             MsgBox(adresa & Chr(13) & ex.Message)
         End Try

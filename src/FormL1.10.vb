@@ -14,8 +14,8 @@ Partial Public Class FormL1
     ''' </summary>
     Public Sub SubZgradeNaKojeSeNeOdnosiPravilnik(Optional ByVal Propisi As Integer = -1)
         Dim G As String = ""
-        ' Each line is ended with a bare carriage return (Cr), not Cr+Lf.
-        Dim R As String = ControlChars.Cr
+        ' Each line is ended with Cr+Lf, which breaks the line on .NET and Mono alike.
+        Dim R As String = vbCrLf
         If Propisi < 0 Then Propisi = FormIntro.PropisiSelected
         Select Case Propisi
             Case Is = 0
@@ -131,14 +131,13 @@ Partial Public Class FormL1
     End Sub
 
     Private Sub LinkLabelWikipedia_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelWikipedia.LinkClicked
-        ' The label's visible text is passed to Process.Start, so it must hold the full address.
-        ' If nothing is registered to open it, Process.Start throws a Win32Exception. The sender
-        ' is late-bound here.
-        System.Diagnostics.Process.Start(sender.text)
+        ' The label's visible text is handed to the opener, so it must hold the full address. If
+        ' nothing opens it, the opener says so. The sender is late-bound here.
+        FormIntro.SubOtvoriAdresu(sender.text)
     End Sub
 
     Private Sub LinkLabelGMaps_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelGMaps.LinkClicked
-        System.Diagnostics.Process.Start(sender.text)
+        FormIntro.SubOtvoriAdresu(sender.text)
     End Sub
 
     ''' <summary>

@@ -136,7 +136,7 @@ Partial Public Class FormM1
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        If LinkLabel1.Text <> "" Then Process.Start(LinkLabel1.Text)
+        If LinkLabel1.Text <> "" Then FormIntro.SubOtvoriAdresu(LinkLabel1.Text)
     End Sub
 
     ''' <summary>

@@ -823,7 +823,7 @@ Public Class FormM2
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        ' The label text is the link set in SubTipProzora2, passed to Process.Start.
-        Process.Start(sender.text)
+        ' The label text is the link set in SubTipProzora2, handed to the opener.
+        FormIntro.SubOtvoriAdresu(sender.text)
     End Sub
 End Class

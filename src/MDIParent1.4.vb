@@ -193,17 +193,17 @@ Partial Public Class MDIParent1
 
     Private Sub PravilnikToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PravilnikToolStripMenuItem.Click
         MatWWW = "http://www.docs.example/files/PRAVILNIK_O_EEZ_19.08.2011.pdf"
-        System.Diagnostics.Process.Start(MatWWW)
+        FormIntro.SubOtvoriAdresu(MatWWW)
     End Sub
 
     Private Sub PasosprilogToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasosprilogToolStripMenuItem.Click
         MatWWW = "http://www.docs.example/files/Prilog-Pravilniku-o-uslovima-sadrzini-i-nacinu-izdavanja.pdf"
-        System.Diagnostics.Process.Start(MatWWW)
+        FormIntro.SubOtvoriAdresu(MatWWW)
     End Sub
 
     Private Sub PasosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasosToolStripMenuItem.Click
         MatWWW = "http://www.docs.example/files/Pravilnik-o-uslovima-sadrzini-i-nacinu-izadavanja-sertifikata-o-energetskim-svojstvima-zgrada_20.07.2012..pdf"
-        System.Diagnostics.Process.Start(MatWWW)
+        FormIntro.SubOtvoriAdresu(MatWWW)
     End Sub
 
     Private Sub EnergijaCGToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnergijaCGToolStripMenuItem.Click
@@ -367,7 +367,7 @@ Partial Public Class MDIParent1
 
     Private Sub CrnaGoraToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CrnaGoraToolStripMenuItem.Click
         MatWWW = "http://www.energetska-efikasnost.me/dokumenti.php?l=mn"
-        System.Diagnostics.Process.Start(MatWWW)
+        FormIntro.SubOtvoriAdresu(MatWWW)
     End Sub 'CrnaGoraToolStripMenuItem_Click
 
     Private Sub EN13788ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

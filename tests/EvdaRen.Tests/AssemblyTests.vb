@@ -373,4 +373,30 @@ Public Class AssemblyTests
         Assert.Equal(1D, E3.AMatrix(Zid, 49))
         Assert.Equal(0.6D, E3.FaktorAlfaMatrix(Zid, 49))
     End Sub
+
+    ''' <summary>
+    ''' Commands > 3D > Import asemblies takes a tab-separated table from the clipboard, rows ended by LF as
+    ''' this system copies them: its first column is dropped, then type, ID and the areas E, S, W, N and other.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportAssembliesTakesATableWithLfLineEnds()
+        Const Tip As Integer = 25
+        Clipboard.SetText("Nr" & vbTab & "Tip" & vbTab & "X" & vbTab & "ID" & vbTab & "E" & vbTab & "S" & vbTab & "W" & vbTab & "N" & vbTab & "Ost" & vbLf &
+                          "1" & vbTab & Tip & vbTab & "x" & vbTab & "I1" & vbTab & "10" & vbTab & "5" & vbTab & "0" & vbTab & "2" & vbTab & "1" & vbLf &
+                          "2" & vbTab & Tip & vbTab & "x" & vbTab & "I2" & vbTab & "3" & vbTab & "0" & vbTab & "0" & vbTab & "0" & vbTab & "0" & vbLf)
+        Try
+            Forms.MDIParent1.ImportAsebliesToolStripMenuItem.PerformClick()
+            Assert.Equal({"I1", "I2"}, {E3.IDMatrix(Tip, 1), E3.IDMatrix(Tip, 2)})
+            Assert.Equal({18D, 3D}, {E3.AMatrix(Tip, 1), E3.AMatrix(Tip, 2)})
+        Finally
+            Forms.FormImportModel.Close()
+            For r As Integer = 1 To 2
+                E3.IDMatrix(Tip, r) = Nothing : E3.OmotacBooleanMatrix(Tip, r) = False
+                For Each a As Decimal(,) In {E3.AMatrix, E3.AMatrix_E, E3.AMatrix_S, E3.AMatrix_W, E3.AMatrix_N, E3.Rezerva7DecimalMatrix,
+                                             E3.UmaxMatrix, E3.FxMatrix, E3.RsiMatrix, E3.RseMatrix}
+                    a(Tip, r) = 0
+                Next
+            Next
+        End Try
+    End Sub
 End Class

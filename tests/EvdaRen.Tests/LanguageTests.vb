@@ -123,4 +123,26 @@ Public Class LanguageTests
             RestoreShqip()
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Commands > Sklopovi > Delete asks in Shqip before it deletes (the box is answered Cancel as it opens, so
+    ''' nothing is deleted).
+    ''' </summary>
+    <Fact>
+    Public Sub TheAssemblyDeleteConfirmationAsksInShqip()
+        NewProject()
+        Dim naslov As String = Nothing
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                                   If box Is Nothing Then Exit Sub
+                                   t.Stop()
+                                   naslov = box.Text
+                                   box.DialogResult = DialogResult.Cancel
+                               End Sub
+            t.Start()
+            Forms.MDIParent1.DeleteToolStripMenuItem.PerformClick()
+        End Using
+        Assert.Equal("Fshirja", naslov)
+    End Sub
 End Class

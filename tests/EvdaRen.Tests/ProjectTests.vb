@@ -277,6 +277,55 @@ Public Class ProjectWindowTests
             m.SubSizeAllForms(Forms.FormNavigatorNew.Visible)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Regulativa's items hand their address to the desktop's opener, under Mono xdg-open (here one put first
+    ''' on PATH that writes down the address it gets), and do not throw.
+    ''' </summary>
+    <Fact>
+    Public Sub RegulativaItemsHandTheirAddressToTheOpener()
+        NewProject()
+        Dim m = Forms.MDIParent1
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "evdaren-xdg-" & Guid.NewGuid().ToString("N"))
+        Dim opener As String = IO.Path.Combine(dir, "xdg-open"), log As String = IO.Path.Combine(dir, "log")
+        IO.Directory.CreateDirectory(dir)
+        IO.File.WriteAllText(opener, "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & log & """" & vbLf)
+        Process.Start("chmod", "+x """ & opener & """").WaitForExit()
+        Dim path As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", dir & ":" & path)
+        Try
+            m.PravilnikToolStripMenuItem.PerformClick()
+            m.PasosToolStripMenuItem.PerformClick()
+            m.PasosprilogToolStripMenuItem.PerformClick()
+            m.CrnaGoraToolStripMenuItem.PerformClick()
+            Dim kraj As Date = Date.Now.AddSeconds(10)
+            While (Not IO.File.Exists(log) OrElse IO.File.ReadAllLines(log).Length < 4) AndAlso Date.Now < kraj
+                Threading.Thread.Sleep(100)
+            End While
+            Assert.Equal({"http://www.docs.example/files/PRAVILNIK_O_EEZ_19.08.2011.pdf",
+                          "http://www.docs.example/files/Pravilnik-o-uslovima-sadrzini-i-nacinu-izadavanja-sertifikata-o-energetskim-svojstvima-zgrada_20.07.2012..pdf",
+                          "http://www.docs.example/files/Prilog-Pravilniku-o-uslovima-sadrzini-i-nacinu-izdavanja.pdf",
+                          "http://www.energetska-efikasnost.me/dokumenti.php?l=mn"}, IO.File.ReadAllLines(log).OrderBy(Function(a) a, StringComparer.Ordinal))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+            IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
+    ''' <summary>The error check ("!") shows its report one item a line.</summary>
+    <Fact>
+    Public Sub ErrorCheckShowsOneItemALine()
+        NewProject()
+        Try
+            Forms.FormErrorCheck.Show()
+            Dim redovi As String() = Forms.FormErrorCheck.RichTextBox1.Lines
+            Assert.StartsWith("1. ", redovi(0))
+            Assert.Contains(redovi, Function(r) r.StartsWith("2. "))
+            Assert.Contains(redovi, Function(r) r.StartsWith("5. "))
+        Finally
+            Forms.FormErrorCheck.Close()
+        End Try
+    End Sub
 End Class
 
 ''' <summary>FormL1: project and building data, construction type limits, wind, heating, description, pictures.</summary>
@@ -583,6 +632,21 @@ Public Class ProjectFormL1Tests
             IO.Directory.Delete(dir, True)
         End Try
     End Sub
+
+    ''' <summary>"Ne primenjuje se na" lists the buildings the rules leave out one a line (Macedonian rules, in Shqip).</summary>
+    <Fact>
+    Public Sub BuildingsTheRulesLeaveOutAreListedOneALine()
+        NewProject()
+        Try
+            Forms.FormL1.SubZgradeNaKojeSeNeOdnosiPravilnik(1)
+            Dim redovi As String() = Forms.FormText.RichTextBox1.Lines
+            Assert.Equal("RREGULLORJA (MK)", redovi(0))
+            Assert.Equal("Neni 4", redovi(2))
+            Assert.StartsWith("1) ", redovi(5))
+        Finally
+            Forms.FormText.Close()
+        End Try
+    End Sub
 End Class
 
 ''' <summary>Help pages (issue 14).</summary>
@@ -590,7 +654,7 @@ Public Class ProjectHelpTests
 
     <Fact>
     Public Sub EveryHelpPageTheCodeNamesIsInTheBuildOutput()
-        ' The tests run from a shadow copy; the build output is where the program was built to.
+        ' The build output is where the program was built to.
         Dim exe As String = New Uri(GetType(EvdaRen.FormL1).Assembly.CodeBase).LocalPath
         Dim help As String = IO.Path.Combine(IO.Path.GetDirectoryName(exe), "Help")
         Dim stranice As String() = {"Oprogramu", "Projekat", "NoviProjekat", "SnimanjeProjekta", "OtvaranjeProjekta",
@@ -606,5 +670,33 @@ Public Class ProjectHelpTests
         For Each s In stranice
             Assert.Contains("<title>", IO.File.ReadAllText(IO.Path.Combine(help, s & ".htm")).ToLowerInvariant())
         Next
+    End Sub
+
+    ''' <summary>
+    ''' FormL1's help button (shown in the S, M, CG and E editions) opens the help window on the page of its tab,
+    ''' which shows the page's title and text; Help > About shows the program's description and copyright.
+    ''' </summary>
+    <Fact>
+    Public Sub AHelpButtonShowsItsPageAndAboutShowsDescriptionAndCopyright()
+        NewProject()
+        Dim L1 = Forms.FormL1
+        Dim vidljivo As Boolean = L1.ButtonHelp.Visible
+        Try
+            L1.ButtonHelp.Visible = True
+            L1.TabControl1.SelectedIndex = 0
+            L1.ButtonHelp.PerformClick()
+            Assert.True(Forms.sfHelp.Visible)
+            Dim stranica As String = Forms.sfHelp.WebBrowser1.Controls.OfType(Of TextBox)().Single().Text
+            Assert.StartsWith("Projekat" & vbCrLf, stranica)
+            Assert.Contains("sadrži podatke o projektu i zgradi, lokaciju", stranica)
+
+            Forms.MDIParent1.AboutToolStripMenuItem.PerformClick()
+            Assert.Equal("© dr Petar Primer d.i.a.", Forms.AboutBox1.LabelCopyright.Text)
+            Assert.Equal("EvdaRen - proračun energetske efikasnosti zgrada.", Forms.AboutBox1.TextBoxDescription.Text)
+        Finally
+            L1.ButtonHelp.Visible = vidljivo
+            Forms.sfHelp.Close()
+            Forms.AboutBox1.Close()
+        End Try
     End Sub
 End Class
