@@ -23,6 +23,8 @@ Partial Public Class FormE2
         ' Runs after both button sets exist, so the edition and regulation checks act on the
         ' finished window.
         SubVerzija()
+        ' The captions, lists and tooltips in the language chosen before this window opened.
+        SubJezik()
         LoadFormE2 = False
     End Sub
     'Metode ispod/Sub below

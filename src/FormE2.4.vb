@@ -223,7 +223,7 @@ GreskaSubDraw1:
 
         'pomocna energija
         o = ButtonSistemiPomocnaEnergija
-        a = Format(FormSistemi.PomocnaEnergija, "0.00")
+        a = Format(MDIParent1.PodaciNew.PodaciSistemiPomocnaEnergija.PomocnaEnergija, "0.00")
         o.Left = t
         o.Width = l * a / amax
         o.Text = "W.a=" & a & "kWh"

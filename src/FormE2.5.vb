@@ -292,48 +292,48 @@ L0:
     End Sub
 
     Private Sub ButtonQtv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonQtv.Click
+        ' The detail window is switched to the tab that holds this grid first: the grid's first
+        ' showing (Mono) selects its first cell alone, which would undo a selection made before.
+        FormE5.TabControl1.SelectedTab = FormE5.TabPageHD
         ' With a multi-select grid, setting Selected on one row does not deselect the others. For
         ' that reason the clearing call runs before a single row is marked.
         SubClearSelectedDD()
         ' The row index comes from FormE5, so this button always points at whatever row FormE5
         ' names for total losses.
         FormE5.DataGridDD.Rows(FormE5.DDredGubiciUkupni).Selected = True
-        ' The detail window is switched to the tab that holds this grid, so the marked row is the
-        ' one shown.
-        FormE5.TabControl1.SelectedTab = FormE5.TabPageHD
     End Sub
 
     Private Sub ButtonQsol_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonQsol.Click
+        FormE5.TabControl1.SelectedTab = FormE5.TabPageHD
         SubClearSelectedDD()
         FormE5.DataGridDD.Rows(FormE5.DDredDobiciSolarni).Selected = True
-        FormE5.TabControl1.SelectedTab = FormE5.TabPageHD
     End Sub
 
     Private Sub ButtonQLj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonQLj.Click
+        FormE5.TabControl1.SelectedTab = FormE5.TabPageHD
         SubClearSelectedDD()
         FormE5.DataGridDD.Rows(FormE5.DDredDobiciOdLjudi).Selected = True
-        FormE5.TabControl1.SelectedTab = FormE5.TabPageHD
     End Sub
 
     Private Sub ButtonQel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonQel.Click
+        FormE5.TabControl1.SelectedTab = FormE5.TabPageHD
         SubClearSelectedDD()
         FormE5.DataGridDD.Rows(FormE5.DDredDobiciOdElektricnih).Selected = True
-        FormE5.TabControl1.SelectedTab = FormE5.TabPageHD
     End Sub
 
     Private Sub ButtonQh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonQh.Click
+        FormE5.TabControl1.SelectedTab = FormE5.TabPageHD
         SubClearSelectedDD()
         FormE5.DataGridDD.Rows(FormE5.DDredPotrebnaEnergija).Selected = True
-        FormE5.TabControl1.SelectedTab = FormE5.TabPageHD
     End Sub
 
     ''' <summary>
     ''' Like ButtonQh, for the row of the total heat gains Qgn.
     ''' </summary>
     Private Sub ButtonQgn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonQgn.Click
+        FormE5.TabControl1.SelectedTab = FormE5.TabPageHD
         SubClearSelectedDD()
         FormE5.DataGridDD.Rows(FormE5.DDredDobiciUkupni).Selected = True
-        FormE5.TabControl1.SelectedTab = FormE5.TabPageHD
     End Sub
 
     ''' <summary>

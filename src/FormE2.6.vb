@@ -13,6 +13,9 @@ Partial Public Class FormE2
     Public Sub SubBtClick(ByVal sender As System.Object, ByVal e As System.EventArgs) '4 klikne na bilo koji cbttn
 
 
+        ' The grid's tab is shown first: its first showing (Mono) selects its first cell alone,
+        ' which would undo the selection made below.
+        FormE5.TabControl1.SelectedTab = FormE5.TabPageHD
         ' Called before anything is selected, so whatever it deselects cannot include the cell
         ' chosen at the end.
         Call SubClearSelectedDD()
@@ -230,8 +233,6 @@ Partial Public Class FormE2
         ' The DataGridView indexer takes column first and row second, so month n lands in column
         ' n. For example, BtQsol3 selects column 3 of the solar gains row.
         FormE5.DataGridDD(brmj, rbrBr).Selected = True
-        ' Switching to the tab shows the grid with the cell already selected.
-        FormE5.TabControl1.SelectedTab = FormE5.TabPageHD
     End Sub
 
 
@@ -304,11 +305,11 @@ Partial Public Class FormE2
         BtMesec1.Click, BtMesec2.Click, BtMesec3.Click, BtMesec4.Click, BtMesec5.Click, BtMesec6.Click,
         BtMesec7.Click, BtMesec8.Click, BtMesec9.Click, BtMesec10.Click, BtMesec11.Click, BtMesec12.Click
         Dim mesec As Integer = CInt(Mid(sender.name, Len("BtMesec") + 1))
+        FormE5.TabControl1.SelectedTab = FormE5.TabPageHD
         Call SubClearSelectedDD()
         For r As Integer = 0 To FormE5.DataGridDD.RowCount - 1
             FormE5.DataGridDD(mesec, r).Selected = True
         Next
-        FormE5.TabControl1.SelectedTab = FormE5.TabPageHD
     End Sub
 
 #End Region

@@ -204,6 +204,16 @@ Partial Public Class FormE5
         Else
             ComboBoxNacinProracunaZapremina.SelectedIndex = 0
         End If
+        ' The hot-water inputs kept with the project (ClassSTV1): tank and mains temperatures,
+        ' yearly consumption, the way of calculation and the loss share.
+        With MDIParent1.PodaciAll.PodaciE3
+            TemperauraVodeURezervoaru = .Rezerva1DecimalMatrix(5, 1)
+            TemperaturaVodeIzVodovoda = .Rezerva1DecimalMatrix(5, 2)
+            GodisnjaPotrosnjaVode = .Rezerva1DecimalMatrix(5, 3)
+            UseStv = .Rezerva1DecimalMatrix(5, 5)
+            GubiciSistemaZaSTVprocenata = .Rezerva1DecimalMatrix(5, 6)
+            EtaW = (100 - GubiciSistemaZaSTVprocenata) / 100
+        End With
 
         SubFillDDparametars()
 

@@ -58,6 +58,50 @@ Partial Public Class FormSistemi
         MDIParent1.PodaciAll.PodaciE3.Rezerva1StringMatrix(7, 5) = CodeFotonaponski
     End Sub
 
+    ''' <summary>
+    ''' An opened project's entries back in this window: the grids from the codes the SubWriteCode
+    ''' subs keep, the heating shares on their sliders, the emergency lighting, the cooling inputs
+    ''' (Rezerva1DecimalMatrix(8, 1..11)) and the auxiliary energy inputs ((5, 15..28)), each
+    ''' recalculated as after an edit. Heating is recalculated by SubCalcEnergijaAll.
+    ''' </summary>
+    Sub SubReadCode()
+        Dim r As ClassE3 = MDIParent1.PodaciAll.PodaciE3
+        ModuleFunkcije.SubReadGridCode(1, r.Rezerva1StringMatrix(7, 3), DataGridViewGrejanje, True, 0)
+        ModuleFunkcije.SubReadGridCode(1, r.Rezerva1StringMatrix(7, 4), DataGridViewVentilacija, True, 0)
+        ModuleFunkcije.SubReadGridCode(1, r.Rezerva1StringMatrix(7, 7), DataGridViewSTV, True, 0)
+        ModuleFunkcije.SubReadGridCode(1, r.Rezerva1StringMatrix(7, 2), DataGridViewOsvetljenje, True, 0)
+        ModuleFunkcije.SubReadGridCode(1, r.Rezerva1StringMatrix(7, 5), DataGridViewFotonaponski, True, 0)
+        SubSetTrackBarsFromCode(DataGridViewGrejanje)
+        TextBoxEnergijaZaPanicnoOsvetljenje.Text = r.Rezerva1StringMatrix(7, 6)
+        SubCalculateDataGridViewVentilacija()
+        SubCalculateDataGridViewSTV()
+        SubCalculateDataGridViewOsvetljenje()
+        SubCalculateDataGridViewFotonaponski()
+
+        Dim hladjenje() As TextBox = {TextBoxHladjenjeQsol, TextBoxHladjenjeTetaC, TextBoxHladjenjeTetaE, TextBoxHladjenjet, TextBoxHladjenjeCDD,
+            TextBoxHladjenjeFl, TextBoxHladjenjeTl, TextBoxHladjenjeFv, TextBoxHladjenjeTv, TextBoxHladjenjeFm, TextBoxHladjenjeTm}
+        For i As Integer = 0 To 10
+            hladjenje(i).Text = r.Rezerva1DecimalMatrix(8, i + 1).ToString(Globalization.CultureInfo.InvariantCulture)
+        Next
+
+        With MDIParent1.PodaciNew.PodaciSistemiPomocnaEnergija
+            .PropPomocnaEnergijaZaGrejanjeZaKotlove = r.Rezerva1DecimalMatrix(5, 15)
+            .PropPomocnaEnergijaZaGrejanjeZaSolarniSistem = r.Rezerva1DecimalMatrix(5, 16)
+            .PropPomocnaEnergijaZaGrejanjeZaMotoreToplotnePumpe = r.Rezerva1DecimalMatrix(5, 17)
+            .PropPomocnaEnergijaZaGrejanjeZaPreuzimanjeDaljinskogGrejanja = r.Rezerva1DecimalMatrix(5, 18)
+            .PropPomocnaEnergijaZaGrejanjeZaPumpe = r.Rezerva1DecimalMatrix(5, 19)
+            .PropPomocnaEnergijaZaGrejanjeZaVentilatore = r.Rezerva1DecimalMatrix(5, 20)
+            .PropPomocnaEnergijaZaGrejanjeZaVlazenje = r.Rezerva1DecimalMatrix(5, 21)
+            .PropPomocnaEnergijaZaHladjenjeZaMotore = r.Rezerva1DecimalMatrix(5, 22)
+            .PropPomocnaEnergijaZaHladjenjeZaPumpe = r.Rezerva1DecimalMatrix(5, 23)
+            .PropPomocnaEnergijaZaHladjenjeZaVentilatore = r.Rezerva1DecimalMatrix(5, 24)
+            .PropPomocnaEnergijaZaVentilaciju = r.Rezerva1DecimalMatrix(5, 25)
+            .PropPomocnaEnergijaZaSTVzaGenerator = r.Rezerva1DecimalMatrix(5, 26)
+            .PropPomocnaEnergijaZaSTVzaCirkulator = r.Rezerva1DecimalMatrix(5, 27)
+            .PropPomocnaEnergijaEfikasnostSitema = r.Rezerva1DecimalMatrix(5, 28)
+        End With
+    End Sub
+
 
     Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
 

@@ -133,13 +133,14 @@ Partial Public Class FormSistemi
             End If
             ' Output: ------------------------------------------------------------
             OutputHve(j) = InputProtok(j) * ColumnWidthAll '0,33
-            ' Example: Hve 33, TetaVe 20, TetaE 0, Vreme 100 gives QveNd = 33 * 20 * 100 = 66000.
-            OutputQveNd(j) = OutputHve(j) * (InputTetaVe(j) - InputTetaE(j)) * InputVreme(j)
-            ' Loss = Nd * (1 - eta) / eta, so Qve works out to Nd / eta. With eta 0.8: 66000 * 0.2
-            ' / 0.8 = 16500, and Qve = 82500.
+            ' W/K · K · h = Wh, divided by 1000 for kWh. Example: Hve 99, TetaVe 20, TetaE 0, Vreme
+            ' 4000 gives QveNd = 99 * 20 * 4000 / 1000 = 7920 kWh.
+            OutputQveNd(j) = OutputHve(j) * (InputTetaVe(j) - InputTetaE(j)) * InputVreme(j) / 1000
+            ' Loss = Nd * (1 - eta) / eta, so Qve works out to Nd / eta. With eta 0.8: 7920 * 0.2
+            ' / 0.8 = 1980, and Qve = 9900.
             OutputQveSys(j) = (OutputQveNd(j) * (1 - InputEta(j))) / InputEta(j)
             OutputQve(j) = OutputQveNd(j) + OutputQveSys(j)
-            ' Example: 82500 * 2.5 = 206250 primary energy, and then 206250 * 0.53 = 109312.5 CO2.
+            ' Example: 9900 * 2.5 = 24750 primary energy, and then 24750 * 0.53 = 13117.5 CO2.
             OutputQvePrim(j) = OutputQve(j) * OutputFc(j)
             OutputEmisijaCO2(j) = OutputQvePrim(j) * InputEmisijaCO2(j)
             ' ----------------------------------------------------------------------------

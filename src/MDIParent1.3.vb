@@ -476,6 +476,7 @@ Partial Public Class MDIParent1
             FormE5.DataGridViewInterniDobici("ColumnInput", r).Value = PodaciAll.PodaciE3.Rezerva1DecimalMatrix(4, r + 1)
             FormE5.DataGridViewInterniDobici("ColumnUseInput", r).Value = PodaciAll.PodaciE3.Rezerva1BooleanMatrix(4, r + 1)
         Next
+        FormSistemi.SubReadCode()
 
         SubPopulate()
         FormLV.Visible = False

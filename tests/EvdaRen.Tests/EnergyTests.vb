@@ -347,6 +347,18 @@ Public Class EnergyTests
         Assert.Equal(3572.8D, e5.QwFin)
         Assert.Equal(0.9D, e5.EtaW)
         Assert.Equal(16.24D, e5.QwPrim1)                           ' 3248 / 200
+        ' Saved, changed (50 m³, 55 - 10 °C, 5 %) and opened: the project's inputs, not the change, count.
+        Dim stv = Forms.MDIParent1.PodaciNew.PodaciSTV1
+        SystemsTests.SaveChangeOpen(Sub()
+                                        stv.PropGodisnjaPotrosnjaVode = 50D
+                                        stv.PropTemperaturaVodeUrezervoaru = 55D
+                                        stv.PropTemperaturaVodeIzVodovoda = 10D
+                                        stv.PropGubiciSistemaSTVprocenata = 5D
+                                    End Sub)
+        Assert.Equal(100D, stv.PropGodisnjaPotrosnjaVode)
+        Assert.Equal(3248D, e5.QwNd)
+        Assert.Equal(324.8D, e5.QwSys)
+        Assert.Equal(0.9D, e5.EtaW)
         ' A negative loss share is ignored.
         Forms.MDIParent1.PodaciNew.PodaciSTV1.PropGubiciSistemaSTVprocenata = -1D
         Assert.Equal(10D, e5.GubiciSistemaZaSTVprocenata)
@@ -505,9 +517,21 @@ Public Class EnergyTests
         Dim e2 = Forms.FormE2
         Dim dd = Forms.FormE5.DataGridDD
         e2.TabControl1.SelectedIndex = 3
-        ' The grid has been on screen once (Mono selects its current cell alone the first time it shows).
-        Forms.FormE5.TabControl1.SelectedTab = Forms.FormE5.TabPageHD
+        ' The grid's tab shows as on the first click, when Mono's grid gets its window and selects its
+        ' first cell alone (DataGridView.OnHandleCreated).
         Forms.FormE5.TabControl1.SelectedIndex = 0
+        Dim prvoPrikazivanje As EventHandler = Sub()
+                                                   dd.ClearSelection()
+                                                   dd(0, 0).Selected = True
+                                               End Sub
+        AddHandler Forms.FormE5.TabControl1.SelectedIndexChanged, prvoPrikazivanje
+        Try
+            Klik(e2.BtQh1)                               ' January's Qh
+        Finally
+            RemoveHandler Forms.FormE5.TabControl1.SelectedIndexChanged, prvoPrikazivanje
+        End Try
+        Assert.Equal(1, dd.SelectedCells.Count)
+        Assert.True(dd(1, Forms.FormE5.DDredPotrebnaEnergija).Selected)
         Klik(e2.BtMesec3)                                ' the whole month column
         Assert.True(dd(3, 0).Selected)
         Assert.True(dd(3, Forms.FormE5.DDredPotrebnaEnergija).Selected)
@@ -556,6 +580,22 @@ Public Class EnergyTests
             Assert.Equal(plavo, b.GetPixel(50 + CInt(nix * 0.55), 104).ToArgb())
         End Using
         Assert.EndsWith("  180 m²)", e2.Text)
+    End Sub
+
+    ''' <summary>FormE2 opened after English was chosen on the intro screen has English captions.</summary>
+    <Fact>
+    Public Sub EnergyFormE2UzimaIzabraniJezik()
+        NewProject()
+        Dim jezik = Forms.FormIntro.ComboBoxALJezikPismo
+        Try
+            Forms.FormE2 = Nothing                       ' not open while the language is chosen
+            jezik.SelectedIndex = 1                      ' English
+            Forms.FormE2.Show()
+            Assert.Equal("Geometry", Forms.FormE2.TabPageGeometrija.Text)
+            Assert.Equal("Systems", Forms.FormE2.TabPage5.Text)
+        Finally
+            jezik.SelectedIndex = 0
+        End Try
     End Sub
 
     <Fact>

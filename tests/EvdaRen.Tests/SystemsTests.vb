@@ -16,6 +16,25 @@ Public Class SystemsTests
         Return Convert.ToString(g.Item(col, row).Value)
     End Function
 
+    ''' <summary>File > Save to a temporary file, the change, then that file opened (SubOpen after its dialog).</summary>
+    Friend Shared Sub SaveChangeOpen(ByVal change As Action)
+        Dim m = Forms.MDIParent1
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "SystemsTests_" & Guid.NewGuid().ToString("N") & ".kt2")
+        Dim oldFile As String = m.FileName
+        Try
+            m.FileName = file
+            m.SaveToolStripMenuItem.PerformClick()
+            change()
+            Using fs As New IO.FileStream(file, IO.FileMode.Open)
+                m.PodaciAll = CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(fs), ClassAll)
+            End Using
+            m.SubAfterOpen()
+        Finally
+            m.FileName = oldFile
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub SistemiMenuShowsTheFilledWindowAndTogglesIt()
         NewProject()
@@ -109,7 +128,7 @@ Public Class SystemsTests
         s.RadioButtonHladjenjeQtr.Checked = True
     End Sub
 
-    ''' <summary>Hve = 0.33·100 = 33; Qnd = 33·20·100 = 66000; η 0.8 gives 82500; electricity 2.5 gives 206250.</summary>
+    ''' <summary>Hve = 0.33·300 = 99 W/K; Qnd = 99·20·4000 Wh = 7920 kWh; η 0.8 gives 9900; electricity 2.5 gives 24750.</summary>
     <Fact>
     Public Sub VentilationEnergyFromAirFlowTemperaturesAndHours()
         Dim s = OpenSistemi()
@@ -118,18 +137,18 @@ Public Class SystemsTests
         s.ComboBoxVentEnergent.SelectedIndex = 5
         s.SubVentilacijaEnergentOK()
         Dim v = Forms.MDIParent1.PodaciNew.PodaciSistemiVentilacija
-        v.PropProtokVazduha = 100D
+        v.PropProtokVazduha = 300D
         v.PropProjektnaTemperaturaDovodnogVazduha = 20D
         v.PropProjektnaSpoljnaTemperatura = 0D
-        v.PropUkupnoVremeRadaVentilacionogSistema = 100D
+        v.PropUkupnoVremeRadaVentilacionogSistema = 4000D
         v.PropEta = 0.8D
         Dim g = s.DataGridViewVentilacija
-        Assert.Equal("33.00", C(g, "ColumnVentHve", 0))
-        Assert.Equal("66000.00", C(g, "ColumnVentQveNd", 0))
-        Assert.Equal("82500.00", C(g, "ColumnVentQve", 0))
-        Assert.Equal("206250.00", C(g, "ColumnVentQvePrim", 0))
-        Assert.Equal("82500.00", C(s.DataGridViewBilans, "ColumnAutoSum", s.BilansRowVentilacija))
-        Assert.Equal("206250.00", C(s.DataGridViewBilans, "ColumnAutoPrim", s.BilansRowVentilacija))
+        Assert.Equal("99.00", C(g, "ColumnVentHve", 0))
+        Assert.Equal("7920.00", C(g, "ColumnVentQveNd", 0))
+        Assert.Equal("9900.00", C(g, "ColumnVentQve", 0))
+        Assert.Equal("24750.00", C(g, "ColumnVentQvePrim", 0))
+        Assert.Equal("9900.00", C(s.DataGridViewBilans, "ColumnAutoSum", s.BilansRowVentilacija))
+        Assert.Equal("24750.00", C(s.DataGridViewBilans, "ColumnAutoPrim", s.BilansRowVentilacija))
     End Sub
 
     ''' <summary>Family houses 35 kWh/m² on 100 m² = 3500; η 0.7 gives 5000; electricity 2.5 gives 12500.</summary>
@@ -190,6 +209,49 @@ Public Class SystemsTests
         Assert.Equal(100D, a.PropPomocnaEnergijaGubiciSistema)
         Assert.Equal("1100.00", C(s.DataGridViewBilans, "ColumnAutoSum", s.BilansRowPomocna))
         Assert.Equal("2500.00", C(s.DataGridViewBilans, "ColumnAutoPrim", s.BilansRowPomocna))
+        ' FormE2's systems tab: its auxiliary-energy bar.
+        Forms.FormE2.SubDrawSistemi(Forms.FormE2.PictureBoxSistemi, Nothing)
+        Assert.Equal("W.a=1000.00kWh", Forms.FormE2.ButtonSistemiPomocnaEnergija.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Save, a change and File > Open: source 1 of heating (gas at η 0.8, 60 %), the cooling and the
+    ''' auxiliary energy inputs come back from the file, and with them their results (gas's factor,
+    ''' Qint, the auxiliary energy of the balance).
+    ''' </summary>
+    <Fact>
+    Public Sub SystemsEntriesComeBackWhenTheProjectOpens()
+        Dim s = OpenSistemi()
+        Dim g = s.DataGridViewGrejanje
+        Dim a = Forms.MDIParent1.PodaciNew.PodaciSistemiPomocnaEnergija
+        Dim unos = Sub(fuel As Integer, eta As String, udeo As Integer, tl As String, kotlovi As Decimal)
+                       s.GridGrejanjeSelRow = 0
+                       s.ComboBoxEnergent.SelectedIndex = fuel
+                       g.Item("ColumnEta", 0).Value = eta
+                       s.TrackBarGrejanje3.Value = 0 : s.SubEnergent3()
+                       s.TrackBarGrejanje1.Value = udeo : s.SubEnergent1()
+                       s.TextBoxHladjenjeTl.Text = tl
+                       a.PropPomocnaEnergijaZaGrejanjeZaKotlove = kotlovi
+                   End Sub
+        Try
+            s.TextBoxHladjenjeFl.Text = "2"
+            unos(2, "0.8", 60, "1000", 1000D)
+            Dim qint = s.TextBoxHladjenjeQint.Text                ' Fl · Tl / 1000 and the rest as they stand
+            SaveChangeOpen(Sub() unos(5, "0.5", 30, "3000", 200D))
+            Assert.Equal("2", C(g, "ColumnEnergentID", 0))
+            Assert.Equal("0.8", C(g, "ColumnEta", 0))
+            Assert.Equal(60, s.TrackBarGrejanje1.Value)
+            Assert.Equal("60", C(g, "ColumnProc", 0))
+            Assert.Equal("1.1", C(g, "ColumnFaktorKonverzije", 0))
+            Assert.Equal("1000", s.TextBoxHladjenjeTl.Text)
+            Assert.Equal(qint, s.TextBoxHladjenjeQint.Text)
+            Assert.Equal(1000D, a.PropPomocnaEnergijaZaGrejanjeZaKotlove)
+            Assert.Equal("1000.00", C(s.DataGridViewBilans, "ColumnAutoNd", s.BilansRowPomocna))
+        Finally
+            s.TextBoxHladjenjeTl.Text = "0"
+            s.TextBoxHladjenjeFl.Text = "0"
+            a.PropPomocnaEnergijaZaGrejanjeZaKotlove = 0D
+        End Try
     End Sub
 
     ''' <summary>Mono-Si, free-standing, south, third tilt: 91.10 kWh/m² a year; 10 m² give 911 kWh, taken off the total.</summary>
