@@ -53,6 +53,18 @@ Partial Public Class FormE5
         EnergyFin = QhFin + QwFin
         EnergyPrimar = QhPrimarna + QwPrimarna
         EnergyCO2 = CO2h + CO2w
+        ' The Macedonian certificate's energy rows: per m² of heated area and in MWh, the reference being
+        ' the Qh,nd the class is rated on; CO2 in kg, printed in t.
+        Dim povrsina As Decimal = MDIParent1.PodaciAll.PodaciE3.AgrejanoKorisno
+        SpecificnaGodisnjaPotrebnaReferentnaEnergija = If(povrsina > 0, QhNd / povrsina, 0)
+        SpecificnaGodisnjaPotrebnaKorisnaEnergija = If(povrsina > 0, EnergyNd / povrsina, 0)
+        SpecificnaGodisnjaPotrebnaFinalnaEnergija = If(povrsina > 0, EnergyFin / povrsina, 0)
+        SpecificnaGodisnjaPrimarnaEnergija = If(povrsina > 0, EnergyPrimar / povrsina, 0)
+        UkupnaGodisnjaPotrebnaReferentnaEnergija = QhNd / 1000
+        UkupnaGodisnjaPotrebnaKorisnaEnergija = EnergyNd / 1000
+        UkupnaGodisnjaPotrebnaFinalnaEnergija = EnergyFin / 1000
+        UkupnaGodisnjaPrimarnaEnergija = EnergyPrimar / 1000
+        EmisijaCO2 = EnergyCO2
         LabelPrimarnaOld.Text = Format(EnergyPrimar, "0.00") & " kWh"
         LabelCO2old.Text = Format(EnergyCO2, "0.00") & " kg CO2"
 

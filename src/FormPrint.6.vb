@@ -108,7 +108,8 @@ Partial Public Class FormPrint
     End Sub
 
     ''' <summary>
-    ''' Starts the all-assemblies pages at the first listed assembly (entry 0 of the print order).
+    ''' Starts the all-assemblies pages at the first listed assembly (entry 0 of the print order),
+    ''' selected as the following pages select theirs, so page 1 draws it and not the selected one.
     ''' With none listed, the first page ends that part instead of asking for pages forever.
     ''' </summary>
     Public Sub SubPrviSviSklopovi()
@@ -116,6 +117,9 @@ Partial Public Class FormPrint
         NumForSelection = PrintNumSklopaMatrixPoRedu(0)
         BrojacCurrentSklop = 1
         KrajPrintSveSklopoveBoolean = (BrojacSklopovaZaPrint = 0)
+        If KrajPrintSveSklopoveBoolean Then Exit Sub
+        Call FormL1.SubSelectTipKonstrukcije(TipForSelection, ModuleFunkcije.TipSklopaMatrix(TipForSelection, FormIntro.Jezik))
+        Call SubSelectRed(TipForSelection, NumForSelection)
     End Sub
 
     Public Sub SubNextSviSklopovi()

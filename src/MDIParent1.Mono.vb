@@ -57,4 +57,31 @@ Partial Class MDIParent1
         End SyncLock
     End Sub
 
+    ''' <summary>
+    ''' The Print button of Mono's print preview only writes "do print here" to the console. Under Mono the
+    ''' button of each open preview prints its document to the default printer, as it does on .NET.
+    ''' </summary>
+    Private Sub MDIParent1_HandleCreatedPrint(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.HandleCreated
+        If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        RemoveHandler Application.Idle, AddressOf SubPreviewIdle
+        AddHandler Application.Idle, AddressOf SubPreviewIdle
+    End Sub
+
+    Private Shared Sub SubPreviewIdle(ByVal sender As Object, ByVal e As EventArgs)
+        For Each pregled As PrintPreviewDialog In Application.OpenForms.OfType(Of PrintPreviewDialog)()
+            For Each traka As ToolBar In pregled.Controls.OfType(Of ToolBar)()
+                RemoveHandler traka.ButtonClick, AddressOf SubPreviewPrint
+                AddHandler traka.ButtonClick, AddressOf SubPreviewPrint
+            Next
+        Next
+    End Sub
+
+    Private Shared Sub SubPreviewPrint(ByVal sender As Object, ByVal e As ToolBarButtonClickEventArgs)
+        ' Mono tags the Print button 0, and its preview leaves a preview controller on the document.
+        If Not (TypeOf e.Button.Tag Is Integer AndAlso CInt(e.Button.Tag) = 0) Then Exit Sub
+        Dim dokument As Printing.PrintDocument = CType(CType(sender, ToolBar).Parent, PrintPreviewDialog).Document
+        dokument.PrintController = New Printing.StandardPrintController()
+        dokument.Print()
+    End Sub
+
 End Class

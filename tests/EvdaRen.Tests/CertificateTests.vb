@@ -1,3 +1,4 @@
+Imports System.Drawing.Printing
 Imports System.Runtime.Serialization.Formatters.Binary
 Imports EvdaRen.My
 
@@ -90,6 +91,18 @@ Public Class CertificateTests
             f.DataGridViewOpstiPodaci.Item("ColumnVrednost", f.RowImeIzvrsitelja).Value = "Ana Petrova"
             f.SubWriteCodeStr1()
             Assert.Equal(4, Pages(f.PrintDocument1))
+
+            ' Page 1's energy block holds the energies FormE5 shows: per m² of heated area the reference
+            ' (the Qh,nd the class is rated on), net and final energy. (Mono's printed text lies at 100/72
+            ' of its place, so the rows below and the primary column fall off the printed page.)
+            ModuleFunkcije.SubCalcEnergijaAll()
+            Dim e5 = Forms.FormE5, a = Forms.MDIParent1.PodaciAll.PodaciE3.AgrejanoKorisno
+            Dim prva As PrintPageEventHandler = Sub(s, e) e.HasMorePages = False
+            AddHandler f.PrintDocument1.PrintPage, prva
+            Dim t = Sazmi(PageText(f.PrintDocument1))
+            RemoveHandler f.PrintDocument1.PrintPage, prva
+            Assert.True(e5.EnergyNd > 0)
+            Assert.Contains(String.Format(" {0} {1} {2} ", e5.LabelQHnd.Text, Format(e5.EnergyNd / a, "0.00"), Format(e5.EnergyFin / a, "0.00")), t)
 
             SnimiIOtvori()
             Forms.FormMakPasos.Close()

@@ -16,8 +16,9 @@ Friend Module PrintHelp
     End Function
 
     Public Function PageText(d As PrintDocument) As String
-        Dim ps As String = IO.Path.Combine(IO.Path.GetTempPath(), "evdaren_print_test.ps")
-        If IO.File.Exists(ps) Then IO.File.Delete(ps)
+        ' A file of its own for each read: with one name for all, a read after another document's print
+        ' could come back with that document's text.
+        Dim ps As String = IO.Path.Combine(IO.Path.GetTempPath(), "evdaren_print_test_" & Guid.NewGuid().ToString("N") & ".ps")
         d.PrinterSettings.PrintToFile = True
         d.PrinterSettings.PrintFileName = ps
         d.PrintController = New StandardPrintController()
@@ -34,6 +35,7 @@ Friend Module PrintHelp
         Using p = Process.Start(si)
             Dim t = p.StandardOutput.ReadToEnd()
             p.WaitForExit()
+            IO.File.Delete(ps)
             Return t
         End Using
     End Function
@@ -58,27 +60,33 @@ Friend Module PrintHelp
                 e3.IDMatrix(t, n) = "" : e3.AMatrix(t, n) = 0 : e3.UMatrix(t, n) = 0
             Next
         Next
-        If e3.IDMatrix(1, 1) <> "Z1" OrElse String.IsNullOrEmpty(e3.CodeMatrix(1, 1)) Then
-            ' FormS1.SubNewSklop after its name dialog: the row, its Umax and Fx, the envelope flag.
-            Dim L1 = Forms.FormL1
-            e3.TipKonstrukcije = 1
-            e3.SelRow = 1
-            e3.IDMatrix(1, 1) = "Z1"
-            L1.TipKonstrukcije = 1
-            L1.SubUmaxDrzava(Forms.FormIntro.PropisiSelected, Forms.MDIParent1.PodaciAll.PodaciL1.TipObjekta, 1, L1.TipVentilisanosti, L1.PanelnoGrejanje, 0, 0, 0, L1.IzmedjuStanova)
-            L1.SubOK()
-            e3.OmotacBooleanMatrix(1, 1) = True
-            Forms.FormS1.DataGridViewSklopovi.RowCount = 50
-            e3.SubReadMatrix2(1)
-            Forms.FormS1.SubSelectedSklop(1, 1)
-            ' FormM2: library wall 113, then its area in the structure properties.
-            Forms.FormM2.MyTag = 113
-            Forms.FormM2.SubOK()
-            e3.AMatrix(1, 1) = 120
-            Forms.FormS1.SubButtonCalc()
-        End If
+        If e3.IDMatrix(1, 1) <> "Z1" OrElse String.IsNullOrEmpty(e3.CodeMatrix(1, 1)) Then NoviSklop(1, 1, "Z1", 113, 120)
         Dim g As New ClassGeometrija()
         g.PropPovrsinaGrejana = 100
+    End Sub
+
+    ''' <summary>
+    ''' A library assembly in row num of type tip as FormS1.SubNewSklop after its name dialog and FormM2's
+    ''' OK leave it: the row, its Umax and Fx, the envelope flag, the library entry, then its area as the
+    ''' structure properties take it.
+    ''' </summary>
+    Public Sub NoviSklop(tip As Integer, num As Integer, id As String, tag As Integer, a As Decimal)
+        Dim e3 = Forms.MDIParent1.PodaciAll.PodaciE3
+        Dim L1 = Forms.FormL1
+        e3.TipKonstrukcije = tip
+        e3.SelRow = num
+        e3.IDMatrix(tip, num) = id
+        L1.TipKonstrukcije = tip
+        L1.SubUmaxDrzava(Forms.FormIntro.PropisiSelected, Forms.MDIParent1.PodaciAll.PodaciL1.TipObjekta, tip, L1.TipVentilisanosti, L1.PanelnoGrejanje, 0, 0, 0, L1.IzmedjuStanova)
+        L1.SubOK()
+        e3.OmotacBooleanMatrix(tip, num) = True
+        Forms.FormS1.DataGridViewSklopovi.RowCount = 50
+        e3.SubReadMatrix2(tip)
+        Forms.FormS1.SubSelectedSklop(tip, num)
+        Forms.FormM2.MyTag = tag
+        Forms.FormM2.SubOK()
+        e3.PropA = a
+        Forms.FormS1.SubButtonCalc()
     End Sub
 
     ''' <summary>FormPrint as the main window's Print button opens it, built afresh so it lists the current assemblies.</summary>
@@ -187,6 +195,35 @@ Public Class PrintReportTests
             RemoveHandler p.PrintDocument5.PrintPage, stoper
         Finally
             Array.Copy(u, e3.UMatrix, u.Length)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' All assemblies, with the roof selected as the last one made: each page draws its own assembly and
+    ''' printing leaves every U and Qh,nd as they were.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintAllConstructionsLeavesTheProjectAsItWas()
+        ProjekatSaZidom()
+        Dim e3 = Forms.MDIParent1.PodaciAll.PodaciE3
+        Try
+            NoviSklop(5, 1, "K1", 5103, 100)
+            Dim uZid = e3.UMatrix(1, 1), uKrov = e3.UMatrix(5, 1)
+            Dim qh = Forms.FormE5.LabelQHnd.Text
+            Dim p = OtvoriPrint()
+            Izaberi(p, 0, p.RadioButtonSveSklopove)
+            Dim t = PageText(p.PrintDocument5)
+            ' Page 1 is the wall (brick, λ 0.768), page 2 the roof (reinforced concrete, ρ 2500).
+            Dim k = Math.Max(t.IndexOf(": K1,"), 0)
+            Dim zid = t.Substring(0, k), krov = t.Substring(k)
+            Assert.Contains(": Z1,", zid) : Assert.Contains("0.768", zid) : Assert.DoesNotContain("2500.0", zid)
+            Assert.Contains("2500.0", krov) : Assert.DoesNotContain("0.768", krov)
+            Assert.Equal(uZid, e3.UMatrix(1, 1))
+            Assert.Equal(uKrov, e3.UMatrix(5, 1))
+            ModuleFunkcije.SubCalcEnergijaAll()
+            Assert.Equal(qh, Forms.FormE5.LabelQHnd.Text)
+        Finally
+            e3.IDMatrix(5, 1) = "" : e3.AMatrix(5, 1) = 0 : e3.UMatrix(5, 1) = 0
         End Try
     End Sub
 
