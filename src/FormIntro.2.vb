@@ -385,6 +385,11 @@ Partial Public Class FormIntro
         MDIParent1.PodaciAll.PodaciE3.ZapreminaGrejanogProstora = 1
         MDIParent1.PodaciAll.PodaciE3.Rezerva1DecimalMatrix(1, 9) = 1
         MDIParent1.PodaciAll.PodaciE3.Rezerva1DecimalMatrix(1, 16) = 1
+        ' The ventilation (Hv of this volume), the internal gains of this area and the balance
+        ' follow these values, as after Open (MDIParent1.SubAfterOpen).
+        FormE5.SubKoeficijenatVentilacionogGubitka()
+        FormL1.SubSelectEnergetskiRazred()
+        ModuleFunkcije.SubCalcEnergijaAll()
 
         FormE2.PropertyGridGeometrija.Refresh()
         FormE2.SubButtonRename()

@@ -178,6 +178,25 @@ Public Class ProjectFileTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The new project's 1 m² and 1 m³ at 1.5 1/h ventilate (Hv 0.495 W/K) before Save as after Open, so
+    ''' a purpose set on FormL1 gives the same, positive Qh,an both times (not −14.67 then 19.38).
+    ''' </summary>
+    <Fact>
+    Public Sub ANewProjectHasTheHeatingNeedItHasAfterSaveAndOpen()
+        NewProject()
+        Dim e5 = Forms.FormE5
+        Try
+            Forms.FormL1.ComboBoxNamenaZgrade.SelectedIndex = 1
+            Dim qh As String = e5.LabelEnergijaUkupnaPoM2.Text
+            SystemsTests.SaveChangeOpen(Sub() Forms.FormL1.ComboBoxNamenaZgrade.SelectedIndex = 0)
+            Assert.Equal(qh, e5.LabelEnergijaUkupnaPoM2.Text)
+            Assert.True(e5.DDenergijaPotrebnaZaGrejanje > 0)
+        Finally
+            Forms.FormL1.ComboBoxNamenaZgrade.SelectedIndex = 0
+        End Try
+    End Sub
+
     <Fact>
     Public Sub TheFolderOfAProjectFileIsFoundWithEitherSeparator()
         NewProject()
