@@ -74,7 +74,7 @@ Public Class ClassPos
             ' field is read on the next line.
             FormPos.SubFindTside(PosSide1, True)
             PosTside1 = FormPos.PosTside
-            FormPos.DataGridViewPos.Item("ColumnPosTSide1", FormPos.Num - 1).Value = PosTside1
+            FormPos.DataGridViewPos.Item("ColumnPosTside1", FormPos.Num - 1).Value = PosTside1
             ' Both sides are passed, so the difference also uses the latest temperature of the
             ' other side.
             FormPos.SubDeltaT(PosTside1, PosTside2)
@@ -95,7 +95,7 @@ Public Class ClassPos
             FormPos.DataGridViewPos.Item("ColumnPosSide2", FormPos.Num - 1).Value = value
             FormPos.SubFindTside(PosSide2, True)
             PosTside2 = FormPos.PosTside
-            FormPos.DataGridViewPos.Item("ColumnPosTSide2", FormPos.Num - 1).Value = PosTside2
+            FormPos.DataGridViewPos.Item("ColumnPosTside2", FormPos.Num - 1).Value = PosTside2
             FormPos.SubDeltaT(PosTside1, PosTside2)
             FormPos.PropertyGridPos.Refresh()
             FormPos.SubWritePosCode()

@@ -151,7 +151,7 @@ Public Class ClassSloj
             MDIParent1.PodaciNew.PodaciSloj.SlojLaKor = CDec(Format(ModuleSloj.SlojLaKor, "0.000"))
 
             ModuleSloj.SlojRc = ModuleSloj.SlojDebljina * 0.01 / ModuleSloj.SlojLaKor
-            .Item("ColumnRKor", ModuleSloj.SlojSelected).Value = ModuleSloj.SlojRc
+            .Item("ColumnRkor", ModuleSloj.SlojSelected).Value = ModuleSloj.SlojRc
             MDIParent1.PodaciNew.PodaciSloj.SlojRc = CDec(Format(ModuleSloj.SlojRc, "0.000"))
         End With
 

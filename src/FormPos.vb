@@ -112,13 +112,13 @@ Public Class FormPos
                 SubFindTside(PosSide1, True)
                 PosTside1 = PosTside
                 MDIParent1.PodaciNew.PodaciPos.PosTside1 = PosTside1
-                DataGridViewPos.Item("ColumnPosTSide1", Num - 1).Value = PosTside1
+                DataGridViewPos.Item("ColumnPosTside1", Num - 1).Value = PosTside1
 
                 'Find Tside2
                 SubFindTside(PosSide2, True)
                 PosTside2 = PosTside
                 MDIParent1.PodaciNew.PodaciPos.PosTside2 = PosTside2
-                DataGridViewPos.Item("ColumnPosTSide2", Num - 1).Value = PosTside2
+                DataGridViewPos.Item("ColumnPosTside2", Num - 1).Value = PosTside2
 
                 'DeltaT
                 SubDeltaT(PosTside1, PosTside2)

@@ -457,7 +457,11 @@ Partial Public Class FormS1
     Private Sub PictureBoxDif_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxDif.Paint
         SubDebljinaSklopa()
         ' The curves are scaled by the vapour pressures FormS2 computes (PinternoPrim + PexternoPrim).
-        If debljinaSklopaDif <= 0 Or FormS2.PinternoPrim + FormS2.PexternoPrim <= 0 Then Exit Sub
+        ' Without Ti - Te, as in a new assembly, SubDrawDijagram's calculation would refresh this box
+        ' from its own paint without end: there is nothing to draw, as in the temperature diagram.
+        With MDIParent1.PodaciAll.PodaciE3
+            If debljinaSklopaDif <= 0 Or FormS2.PinternoPrim + FormS2.PexternoPrim <= 0 Or .TiMatrix(.TipKonstrukcije, .SelRow) <= .TeMatrix(.TipKonstrukcije, .SelRow) Then Exit Sub
+        End With
         ModuleS1.SubDraw(sender, e, DifBoolean, SkalaDif, KonstRazmeraBoolean, BojaBooleanDif, sender.height / 3, False, XstartDif, XendDif, True, OrijentacijaDif, OpisBooleanDif, 0, 1)
     End Sub
 

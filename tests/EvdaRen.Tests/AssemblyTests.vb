@@ -216,12 +216,68 @@ Public Class AssemblyTests
             Assert.Equal(2D, E3.Rezerva8DecimalMatrix(Zid, 44))
             Assert.Equal("Stop.ico", f.TabPageDifuzija.ImageKey)
 
-            ' Without a temperature difference there is no temperature curve.
-            E3.TeMatrix(Zid, 44) = 20
+            ' A new assembly has Ti = Te = 0: no temperature difference, no curves. Its Difuzija
+            ' tab shows, and its paint does not refresh the box from within itself without end
+            ' (which overflowed the stack): past 3 refreshes a temperature difference ends them.
+            E3.TiMatrix(Zid, 44) = 0 : E3.TeMatrix(Zid, 44) = 0
             f.SubSelectedSklop(Zid, 44)
             Assert.True(Boje(f.PictureBoxTemp) <= 2, "no temperature diagram")
+            Dim osvezeno As Integer
+            Dim brojac As InvalidateEventHandler = Sub(o, a)
+                                                       osvezeno += 1
+                                                       If osvezeno > 3 Then E3.TeMatrix(Zid, 44) = -5
+                                                   End Sub
+            Dim tab As TabPage = f.TabControl2.SelectedTab
+            AddHandler f.PictureBoxDif.Invalidated, brojac
+            Try
+                f.TabControl2.SelectedTab = f.TabPageDifuzija
+                f.SubTabControl2Click()
+                Assert.True(osvezeno <= 3, "PictureBoxDif refreshed " & osvezeno & " times")
+                Assert.True(Boje(f.PictureBoxDif) <= 2, "no diffusion diagram")
+
+                ' Ti and Te typed in the assembly's properties draw it.
+                E3.PropTi = "20" : E3.PropTe = "-5"
+                f.SubTabControl2Click()
+                Assert.True(Boje(f.PictureBoxDif) > 2, "diffusion diagram")
+            Finally
+                RemoveHandler f.PictureBoxDif.Invalidated, brojac
+                f.TabControl2.SelectedTab = tab
+            End Try
         Finally
             L1.DanaVlazenja = vlazenje : L1.DanaIsusenja = isusenje
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Under the Romanian rules the Slojevi tab's OK gives the assembly's layers to Romania >
+    ''' Layers, where a correction factor typed for a layer (its property grid) changes its Rc, the
+    ''' total Rc and Uc.
+    ''' </summary>
+    <Fact>
+    Public Sub ACorrectionFactorOnARomanianLayerChangesItsRcTheTotalRcAndUc()
+        Dim f = Forms.FormS1
+        Dim sirina As Integer = f.Width
+        Forms.FormIntro.PropisiSelected = 4
+        Ucitaj(48, "[1=^Ob#25][2=^Љν#10]")
+        f.TabControl2.SelectedIndex = 1             ' a click on the Slojevi tab, then its OK
+        f.SubTabControl2Click()
+        Klik(f.Button4)
+        Forms.MDIParent1.LayersToolStripMenuItem.PerformClick()
+        Dim s = Forms.FormRumunijaSlojevi
+        Try
+            ' Stone wool, λ 0.039: R 0.1/0.039 = 2.564; Rc = 0.13 + 0.329 + 2.564 + 0.04 = 3.063
+            Assert.Equal(3.063D, s.Rcor)
+            s.SlojSelected = 1 : ModuleSloj.SlojSelected = 1
+            s.SubReadSlojProp(1)
+            Forms.MDIParent1.PodaciNew.PodaciSloj.PropKorekcija = 1.6D
+            ' λc = 0.039·1.6 = 0.0624: Rc 0.1/0.0624 = 1.603, total 2.102, Uc = 1/2.102 = 0.476
+            Assert.Equal(1.603, CDbl(s.DataGridView1("ColumnRkor", 1).Value), 3)
+            Assert.Equal(2.102D, Math.Round(s.Rcor, 3))
+            Assert.Equal(0.476D, Math.Round(s.Ucor, 3))
+        Finally
+            s.Close()
+            E3.Rezerva5StringMatrix(Zid, 48) = ""
+            f.Width = sirina
         End Try
     End Sub
 
