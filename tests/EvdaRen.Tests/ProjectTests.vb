@@ -181,12 +181,19 @@ Public Class ProjectFileTests
     ''' <summary>
     ''' The new project's 1 m² and 1 m³ at 1.5 1/h ventilate (Hv 0.495 W/K) before Save as after Open, so
     ''' a purpose set on FormL1 gives the same, positive Qh,an both times (not −14.67 then 19.38).
+    ''' The user makes it with View > Intro > "Projekt i ri" from an opened project of 300 m³ (opened, so
+    ''' that its degree-days, air changes, Ht and solar gains are the ones Open computes from its data,
+    ''' not the ones other tests write into the forms and the data).
     ''' </summary>
     <Fact>
     Public Sub ANewProjectHasTheHeatingNeedItHasAfterSaveAndOpen()
         NewProject()
         Dim e5 = Forms.FormE5
         Try
+            Forms.MDIParent1.PodaciAll.PodaciE3.ZapreminaGrejanogProstora = 300
+            SystemsTests.SaveChangeOpen(Sub() Return)
+            Forms.MDIParent1.IntroToolStripMenuItem.PerformClick()
+            Forms.FormIntro.ButtonNoviProjekat.PerformClick()
             Forms.FormL1.ComboBoxNamenaZgrade.SelectedIndex = 1
             Dim qh As String = e5.LabelEnergijaUkupnaPoM2.Text
             SystemsTests.SaveChangeOpen(Sub() Forms.FormL1.ComboBoxNamenaZgrade.SelectedIndex = 0)
