@@ -1017,8 +1017,8 @@ Module ModuleS1
     End Sub
 
     ''' <summary>
-    ''' Draws the selection highlight, layer markers, layer buttons and labels. All nine buttons are
-    ''' hidden first, so only those for drawn layers show again.
+    ''' Draws the selection highlight, layer markers, layer buttons and labels. Only the buttons of
+    ''' layers not drawn are hidden: a change of a button's visibility repaints the sketch.
     ''' </summary>
     Public Sub SubDrawOprema(sender As Object, e As System.Windows.Forms.PaintEventArgs, oprema As Boolean, skala As Double, KonstantnaRazmera As Boolean, boja As Boolean, Ystart As Integer, Temperature As Boolean, X1 As Integer, X2 As Integer, Difuzija As Boolean, orijentacija As Integer, OpisSlojeva As Boolean, dy As Double, ori_prirast As Integer, ori_znak As Integer, gore As Double, dole As Double)
         Dim g As System.Drawing.Graphics = e.Graphics
@@ -1027,15 +1027,15 @@ Module ModuleS1
         Dim ddy As Integer = 0
         Dim s As String, s0 As String
         Dim b As Button
-        FormS1.ButtonSloj1.Visible = False
-        FormS1.ButtonSloj2.Visible = False
-        FormS1.ButtonSloj3.Visible = False
-        FormS1.ButtonSloj4.Visible = False
-        FormS1.ButtonSloj5.Visible = False
-        FormS1.ButtonSloj6.Visible = False
-        FormS1.ButtonSloj7.Visible = False
-        FormS1.ButtonSloj8.Visible = False
-        FormS1.ButtonSloj9.Visible = False
+        If Not AnteneBoolean Or nSlojeva <= 1 Then FormS1.ButtonSloj1.Visible = False
+        If Not AnteneBoolean Or nSlojeva <= 2 Then FormS1.ButtonSloj2.Visible = False
+        If Not AnteneBoolean Or nSlojeva <= 3 Then FormS1.ButtonSloj3.Visible = False
+        If Not AnteneBoolean Or nSlojeva <= 4 Then FormS1.ButtonSloj4.Visible = False
+        If Not AnteneBoolean Or nSlojeva <= 5 Then FormS1.ButtonSloj5.Visible = False
+        If Not AnteneBoolean Or nSlojeva <= 6 Then FormS1.ButtonSloj6.Visible = False
+        If Not AnteneBoolean Or nSlojeva <= 7 Then FormS1.ButtonSloj7.Visible = False
+        If Not AnteneBoolean Or nSlojeva <= 8 Then FormS1.ButtonSloj8.Visible = False
+        If Not AnteneBoolean Or nSlojeva <= 9 Then FormS1.ButtonSloj9.Visible = False
         ' Stops one before nSlojeva, because SubDebljinaSklopa leaves it on the zero-thickness
         ' layer.
         For i As Integer = 1 To nSlojeva - 1

@@ -249,6 +249,54 @@ Public Class AssemblyTests
     End Sub
 
     ''' <summary>
+    ''' The sketch of an enlarged FormS1 (issue 25) shows a numbered button for each drawn layer and
+    ''' paints once: under Mono a button hidden and shown again within the paint repainted it without end.
+    ''' </summary>
+    <Fact>
+    Public Sub TheLayersSketchShowsTheDrawnLayersButtonsAndComesToRest()
+        Dim f = Forms.FormS1
+        Dim w As Integer = f.Width, h As Integer = f.Height
+        Dim slike As Integer
+        ' Past 20 paints the markers go off, whose paint hides all buttons, which ends the repaints.
+        Dim brojac As PaintEventHandler = Sub(o, a)
+                                              slike += 1
+                                              If slike > 20 Then ModuleS1.AnteneBoolean = False
+                                          End Sub
+        Dim dugmad As Button() = {f.ButtonSloj1, f.ButtonSloj2, f.ButtonSloj3}
+        Dim vidljiva = Function() String.Join(",", dugmad.Select(Function(b) b.Visible))
+        Dim cekaj = Sub()
+                        Dim kraj As Date = Now.AddSeconds(1)
+                        While Now < kraj : Application.DoEvents() : End While
+                    End Sub
+        Ucitaj(49, "[1=^Ob#25][2=^Ље#10][3=^Mc#2]")
+        Klik(f.ButtonMax) : Klik(f.ButtonMax)
+        Dim c As Control = f.PictureBoxSklop
+        While c IsNot Nothing
+            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
+            c = c.Parent
+        End While
+        AddHandler f.PictureBoxSklop.Paint, brojac
+        Try
+            cekaj()
+            Assert.True(slike <= 10, "PictureBoxSklop painted " & slike & " times in a second")
+            Assert.Equal("True,True,True", vidljiva())
+            Klik(f.ButtonSloj2)
+            Assert.Equal(2, ModuleS1.SslojSelected)
+            f.CheckBoxAntene.Checked = False
+            Assert.Equal("False,False,False", vidljiva())
+            f.CheckBoxAntene.Checked = True
+            Assert.Equal("True,True,True", vidljiva())
+            Ucitaj(50, Opeka)
+            cekaj()
+            Assert.Equal("True,True,False", vidljiva())
+        Finally
+            RemoveHandler f.PictureBoxSklop.Paint, brojac
+            f.CheckBoxAntene.Checked = True : ModuleS1.AnteneBoolean = True
+            f.Width = w : f.Height = h
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Under the Romanian rules the Slojevi tab's OK gives the assembly's layers to Romania >
     ''' Layers, where a correction factor typed for a layer (its property grid) changes its Rc, the
     ''' total Rc and Uc.
