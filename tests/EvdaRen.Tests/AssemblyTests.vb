@@ -56,13 +56,17 @@ Public MustInherit Class AssemblyFixture
         Forms.FormS1.SubSelectedSklop(Zid, red)
     End Sub
 
-    ''' <summary>Clicks a button of a form, bringing up the tab pages that hold it.</summary>
-    Protected Shared Sub Klik(b As Button)
-        Dim c As Control = b
+    ''' <summary>Brings up the tab pages that hold a control.</summary>
+    Protected Shared Sub Pokazi(c As Control)
         While c IsNot Nothing
             If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
             c = c.Parent
         End While
+    End Sub
+
+    ''' <summary>Clicks a button of a form, bringing up the tab pages that hold it.</summary>
+    Protected Shared Sub Klik(b As Button)
+        Pokazi(b)
         Assert.True(b.CanSelect, b.Name & " cannot be clicked")
         b.PerformClick()
     End Sub
@@ -270,11 +274,7 @@ Public Class AssemblyTests
                     End Sub
         Ucitaj(49, "[1=^Ob#25][2=^Ље#10][3=^Mc#2]")
         Klik(f.ButtonMax) : Klik(f.ButtonMax)
-        Dim c As Control = f.PictureBoxSklop
-        While c IsNot Nothing
-            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
-            c = c.Parent
-        End While
+        Pokazi(f.PictureBoxSklop)
         AddHandler f.PictureBoxSklop.Paint, brojac
         Try
             cekaj()
