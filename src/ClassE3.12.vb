@@ -129,7 +129,8 @@ CategoryAttribute("1.  Qh.l")>
     Public ReadOnly Property PropQhL() As String
         Get
             ' Reads the fields QhT and QhV, which only the PropQhT and PropQhV getters fill, so
-            ' those must be read first or this sum uses zeros or values from an earlier read.
+            ' those getters are called here first.
+            Dim strOsvezi As String = PropQhT & PropQhV
             QhL = QhT + QhV
             Return Format(QhT + QhV, "0.000")
         End Get
@@ -163,8 +164,9 @@ CategoryAttribute("1.  Qh.l")>
     CategoryAttribute("2.  Qh.gn")>
     Public ReadOnly Property PropQhGn() As String
         Get
-            ' QhSol, QhP and QhE are likewise set only by their own getters, which must run before
-            ' this one.
+            ' QhSol, QhP and QhE are likewise set only by their own getters, which are called
+            ' here first.
+            Dim strOsvezi As String = PropQhSol & PropQhP & PropQhE
             QhGn = QhSol + QhP + QhE
             Return Format(QhGn, "0.000")
         End Get
