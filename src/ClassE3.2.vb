@@ -63,7 +63,7 @@ Partial Public Class ClassE3
             ' The flag is stored on FormL1 first because the next call passes
             ' FormL1.PanelnoGrejanje.
             FormL1.PanelnoGrejanje = bool4Value
-            FormL1.SubUmaxDrzava(FormIntro.PropisiSelected, MDIParent1.PodaciAll.PodaciL1.TipObjekta, FormL1.TipKonstrukcije, FormL1.TipVentilisanosti, FormL1.PanelnoGrejanje, 0, FormL1.MalePovrsine, 9, FormL1.IzmedjuStanova)
+            FormL1.SubUmaxDrzava(FormIntro.PropisiSelected, MDIParent1.PodaciAll.PodaciL1.TipObjekta, FormL1.TipKonstrukcije, FormL1.TipVentilisanosti, FormL1.PanelnoGrejanje, FormL1.WindowFrameType, FormL1.MalePovrsine, FormL1.Lagan, FormL1.IzmedjuStanova)
             FormL1.SubOK()
             MDIParent1.PodaciAll.PodaciE3.SubGridSelect()
             SubCalcEnergijaAll()
@@ -302,7 +302,7 @@ Partial Public Class ClassE3
             MDIParent1.PodaciAll.PodaciE3.Rezerva5DecimalMatrix(Red, kolona) = Value
 
             FormL1.WindowFrameType = Value
-            FormL1.SubUmaxDrzava(FormIntro.PropisiSelected, MDIParent1.PodaciAll.PodaciL1.TipObjekta, FormL1.TipKonstrukcije, FormL1.TipVentilisanosti, FormL1.PanelnoGrejanje, Value, 0, 0, FormL1.IzmedjuStanova)
+            FormL1.SubUmaxDrzava(FormIntro.PropisiSelected, MDIParent1.PodaciAll.PodaciL1.TipObjekta, FormL1.TipKonstrukcije, FormL1.TipVentilisanosti, FormL1.PanelnoGrejanje, Value, FormL1.MalePovrsine, FormL1.Lagan, FormL1.IzmedjuStanova)
             FormL1.SubOK()
             MDIParent1.PodaciAll.PodaciE3.SubGridSelect()
             SubCalcEnergijaAll()

@@ -353,8 +353,8 @@ Partial Public Class ClassE3
             ' argument passed.
             FormL1.TipVentilisanosti = TipVentil
             ' The construction type comes from FormL1.TipKonstrukcije, not from
-            ' PodaciE3.TipKonstrukcije. The three zero arguments are passed as fixed values.
-            FormL1.SubUmaxDrzava(FormIntro.PropisiSelected, MDIParent1.PodaciAll.PodaciL1.TipObjekta, FormL1.TipKonstrukcije, TipVentil, FormL1.PanelnoGrejanje, 0, 0, 0, FormL1.IzmedjuStanova)
+            ' PodaciE3.TipKonstrukcije.
+            FormL1.SubUmaxDrzava(FormIntro.PropisiSelected, MDIParent1.PodaciAll.PodaciL1.TipObjekta, FormL1.TipKonstrukcije, TipVentil, FormL1.PanelnoGrejanje, FormL1.WindowFrameType, FormL1.MalePovrsine, FormL1.Lagan, FormL1.IzmedjuStanova)
             ' SubOK runs after the limits have been recomputed for the new ventilation type.
             FormL1.SubOK()
 
