@@ -243,7 +243,7 @@ Partial Public Class ClassE3
             ' A negative area is stored first and then overwritten with 0. The recalculation below
             ' always runs, so it sees 0 and never the negative entry. For example, "-3" is stored
             ' as 0.
-            If Val(Value) < 0 Then
+            If MDIParent1.PodaciAll.PodaciE3.AMatrix_E(i, j) < 0 Then
                 MsgBox("A_East < 0")
                 MDIParent1.PodaciAll.PodaciE3.AMatrix_E(i, j) = 0
             End If
@@ -278,7 +278,7 @@ Partial Public Class ClassE3
             ' Same handling as the East area: convert on store, reset a negative value to 0, then
             ' recalculate.
             MDIParent1.PodaciAll.PodaciE3.AMatrix_S(i, j) = Value
-            If Val(Value) < 0 Then
+            If MDIParent1.PodaciAll.PodaciE3.AMatrix_S(i, j) < 0 Then
                 MsgBox("A_South < 0")
                 MDIParent1.PodaciAll.PodaciE3.AMatrix_S(i, j) = 0
             End If
@@ -306,7 +306,7 @@ Partial Public Class ClassE3
             Dim j As Integer = MDIParent1.PodaciAll.PodaciE3.SelRow
             ' Same handling as the East area.
             MDIParent1.PodaciAll.PodaciE3.AMatrix_W(i, j) = Value
-            If Val(Value) < 0 Then
+            If MDIParent1.PodaciAll.PodaciE3.AMatrix_W(i, j) < 0 Then
                 MsgBox("A_West < 0")
                 MDIParent1.PodaciAll.PodaciE3.AMatrix_W(i, j) = 0
             End If
@@ -334,7 +334,7 @@ Partial Public Class ClassE3
             Dim j As Integer = MDIParent1.PodaciAll.PodaciE3.SelRow
             ' Same handling as the East area.
             MDIParent1.PodaciAll.PodaciE3.AMatrix_N(i, j) = Value
-            If Val(Value) < 0 Then
+            If MDIParent1.PodaciAll.PodaciE3.AMatrix_N(i, j) < 0 Then
                 MsgBox("A_North < 0")
                 MDIParent1.PodaciAll.PodaciE3.AMatrix_N(i, j) = 0
             End If

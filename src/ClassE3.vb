@@ -267,7 +267,7 @@ Partial Public Class ClassE3
             ' The text is stored first and then checked. A negative value shows a message and is
             ' reset to 0, for example "-3" becomes 0.
             MDIParent1.PodaciAll.PodaciE3.AMatrix(tipKonst, SelRow) = Value
-            If Val(Value) < 0 Then MsgBox("A<0") : MDIParent1.PodaciAll.PodaciE3.AMatrix(tipKonst, SelRow) = 0
+            If MDIParent1.PodaciAll.PodaciE3.AMatrix(tipKonst, SelRow) < 0 Then MsgBox("A<0") : MDIParent1.PodaciAll.PodaciE3.AMatrix(tipKonst, SelRow) = 0
             ' Only for regulation choice 4, and only while FormRumunijaSlojevi is visible. SumaA
             ' is set before SubCalcUprim and SubPopulateRTB so that both use the new area.
             If FormIntro.PropisiSelected = 4 Then
