@@ -205,7 +205,7 @@ Partial Public Class ClassE3
             ' The 2102x types are the 2101x types with a leading Do layer of 2. The last digit
             ' maps to Qh thickness the same way.
             Case 21020
-                MDIParent1.PodaciAll.PodaciE3.code = "[1=^Do#2][2=^Mf#4][2=^Bf#10]"
+                MDIParent1.PodaciAll.PodaciE3.code = "[1=^Do#2][2=^Mf#4][3=^Bf#10]"
                 MDIParent1.PodaciAll.PodaciE3.IzolacijaCode = ""
             Case 21021
                 MDIParent1.PodaciAll.PodaciE3.code = "[1=^Do#2][2=^Mf#4][3=^Qh#4][4=^Mf#4][5=^Bf#10]"
