@@ -262,6 +262,7 @@ Partial Public Class ClassE3
         Else
             Dim g As Drawing.Graphics = FormS1.PictureBoxSklop.CreateGraphics
             g.Clear(System.Drawing.Color.Transparent)
+            g.Dispose()
         End If
 
     End Sub
@@ -301,12 +302,15 @@ Partial Public Class ClassE3
 
             Dim g As Drawing.Graphics = FormS1.PictureBox1.CreateGraphics
             g.Clear(System.Drawing.Color.Transparent)
+            g.Dispose()
 
             Dim g1 As Drawing.Graphics = FormS1.PictureBoxTemp.CreateGraphics
             g1.Clear(FormS1.BackColor)
+            g1.Dispose()
 
             Dim g2 As Drawing.Graphics = FormS1.PictureBoxDif.CreateGraphics
             g2.Clear(FormS1.BackColor)
+            g2.Dispose()
 
         End If
 
