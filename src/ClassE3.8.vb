@@ -163,7 +163,7 @@ L0:
         '4. Transmisija
         ' VB6 source file Transmisija.frm
         ' KORIGOVANO 060730
-        On Error Resume Next
+        On Error GoTo ErrorSubTransmisija
         'naredne vrednosti su hardkodirane
         'moze i da se izbaci odavde i postavi u obliku nekog pravila
         Dim KoeficijenatDvozidnogZida As Double = 1
@@ -312,7 +312,7 @@ L0:
                 ' KorekcijaLinijskihGubitaka is a percentage. Example: 10 becomes 0.1.
                 ProcetakOmotaca = CDec(MDIParent1.PodaciAll.PodaciE3.KorekcijaLinijskihGubitaka / 100)
                 For i = 1 To 100
-                    If FormE5.DataGridView2.Item("ColBr", i - 1).Value <> "" Then
+                    If CStr(FormE5.DataGridView2.Item("ColBr", i - 1).Value) <> "" Then
                         tipID = CInt(Val(FormE5.DataGridView2.Item("ColTip", i - 1).Value))
                         Num1 = CInt(Val(FormE5.DataGridView2.Item("ColNum", i - 1).Value))
 
