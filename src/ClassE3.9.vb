@@ -487,6 +487,7 @@ err_:
         Dim GGG As Object = FormS1.PictureBox1
         aaa = GGG.CreateGraphics
         aaa.Clear(FormS1.BackColor)
+        aaa.Dispose()
 
 
     End Sub
