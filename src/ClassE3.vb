@@ -272,7 +272,7 @@ Partial Public Class ClassE3
             ' is set before SubCalcUprim and SubPopulateRTB so that both use the new area.
             If FormIntro.PropisiSelected = 4 Then
                 If FormRumunijaSlojevi.Visible Then
-                    FormRumunijaSlojevi.SumaA = Value
+                    FormRumunijaSlojevi.SumaA = MDIParent1.PodaciAll.PodaciE3.AMatrix(tipKonst, SelRow)
                     FormRumunijaSlojevi.SubCalcUprim()
                     FormRumunijaSlojevi.SubPopulateRTB()
                 End If
