@@ -119,6 +119,8 @@ Imports System.Math
       SubCalcObim(TipOsnove)
       SubCalcPovrsinaFasadeBruto(TipOsnove)
       SubCalcArea(TipOsnove)
+      SubCalcPovrsinaFasadeNeto()
+      SubCalcVolume(TipPreseka)
     End Set
   End Property
 
@@ -133,6 +135,7 @@ Imports System.Math
       ' Rerun so floor, ceiling and roof areas are split by the new section type before the volume
       ' is taken.
       SubCalcArea(TipOsnove)
+      SubCalcPovrsinaFasadeNeto()
       SubCalcVolume(TipPreseka)
     End Set
 
@@ -149,6 +152,7 @@ Imports System.Math
       If CDbl(MDIParent1.PodaciAll.PodaciG.Z1 / Value) > 2.6 Then
         MDIParent1.PodaciAll.PodaciG.BrojEtaza = Value
         MDIParent1.PodaciAll.PodaciG.SubCalcArea(MDIParent1.PodaciAll.PodaciG.TipOsnove)
+        MDIParent1.PodaciAll.PodaciG.SubCalcPovrsinaFasadeNeto()
       Else
         MsgBox("Nedovoljna visina Z1 za definisani broj etaza")
       End If
@@ -163,6 +167,7 @@ Imports System.Math
     Set(ByVal Value As ProcZauzetostiZidovima)
       MDIParent1.PodaciAll.PodaciG.ZauzetostPovrsineZidovima = CInt(Value)
       SubCalcArea(MDIParent1.PodaciAll.PodaciG.TipOsnove)
+      SubCalcPovrsinaFasadeNeto()
     End Set
   End Property
 
@@ -267,13 +272,13 @@ Imports System.Math
     End Get
 
     Set(ByVal Value As Decimal)
-      ' Order matters: Obim, then gross facade, then net facade, then Area, then volume. Each step
+      ' Order matters: Obim, then gross facade, then Area, then net facade, then volume. Each step
       ' reads what the step before it stored.
       MDIParent1.PodaciAll.PodaciG.X1 = Value
       SubCalcObim(TipOsnove)
       SubCalcPovrsinaFasadeBruto(TipOsnove)
-      SubCalcPovrsinaFasadeNeto()
       SubCalcArea(TipOsnove)
+      SubCalcPovrsinaFasadeNeto()
       SubCalcVolume(TipPreseka)
     End Set
   End Property
@@ -286,7 +291,10 @@ Imports System.Math
 
     Set(ByVal Value As Decimal)
       MDIParent1.PodaciAll.PodaciG.X2 = Value
+      SubCalcObim(TipOsnove)
+      SubCalcPovrsinaFasadeBruto(TipOsnove)
       SubCalcArea(TipOsnove)
+      SubCalcPovrsinaFasadeNeto()
       SubCalcVolume(TipPreseka)
     End Set
   End Property
@@ -299,7 +307,10 @@ Imports System.Math
 
     Set(ByVal Value As Decimal)
       MDIParent1.PodaciAll.PodaciG.X3 = Value
+      SubCalcObim(TipOsnove)
+      SubCalcPovrsinaFasadeBruto(TipOsnove)
       SubCalcArea(TipOsnove)
+      SubCalcPovrsinaFasadeNeto()
       SubCalcVolume(TipPreseka)
     End Set
   End Property
@@ -314,8 +325,8 @@ Imports System.Math
       MDIParent1.PodaciAll.PodaciG.Y1 = Value
       SubCalcObim(TipOsnove)
       SubCalcPovrsinaFasadeBruto(TipOsnove)
-      SubCalcPovrsinaFasadeNeto()
       SubCalcArea(TipOsnove)
+      SubCalcPovrsinaFasadeNeto()
       SubCalcVolume(TipPreseka)
     End Set
   End Property
@@ -328,7 +339,10 @@ Imports System.Math
 
     Set(ByVal Value As Decimal)
       MDIParent1.PodaciAll.PodaciG.Y2 = Value
+      SubCalcObim(TipOsnove)
+      SubCalcPovrsinaFasadeBruto(TipOsnove)
       SubCalcArea(TipOsnove)
+      SubCalcPovrsinaFasadeNeto()
       SubCalcVolume(TipPreseka)
     End Set
   End Property
@@ -341,7 +355,10 @@ Imports System.Math
 
     Set(ByVal Value As Decimal)
       MDIParent1.PodaciAll.PodaciG.Y3 = Value
+      SubCalcObim(TipOsnove)
+      SubCalcPovrsinaFasadeBruto(TipOsnove)
       SubCalcArea(TipOsnove)
+      SubCalcPovrsinaFasadeNeto()
       SubCalcVolume(TipPreseka)
     End Set
   End Property
