@@ -146,7 +146,7 @@ Public Class ClassGrid
             PropCellOnSouthIs = MDIParent1.PodaciNew.PodaciGrid.CellOnSouthIs
         End Get
         Set(ByVal Value As String)
-            If FormGrid.Kolona > 1 And FormGrid.Red > 1 Then
+            If FormGrid.Kolona > 0 And FormGrid.Red > 0 Then
 
                 CellOnSouthIs = Value
                 ' The south neighbour is one row down, at row Red.
