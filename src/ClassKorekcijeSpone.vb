@@ -85,6 +85,7 @@ Public Class ClassKorekcijeSpone
             End If
             SponeBrojKomadaPoM2 = value
             FormSpone.SponeBrojKomadaPoM2 = value
+            SponeTotalArea = SponeArea * SponeBrojKomadaPoM2
 
             SubCalcUf()
             SubWriteCodeSpone()
