@@ -63,8 +63,8 @@ Public Class ClassPNTuPodrumu
         End Get
         Set(ByVal Value As Decimal)
             RsiF2 = Value
-            FormTlo.RsiF2 = RsiF2
             If RsiF2 < 0 Then RsiF2 = 0
+            FormTlo.RsiF2 = RsiF2
             FormTlo.SubRacunicaPNT2()
         End Set
     End Property
@@ -77,8 +77,8 @@ Public Class ClassPNTuPodrumu
         End Get
         Set(ByVal Value As Decimal)
             Rf2 = Value
-            FormTlo.Rf2 = Rf2
             If Rf2 < 0 Then Rf2 = 0
+            FormTlo.Rf2 = Rf2
             FormTlo.SubRacunicaPNT2()
         End Set
     End Property
@@ -91,8 +91,8 @@ Public Class ClassPNTuPodrumu
         End Get
         Set(ByVal Value As Decimal)
             RseF2 = Value
-            FormTlo.RseF2 = RseF2
             If RseF2 < 0 Then RseF2 = 0
+            FormTlo.RseF2 = RseF2
             FormTlo.SubRacunicaPNT2()
         End Set
     End Property

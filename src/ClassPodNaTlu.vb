@@ -87,8 +87,8 @@ Public Class ClassPodNaTlu
         End Get
         Set(ByVal Value As Decimal)
             Rsi = Value
-            FormTlo.Rsi = Rsi
             If Rsi < 0 Then Rsi = 0
+            FormTlo.Rsi = Rsi
             FormTlo.SubRacunica()
         End Set
     End Property
@@ -101,8 +101,8 @@ Public Class ClassPodNaTlu
         End Get
         Set(ByVal Value As Decimal)
             Rf = Value
-            FormTlo.Rf = Rf
             If Rf < 0 Then Rf = 0
+            FormTlo.Rf = Rf
             FormTlo.SubRacunica()
         End Set
     End Property
@@ -115,8 +115,8 @@ Public Class ClassPodNaTlu
         End Get
         Set(ByVal Value As Decimal)
             Rse = Value
-            FormTlo.Rse = Rse
             If Rse < 0 Then Rse = 0
+            FormTlo.Rse = Rse
             FormTlo.SubRacunica()
         End Set
     End Property

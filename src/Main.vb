@@ -403,10 +403,10 @@ Public Class ClassZTuPodrumu
         End Get
         Set(ByVal VALUE As Decimal)
             RsiW = VALUE
-            FormTlo.RsiW = RsiW
-            ' Any value is stored here and passed to FormTlo, including negative ones.
+            ' Any value is stored here, including negative ones.
             MDIParent1.PodaciAll.PodaciE3.Rezerva1DecimalMatrix(2, 27) = RsiW
             If RsiW < 0 Then RsiW = Nothing
+            FormTlo.RsiW = RsiW
             FormTlo.SubRacunicaPNT2()
         End Set
     End Property
@@ -419,9 +419,9 @@ Public Class ClassZTuPodrumu
         End Get
         Set(ByVal VALUE As Decimal)
             Rw = VALUE
-            FormTlo.Rw = Rw
             MDIParent1.PodaciAll.PodaciE3.Rezerva1DecimalMatrix(2, 28) = Rw
             If Rw < 0 Then Rw = Nothing
+            FormTlo.Rw = Rw
             FormTlo.SubRacunicaPNT2()
         End Set
     End Property
@@ -433,9 +433,9 @@ Public Class ClassZTuPodrumu
         End Get
         Set(ByVal VALUE As Decimal)
             RseW = VALUE
-            FormTlo.RseW = RseW
             MDIParent1.PodaciAll.PodaciE3.Rezerva1DecimalMatrix(2, 29) = RseW
             If RseW < 0 Then RseW = Nothing
+            FormTlo.RseW = RseW
             FormTlo.SubRacunicaPNT2()
         End Set
     End Property
