@@ -95,6 +95,7 @@ Public Class ClassSloj
             Return ModuleSloj.SlojHeterogen
         End Get
         Set(ByVal Pred As Boolean)
+            ModuleSloj.SlojHeterogen = Pred
             MDIParent1.PodaciNew.PodaciSloj.SlojHeterogen = Pred
             FormProp.PropertyGrid1.Refresh()
         End Set
