@@ -37,6 +37,7 @@ Partial Public Class FormE2
         Me.Cursor = Cursors.Arrow
         Exit Sub
 Err_Renamed:
+        Me.Cursor = Cursors.Arrow
         MsgBox("ErrorbtClicked  " + CStr(Err().Number))
     End Sub
 
@@ -70,6 +71,7 @@ Err_Renamed:
         Me.Cursor = Cursors.Arrow
         Exit Sub
 Err_Renamed:
+        Me.Cursor = Cursors.Arrow
         MsgBox("Errorbt2Clicked  " + CStr(Err().Number))
     End Sub
 
@@ -136,10 +138,12 @@ Err_Renamed:
 
             Gr.DrawRectangle(Pens.Black, r)
             If Linija > 0 Then
-                Gr.DrawString(Format(Linija, "0.00") & "W/K", New Font("Arial", 7), Brushes.Blue, New PointF(r.X + r.Width, r.Y))
-                ' Share of the total, e.g. 50 of 250 gives 20.00%.
-                Gr.DrawString(Format((Linija * 100) / DeljenikSuma, "0.00") & "%", New Font("Arial", 7), Brushes.Blue, New PointF(r.X + r.Width, r.Y + 10))
-                Gr.DrawString((i).ToString & " - " & TipSklopaMatrix(i, MDIParent1.Jezik), New Font("Arial", 8), Brushes.Black, New PointF(nix + 130, r.Y))
+                Using f7 As New Font("Arial", 7), f8 As New Font("Arial", 8)
+                    Gr.DrawString(Format(Linija, "0.00") & "W/K", f7, Brushes.Blue, New PointF(r.X + r.Width, r.Y))
+                    ' Share of the total, e.g. 50 of 250 gives 20.00%.
+                    Gr.DrawString(Format((Linija * 100) / DeljenikSuma, "0.00") & "%", f7, Brushes.Blue, New PointF(r.X + r.Width, r.Y + 10))
+                    Gr.DrawString((i).ToString & " - " & TipSklopaMatrix(i, MDIParent1.Jezik), f8, Brushes.Black, New PointF(nix + 130, r.Y))
+                End Using
             End If
         Next
 
@@ -222,7 +226,7 @@ Err_Renamed:
             If Linije(i) > Najveca Then Najveca = Linije(i)
             DeljenikSuma = DeljenikSuma + Linije(i)
         Next
-        If DeljenikSuma = 0 Then Exit Sub
+        If DeljenikSuma = 0 Then txt.Dispose() : Exit Sub
         For i As Integer = 1 To 25
             Select Case Graf
                 Case 4
@@ -306,11 +310,13 @@ Err_Renamed:
         tip1 = JezikNamespace.ModuleJezik.PovrsinaProzoraIBalkonskihVrata(FormIntro.Jezik)
         tip2 = JezikNamespace.ModuleJezik.ProcenatPovrsineFasade(FormIntro.Jezik)
         ToolStripStatusUdeoProzora.Text = tip1 & MDIParent1.PodaciAll.PodaciE3.UdeoProzora & tip2
+        txt.Dispose()
 
 
         Exit Sub
 
 Err_Renamed:
+        If txt IsNot Nothing Then txt.Dispose()
         MsgBox("ErrorSubDraw7  " + CStr(Err().Number))
 
     End Sub
