@@ -455,7 +455,8 @@ Err_:
 
     Private Sub ButtonCopyToClipboard1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCopyToClipboard1.Click
         ' Only the currently selected cells are copied.
-        Clipboard.SetDataObject(DataGridDD.GetClipboardContent())
+        Dim sadrzaj As DataObject = DataGridDD.GetClipboardContent()
+        If sadrzaj IsNot Nothing Then Clipboard.SetDataObject(sadrzaj)
     End Sub
 
     Private Sub DataGridViewEnergetskiRazred_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewEnergetskiRazred.CellContentClick

@@ -804,7 +804,8 @@ err1:
     Private Sub ButtonCopyToClipboard3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCopyToClipboard3.Click
 
         ' Copies only the currently selected cells of the day grid.
-        Clipboard.SetDataObject(DataGridDayTemperatures.GetClipboardContent())
+        Dim sadrzaj As DataObject = DataGridDayTemperatures.GetClipboardContent()
+        If sadrzaj IsNot Nothing Then Clipboard.SetDataObject(sadrzaj)
     End Sub
     Public Sub SubLicencaType()
 

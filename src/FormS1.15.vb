@@ -100,7 +100,8 @@ Partial Public Class FormS1
         TextBoxMatDeb.Text = Number1 + Step1
     End Sub
     Private Sub ButtonCopyToClipboard1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonCopyToClipboard1.Click
-        Clipboard.SetDataObject(Me.DataGridView2.GetClipboardContent())
+        Dim sadrzaj As DataObject = Me.DataGridView2.GetClipboardContent()
+        If sadrzaj IsNot Nothing Then Clipboard.SetDataObject(sadrzaj)
     End Sub
     Private Sub TextBoxATANinput_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxATANinput.TextChanged
 

@@ -366,7 +366,8 @@ err_:
 
     Private Sub ButtonCopyOnClipboard_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonCopyOnClipboard.Click
         ' storing the copied selection in the clipboard
-        Clipboard.SetDataObject(DataGridView2.GetClipboardContent())
+        Dim sadrzaj As DataObject = DataGridView2.GetClipboardContent()
+        If sadrzaj IsNot Nothing Then Clipboard.SetDataObject(sadrzaj)
     End Sub
 
     Private Sub ButtonCopyOnClipboardRTF_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonCopyOnClipboardRTF.Click
