@@ -129,6 +129,9 @@ Partial Public Class FormE5
 
 #Region "Transmisioni gubici rslt form"
 
+    ' Label font shared by all graph draw routines.
+    Private Shared ReadOnly GraphLabelFont As New Font("Arial", 7)
+
     ''' <summary>
     ''' Draws the transmission bars. The top three rows are scaled so the total coefficient fills
     ''' Xmax. The last two are scaled so HtPrimMax fills Xmax. Example: box width 400 gives Xmax
@@ -179,7 +182,7 @@ Partial Public Class FormE5
             ' Format uses the current culture, so the decimal separator follows the system
             ' settings.
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
             rect.X = X0
             rect.Y = Yoffset2 + Ystep * 1
@@ -188,7 +191,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Black, rect) 'draws rectangle
             Y = Htb * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
             rect.X = X0
             rect.Y = Yoffset2 + Ystep * 2
@@ -196,7 +199,7 @@ Partial Public Class FormE5
             rect.Height = GHeight
             g.DrawRectangle(Pens.Black, rect) 'draws rectangle
             percent = "100%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
         End If
 
         ' HtPrimMax is the 100% reference for HtPrim; the two rows below are not scaled against
@@ -216,10 +219,10 @@ Partial Public Class FormE5
             ' the bar end. Example: 120% gives a bar 1.2 × Xmax wide.
             If Y > 100 Then
                 g.DrawRectangle(Pens.Red, rect) 'draws rectangle
-                g.DrawString(percent, New Font("Arial", 7), Brushes.Red, PictureBoxTransmisioni.Width - rRight, rect.Y)
+                g.DrawString(percent, GraphLabelFont, Brushes.Red, PictureBoxTransmisioni.Width - rRight, rect.Y)
             Else
                 g.DrawRectangle(Pens.Blue, rect) 'draws rectangle
-                g.DrawString(percent, New Font("Arial", 7), Brushes.Blue, rect.X + rect.Width, rect.Y)
+                g.DrawString(percent, GraphLabelFont, Brushes.Blue, rect.X + rect.Width, rect.Y)
             End If
 
             rect.X = X0
@@ -230,7 +233,7 @@ Partial Public Class FormE5
             Y = HtPrimMax * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
             g.DrawRectangle(Pens.Blue, rect) 'draws rectangle
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Blue, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Blue, rect.X + rect.Width, rect.Y)
 
         End If
 
@@ -292,7 +295,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Black, rect) 'draws rectangle
             Y = EnergyNd * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
             rect.X = X0
             rect.Y = Yoffset2 + Ystep * 1
@@ -301,7 +304,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Black, rect) 'draws rectangle
             Y = EnergySys * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
             rect.X = X0
             rect.Y = Yoffset2 + Ystep * 2
@@ -310,7 +313,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Black, rect) 'draws rectangle
             Y = EnergyFin * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
             rect.X = X0
             rect.Y = Yoffset2 + Ystep * 3
@@ -319,7 +322,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Black, rect) 'draws rectangle
             Y = EnergyPrimar * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
 
         End If
@@ -379,7 +382,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Black, rect)
             Y = QwNd * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
             i = i + 2
 
@@ -390,7 +393,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Black, rect) 'draws rectangle
             Y = QwSys * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
             i = i + 1
 
@@ -401,7 +404,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Black, rect) 'draws rectangle
             Y = QwFin * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
             i = i + 2
 
@@ -412,7 +415,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Black, rect) 'draws rectangle
             Y = QwPrimarna * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
 
         End If
@@ -472,7 +475,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Black, rect)
             Y = EnergyKorisnaGraph * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
             i = i + 2
 
@@ -484,7 +487,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Black, rect) 'draws rectangle
             Y = EnergyKorisnaGraph * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
             i = i + 1
 
@@ -496,7 +499,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Black, rect) 'draws rectangle
             Y = EnergyKorisnaGraph * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
             i = i + 2
 
@@ -508,7 +511,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Black, rect) 'draws rectangle
             Y = EnergyKorisnaGraph * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
 
         End If
@@ -563,7 +566,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Black, rect)
             Y = EnergyKorisnaGraph * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
             i = i + 1
 
@@ -575,7 +578,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Black, rect) 'draws rectangle
             Y = EnergyKorisnaGraph * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
             i = i + 1
 
@@ -588,7 +591,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Blue, rect) 'draws rectangle
             Y = EnergyKorisnaGraph * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
             i = i + 2
 
@@ -600,7 +603,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Black, rect) 'draws rectangle
             Y = EnergyKorisnaGraph * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
             i = i + 1
 
@@ -612,7 +615,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Black, rect) 'draws rectangle
             Y = EnergyKorisnaGraph * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
             i = i + 1
 
@@ -624,7 +627,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Black, rect) 'draws rectangle
             Y = EnergyKorisnaGraph * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
             i = i + 1
 
@@ -638,7 +641,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Orange, rect) 'draws rectangle
             Y = EnergyKorisnaGraph * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
             i = i + 2
 
@@ -650,7 +653,7 @@ Partial Public Class FormE5
             g.DrawRectangle(Pens.Red, rect) 'draws rectangle
             Y = EnergyKorisnaGraph * 100 / EnergySum
             percent = Format(Y, "0.00") & "%"
-            g.DrawString(percent, New Font("Arial", 7), Brushes.Black, rect.X + rect.Width, rect.Y)
+            g.DrawString(percent, GraphLabelFont, Brushes.Black, rect.X + rect.Width, rect.Y)
 
 
         End If
