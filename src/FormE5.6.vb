@@ -291,8 +291,8 @@ Partial Public Class FormE5
         FormStructureProperties.PropertyGrid1.Refresh()
 
         ' The increase is measured against Urs. For example, 0.38 / 0.30 gives 26.67 %. When
-        ' SelectedSklopU is 0, the label shows the previous percentage.
-        If SelectedSklopU > 0 Then
+        ' Urs is 0, the label shows the previous percentage.
+        If Urs > 0 Then
             SelectedSklopUprirastProcenata = (100 * UcespPsiLitle / Urs) - 100
         End If
         LabelSelectedSklopUprirast.Text = "dU =" & Format(SelectedSklopUprirastProcenata, "0.00") & "%"
