@@ -89,12 +89,14 @@ Partial Public Class FormE5
                 ComboBoxKotloviOptions.Items.Add(d)
             Next d
 
-            Dim LastIndex As Integer = MDIParent1.PodaciAll.PodaciE3.Rezerva1DecimalMatrix(6, 5)
-            If LastIndex <= d Then
+            Dim LastEta As Decimal = MDIParent1.PodaciAll.PodaciE3.Rezerva1DecimalMatrix(6, 5)
+            Dim LastIndex As Integer = ComboBoxKotloviOptions.Items.IndexOf(LastEta)
+            If LastIndex > 0 Then
                 SelectItemFromCombo = LastIndex
             Else
                 SelectItemFromCombo = 1
             End If
+            ComboBoxKotloviOptions.SelectedIndex = SelectItemFromCombo
         End If
 
     End Sub
