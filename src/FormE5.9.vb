@@ -113,11 +113,13 @@ Partial Public Class FormE5
         ComboBoxNacinRegulacije.Items.Add(RucnaCentralnaRegulacija(FormIntro.Jezik))
         ComboBoxNacinRegulacije.SelectedIndex = Index1
 
-        ' The zoning list is refilled here with no saved index. Index 0 is no zoning and 1 is
+        ' The zoning list is refilled here and keeps its selected index. Index 0 is no zoning and 1 is
         ' zoning, which is the value kept in PodelaNaZone.
+        Dim Index2 As Integer = ComboBoxPodelaNaZone.SelectedIndex
         ComboBoxPodelaNaZone.Items.Clear()
         ComboBoxPodelaNaZone.Items.Add(BezPodeleNaZone(FormIntro.Jezik))
         ComboBoxPodelaNaZone.Items.Add(SaPodelomNaZone(FormIntro.Jezik))
+        ComboBoxPodelaNaZone.SelectedIndex = Index2
     End Sub
 
     ''' <summary>
