@@ -295,18 +295,15 @@ ErrorSubReadVentCode:
 
         If openFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
 
-            Dim fs As New System.IO.FileStream(openFileDialog1.FileName, _
-            System.IO.FileMode.Open)
-
             Try
-
+                Dim fs As New System.IO.FileStream(openFileDialog1.FileName, _
+                System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                fs.Close()
             Catch ex As Exception
 
                 MsgBox(ex.Message)
 
             End Try
-
-            fs.Close()
 
             MySelectedFile = openFileDialog1.FileName
             FileTitleSizeInteger = Len(MySelectedFile)

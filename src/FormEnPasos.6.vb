@@ -282,6 +282,9 @@ Partial Public Class FormEnPasos
 
             End If
         End If
+        f3.Dispose()
+        f3Bold.Dispose()
+        f3p.Dispose()
     End Sub
 
 
@@ -486,12 +489,12 @@ Partial Public Class FormEnPasos
 
         If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then                        ''''''SAMO NACIN
             Dim f As System.IO.FileStream
-            f = New System.IO.FileStream(dlg.FileName, IO.FileMode.Open)
             Try
+                f = New System.IO.FileStream(dlg.FileName, IO.FileMode.Open, IO.FileAccess.Read)
+                f.Close()
             Catch exp As Exception
                 MsgBox(exp.Message)
             End Try
-            f.Close()
             Dim aSplit As String
             Dim full As String
             Dim path As String
@@ -538,10 +541,13 @@ Partial Public Class FormEnPasos
     Sub SubSlikaLoad(ByVal s As String)
         On Error GoTo weddf
         Dim newImage As System.Drawing.Image = Image.FromFile(s)
+        Dim oldImage As System.Drawing.Image = PictureBox1.Image
         PictureBox1.Image = newImage
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         Me.Text = s
         Exit Sub
 weddf:
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = Nothing
         Me.Text = "Ne postoji fajl   " & s
         Exit Sub

@@ -117,6 +117,7 @@ Partial Public Class FormS1
     End Sub
 
     Sub SubMalaSlika(ByVal pb As PictureBox, ByVal Putanja As String, ByVal ImeSlike As String)
+        If pb.Image IsNot Nothing Then pb.Image.Dispose()
         pb.Image = Nothing
         If ImeSlike <> "" AndAlso IO.File.Exists(Putanja & ImeSlike) Then
             pb.Image = Image.FromFile(Putanja & ImeSlike)

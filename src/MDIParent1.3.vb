@@ -377,7 +377,7 @@ Partial Public Class MDIParent1
         openFileDialog1.Filter = "EvdaRen|*.kt2"
         If (openFileDialog1.ShowDialog() = DialogResult.OK) Then
             Dim binaryFormatter As System.Runtime.Serialization.Formatters.Binary.BinaryFormatter = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-            Dim fs As System.IO.FileStream = New System.IO.FileStream(openFileDialog1.FileName, IO.FileMode.Open)
+            Dim fs As System.IO.FileStream = New System.IO.FileStream(openFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
             Try
                 PodaciAll = CType(binaryFormatter.Deserialize(fs), ClassAll)
                 FileOpened = True
