@@ -38,15 +38,15 @@ Public Class FormErrorCheck
         TextBas = "1. " & Tipologija(FormIntro.Jezik) & ""
         ErrorTextPasos = ""
         '
-        If FormL1.ComboBoxZgradaPostojecaNova.SelectedText = "" Then
+        If FormL1.ComboBoxZgradaPostojecaNova.Text = "" Then
             ErrorTextPasos = ErrorTextPasos & "   - " & FormL1.LabTipZgrade.Text & Chr(13)
         End If
         '
-        If FormL1.ComboBoxNamenaZgrade.SelectedText = "" Then
+        If FormL1.ComboBoxNamenaZgrade.Text = "" Then
             ErrorTextPasos = ErrorTextPasos & "   - " & FormL1.LabNamenaZgrade.Text & Chr(13)
         End If
         '
-        If FormL1.ComboBoxNamenaZgradeZaEnergetskiRazred.SelectedText = "" Then
+        If FormL1.ComboBoxNamenaZgradeZaEnergetskiRazred.Text = "" Then
             ErrorTextPasos = ErrorTextPasos & "   - " & FormL1.LabVrstaZgrade.Text & Chr(13)
         End If
         '
