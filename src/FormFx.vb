@@ -23,11 +23,11 @@ Public Class FormFx
         ' Local indoor temperature of the row selected in the structure grid; OK writes back to
         ' this same cell.
         Tlokal = MDIParent1.PodaciAll.PodaciE3.TiMatrix(tipk, selrow)
-        TextBoxTe.Text = Te
-        TextBoxTi.Text = Ti
+        TextBoxTe.Text = Te.ToString(System.Globalization.CultureInfo.InvariantCulture)
+        TextBoxTi.Text = Ti.ToString(System.Globalization.CultureInfo.InvariantCulture)
         ' Te is already set above, so the TextBoxTlokal handler computes dTlokal = Tlokal - Te
         ' correctly even while loading.
-        TextBoxTlokal.Text = Tlokal
+        TextBoxTlokal.Text = Tlokal.ToString(System.Globalization.CultureInfo.InvariantCulture)
         dT = Ti - Te
         LabelDeltaT.Text = dT
         SubJezik()
@@ -67,6 +67,7 @@ Public Class FormFx
         ' empty or non-numeric text.
         Te = Val(TextBoxTe.Text)
         Ti = Val(TextBoxTi.Text)
+        dTlokal = Tlokal - Te
         dT = Ti - Te
         LabelDeltaT.Text = "dT = " + CStr(dT) + " C"
         ' When dT is 0, Fx keeps its previous value, which is 0 if none was computed yet.
@@ -86,7 +87,7 @@ Public Class FormFx
 
     Private Sub TextBoxTlokal_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxTlokal.TextChanged
         Tlokal = Val(TextBoxTlokal.Text)
-        ' dTlokal is recomputed only here, from the current Te field.
+        ' dTlokal is recomputed here and in SubCalcFx, from the current Te field.
         dTlokal = Tlokal - Te
         If OnLoadBoolean = True Then
             Exit Sub

@@ -152,17 +152,17 @@ Public Class FormNumeric
             Case "15"
                 ' The field is set before SubCalcFx so the recalculation uses the new value.
                 FormFx.Tlokal = sillisis
-                FormFx.TextBoxTlokal.Text = CStr(FormFx.Tlokal)
+                FormFx.TextBoxTlokal.Text = FormFx.Tlokal.ToString(System.Globalization.CultureInfo.InvariantCulture)
                 FormFx.TextBoxTlokal.BackColor = Color.White
                 FormFx.SubCalcFx()
             Case "16"
                 FormFx.Ti = sillisis
-                FormFx.TextBoxTi.Text = CStr(FormFx.Ti)
+                FormFx.TextBoxTi.Text = FormFx.Ti.ToString(System.Globalization.CultureInfo.InvariantCulture)
                 FormFx.TextBoxTi.BackColor = Color.White
                 FormFx.SubCalcFx()
             Case "17"
                 FormFx.Te = sillisis
-                FormFx.TextBoxTe.Text = CStr(FormFx.Te)
+                FormFx.TextBoxTe.Text = FormFx.Te.ToString(System.Globalization.CultureInfo.InvariantCulture)
                 FormFx.TextBoxTe.BackColor = Color.White
                 FormFx.SubCalcFx()
         End Select
