@@ -6,6 +6,8 @@ Public Class FormGodisnjeTemperature
     Public Tkor As Decimal
     Public DaySelected As Integer
     Public MonthSelected As Integer
+    Private ReadOnly FontOznaka As New System.Drawing.Font("ArialNarrow", 7)
+    Private ReadOnly FontMesec As New System.Drawing.Font("ArialNarrow", 10)
     ''' <summary>
     ''' Index 0 is never used. Days run 1 to 365 and months 1 to 12.
     ''' </summary>
@@ -451,10 +453,10 @@ Public Class FormGodisnjeTemperature
     Private Sub TextBoxKrajGrejanja_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxKrajGrejanja.TextChanged
         ' Zero, negative or empty input leaves KrajGrejanja unchanged and skips recalculation. A
         ' valid value recalculates both grids in the required order.
-        If Val(TextBoxKrajGrejanja.Text) > 0 Then KrajGrejanja = sender.text : SubCalc() : SubMesecneTemperature()
+        If Val(TextBoxKrajGrejanja.Text) > 0 Then KrajGrejanja = CInt(Val(TextBoxKrajGrejanja.Text)) : SubCalc() : SubMesecneTemperature()
     End Sub
     Private Sub TextBoxPocetakGrejanja_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxPocetakGrejanja.TextChanged
-        If Val(TextBoxPocetakGrejanja.Text) > 0 Then PocetakGrejanja = sender.text : SubCalc() : SubMesecneTemperature()
+        If Val(TextBoxPocetakGrejanja.Text) > 0 Then PocetakGrejanja = CInt(Val(TextBoxPocetakGrejanja.Text)) : SubCalc() : SubMesecneTemperature()
     End Sub
     Private Sub TextBoxTkor_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxTkor.TextChanged
         ' Empty or non-numeric text gives Tkor = 0, and recalculation always follows.
@@ -570,7 +572,7 @@ Public Class FormGodisnjeTemperature
                 Case 12 : kojiMesec = "decembar"
             End Select
 
-            g.DrawString(Format(Te, "0.00") & tekst3 & "(" & kojiMesec & ")", New System.Drawing.Font("ArialNarrow", 7), _
+            g.DrawString(Format(Te, "0.00") & tekst3 & "(" & kojiMesec & ")", FontOznaka, _
                         System.Drawing.Brushes.Black, New System.Drawing.PointF(myRectangle.X + myRectangle.Width + 5, myRectangle.Y))
             Y2 = myRectangle.Y
         Next i
@@ -678,7 +680,7 @@ err1:
             g.FillRectangle(bckgncolor, myRectangle) 'crta pravougaonike i boja fill
             g.DrawRectangle(Pens.Black, myRectangle) ' crta ivicu pravougaonika
             If i = DaySelected Then
-                g.DrawString(Format(DataGridDayTemperatures.Item(column, i - 1).Value, "0.00") & tekst3, New System.Drawing.Font("ArialNarrow", 7), _
+                g.DrawString(Format(DataGridDayTemperatures.Item(column, i - 1).Value, "0.00") & tekst3, FontOznaka, _
                             System.Drawing.Brushes.Black, New System.Drawing.PointF(myRectangle.X + myRectangle.Width + 5, myRectangle.Y - 5))
             End If
             Y2 = myRectangle.Y
@@ -695,71 +697,71 @@ err1:
         myRectangle.Height = CInt(deo * 31)
 
         g.DrawRectangle(Pens.Black, myRectangle) ' crta ivicu pravougaonika
-        g.DrawString("I", New System.Drawing.Font("ArialNarrow", 10), _
+        g.DrawString("I", FontMesec, _
             System.Drawing.Brushes.Black, New System.Drawing.PointF(PictureBoxDayTemperatures.Width - xtekst, myRectangle.Y + ytekst))
         ' For example, February's frame starts at 12 + 2 × 31 = 74, the same y as day 32's bar.
         myRectangle.Y = xgore + deo * 31 'gornja koordinata
         myRectangle.Height = CInt(deo * 28)
         g.DrawRectangle(Pens.Black, myRectangle) ' crta ivicu pravougaonika
-        g.DrawString("II", New System.Drawing.Font("ArialNarrow", 10), _
+        g.DrawString("II", FontMesec, _
             System.Drawing.Brushes.Black, New System.Drawing.PointF(PictureBoxDayTemperatures.Width - xtekst, myRectangle.Y + ytekst))
         myRectangle.Y = xgore + deo * 59 'gornja koordinata
         myRectangle.Height = CInt(deo * 31)
         g.DrawRectangle(Pens.Black, myRectangle) ' crta ivicu pravougaonika
-        g.DrawString("III", New System.Drawing.Font("ArialNarrow", 10), _
+        g.DrawString("III", FontMesec, _
             System.Drawing.Brushes.Black, New System.Drawing.PointF(PictureBoxDayTemperatures.Width - xtekst, myRectangle.Y + ytekst))
 
         myRectangle.Y = xgore + deo * 90 'gornja koordinata
         myRectangle.Height = CInt(deo * 30)
         g.DrawRectangle(Pens.Black, myRectangle) ' crta ivicu pravougaonika
-        g.DrawString("IV", New System.Drawing.Font("ArialNarrow", 10), _
+        g.DrawString("IV", FontMesec, _
             System.Drawing.Brushes.Black, New System.Drawing.PointF(PictureBoxDayTemperatures.Width - xtekst, myRectangle.Y + ytekst))
 
         myRectangle.Y = xgore + deo * 120 'gornja koordinata
         myRectangle.Height = CInt(deo * 31)
         g.DrawRectangle(Pens.Black, myRectangle) ' crta ivicu pravougaonika
-        g.DrawString("V", New System.Drawing.Font("ArialNarrow", 10), _
+        g.DrawString("V", FontMesec, _
             System.Drawing.Brushes.Black, New System.Drawing.PointF(PictureBoxDayTemperatures.Width - xtekst, myRectangle.Y + ytekst))
 
         myRectangle.Y = xgore + deo * 151 'gornja koordinata
         myRectangle.Height = CInt(deo * 30)
         g.DrawRectangle(Pens.Black, myRectangle) ' crta ivicu pravougaonika
-        g.DrawString("VI", New System.Drawing.Font("ArialNarrow", 10), _
+        g.DrawString("VI", FontMesec, _
             System.Drawing.Brushes.Black, New System.Drawing.PointF(PictureBoxDayTemperatures.Width - xtekst, myRectangle.Y + ytekst))
 
         myRectangle.Y = xgore + deo * 181 'gornja koordinata
         myRectangle.Height = CInt(deo * 31)
         g.DrawRectangle(Pens.Black, myRectangle) ' crta ivicu pravougaonika
-        g.DrawString("VII", New System.Drawing.Font("ArialNarrow", 10), _
+        g.DrawString("VII", FontMesec, _
         System.Drawing.Brushes.Black, New System.Drawing.PointF(PictureBoxDayTemperatures.Width - xtekst, myRectangle.Y + ytekst))
         myRectangle.Y = xgore + deo * 212 'gornja koordinata
         myRectangle.Height = CInt(deo * 31)
         g.DrawRectangle(Pens.Black, myRectangle) ' crta ivicu pravougaonika
-        g.DrawString("VIII", New System.Drawing.Font("ArialNarrow", 10), _
+        g.DrawString("VIII", FontMesec, _
             System.Drawing.Brushes.Black, New System.Drawing.PointF(PictureBoxDayTemperatures.Width - xtekst, myRectangle.Y + ytekst))
 
         myRectangle.Y = xgore + deo * 243 'gornja koordinata
         myRectangle.Height = CInt(deo * 30)
         g.DrawRectangle(Pens.Black, myRectangle) ' crta ivicu pravougaonika
-        g.DrawString("IX", New System.Drawing.Font("ArialNarrow", 10), _
+        g.DrawString("IX", FontMesec, _
             System.Drawing.Brushes.Black, New System.Drawing.PointF(PictureBoxDayTemperatures.Width - xtekst, myRectangle.Y + ytekst))
 
         myRectangle.Y = xgore + deo * 273 'gornja koordinata
         myRectangle.Height = CInt(deo * 31)
         g.DrawRectangle(Pens.Black, myRectangle) ' crta ivicu pravougaonika
-        g.DrawString("X", New System.Drawing.Font("ArialNarrow", 10), _
+        g.DrawString("X", FontMesec, _
             System.Drawing.Brushes.Black, New System.Drawing.PointF(PictureBoxDayTemperatures.Width - xtekst, myRectangle.Y + ytekst))
 
         myRectangle.Y = xgore + deo * 304 'gornja koordinata
         myRectangle.Height = CInt(deo * 30)
         g.DrawRectangle(Pens.Black, myRectangle) ' crta ivicu pravougaonika
-        g.DrawString("XI", New System.Drawing.Font("ArialNarrow", 10), _
+        g.DrawString("XI", FontMesec, _
             System.Drawing.Brushes.Black, New System.Drawing.PointF(PictureBoxDayTemperatures.Width - xtekst, myRectangle.Y + ytekst))
 
         myRectangle.Y = xgore + deo * 334 'gornja koordinata
         myRectangle.Height = CInt(deo * 31)
         g.DrawRectangle(Pens.Black, myRectangle) ' crta ivicu pravougaonika
-        g.DrawString("XII", New System.Drawing.Font("ArialNarrow", 10), _
+        g.DrawString("XII", FontMesec, _
             System.Drawing.Brushes.Black, New System.Drawing.PointF(PictureBoxDayTemperatures.Width - xtekst, myRectangle.Y + ytekst))
 
         Exit Sub
