@@ -71,6 +71,7 @@ Public Class FormGrid
         Level = 0
 
         MDIParent1.PodaciNew.PodaciLevels.LevelsID = Level
+        MDIParent1.PodaciNew.PodaciLevels.LevelsZsize = LevelZsize(Level)
         MDIParent1.PodaciNew.PodaciLevels.LevelsDescription = MDIParent1.PodaciAll.PodaciE3.Rezerva1StringMatrix(21, Level)
         PropertyGridLevels.Refresh()
 
@@ -431,6 +432,7 @@ errorLoad:
 
     Private Sub TrackBar1_Scroll(sender As System.Object, e As System.EventArgs) Handles TrackBar1.Scroll
         Zoom = TrackBar1.Value
+        OnLoadBoolean = True
         For j = 0 To MaxCols - 1
             ' The display is rebuilt from the stored sizes, so zooming in and out does not drift
             ' the stored widths and heights.
@@ -440,6 +442,7 @@ errorLoad:
         For j = 0 To MaxRows - 1
             DataGridView1.Rows(j).Height = (Zoom * CellHeightMatrix(j)) / Sc
         Next
+        OnLoadBoolean = False
         PropertyGridCell.Refresh()
     End Sub
 
