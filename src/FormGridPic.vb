@@ -39,11 +39,18 @@ Public Class FormGridPic
         Dim imageS As String = MDIParent1.PodaciAll.PodaciE3.SlikaMatrix_S(MDIParent1.PodaciAll.PodaciE3.TipKonstrukcije, MDIParent1.PodaciAll.PodaciE3.SelRow)
         Dim imageW As String = MDIParent1.PodaciAll.PodaciE3.SlikaMatrix_W(MDIParent1.PodaciAll.PodaciE3.TipKonstrukcije, MDIParent1.PodaciAll.PodaciE3.SelRow)
         Dim imageN As String = MDIParent1.PodaciAll.PodaciE3.SlikaMatrix_N(MDIParent1.PodaciAll.PodaciE3.TipKonstrukcije, MDIParent1.PodaciAll.PodaciE3.SelRow)
-        Me.DataGridView1.Item(0, 0).Value = Image.FromFile(FilePath & imageE)
-        Me.DataGridView1.Item(1, 0).Value = Image.FromFile(FilePath & imageS)
-        Me.DataGridView1.Item(2, 0).Value = Image.FromFile(FilePath & imageW)
-        Me.DataGridView1.Item(3, 0).Value = Image.FromFile(FilePath & imageN)
+        SetCellImage(0, FilePath & imageE)
+        SetCellImage(1, FilePath & imageS)
+        SetCellImage(2, FilePath & imageW)
+        SetCellImage(3, FilePath & imageN)
 
+    End Sub
+
+    Private Sub SetCellImage(col As Integer, path As String)
+        Dim newImage As Image = Image.FromFile(path)
+        Dim oldImage As Image = TryCast(Me.DataGridView1.Item(col, 0).Value, Image)
+        Me.DataGridView1.Item(col, 0).Value = newImage
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub FormGridPic_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
