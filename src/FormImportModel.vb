@@ -42,8 +42,6 @@ Public Class FormImportModel
                 End If
             Next u
 
-        End If
-
         ' Shifts values and headers one column left and drops the last column, so the first pasted
         ' field is discarded; SubCreateSklop reads columns by these shifted positions.
         For i = 0 To myDataGridView.Rows.Count - 1
@@ -55,6 +53,7 @@ Public Class FormImportModel
             myDataGridView.Columns.Item(i).HeaderText = myDataGridView.Columns.Item(i + 1).HeaderText
         Next
         myDataGridView.Columns.RemoveAt(myDataGridView.ColumnCount - 1)
+        End If
     End Sub
 
     Private Sub ButtonCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCreate.Click
@@ -96,11 +95,11 @@ Public Class FormImportModel
                 Continue For
             End If
             Rezerva7String = DataGridViewModel.Item(2, i).Value
-            Rb = DataGridViewModel.Item(3, i).Value
-            Rd = DataGridViewModel.Item(4, i).Value
-            Rc = DataGridViewModel.Item(5, i).Value
-            Re = DataGridViewModel.Item(6, i).Value
-            Rezerva7Decimal = DataGridViewModel.Item(7, i).Value
+            Rb = CellToDecimal(DataGridViewModel.Item(3, i).Value)
+            Rd = CellToDecimal(DataGridViewModel.Item(4, i).Value)
+            Rc = CellToDecimal(DataGridViewModel.Item(5, i).Value)
+            Re = CellToDecimal(DataGridViewModel.Item(6, i).Value)
+            Rezerva7Decimal = CellToDecimal(DataGridViewModel.Item(7, i).Value)
             ' Four orientations plus column 7, e.g. 10 + 5 + 0 + 2 + 1 = 18.
             Rezerva8Real = Rb + Rd + Rc + Re + Rezerva7Decimal
             MDIParent1.PodaciAll.PodaciE3.IDMatrix(GlavniBroj, PodBroj) = Rezerva7String
@@ -121,4 +120,9 @@ Public Class FormImportModel
             MDIParent1.PodaciAll.PodaciE3.OmotacBooleanMatrix(GlavniBroj, PodBroj) = True
         Next
     End Sub
+
+    Private Function CellToDecimal(ByVal v As Object) As Decimal
+        If v Is Nothing OrElse v.ToString.Trim = "" Then Return 0
+        Return CDec(v)
+    End Function
 End Class
