@@ -322,7 +322,7 @@ Partial Public Class FormInputCG
                 Handles DataGridViewSistemRasvjeteCG.CellMouseClick
 
         ' The row is recorded before saving, so the OK buttons target the row just clicked.
-        SistemRasvjeteSelectedRow = e.RowIndex
+        If e.RowIndex >= 0 Then SistemRasvjeteSelectedRow = e.RowIndex
 
         SubSaveGrid(DataGridViewSistemRasvjeteCG, TextBoxSistemRasvjeteCgCode, SistemRasvjeteCGcode, 13, 17)
 
