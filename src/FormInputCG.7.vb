@@ -209,9 +209,9 @@ Partial Public Class FormInputCG
 
         Next
 
-        ' Rows are written up to Counter2. With no imported entry, Counter2 is 0 and the exit
-        ' never triggers, so every grid row gets a zero g and area, and the calculation stops at
-        ' its first row.
+        ' Rows are written up to Counter2 + 1, the last with a zero g and area, so the calculation
+        ' stops there. With no imported entry, only the first row is written, with a zero g and
+        ' area, and the calculation stops at its first row.
         For i = 1 To DataGridViewGtotCG.RowCount - 1
 
             DataGridViewGtotCG.Item("ColumnG", i - 1).Value = factorG(i)
@@ -225,7 +225,7 @@ Partial Public Class FormInputCG
             FcCGvalue(i) = MDIParent1.PodaciAll.PodaciE3.FactorZastite
             DataGridViewGtotCG.Item("ColumnFc", i - 1).Value = FcCGvalue(i)
 
-            If i = Counter2 Then Exit For
+            If i = Counter2 + 1 Then Exit For
 
         Next
 
@@ -275,9 +275,9 @@ Partial Public Class FormInputCG
 
             DataGridViewInfiltracijaCG.Item("ColumnInfiltracijaOznaka", i).Value = FormProzori.DataGridView1.Item("ColumnOznakaSpecifikacije", i).Value
             DataGridViewInfiltracijaCG.Item("ColumnInfiltracijaBrojKomada", i).Value = FormProzori.DataGridView1.Item("ColumnBrojKomada", i).Value
-            ' Val reads only a period as the decimal point and stops at the first other character,
-            ' so "1,5" is stored as 1.
-            DataGridViewInfiltracijaCG.Item("ColumnInfiltracijaDuzinaSpojeva", i).Value = Val(FormProzori.DataGridView1.Item("ColumnDuzinaFuga", i).Value)
+            ' Val reads only a period as the decimal point, so a comma is turned into a period
+            ' first and "1,5" is stored as 1.5.
+            DataGridViewInfiltracijaCG.Item("ColumnInfiltracijaDuzinaSpojeva", i).Value = Val(Replace(CStr(FormProzori.DataGridView1.Item("ColumnDuzinaFuga", i).Value), ",", "."))
 
             DataGridViewInfiltracijaCG.Item("ColumnInfiltracijaKlasaSpojeva", i).Value = FormProzori.DataGridView1.Item("ColumnKlasaSpojeva", i).Value
             DataGridViewInfiltracijaCG.Item("ColumnInfiltracijaKoeficijenatPropustljivosti", i).Value = FormProzori.DataGridView1.Item("ColumnKoefPropustljivosti", i).Value
