@@ -43,7 +43,7 @@ Partial Public Class FormL1
                     G = G & "6) Ndërtesat individuale me sipërfaqe totale të dobishme deri në 60m2 " & R
                     G = G & "7) Ndërtesat për të cilat nuk lëshohet miratimi për ndërtim  " & R
                     G = G & "8) Ndërtesat të cilat janë ndërtuar në bazë të miratimit për vendosje (objektet e përkohshme dhe pajisjet urbane)" & R
-                    G = G & "9) Ndërtesat të cilat janë ndërtuar në bazë të miratimit për vendosje (objektet e përkohshme dhe pajisjet urbane) " & R
+                    G = G & "9) Ndërtesat ndihmëse të sistemeve të telekomunikimeve elektronike " & R
                     G = G & "10) Ndërtesat të cilat nuk ngrohen, apo ngrohen në temperaturë deri në +12º C" & R
                     G = G & "11) Strehimoret  " & R
                 Else
@@ -95,16 +95,16 @@ Partial Public Class FormL1
                     G = G & "Član(4)" & R & R
                     G = G & "Zgrade koje, u skladu sa namjenom, ne moraju da ispunjavaju minimalne energetske karakteristike(su)" & R
                     G = G & "- zgrade za koje je predviđeno grijanje na temperaturi nižoj od 12°C;" & R
-                    G = G & "- zgrade koje su pod zaštitom (upisane u registar spomenika kulture, ili djelovi zaštićenih"
-                    G = G & "ambijentalnih cjelina graditeljskog nasljeđa), zbog njihovog specifičnog arhitektonskog i/ili"
-                    G = G & "istorijskog značaja, ili zbog toga što čine djelove određene zaštićene urbane ili ruralne"
-                    G = G & "sredine, gdje bi usaglašavanje sa zahtjevima izazvalo neprihvatljive promjene njihovog"
+                    G = G & "- zgrade koje su pod zaštitom (upisane u registar spomenika kulture, ili djelovi zaštićenih "
+                    G = G & "ambijentalnih cjelina graditeljskog nasljeđa), zbog njihovog specifičnog arhitektonskog i/ili "
+                    G = G & "istorijskog značaja, ili zbog toga što čine djelove određene zaštićene urbane ili ruralne "
+                    G = G & "sredine, gdje bi usaglašavanje sa zahtjevima izazvalo neprihvatljive promjene njihovog "
                     G = G & "karaktera i/ili izgleda;" & R
                     G = G & "- zgrade koje se koriste kao mjesto bogosluženja i za religiozne aktivnosti;" & R
                     G = G & "- privremene zgrade u okviru gradilišta;" & R
                     G = G & "- staklenici u poljoprivredi ili staklenici koji su dio zgrade, a ne griju/hlade se;" & R
                     G = G & "- poljoprivredni objekti koji se ne griju/hlade;" & R
-                    G = G & "- skladišta, radionice, proizvodne hale, industrijske zgrade i sl. koje se moraju, u skladu sa"
+                    G = G & "- skladišta, radionice, proizvodne hale, industrijske zgrade i sl. koje se moraju, u skladu sa "
                     G = G & "svojom namjenom, veći dio vremena držati otvorenima (više od pola radnog vremena);" & R
                     G = G & "- skloništa i javne sanitarne prostorije;" & R
                     G = G & "- nove i postojeće zgrade koje imaju korisnu površinu manju od 50 m2." & R
@@ -205,8 +205,11 @@ Partial Public Class FormL1
         FormGridT.BringToFront()
         ' Data is loaded before a row is selected, because the row has to exist first.
         FormGridT.SubLoadDataAlbaniaT()
-        ' A SelectedIndex of -1, or one past the last row, throws ArgumentOutOfRangeException.
-        FormGridT.DataGridView1.Rows(ComboBoxLokacija.SelectedIndex).Selected = True
+        ' With no location selected (-1) no row is selected. An index one past the last row throws
+        ' ArgumentOutOfRangeException.
+        If ComboBoxLokacija.SelectedIndex >= 0 Then
+            FormGridT.DataGridView1.Rows(ComboBoxLokacija.SelectedIndex).Selected = True
+        End If
 
     End Sub
 
