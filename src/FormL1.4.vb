@@ -427,6 +427,7 @@ Partial Public Class FormL1
         End Select
 
 
+        FormE5.SubKoeficijenatVentilacionogGubitka()
         FormE5.SubPotrosnjaPrimarneEnergije()
         FormE5.SubPotrosnjaUkupneEnergije()
 
