@@ -72,6 +72,7 @@ Partial Public Class FormL1
         ' Drawing done through CreateGraphics is not kept by the control, so the box is cleared
         ' before the picture is drawn again.
         G.Clear(Color.Transparent)
+        G.Dispose()
 
         '    KREIRAM LABELU STATUS STRIPA
         '    ----------------------------
