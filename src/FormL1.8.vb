@@ -268,8 +268,9 @@ Partial Public Class FormL1
                     FormE5.ComboBoxSolarTabela.SelectedIndex = Zi + 3
                     BGzona = Zi
             End Select
-            ' Only cases 10 to 12 assign BGzona above. For cases 1 to 9 the matrix loaded here
-            ' follows whatever BGzona already holds. Any value outside 1 to 9 leaves the matrix
+            If Zi <> 0 Then BGzona = Zi
+            ' Every case above sets Zi, which becomes BGzona here. When index matches no case the
+            ' matrix follows whatever BGzona already holds. Any value outside 1 to 9 leaves the matrix
             ' cleared.
             Select Case BGzona
                 Case 1
