@@ -321,6 +321,7 @@ Partial Public Class FormM1
 
         Dim hBrush As New System.Drawing.Drawing2D.HatchBrush(srafura, bojaOlovke, bojaPozadine)
         slika.FillRectangle(hBrush, rectangle)
+        hBrush.Dispose()
     End Sub
 
     Private Sub Button3_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -339,6 +340,7 @@ Partial Public Class FormM1
 
         ' A 50 by 50 swatch with black hatch lines on the material colour.
         srafiraRectangle(paintbox, rect, MatHatch, Color.Black, MatColor1)
+        paintbox.Dispose()
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
@@ -359,6 +361,7 @@ Partial Public Class FormM1
 
         ' Same swatch, but on ModuleM1.boja1 instead of the material colour.
         srafiraRectangle(paintbox, rect, MatHatch, Color.Black, ModuleM1.boja1)
+        paintbox.Dispose()
 
     End Sub
 
