@@ -444,6 +444,7 @@ Public Class FormM2
             With FormS1.PictureBoxSklop
                 gr4 = .CreateGraphics
                 gr4.Clear(Me.BackColor)
+                gr4.Dispose()
                 .visible = False
             End With
         End If
