@@ -26,7 +26,7 @@ Public Class FormOptions
     End Sub
 
     Private Sub ButtonBackGroundColor_Click(sender As System.Object, ByVal e As System.EventArgs) Handles ButtonBackGroundColor.Click
-        Dim OPFD = New System.Windows.Forms.ColorDialog()
+        Using OPFD = New System.Windows.Forms.ColorDialog()
 
         ' On Cancel the background and all other windows stay unchanged.
         If (OPFD.ShowDialog() = Windows.Forms.DialogResult.OK) Then
@@ -34,6 +34,7 @@ Public Class FormOptions
 
             SubBackColor()
         End If
+        End Using
 
     End Sub
 
@@ -50,7 +51,7 @@ Public Class FormOptions
 
         ' Text colour follows the background: lime on a background equal to Color.Black, black on
         ' any other.
-        If (Me.BackColor = Color.Black) Then
+        If (Me.BackColor.ToArgb() = Color.Black.ToArgb()) Then
             NewColor = Color.Lime
         Else
             NewColor = Color.Black
@@ -92,7 +93,7 @@ Public Class FormOptions
 
         ' The status strip is black with lime text only on a black background, and light gray with
         ' black text otherwise.
-        If (Me.BackColor = Color.Black) Then
+        If (Me.BackColor.ToArgb() = Color.Black.ToArgb()) Then
             StatusStripBackColor = Color.Black
             StatusStripForeColor = Color.Lime
 
@@ -111,7 +112,7 @@ Public Class FormOptions
         FormS1.TabPageTemperature.BackColor = Me.BackColor
         FormS1.TabPageDifuzija.BackColor = Me.BackColor
         FormS1.TabPageLetnjiRezim.BackColor = Me.BackColor
-        FormS1.TabPageLetnjiRezim.UseVisualStyleBackColor = True
+        FormS1.TabPageLetnjiRezim.UseVisualStyleBackColor = False
 
         FormS1.TabPageTabela.BackColor = Me.BackColor
 
@@ -124,7 +125,7 @@ Public Class FormOptions
         FormS1.GroupBoxDif.BackColor = Me.BackColor
 
         ' Same test as the one for FormL1, so FormS1 and FormE5 get the same text colour.
-        If (Me.BackColor = Color.Black) Then
+        If (Me.BackColor.ToArgb() = Color.Black.ToArgb()) Then
             NewColor = Color.Lime
 
         Else
