@@ -49,7 +49,7 @@ Public Class FormPicDD
 
     ''' <summary>
     ''' Grid cells are addressed as (column, row), with months in columns 1 to 12. Te is in row 0,
-    ''' HDD in row 2 and Te.HD in row 3. The Q rows come from FormE5's row index fields.
+    ''' HDD in row 1 and Te.HD in row 3. The Q rows come from FormE5's row index fields.
     ''' </summary>
     Public Sub SubLoadData()
 
@@ -58,7 +58,7 @@ Public Class FormPicDD
             ' conversion.
             Te(i) = FormE5.DataGridDD(i, 0).Value
             TeHD(i) = FormE5.DataGridDD(i, 3).Value
-            HDD(i) = FormE5.DataGridDD(i, 2).Value
+            HDD(i) = FormE5.DataGridDD(i, 1).Value
             Qt(i) = FormE5.DataGridDD(i, FormE5.DDredGubiciTransmisioni).Value
             Qv(i) = FormE5.DataGridDD(i, FormE5.DDredGubiciVentilacioni).Value
             Qtv(i) = FormE5.DataGridDD(i, FormE5.DDredGubiciUkupni).Value
@@ -285,6 +285,7 @@ Public Class FormPicDD
             g.DrawString(MesecRimski, Me.Font, Brushes.Black, xs2, yS2)
         Next j
 
+        drawstring.Dispose()
     End Sub
     Public Sub SubDrawChart2(sender As Object, e As System.Windows.Forms.PaintEventArgs)
 
@@ -423,6 +424,7 @@ Public Class FormPicDD
             g.DrawString(MesecRimski, Me.Font, Brushes.Black, xs2, yS2)
         Next j
 
+        drawstring.Dispose()
     End Sub
 
     ''' <summary>
