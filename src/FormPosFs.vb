@@ -261,14 +261,20 @@ Public Class FormPosFs
             FilePath1 = MDIParent1.PodaciAll.PodaciL1.Putanja
         End If
         Putanja2 = FilePath1 + s
+        Dim OldImage As Image = PictureBoxImage.Image
         ' Image.FromFile keeps the file open until the Image is disposed.
-        SImage = Image.FromFile(Putanja2)
+        Dim FileImage As Image = Image.FromFile(Putanja2)
+        SImage = New Bitmap(FileImage)
+        FileImage.Dispose()
         PictureBoxImage.Visible = True
         PictureBoxImage.Image = SImage
+        If OldImage IsNot Nothing Then OldImage.Dispose()
         PictureBoxImage.Refresh()
         Exit Sub
 L0:
+        OldImage = PictureBoxImage.Image
         PictureBoxImage.Image = Nothing
+        If OldImage IsNot Nothing Then OldImage.Dispose()
 
 
     End Sub
@@ -316,12 +322,21 @@ L0:
     End Sub
 
     ''' <summary>
-    ''' Runs on every key release in the grid, including navigation keys. It recomputes the selected
-    ''' row and then saves the whole grid.
+    ''' Runs on every key release in the grid, including navigation keys. It recomputes the row of
+    ''' the current cell and then saves the whole grid; SelectedRow, the row FormFs writes to, is kept.
     ''' </summary>
     Private Sub DataGridViewPos_KeyUp(sender As Object, e As KeyEventArgs) Handles DataGridViewPos.KeyUp
 
-        SubCalc()
+        If DataGridViewPos.CurrentCellAddress.Y < 0 Then Exit Sub
+        Dim Red As Integer = SelectedRow
+        SelectedRow = DataGridViewPos.CurrentCellAddress.Y
+        Try
+            SubCalc()
+        Catch ex As InvalidCastException
+            Exit Sub
+        Finally
+            SelectedRow = Red
+        End Try
         ' SubCalc must run first so the saved code holds the recomputed nett and Ared values.
         SubWriteGridCode(DataGridViewPos)
         TextBoxCode.Text = MyGridCode
@@ -359,6 +374,8 @@ L0:
         Fs = DataGridViewPos.Item("ColumnFs", SelectedRow).Value
         Fc = DataGridViewPos.Item("ColumnFc", SelectedRow).Value
         Fw = DataGridViewPos.Item("ColumnFw", SelectedRow).Value
+        If Fc = 0 Then Fc = 1
+        If Fw = 0 Then Fw = 1
         gfaktor = DataGridViewPos.Item("ColumnG", SelectedRow).Value
         ' A g of 0 would zero Ared, so it is taken as 1.
         If gfaktor = 0 Then gfaktor = 1
