@@ -297,6 +297,13 @@ Partial Public Class FormPrint
 
         End If
 
+        fnt.Dispose()
+        fntTitle.Dispose()
+        fntSlovo.Dispose()
+        If SF IsNot Nothing Then
+            SF.Dispose()
+        End If
+
     End Sub
 
     ''' <summary>
