@@ -258,8 +258,6 @@ Partial Public Class FormPrint
                         Call SubResetBilansStranaBoolean()
                         BilansStranaBoolean(6) = True
                     End If
-                    Call SubDrawObvivelHeader(sender, e)
-                    Call SubDrawPageNumber(sender, e)
                     If DrawKomoraTransmisioniGubiciToploteZgradeBoolean = True Then
                         Call SubDrawKomoraTransmisioniGubiciToploteZgrade(sender, e, 100, 100, Poglavlje + 1 & ".1.2   ", 2)
                         DrawKomoraTransmisioniGubiciToploteZgradeBoolean = False
