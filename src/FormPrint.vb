@@ -102,8 +102,9 @@ Partial Public Class FormPrint
 
         PrintStyle = MDIParent1.PrintStyle
         ' The saved index must exist in the list built above. Set 4 offers only one style, so a
-        ' stored 1 or 2 raises ArgumentOutOfRangeException.
-        ComboBoxStyle.SelectedIndex = MDIParent1.PrintStyle
+        ' stored 1 or 2 falls back to the first style.
+        If PrintStyle >= ComboBoxStyle.Items.Count Then PrintStyle = 0
+        ComboBoxStyle.SelectedIndex = PrintStyle
         Me.CheckBoxPrintChapterNumber.Checked = MDIParent1.PrintChapterNumberBoolean
         ' The saved chapter index must likewise be within ComboBoxPoglavlje's items.
         Me.ComboBoxPoglavlje.SelectedIndex = MDIParent1.Poglavlje
