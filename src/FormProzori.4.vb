@@ -6,6 +6,7 @@ Partial Public Class FormProzori
 	Private Sub DataGridView1_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseClick
 		'ruta pokazuje i upisuje red na labelu pored baze Proizvodni program
 		'ne prepoznaje prvi red, brojita se celije 0 1 2 3..
+		If e.RowIndex < 0 Then Exit Sub
 		SelectedRow = e.RowIndex + 1
 		LabelSelectedRow.Text = SelectedRow
 		SelectedCol = e.ColumnIndex + 1
@@ -57,7 +58,7 @@ Partial Public Class FormProzori
 				TabControl1.SelectedTab = TabPage1
 			Case 5 'Material_Rama
 				' An empty cell or any value other than 1, 2 or 3 matches no case.
-				Select Case DataGridView1.Item("ColumnIDrama", SelectedRow - 1).Value
+				Select Case Val(DataGridView1.Item("ColumnIDrama", SelectedRow - 1).Value)
 					Case Is = 1
 						TabControl1.SelectedTab = TabPage2
 					Case Is = 2
@@ -156,10 +157,10 @@ Partial Public Class FormProzori
 		End Select
 		
 		' Unlike the Val reads above, these are implicit conversions under Option Strict Off. The
-		' cells must hold numeric text, and an empty string does not convert to Decimal.
-		Uf = DataGridView1.Item("ColumnUf", SelectedRow - 1).Value
-		Ug = DataGridView1.Item("ColumnUg", SelectedRow - 1).Value
-		Psig = DataGridView1.Item("ColumnPsi", SelectedRow - 1).Value
+		' cells must hold numeric text, and an empty cell reads as 0.
+		Uf = CellDecimal(DataGridView1.Item("ColumnUf", SelectedRow - 1).Value)
+		Ug = CellDecimal(DataGridView1.Item("ColumnUg", SelectedRow - 1).Value)
+		Psig = CellDecimal(DataGridView1.Item("ColumnPsi", SelectedRow - 1).Value)
 		
 		PsiSelected = Psig
 		UfSelected = Uf
@@ -294,4 +295,9 @@ Partial Public Class FormProzori
 		TextBoxProzoriCode.Text = Cod
 		MDIParent1.PodaciAll.PodaciE3.Rezerva1StringMatrix(6, 1) = Cod
 	End Sub
+	
+	Private Function CellDecimal(ByVal v As Object) As Decimal
+		If CStr(v) = "" Then Return 0
+		Return v
+	End Function
 End Class

@@ -182,7 +182,7 @@ Partial Public Class FormProzori
     Private Sub ButtonUfMetalOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUfMetalOK.Click
         ' Metal Uf is stored only when the row's frame code is 3. Otherwise a message is shown and
         ' the row stays unchanged.
-        If DataGridView1("ColumnIDrama", SelectedRow - 1).Value = 3 Then
+        If Val(DataGridView1("ColumnIDrama", SelectedRow - 1).Value) = 3 Then
             DataGridView1("ColumnUf", SelectedRow - 1).Value = UfMetalIzabrano
             SubPovrsinaProzora(TipSelected)
             SubKomentar()
@@ -204,7 +204,7 @@ Partial Public Class FormProzori
     End Sub
     Private Sub ButtonUfPVCok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUfPVCok.Click
         ' PVC Uf is stored only for frame code 2.
-        If DataGridView1("ColumnIDrama", SelectedRow - 1).Value = 2 Then
+        If Val(DataGridView1("ColumnIDrama", SelectedRow - 1).Value) = 2 Then
             DataGridView1("ColumnUf", SelectedRow - 1).Value = UfPVCIzabrano
             SubPovrsinaProzora(TipSelected)
             SubKomentar()
@@ -226,7 +226,7 @@ Partial Public Class FormProzori
     End Sub
     Private Sub ButtonUfDrvoOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUfDrvoOK.Click
         ' Wood Uf is stored only for frame code 1.
-        If DataGridView1("ColumnIDrama", SelectedRow - 1).Value = 1 Then
+        If Val(DataGridView1("ColumnIDrama", SelectedRow - 1).Value) = 1 Then
             DataGridView1("ColumnUf", SelectedRow - 1).Value = UfDrvoIzabrano
             SubPovrsinaProzora(TipSelected)
             SubKomentar()
