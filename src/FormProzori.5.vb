@@ -472,8 +472,8 @@ Partial Public Class FormProzori
                     Next FrameTypeInt
 
                     ' The last field is closed by "!" instead of "_". If no "!" comes within 10
-                    ' characters, CursorInt, LengthInt and ColumnInt are left as they are. The Do
-                    ' then parses again from the same "!" without LengthInt being reset.
+                    ' characters, CursorInt moves to the last separator found and LengthInt and
+                    ' ColumnInt are reset, so the scan goes on from there.
                     For FrameTypeInt = 1 To 10
                         If Mid(DataString, CursorInt + LengthInt + FrameTypeInt, 1) = "!" Then
                             Vrij8 = Mid(DataString, CursorInt + LengthInt + 1, FrameTypeInt - 1)
@@ -482,16 +482,18 @@ Partial Public Class FormProzori
                             End If
                             LengthInt = LengthInt + FrameTypeInt
                             ' LengthInt already includes FrameTypeInt here, so the new cursor is
-                            ' the position of the closing "!" plus FrameTypeInt - 1. With an empty
-                            ' last field ("_!"), FrameTypeInt is 1 and the cursor lands exactly on
-                            ' that "!". With a one-character last field ("_7!"), FrameTypeInt is 2
-                            ' and the cursor lands one past it.
-                            CursorInt = CursorInt + LengthInt + FrameTypeInt - 1
+                            ' the position of the closing "!", which also starts the next record.
+                            CursorInt = CursorInt + LengthInt
                             LengthInt = 1
                             ColumnInt = 0
                             Exit For
                         End If
                     Next FrameTypeInt
+                    If FrameTypeInt > 10 Then
+                        CursorInt = CursorInt + LengthInt
+                        LengthInt = 1
+                        ColumnInt = 0
+                    End If
 
                     ' The check comes after the record has been parsed, so rows are written only
                     ' for RowInt 1 to 49, which are grid rows 0 to 48. The 50th record ends the
