@@ -152,6 +152,7 @@ Partial Public Class FormProzori
     End Sub
     Private Sub DataGridViewUg_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridViewUg.CellMouseClick
         ' Kept 1-based like SelectedRow.
+        If e.RowIndex < 0 Then Exit Sub
         UgSelectedRow = e.RowIndex + 1
         UgIzabrano = DataGridViewUg.Item("ColumnUgIzabrano", UgSelectedRow - 1).Value
         LabelUgIzabrano.Text = "Ug=" & UgIzabrano & " W/m2K"
@@ -170,6 +171,7 @@ Partial Public Class FormProzori
     Private Sub DataGridViewUfMetalni_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewUfMetalni.CellContentClick
     End Sub
     Private Sub DataGridViewUfMetalni_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridViewUfMetalni.CellMouseClick
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
         UfMetalSelectedRow = e.RowIndex + 1
         ' Clicking column 0 takes the minimum column. Any other column takes the clicked cell.
         If e.ColumnIndex = 0 Then
@@ -194,6 +196,7 @@ Partial Public Class FormProzori
     Private Sub DataGridViewUfPVC_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewUfPVC.CellContentClick
     End Sub
     Private Sub DataGridViewUfPVC_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridViewUfPVC.CellMouseClick
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
         UfPVCSelectedRow = e.RowIndex + 1
         If e.ColumnIndex = 0 Then
             UfPVCIzabrano = DataGridViewUfPVC.Item("ColumnPVCUfMin", UfPVCSelectedRow - 1).Value
@@ -216,6 +219,7 @@ Partial Public Class FormProzori
     Private Sub DataGridViewUfDrvo_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewUfDrvo.CellContentClick
     End Sub
     Private Sub DataGridViewUfDrvo_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridViewUfDrvo.CellMouseClick
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
         UfDrvoSelectedRow = e.RowIndex + 1
         If e.ColumnIndex = 0 Then
             UfDrvoIzabrano = DataGridViewUfDrvo.Item("ColumnDrvoUfMin", UfDrvoSelectedRow - 1).Value
@@ -240,6 +244,7 @@ Partial Public Class FormProzori
     End Sub
 
     Private Sub DataGridViewPsi_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridViewPsi.CellMouseClick
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
         PsiSelectedRow = e.RowIndex + 1
         If e.ColumnIndex = 0 Then
             PsiIzabrano = DataGridViewPsi.Item("ColumnPsi1", PsiSelectedRow - 1).Value
