@@ -62,7 +62,7 @@ Public Class FormRumunijaSlojevi
         Next
         ' Each layer gets R = d[cm] · 0.01 / λ. For example, d = 20 cm and λ = 0.04 give 5.000.
         ' The correction factor starts at 1, so λc = λ and Rc = R.
-        For I = 1 To DataGridView1.RowCount - 2
+        For I = 0 To DataGridView1.RowCount - 1
             Dsloj = DataGridView1("ColumnD", I).Value
             LaSloj = Val(DataGridView1("ColumnLa", I).Value)
             ' A zero or non-numeric λ gives R = 0 instead of a division error.
@@ -591,7 +591,7 @@ Public Class FormRumunijaSlojevi
         Dim i As Integer
         Dim S1(30), S2(30) As String
         ' The last row cannot move down. SlojSelected still holds the old index after the swap.
-        If SlojSelected = DataGridView1.RowCount - 1 Then
+        If SlojSelected >= DataGridView1.RowCount - 1 Then
             Exit Sub
         Else
             For i = 0 To DataGridView1.ColumnCount - 1
