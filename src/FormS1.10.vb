@@ -102,6 +102,9 @@ Partial Public Class FormS1
         Dim InputR1, Povrsinskamasa As Decimal
         InputR1 = 0
         Povrsinskamasa = 0
+        ' With all fourteen rows filled the list ends as if row 14 were empty (p = 15).
+        PoslednjiSloj = 15 + 1
+        FormS2.nSlojeva = 15 - 1
 
         For p As Integer = 1 To 14
             InputR1 = 0
