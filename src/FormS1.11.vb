@@ -212,7 +212,7 @@ Err:
     ''' 0 for non-numeric thickness text, which falls into the below-minimum branch for air IDs.
     ''' </summary>
     Private Sub LabelMatID_Paint(sender As Object, e As PaintEventArgs) Handles LabelMatID.Paint
-        SubVazduhR(sender.text, CDec(Val(TextBoxMatDeb.Text)))
+        SubVazduhR(sender.text, CDec(Val(Replace(TextBoxMatDeb.Text, ",", "."))))
     End Sub
     ''' <summary>
     ''' Looks up the air-layer value from the material ID and thickness d in cm, then stores it in

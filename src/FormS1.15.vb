@@ -58,7 +58,7 @@ Partial Public Class FormS1
         Dim Number1 As Decimal
 
         ' Val reads only the leading number and always uses "." as the decimal point.
-        Number1 = Val(TextBoxMatDeb.Text)
+        Number1 = Val(Replace(TextBoxMatDeb.Text, ",", "."))
 
         ' The step depends on the range: 0.01 up to 0.1, 0.1 up to 1, and 1 up to 100. At exactly
         ' 0.1 the step is 0.01, giving 0.09. Values at or below 0.01, or above 100, match no
@@ -79,7 +79,7 @@ Partial Public Class FormS1
         Dim Step1 As Decimal
         Dim Number1 As Decimal
 
-        Number1 = Val(TextBoxMatDeb.Text)
+        Number1 = Val(Replace(TextBoxMatDeb.Text, ",", "."))
 
         ' At 0.1 the step is 0.1, giving 0.2. At 100 both of the last two ranges match, and the
         ' later one wins, so the step is 10. Values at or below 0.01, or above 1000, are
@@ -280,7 +280,7 @@ Partial Public Class FormS1
         ' becomes 7.
         m = m + 3 + AirGapTempStaus
         ' Read Alfa
-        E = Mid(ElaborCode, m, 1)
+        E = Mid(ElaborCode, m, TempSeparatorLocation(2) - m)
         TextBoxSponeAlfa.Text = E
         Select Case E
             Case "5"
