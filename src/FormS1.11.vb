@@ -99,7 +99,7 @@ Partial Public Class FormS1
     End Sub
 
     Private Sub ButtonCopyCodeToClipboard_Click(sender As Object, e As EventArgs) Handles ButtonCopyCodeToClipboard.Click
-        Clipboard.SetText(TextBoxCode.Text)
+        If TextBoxCode.Text <> "" Then Clipboard.SetText(TextBoxCode.Text)
     End Sub
     Private Sub ButtonDuplicate_Click(sender As Object, e As EventArgs) Handles ButtonDuplicate.Click
         SubDuplicateSklop()

@@ -60,10 +60,10 @@ Partial Public Class FormS1
 
     Private Sub ButtonCopyToClipborad2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCopyToClipborad2.Click
         ' Only the selection is copied when there is one, otherwise the whole text. SetText
-        ' rejects empty text, so the box needs some content.
+        ' rejects empty text, so an empty box copies nothing.
         If RTBdif.SelectedText <> "" Then
             Clipboard.SetText(RTBdif.SelectedText)
-        Else
+        ElseIf RTBdif.Text <> "" Then
             Clipboard.SetText(RTBdif.Text)
         End If
     End Sub
@@ -71,7 +71,7 @@ Partial Public Class FormS1
     Private Sub ButtonCopyToClipborad3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCopyToClipborad3.Click
         If RTBleto.SelectedText <> "" Then
             Clipboard.SetText(RTBleto.SelectedText)
-        Else
+        ElseIf RTBleto.Text <> "" Then
             Clipboard.SetText(RTBleto.Text)
         End If
     End Sub

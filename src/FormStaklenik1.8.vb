@@ -374,7 +374,7 @@ err_:
         ' RichText text copy
         If RTBstaklenik.SelectedText <> "" Then
             Clipboard.SetText(RTBstaklenik.SelectedText)
-        Else
+        ElseIf RTBstaklenik.Text <> "" Then
             Clipboard.SetText(RTBstaklenik.Text)
         End If
     End Sub

@@ -26,7 +26,7 @@ Public Class FormText
     Private Sub ButtonCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCopy.Click
         If RichTextBox1.SelectedText.Length > 0 Then
             Clipboard.SetText(RichTextBox1.SelectedText)
-        Else
+        ElseIf RichTextBox1.Text <> "" Then
             Clipboard.SetText(RichTextBox1.Text)
         End If
     End Sub
