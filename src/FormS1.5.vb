@@ -201,12 +201,12 @@ Partial Public Class FormS1
         LabelMatID.Text = SMat1ID(Sa)
     End Sub
     ''' <summary>
-    ''' Refreshes the grid rows for layers 1 to 13 from the layer arrays, then totals them with
+    ''' Refreshes the grid rows for layers 1 to 14 from the layer arrays, then totals them with
     ''' SubSumaR. Layers with an empty ID are skipped, so their cells keep their earlier content.
     ''' </summary>
     Public Sub SubFindAllSlojevi()
         Dim MojR As Decimal
-        For Sloj = 1 To 13
+        For Sloj = 1 To 14
             If SMatID(Sloj) = "" Then
             Else
                 ' For air layers Va, Vb and Vc, Rvazduha is read straight after SubVazduhR, so
@@ -292,7 +292,7 @@ Partial Public Class FormS1
         Dim Debljinacm As Decimal
         Dim La As Decimal
         Dim Rc As Decimal
-        For m = 0 To 14
+        For m = 0 To 13
             Debljinacm = Val(DataGridView1("ColumnD", m).Value)
             La = Val(DataGridView1("ColumnLa", m).Value)
             If Debljinacm <= 0 Or La <= 0 Then Exit For
@@ -301,7 +301,7 @@ Partial Public Class FormS1
             DataGridView1("ColumnRbasic", m).Value = Format(Rc, "0.000")
         Next m
         'Korekcija
-        For m = 0 To 14
+        For m = 0 To 13
             ' This pass must follow the first, since it copies ColumnRbasic into ColumnRkor. A
             ' missing correction (0) becomes 1, so the corrected values equal the basic ones. An
             ' existing nonzero correction is left as it is, and its ColumnLaKor and ColumnRkor are

@@ -411,8 +411,8 @@ Partial Public Class FormS1
         Dim Str1 As String = ""
 
         ' The code stops at the first layer without an ID or with a thickness of 0 or less, so
-        ' later layers are left out even when filled. At most 13 layers are written.
-        For i = 1 To 13
+        ' later layers are left out even when filled. At most 14 layers are written.
+        For i = 1 To 14
             If SMatID(i) = "" Or CDec(SMatDeb(i)) <= 0 Then Exit For
             If SHet(i) = True Then ' Het sloj
                 Str1 = Chr(36)
