@@ -314,6 +314,7 @@ Partial Public Class FormS1
 
         For i = 1 To 14
             DataGridView1("ColumnSifra", i - 1).Value = SMatID(i)
+            MatAvD = SMatDeb(i)
             If MatAvD > 0 Then
                 DataGridView1("ColumnD", i - 1).Value = MatAvD
             Else
