@@ -27,6 +27,7 @@ Partial Public Class FormS1
         ' PictureBoxSklop, the value o starts with. With Option Strict Off, CreateGraphics and
         ' later Width and Height are late-bound calls on o.
         g = o.CreateGraphics
+        Try
         g.Clear(Color.White)
 
         HighlightSelected = Selektovan
@@ -132,10 +133,10 @@ Partial Public Class FormS1
             Else
 dalje:
                 If orijentacijaHor = True Then
-                    Rect.X = oriXstart * skala
-                    kvad.X = (Rect.X + 1) * skala
-                    Rect.Y = FunOrijentacija(o, OrijentacijaSklopa, Rect.Y, IIsloj, skala) * skala
-                    kvad.Y = (Rect.Y + 1) * skala
+                    Rect.X = oriXstart
+                    kvad.X = Rect.X + 1
+                    Rect.Y = FunOrijentacija(o, OrijentacijaSklopa, Rect.Y, IIsloj, skala)
+                    kvad.Y = Rect.Y + 1
                     ' A solid horizontal layer spans the full width of the target box.
                     Rect.Width = o.Width
                     Rect.Height = SMatDeb(IIsloj) * skala
@@ -190,9 +191,10 @@ dole:
                     ' Only the selected layer gets the 3 px magenta outline. Rect is computed for
                     ' every layer but drawn for this one only.
                     If IIsloj = SslojSelected Then
-                        Dim RozaPen = New Pen(Brushes.Magenta)
-                        RozaPen.Width = 3
-                        g.DrawRectangle(RozaPen, Rect)
+                        Using RozaPen As New Pen(Brushes.Magenta)
+                            RozaPen.Width = 3
+                            g.DrawRectangle(RozaPen, Rect)
+                        End Using
                     End If
                 End If
 
@@ -200,13 +202,17 @@ dole:
                     oriY1 = FunOrijentacija(o, OrijentacijaSklopa, oriY1, IIsloj, skala)
                     ' Horizontal labels stack 10 px apart from oriYup. Each leader line runs from
                     ' its label to the middle of its layer, oriY1 + oriY2 / 2.
-                    g.DrawString(IIsloj.ToString + ": " + SMatOpis(IIsloj) + " d=" + CStr(SMatDeb(IIsloj)) + " cm", New Font("Arial", 6), Brushes.Black, New PointF(oriX + 3, oriYup + A))
+                    Using fontLabel As New Font("Arial", 6)
+                        g.DrawString(IIsloj.ToString + ": " + SMatOpis(IIsloj) + " d=" + CStr(SMatDeb(IIsloj)) + " cm", fontLabel, Brushes.Black, New PointF(oriX + 3, oriYup + A))
+                    End Using
                     g.DrawLine(Pens.Black, oriX + 10, oriYup + A, oriX + 10, oriY1 + oriY2 / 2)
                     A += 10
                 Else
 
                     oriX1 = FunOrijentacija(o, OrijentacijaSklopa, oriX1, IIsloj, skala)
-                    g.DrawString(IIsloj.ToString, New Font("Arial", 10), Brushes.Black, New PointF(oriXstart - 40, oriY + 4))
+                    Using fontLabel As New Font("Arial", 10)
+                        g.DrawString(IIsloj.ToString, fontLabel, Brushes.Black, New PointF(oriXstart - 40, oriY + 4))
+                    End Using
                     g.DrawLine(Pens.Black, oriXstart - 20, oriY + 12, oriXstart + (oriX1 + oriX2 / 2), oriY + 12)
                 End If
                 If orijentacijaHor = True Then
@@ -243,8 +249,10 @@ strelica:
                 g.DrawString(InSS, New Font("Arial", 7 * skala), Brushes.Red, New PointF(oriXin, oriYin))
                 g.DrawString(OutSS, New Font("Arial", 7 * skala), Brushes.Blue, New PointF(oriXout, oriYout))
             End If
-            g.Dispose()
         End If
+        Finally
+            g.Dispose()
+        End Try
     End Sub
 
 
