@@ -108,19 +108,12 @@ Public Class FormS2
             ' 0.5 and SumaR 2.5 give 5.
             SlojdT(i) = SumaT * SlojR(i) / SumaR
             SlojdTdif(i) = SumaTdif * SlojR(i) / SumaR
-            If i > 0 Then
-                SlojdPprim(i) = SlojPprim(i - 1) - SlojPprim(i)
-                DataGridView1.Item("ColumndPprim", i + 1).Value = Format(SlojdPprim(i), "0.000")
-            End If
 
             SumaRdif += SlojDifR(i)
             DataGridView1.Item("ColumndT", i + 1).Value = Format(SlojdT(i), "0.000")
             DataGridView1.Item("ColumndTdif", i + 1).Value = Format(SlojdTdif(i), "0.000")
 
         Next i
-
-        SlojdPprim(0) = PinternoPrim - SlojPprim(0)
-        DataGridView1.Item("ColumndPprim", 1).Value = Format(SlojdPprim(0), "0.000")
 
         SlojT(0) = Ti - SlojdT(0)
         SlojTdif(0) = TiDif - SlojdTdif(0)
@@ -165,6 +158,13 @@ Public Class FormS2
             Else
                 SlojPprim(i) = 0.6107 * (1 + SlojTdif(i) / 109.8) ^ 8.02
             End If
+        Next
+
+        SlojdPprim(0) = PinternoPrim - SlojPprim(0)
+        DataGridView1.Item("ColumndPprim", 1).Value = Format(SlojdPprim(0), "0.000")
+        For i As Integer = 1 To nSlojeva + 1
+            SlojdPprim(i) = SlojPprim(i - 1) - SlojPprim(i)
+            DataGridView1.Item("ColumndPprim", i + 1).Value = Format(SlojdPprim(i), "0.000")
         Next
 
         For i As Integer = 0 To nSlojeva
@@ -266,8 +266,8 @@ Public Class FormS2
         'Dry
         Dim qm01, PrimerDry As Decimal
         qm01 = 0 : PrimerDry = 0
-        If SumaDifR2 > 0 Then
-            ' qm01 stays 0 unless SumaDifR2 > 0, and PrimerDry stays 0 unless qm01 > 0, which
+        If SumaDifR1 > 0 AndAlso SumaDifR2 > 0 Then
+            ' qm01 stays 0 unless SumaDifR1 and SumaDifR2 are both > 0, and PrimerDry stays 0 unless qm01 > 0, which
             ' makes the report line show "-" instead of a day count.
             qm01 = NulaSedeset * (2.063 - 1.341) / SumaDifR1 + NulaSedeset * (2.063 - 1.341) / SumaDifR2
         End If
