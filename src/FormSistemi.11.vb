@@ -188,7 +188,8 @@ Partial Public Class FormSistemi
             SubWriteCodeVentilacija()
             ' RowCount - 2 is the last row before the grid's final row. Stepping onto that final
             ' row hides the property grid instead of loading properties for it.
-            If GridVentilacijaSelRow = DataGridViewVentilacija.RowCount - 2 Then
+            If GridVentilacijaSelRow = DataGridViewVentilacija.RowCount - 1 Then
+            ElseIf GridVentilacijaSelRow = DataGridViewVentilacija.RowCount - 2 Then
                 GridVentilacijaSelRow = GridVentilacijaSelRow + 1
                 PropertyGridVentilacija.Visible = False
             Else
@@ -207,7 +208,8 @@ Partial Public Class FormSistemi
         End If
 
         If e.KeyCode = Keys.Down Then
-            If GridVentilacijaSelRow = DataGridViewVentilacija.RowCount - 2 Then
+            If GridVentilacijaSelRow = DataGridViewVentilacija.RowCount - 1 Then
+            ElseIf GridVentilacijaSelRow = DataGridViewVentilacija.RowCount - 2 Then
                 GridVentilacijaSelRow = GridVentilacijaSelRow + 1
                 PropertyGridVentilacija.Visible = False
             Else
@@ -264,7 +266,8 @@ Partial Public Class FormSistemi
         If e.KeyCode = Keys.Enter Then
             SubCalculateDataGridViewOsvetljenje()
             SubWriteCodeOsvetljenje()
-            If GridOsvetljenjeSelectedRow = DataGridViewOsvetljenje.RowCount - 2 Then
+            If GridOsvetljenjeSelectedRow = DataGridViewOsvetljenje.RowCount - 1 Then
+            ElseIf GridOsvetljenjeSelectedRow = DataGridViewOsvetljenje.RowCount - 2 Then
                 GridOsvetljenjeSelectedRow = GridOsvetljenjeSelectedRow + 1
                 PropertyGridVentilacija.Visible = False
             Else
@@ -282,7 +285,8 @@ Partial Public Class FormSistemi
         End If
 
         If e.KeyCode = Keys.Down Then
-            If GridOsvetljenjeSelectedRow = DataGridViewOsvetljenje.RowCount - 2 Then
+            If GridOsvetljenjeSelectedRow = DataGridViewOsvetljenje.RowCount - 1 Then
+            ElseIf GridOsvetljenjeSelectedRow = DataGridViewOsvetljenje.RowCount - 2 Then
                 GridOsvetljenjeSelectedRow = GridOsvetljenjeSelectedRow + 1
                 PropertyGridVentilacija.Visible = False
             Else
