@@ -126,6 +126,7 @@ Partial Public Class FormSistemi
             ' The row at RowCount - 1 is never loaded into the properties: stepping onto it hides
             ' the property grid and exits. The index still advances, so a later Up returns to
             ' RowCount - 2.
+            If GridSTVselRow >= DataGridViewSTV.RowCount - 1 Then Exit Sub
             If GridSTVselRow = DataGridViewSTV.RowCount - 2 Then
                 GridSTVselRow = GridSTVselRow + 1
                 PropertyGridSTV.Visible = False
@@ -141,6 +142,7 @@ Partial Public Class FormSistemi
             Call SubGridViewSTVupDown()
         End If
         If e.KeyCode = Keys.Down Then
+            If GridSTVselRow >= DataGridViewSTV.RowCount - 1 Then Exit Sub
             If GridSTVselRow = DataGridViewSTV.RowCount - 2 Then
                 GridSTVselRow = GridSTVselRow + 1
                 PropertyGridSTV.Visible = False
