@@ -19,7 +19,7 @@ Partial Public Class FormSistemi
         FotonaponskiEnergija(ind, IndAzimuth, IndI, 1) = 3.18D
         FotonaponskiEnergija(ind, IndAzimuth, IndI, 2) = 5.43D
         FotonaponskiEnergija(ind, IndAzimuth, IndI, 3) = 9.58D
-        FotonaponskiEnergija(ind, IndAzimuth, IndI, 4) = 1.36D
+        FotonaponskiEnergija(ind, IndAzimuth, IndI, 4) = 13.6D
         FotonaponskiEnergija(ind, IndAzimuth, IndI, 5) = 16.99D
         FotonaponskiEnergija(ind, IndAzimuth, IndI, 6) = 17.72D
         FotonaponskiEnergija(ind, IndAzimuth, IndI, 7) = 18.99D
@@ -125,7 +125,7 @@ Partial Public Class FormSistemi
         FotonaponskiEnergija(ind, IndAzimuth, IndI, 1) = 3.18D
         FotonaponskiEnergija(ind, IndAzimuth, IndI, 2) = 5.43D
         FotonaponskiEnergija(ind, IndAzimuth, IndI, 3) = 9.58D
-        FotonaponskiEnergija(ind, IndAzimuth, IndI, 4) = 1.36D
+        FotonaponskiEnergija(ind, IndAzimuth, IndI, 4) = 13.6D
         FotonaponskiEnergija(ind, IndAzimuth, IndI, 5) = 16.99D
         FotonaponskiEnergija(ind, IndAzimuth, IndI, 6) = 17.72D
         FotonaponskiEnergija(ind, IndAzimuth, IndI, 7) = 18.99D
