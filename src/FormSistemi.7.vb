@@ -108,6 +108,8 @@ Partial Public Class FormSistemi
 
 
         Next count
+        coef.Dispose()
+        Font.Dispose()
         'counter za iscrtavanje osa grafa
         mesecINTi = mesecINTi + 1
 
