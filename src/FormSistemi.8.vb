@@ -116,7 +116,14 @@ Partial Public Class FormSistemi
             End If
 
             'predefinisana vrednost Fc----------------------------------------------------------------------------------------------------
-            OutputFc(j) = Val(DataGridViewVentilacija.Item("ColumnVentFc", j - 1).Value)
+            TempColumn = "ColumnVentFc"
+            If DataGridViewVentilacija.Item(TempColumn, j - 1).Value <> Nothing Then
+                TempString = DataGridViewVentilacija.Item(TempColumn, j - 1).Value.ToString
+                Call FormNumeric.SubConvertStringToNumber(TempString)
+                TempValue = FormNumeric.NumberFromString 'true value
+            Else : TempValue = 0
+            End If
+            OutputFc(j) = TempValue
             ' A missing Fc also replaces the CO2 factor with the default for the selected
             ' regulation (PropisiSelected = 2 or any other value), even if a CO2 value was
             ' entered.
