@@ -28,6 +28,7 @@ Partial Public Class FormSolMatrix
         Dim YS As Integer
         Dim ZeroSol As Integer = 1 '  positive = 1; negative = -1
         Dim brush As System.Drawing.Brush
+        Dim labelFont As New System.Drawing.Font("ArialNarrow", 7)
         vs = 1
 
         ' Scale depends only on SolDayBoolean, so the passed skala has no effect.
@@ -101,18 +102,19 @@ Line1:
             dan = dan + MesecEnd(i)
             R.Width = vsX * MesecEnd(i)
             G.DrawRectangle(Pens.Black, R)
-            G.DrawString(MesecRimski(i), New System.Drawing.Font("ArialNarrow", 7), Brushes.Black, New System.Drawing.PointF(R.X, R.Y))
+            G.DrawString(MesecRimski(i), labelFont, Brushes.Black, New System.Drawing.PointF(R.X, R.Y))
         Next
 
         If SolString = "Ta" Then 'draw zero line for temperatur
             G.DrawLine(Pens.Blue, 0, sender.height - groundLevel, sender.width, sender.height - groundLevel)
-            G.DrawString("Ta=0C", New System.Drawing.Font("ArialNarrow", 7), Brushes.Black, New System.Drawing.PointF(4, sender.height - groundLevel - 11))
+            G.DrawString("Ta=0C", labelFont, Brushes.Black, New System.Drawing.PointF(4, sender.height - groundLevel - 11))
             YS = 12 * skala '   12C
 
             G.DrawLine(Pens.Red, 0, sender.height - groundLevel - YS, sender.width, sender.height - groundLevel - YS)
-            G.DrawString("Ta=12C", New System.Drawing.Font("ArialNarrow", 7), Brushes.Black, New System.Drawing.PointF(4, sender.height - groundLevel - YS - 11))
+            G.DrawString("Ta=12C", labelFont, Brushes.Black, New System.Drawing.PointF(4, sender.height - groundLevel - YS - 11))
 
         End If
+        labelFont.Dispose()
     End Sub
 
     ''' <summary>
@@ -139,6 +141,7 @@ Line1:
         Dim SolHDay As Integer
         Dim SolHDayBefore As Integer
         Dim YSSolartitle As Integer
+        Dim labelFont As New System.Drawing.Font("ArialNarrow", 7)
 
         vs = 1 ' scale of the month rectangle
         SolMax = 2
@@ -183,7 +186,7 @@ Line1:
             dan = dan + MesecEnd(i)
             R.Width = vs * MesecEnd(i)
             G.DrawRectangle(Pens.LightGray, R)
-            G.DrawString(MesecRimski(i), New System.Drawing.Font("ArialNarrow", 7), Brushes.Black, New System.Drawing.PointF(R.X, R.Y))
+            G.DrawString(MesecRimski(i), labelFont, Brushes.Black, New System.Drawing.PointF(R.X, R.Y))
         Next
         YSS = sender.height - 150 'xy coordinate
         ' DayHeatingEnd and DayHeatingStart are day numbers on the same axis, offset by 30.
@@ -192,21 +195,22 @@ Line1:
         SolHHeating = YSCorrection + DayHeatingStart
         G.DrawLine(Pens.Orange, SolHHeating, sender.height - 5, SolHHeating, YSS)
         ' Text is anchored at the marker lines, so the labels move with the heating dates.
-        G.DrawString("Non-heating period", New System.Drawing.Font("ArialNarrow", 7), Brushes.Orange, New System.Drawing.PointF(DayHeating, YSS))
-        G.DrawString("Heating", New System.Drawing.Font("ArialNarrow", 7), Brushes.Blue, New System.Drawing.PointF(SolHHeating, YSS))
-        G.DrawString("Heating period", New System.Drawing.Font("ArialNarrow", 7), Brushes.Blue, New System.Drawing.PointF(YSCorrection + 2, YSS))
+        G.DrawString("Non-heating period", labelFont, Brushes.Orange, New System.Drawing.PointF(DayHeating, YSS))
+        G.DrawString("Heating", labelFont, Brushes.Blue, New System.Drawing.PointF(SolHHeating, YSS))
+        G.DrawString("Heating period", labelFont, Brushes.Blue, New System.Drawing.PointF(YSCorrection + 2, YSS))
 
-        G.DrawString("SOLAR RADIATION - " & Me.ComboBoxAlbaniaLocation.Text & " , " & JM, New System.Drawing.Font("ArialNarrow", 7), Brushes.Black, New System.Drawing.PointF(YSCorrection, 10))
+        G.DrawString("SOLAR RADIATION - " & Me.ComboBoxAlbaniaLocation.Text & " , " & JM, labelFont, Brushes.Black, New System.Drawing.PointF(YSCorrection, 10))
         ''''''''''''''''''''''''' draw legends '''''''''''''''
         YSSolartitle = 30
         ' Legend rows are 30 px apart. Each text colour matches the pen used for that series
         ' above.
-        G.DrawString("SURFACE", New System.Drawing.Font("ArialNarrow", 7), Brushes.Black, New System.Drawing.PointF(420, YSSolartitle))
-        G.DrawString("Horizontal", New System.Drawing.Font("ArialNarrow", 7), Brushes.Black, New System.Drawing.PointF(420, YSSolartitle * 2))
-        G.DrawString("Vertical East", New System.Drawing.Font("ArialNarrow", 7), Brushes.Cyan, New System.Drawing.PointF(420, YSSolartitle * 3))
-        G.DrawString("Vertical South", New System.Drawing.Font("ArialNarrow", 7), Brushes.Red, New System.Drawing.PointF(420, YSSolartitle * 4))
-        G.DrawString("Vertical West", New System.Drawing.Font("ArialNarrow", 7), Brushes.Magenta, New System.Drawing.PointF(420, YSSolartitle * 5))
-        G.DrawString("Vertical North", New System.Drawing.Font("ArialNarrow", 7), Brushes.Blue, New System.Drawing.PointF(420, YSSolartitle * 6))
+        G.DrawString("SURFACE", labelFont, Brushes.Black, New System.Drawing.PointF(420, YSSolartitle))
+        G.DrawString("Horizontal", labelFont, Brushes.Black, New System.Drawing.PointF(420, YSSolartitle * 2))
+        G.DrawString("Vertical East", labelFont, Brushes.Cyan, New System.Drawing.PointF(420, YSSolartitle * 3))
+        G.DrawString("Vertical South", labelFont, Brushes.Red, New System.Drawing.PointF(420, YSSolartitle * 4))
+        G.DrawString("Vertical West", labelFont, Brushes.Magenta, New System.Drawing.PointF(420, YSSolartitle * 5))
+        G.DrawString("Vertical North", labelFont, Brushes.Blue, New System.Drawing.PointF(420, YSSolartitle * 6))
+        labelFont.Dispose()
 
     End Sub
 
@@ -217,14 +221,13 @@ Line1:
         Dim LabelString As String
         ' While OnCalcBoolean is set, the label keeps its previous text.
         If OnCalcBoolean = True Then Exit Sub
-        ' Reverses the bar mapping x = 50 + 2*day. For example, x=152 gives day 50. CInt rounds
-        ' halves to even, so x=53 gives 0.
-        day = CInt((e.X - 52) / 2)
+        ' Reverses the bar mapping x = 50 + 2*day. For example, x=150 and x=151 give day 50.
+        day = (e.X - 50) \ 2
         Description = ""
         LabelString = ""
 
-        ' x from 53 to 782 keeps day within 0..365.
-        If e.X <= 782 And e.X > 52 Then
+        ' x from 52 to 781 keeps day within 1..365.
+        If e.X < 782 And e.X >= 52 Then
             temp = Ta(day)
             ' The period shown here comes from the day's temperature, not from DayHeatingStart or
             ' DayHeatingEnd.
@@ -253,10 +256,10 @@ Line1:
         Dim Description As String
         Dim LabelString As String
         If OnCalcBoolean = True Then Exit Sub
-        day = CInt((e.X - 52) / 2)
+        day = (e.X - 50) \ 2
         Description = ""
         LabelString = ""
-        If e.X <= 782 And e.X > 52 Then
+        If e.X < 782 And e.X >= 52 Then
             temp = Ta(day)
             If temp < 12 Then Description = "Heating period" Else Description = "Non-heating period"
             LabelString = "SolE=" & CStr(SolE(day)) & JM & " , " & DayLabel(day) & " , day num. " & CStr(day) & ", " & Description
@@ -280,10 +283,10 @@ Line1:
         Dim Description As String
         Dim LabelString As String
         If OnCalcBoolean = True Then Exit Sub
-        day = CInt((e.X - 52) / 2)
+        day = (e.X - 50) \ 2
         Description = ""
         LabelString = ""
-        If e.X <= 782 And e.X > 52 Then
+        If e.X < 782 And e.X >= 52 Then
             temp = Ta(day)
             If temp < 12 Then Description = "Heating period" Else Description = "Non-heating period"
             LabelString = "SolS=" & CStr(SolS(day)) & JM & " , " & DayLabel(day) & " , day num. " & CStr(day) & ", " & Description
@@ -307,10 +310,10 @@ Line1:
         Dim Description As String
         Dim LabelString As String
         If OnCalcBoolean = True Then Exit Sub
-        day = CInt((e.X - 52) / 2)
+        day = (e.X - 50) \ 2
         Description = ""
         LabelString = ""
-        If e.X <= 782 And e.X > 52 Then
+        If e.X < 782 And e.X >= 52 Then
             temp = Ta(day)
             If temp < 12 Then Description = "Heating period" Else Description = "Non-heating period"
             LabelString = "SolW=" & CStr(SolW(day)) & JM & " , " & DayLabel(day) & " , day num. " & CStr(day) & ", " & Description

@@ -5,14 +5,14 @@ Partial Public Class FormSolMatrix
 		' While OnCalcBoolean is set, the label keeps its previous text.
 		If OnCalcBoolean = True Then Exit Sub
 
-		' The plot starts 52 px from the left, with 2 px per day. VB "/" gives a Double that is
-		' rounded to even on assignment, so e.X 57 gives day 2 and e.X 59 gives day 4. X values 53
-		' to 782 give days 0 to 365, so Ta, SolN and DayLabel need index 365.
-		Dim DayPos As Integer = (e.X - 52) / 2
+		' The plot starts 52 px from the left, with 2 px per day: day = (e.X - 50) \ 2, so e.X 52
+		' and 53 give day 1. X values 52 to 781 give days 1 to 365, so Ta, SolN and DayLabel need
+		' index 365.
+		Dim DayPos As Integer = (e.X - 50) \ 2
 		Dim DayType As String = ""
 		Dim OutputString As String = ""
 		Dim TempDecimal As Decimal
-		If (e.X <= 782) And (e.X > 52) Then
+		If (e.X < 782) And (e.X >= 52) Then
 			' The season is judged from Ta even on the SolN chart.
 			TempDecimal = Ta(DayPos)
 			' Exactly 12 ºC counts as non-heating.
@@ -45,11 +45,11 @@ Partial Public Class FormSolMatrix
 	Private Sub PictureBoxTa_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxTa.MouseMove
 		If OnCalcBoolean = True Then Exit Sub
 
-		Dim DayPos As Integer = (e.X - 52) / 2
+		Dim DayPos As Integer = (e.X - 50) \ 2
 		Dim DayType As String = ""
 		Dim OutputString As String = ""
 		Dim TempDecimal As Decimal
-		If (e.X <= 782) And (e.X > 52) Then
+		If (e.X < 782) And (e.X >= 52) Then
 			TempDecimal = Ta(DayPos)
 			If TempDecimal < 12 Then
 				DayType = "Heating period"
