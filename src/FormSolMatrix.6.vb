@@ -425,6 +425,7 @@ Partial Public Class FormSolMatrix
     Private Sub DataGridView1_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseClick
         ' The grid column index is used directly as the month index, matching the "Column" & month
         ' names used in SubCalc.
+        If e.ColumnIndex < 0 Then Exit Sub
         SelCol = e.ColumnIndex
 
         ' Adding 1 turns the 0-based row index into the day number.
@@ -436,17 +437,17 @@ Partial Public Class FormSolMatrix
     End Sub
 
     ''' <summary>
-    ''' The selection is tracked by counting key presses. Nothing here limits SelCol, and the array
-    ''' read below needs it to stay within 1 to 12.
+    ''' The selection is tracked by counting key presses. Right and Left keep SelCol within 0 to 12
+    ''' (the grid's columns), which the array read below needs.
     ''' </summary>
     Private Sub DataGridView1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyUp
         If e.KeyCode = Keys.Right Then
-            SelCol += 1
+            If SelCol < 12 Then SelCol += 1
             LabelCol.Text = CStr(SelCol)
         End If
 
         If e.KeyCode = Keys.Left Then
-            SelCol -= 1
+            If SelCol > 0 Then SelCol -= 1
             LabelCol.Text = CStr(SelCol)
         End If
         If e.KeyCode = Keys.Up Then
@@ -478,6 +479,7 @@ Partial Public Class FormSolMatrix
     End Sub
 
     Private Sub DataGridViewClimateData_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridViewClimateData.CellMouseClick
+        If e.ColumnIndex < 0 Then Exit Sub
         ClimateDataSelCol = e.ColumnIndex
         LabelClimateDataCol.Text = CStr(ClimateDataSelCol)
         ClimateDataValue(ClimateDataSelCol) = CDec(Val(DataGridViewClimateData(ClimateDataSelCol, 0).Value))
@@ -486,12 +488,12 @@ Partial Public Class FormSolMatrix
 
     Private Sub DataGridViewClimateData_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridViewClimateData.KeyUp
         If e.KeyCode = Keys.Right Then
-            ClimateDataSelCol += 1
+            If ClimateDataSelCol < 12 Then ClimateDataSelCol += 1
             LabelClimateDataCol.Text = CStr(ClimateDataSelCol)
         End If
 
         If e.KeyCode = Keys.Left Then
-            ClimateDataSelCol -= 1
+            If ClimateDataSelCol > 0 Then ClimateDataSelCol -= 1
             LabelClimateDataCol.Text = CStr(ClimateDataSelCol)
         End If
 
