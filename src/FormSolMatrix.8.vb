@@ -100,10 +100,9 @@ Partial Public Class FormSolMatrix
             LocalGridSolHName.Item(LocalGridSolHColumnName & n, FeFront1).Value = DayValue(i)
             FeFront1 += 1
             SumaSolar += DayValue(i)
-            ' Ta is read here before the final loop updates it. When SolString is "Ta", the
-            ' heating days counted in every month block come from the Ta values of the previous
-            ' call, not the ones being read now.
-            If Ta(i) < 12 Then
+            ' Ta is updated only by the final loop. When SolString is "Ta", the heating days
+            ' counted in every month block come from the day values being read now.
+            If If(SolString = "Ta", DayValue(i), Ta(i)) < 12 Then
                 HDmesecno(n) += 1
             End If
         Next
@@ -134,7 +133,7 @@ Partial Public Class FormSolMatrix
             LocalGridSolHName.Item(LocalGridSolHColumnName & n, FeFront1).Value = DayValue(i)
             FeFront1 += 1
             SumaSolar += DayValue(i)
-            If Ta(i) < 12 Then
+            If If(SolString = "Ta", DayValue(i), Ta(i)) < 12 Then
                 HDmesecno(n) += 1
             End If
         Next
@@ -158,7 +157,7 @@ Partial Public Class FormSolMatrix
             LocalGridSolHName.Item(LocalGridSolHColumnName & n, FeFront1).Value = DayValue(i)
             FeFront1 += 1
             SumaSolar += DayValue(i)
-            If Ta(i) < 12 Then
+            If If(SolString = "Ta", DayValue(i), Ta(i)) < 12 Then
                 HDmesecno(n) += 1
             End If
         Next
@@ -182,7 +181,7 @@ Partial Public Class FormSolMatrix
             LocalGridSolHName.Item(LocalGridSolHColumnName & n, FeFront1).Value = DayValue(i)
             FeFront1 += 1
             SumaSolar += DayValue(i)
-            If Ta(i) < 12 Then
+            If If(SolString = "Ta", DayValue(i), Ta(i)) < 12 Then
                 HDmesecno(n) += 1
             End If
         Next
@@ -206,7 +205,7 @@ Partial Public Class FormSolMatrix
             LocalGridSolHName.Item(LocalGridSolHColumnName & n, FeFront1).Value = DayValue(i)
             FeFront1 += 1
             SumaSolar += DayValue(i)
-            If Ta(i) < 12 Then
+            If If(SolString = "Ta", DayValue(i), Ta(i)) < 12 Then
                 HDmesecno(n) += 1
             End If
         Next
@@ -230,7 +229,7 @@ Partial Public Class FormSolMatrix
             LocalGridSolHName.Item(LocalGridSolHColumnName & n, FeFront1).Value = DayValue(i)
             FeFront1 += 1
             SumaSolar += DayValue(i)
-            If Ta(i) < 12 Then
+            If If(SolString = "Ta", DayValue(i), Ta(i)) < 12 Then
                 HDmesecno(n) += 1
             End If
         Next
@@ -254,7 +253,7 @@ Partial Public Class FormSolMatrix
             LocalGridSolHName.Item(LocalGridSolHColumnName & n, FeFront1).Value = DayValue(i)
             FeFront1 += 1
             SumaSolar += DayValue(i)
-            If Ta(i) < 12 Then
+            If If(SolString = "Ta", DayValue(i), Ta(i)) < 12 Then
                 HDmesecno(n) += 1
             End If
         Next
@@ -278,7 +277,7 @@ Partial Public Class FormSolMatrix
             LocalGridSolHName.Item(LocalGridSolHColumnName & n, FeFront1).Value = DayValue(i)
             FeFront1 += 1
             SumaSolar += DayValue(i)
-            If Ta(i) < 12 Then
+            If If(SolString = "Ta", DayValue(i), Ta(i)) < 12 Then
                 HDmesecno(n) += 1
             End If
         Next
@@ -302,7 +301,7 @@ Partial Public Class FormSolMatrix
             LocalGridSolHName.Item(LocalGridSolHColumnName & n, FeFront1).Value = DayValue(i)
             FeFront1 += 1
             SumaSolar += DayValue(i)
-            If Ta(i) < 12 Then
+            If If(SolString = "Ta", DayValue(i), Ta(i)) < 12 Then
                 HDmesecno(n) += 1
             End If
         Next
@@ -326,7 +325,7 @@ Partial Public Class FormSolMatrix
             LocalGridSolHName.Item(LocalGridSolHColumnName & n, FeFront1).Value = DayValue(i)
             FeFront1 += 1
             SumaSolar += DayValue(i)
-            If Ta(i) < 12 Then
+            If If(SolString = "Ta", DayValue(i), Ta(i)) < 12 Then
                 HDmesecno(n) += 1
             End If
         Next
@@ -350,7 +349,7 @@ Partial Public Class FormSolMatrix
             LocalGridSolHName.Item(LocalGridSolHColumnName & n, FeFront1).Value = DayValue(i)
             FeFront1 += 1
             SumaSolar += DayValue(i)
-            If Ta(i) < 12 Then
+            If If(SolString = "Ta", DayValue(i), Ta(i)) < 12 Then
                 HDmesecno(n) += 1
             End If
         Next
@@ -374,7 +373,7 @@ Partial Public Class FormSolMatrix
             LocalGridSolHName.Item(LocalGridSolHColumnName & n, FeFront1).Value = DayValue(i)
             FeFront1 += 1
             SumaSolar += DayValue(i)
-            If Ta(i) < 12 Then
+            If If(SolString = "Ta", DayValue(i), Ta(i)) < 12 Then
                 HDmesecno(n) += 1
             End If
         Next
