@@ -240,7 +240,7 @@ Partial Public Class FormStaklenik1
                     Temp(0) = "Φ.si = (1-Fu) * (Fs * Fc.e * Ff.e * 0.9) * g.e * (Suma(Isi.m * α.si * Ai) - Ip.m * α.sp * Ap * Up * Rse)"
                     ' Here the five orientation terms are printed one by one instead of SumaMesec.
                     ' Their sum is the value the result uses.
-                    Temp(1) = "Φ.si = " & (1 - Fu) & " * (" & Fs & "*" & Fce & "*" & Ffe & "* 0.9) * " & Ge & " * ((" & Isih & "+" & Isie & "+" & Isis & "+" & Isiw & "+" & Isin & ") - " & Ipm(mes) & "* " & AlfaSp & "* " & Ap & "* " & Up & "* " & Rse & "))"
+                    Temp(1) = "Φ.si = " & (1 - Fu) & " * (" & Fs & "*" & Fce & "*" & Ffe & "* 0.9) * " & Ge & " * ((" & Isih & "+" & Isie & "+" & Isis & "+" & Isiw & "+" & Isin & ") - " & Ipm(mes) & "* " & AlfaSp & "* " & Ap & "* " & Up & "* " & Rse & ")"
                     Temp(2) = "Φ.si = " & Format(FIsi(mes), "0.00") & " kWh"
             End Select
 
