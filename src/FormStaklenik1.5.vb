@@ -7,7 +7,11 @@ Partial Public Class FormStaklenik1
             ' the negative check below.
             Rse = Nothing
         Else
-            Rse = sender.text
+            Dim parsedRse As Decimal
+            If Not Decimal.TryParse(sender.text, parsedRse) Then
+                Exit Sub
+            End If
+            Rse = parsedRse
         End If
         ' Only negative values are reset to 0.04. Writing it back to the box raises TextChanged
         ' again, which then runs with the valid value.
@@ -32,6 +36,9 @@ Partial Public Class FormStaklenik1
     End Sub
 
     Private Sub DataGridView1_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseClick
+        If e.RowIndex < 0 Then
+            Exit Sub
+        End If
         GroupBoxInput.Visible = True
         GroupBoxOutput.Visible = True
         PanelCommand.Visible = True
