@@ -146,7 +146,7 @@ Partial Public Class FormStaklenik1
 
     Private Sub DataGridViewFi_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridViewFi.CellMouseClick
         ' Rows 0 to 11 are months 1 to 12; clicks on row 12 or below leave Mesec unchanged.
-        If e.RowIndex >= 12 Then
+        If e.RowIndex >= 12 Or e.RowIndex < 0 Then
         Else
             Mesec = e.RowIndex + 1
             ComboBoxMesec.Text = Mesec
@@ -250,7 +250,9 @@ Partial Public Class FormStaklenik1
         On Error GoTo err_
         Dim ImeSlike As String = s
         Dim NewImage As Image = Image.FromFile(ImeSlike)
+        Dim OldImage As Image = PictureBoxSlika.Image
         PictureBoxSlika.Image = NewImage          'ucitavanje slike
+        If OldImage IsNot Nothing Then OldImage.Dispose()
         Text = Staklenik(FormIntro.Jezik) & "Image = " & s
         Exit Sub
 err_:
