@@ -133,7 +133,7 @@ Public Class FormSuncevoZracenjeOpste
             Case 2
                 IdentSuncevoZracenje = "Klimatski podaci, Crna Gora, zona 2, Nikšić"
             Case 3
-                IdentSuncevoZracenje = "Klimatski podaci, Crna Gora, zona 1, Pljevlja"
+                IdentSuncevoZracenje = "Klimatski podaci, Crna Gora, zona 3, Pljevlja"
             Case 4
                 IdentSuncevoZracenje = "Climate data, Bulgaria, zone 1, North coast of the Black see"
             Case 5
