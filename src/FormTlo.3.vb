@@ -130,10 +130,10 @@ Partial Public Class FormTlo
 
     Public Sub SubPodnaIzolacija()
 
-        ' A non-positive conductivity or thickness exits before any division. Rf and the stored
-        ' value then keep their previous values, even when case 0 is selected.
-        If LambdaPodneIzolacije <= 0 Then Exit Sub
-        If DebljinaPodneIzolacije <= 0 Then Exit Sub
+        ' For case 1, a non-positive conductivity or thickness exits before any division. Rf and
+        ' the stored value then keep their previous values.
+        If PodnaIzolacijaCase = 1 And LambdaPodneIzolacije <= 0 Then Exit Sub
+        If PodnaIzolacijaCase = 1 And DebljinaPodneIzolacije <= 0 Then Exit Sub
         Dim x As Decimal
         ' Only cases 0 and 1 are handled. Any other index leaves x at 0.
         Select Case PodnaIzolacijaCase
@@ -438,7 +438,7 @@ Partial Public Class FormTlo
 
 
         i = i + 1
-        PrintZidUTlu(i) = ToplotniOtporZida(FormIntro.Jezik) & "Rsi=" & RsiW & " m²K/W ;  Rf = " & Rw & " m²K/W ;  Rse = " & RseW & " m²K/W "
+        PrintZidUTlu(i) = ToplotniOtporZida(FormIntro.Jezik) & "Rsi=" & RsiW & " m²K/W ;  Rw = " & Rw & " m²K/W ;  Rse = " & RseW & " m²K/W "
 
 
         i = i + 1
