@@ -44,7 +44,9 @@ Partial Public Class FormTlo
         End If
 
         ' Font size follows the box height, e.g. 160 px gives 10 pt.
-        G.DrawString(string2, New Font(FormOptions.FontDraw, (sender.height / 16)), Brushes.Gray, 10, 10)
+        Using fontCaption As New Font(FormOptions.FontDraw, (sender.height / 16))
+            G.DrawString(string2, fontCaption, Brushes.Gray, 10, 10)
+        End Using
 
         ' Case 0 draws only the caption.
         If IvicnaIzolacijaCase = 0 Then
@@ -109,7 +111,9 @@ Partial Public Class FormTlo
 
             ' x and y place the "D" label, set per case above; they are 0 for case 0, which never
             ' reaches here.
-            G.DrawString("D", New Font(FormOptions.FontDraw, (sender.height / 16)), Brushes.White, x, y)
+            Using fontLabel As New Font(FormOptions.FontDraw, (sender.height / 16))
+                G.DrawString("D", fontLabel, Brushes.White, x, y)
+            End Using
 
         End If
 
@@ -316,9 +320,13 @@ Partial Public Class FormTlo
                 MDIParent1.PodaciNew.PodaciPodnaIzolacija.DebljinaPodneIzolacije = PTdata(9)
                 ComboBoxPodnaIzolacijaCase.SelectedIndex = PTdata(10)
                 LambdaIvicneIzolacije = PTdata(11)
+                MDIParent1.PodaciNew.PodaciIvicnaIzolacija.LambdaIvicneIzolacije = PTdata(11)
                 DebljinaIvicneIzolacije = PTdata(12)
+                MDIParent1.PodaciNew.PodaciIvicnaIzolacija.DebljinaIvicneIzolacije = PTdata(12)
                 SirinaIvicneIzolacije = PTdata(13)
+                MDIParent1.PodaciNew.PodaciIvicnaIzolacija.SirinaIvicneIzolacije = PTdata(13)
                 VisinaIvicneIzolacije = PTdata(14)
+                MDIParent1.PodaciNew.PodaciIvicnaIzolacija.VisinaIvicneIzolacije = PTdata(14)
                 ComboBoxIvicnaIzolacijaCase.SelectedIndex = PTdata(15)
                 Z = PTdata(16)
                 Psi = PTdata(17)
