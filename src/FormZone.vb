@@ -144,9 +144,9 @@ myerror:
             If (Zone1 <> Nothing) And Zone1 = ZoneID Then
 
                 ZonixID = FormPos.DataGridViewPos.Item("ColumnPosID", i).Value
-                ZoneQt = Val(FormPos.DataGridViewPos.Item("ColumnPosQt", i).Value)
-                ZoneT1 = Val(FormPos.DataGridViewPos.Item("ColumnPosTside1", i).Value)
-                ZoneT2 = Val(FormPos.DataGridViewPos.Item("ColumnPosTside2", i).Value)
+                ZoneQt = Val(Replace(FormPos.DataGridViewPos.Item("ColumnPosQt", i).Value, ",", "."))
+                ZoneT1 = Val(Replace(FormPos.DataGridViewPos.Item("ColumnPosTside1", i).Value, ",", "."))
+                ZoneT2 = Val(Replace(FormPos.DataGridViewPos.Item("ColumnPosTside2", i).Value, ",", "."))
                 If ZoneT1 > ZoneT2 Then
                     DeltaT = "losses"
                     Znak = 1
@@ -167,9 +167,9 @@ myerror:
             ' Qt=100 adds +100 W to this zone.
             If (Zone2 <> Nothing) And Zone2 = ZoneID Then
                 ZonixID = FormPos.DataGridViewPos.Item("ColumnPosID", i).Value
-                ZoneQt = Val(FormPos.DataGridViewPos.Item("ColumnPosQt", i).Value)
-                ZoneT1 = Val(FormPos.DataGridViewPos.Item("ColumnPosTside1", i).Value)
-                ZoneT2 = Val(FormPos.DataGridViewPos.Item("ColumnPosTside2", i).Value)
+                ZoneQt = Val(Replace(FormPos.DataGridViewPos.Item("ColumnPosQt", i).Value, ",", "."))
+                ZoneT1 = Val(Replace(FormPos.DataGridViewPos.Item("ColumnPosTside1", i).Value, ",", "."))
+                ZoneT2 = Val(Replace(FormPos.DataGridViewPos.Item("ColumnPosTside2", i).Value, ",", "."))
                 If ZoneT1 < ZoneT2 Then
                     DeltaT = "losses"
                     Znak = 1
@@ -222,6 +222,7 @@ myerror:
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         Dim ItemString As String
         Dim ChangeString As String = ""
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
         ' Late-bound Text of the list box is the selected item's text.
         ItemString = sender.text
         Dim Ang1 As Integer = 1
