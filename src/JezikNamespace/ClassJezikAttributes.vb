@@ -659,8 +659,8 @@ Public Class CO2h
         Get
 
             Dim nameValue As String
-            ' CO2h and CO2w also produce identical text. EnergyCO2 uses the same entry with a
-            ' different suffix, so editing EmisijaCO2 changes all three labels.
+            ' CO2h and CO2w also produce identical text. EnergyCO2 uses the same entry with the
+            ' same suffix, so editing EmisijaCO2 changes all three labels.
             nameValue = ModuleJezik.EmisijaCO2(FormIntro.Jezik) & "  [kg]"
             Return nameValue
         End Get
@@ -847,7 +847,7 @@ Public Class EnergyCO2
         Get
 
             Dim nameValue As String
-            nameValue = ModuleJezik.EmisijaCO2(FormIntro.Jezik) & "  [kWh]"
+            nameValue = ModuleJezik.EmisijaCO2(FormIntro.Jezik) & "  [kg]"
             Return nameValue
         End Get
     End Property
@@ -1004,7 +1004,7 @@ Public Class QhNeeded
         Get
 
             Dim nameValue As String
-            nameValue = ModuleJezik.EnergijaPotrebnaZaGrejanje(FormIntro.Jezik) & " Qh.nd = Qh.l - Qh.nd [kWh]"
+            nameValue = ModuleJezik.EnergijaPotrebnaZaGrejanje(FormIntro.Jezik) & " Qh.nd = Qh.l - Qh.gn [kWh]"
             Return nameValue
         End Get
     End Property
