@@ -386,6 +386,10 @@ Partial Public Class MDIParent1
                 FileOpened = False
             End Try
             fs.Close()
+            If Not FileOpened Then
+                FormIntro.Cursor = Cursors.Arrow
+                Exit Sub
+            End If
             FileName = openFileDialog1.FileName
             SubDetectFilePath(FileName)
             FormL1.TextBoxFileName.Text = FileName
@@ -506,6 +510,7 @@ Partial Public Class MDIParent1
         End If
         LabelHead.Text = filesStr
         Me.Cursor = Cursors.Arrow
+        FormIntro.Cursor = Cursors.Arrow
 
     End Sub
 
