@@ -611,7 +611,7 @@ ErrorSubReadVentCode:
         Next
 
         RichTextBox1.Text = Text
-        Clipboard.SetText(Text)
+        If Text <> "" Then Clipboard.SetText(Text)
 
     End Sub
 

@@ -4,6 +4,10 @@ Partial Public Class MDIParent1
     Public Sub SubSave()
         'save podatka        
         Dim formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        If FileName = "" Then
+            SubSaveAs()
+            Exit Sub
+        End If
         Dim fs As New IO.FileStream(FileName, IO.FileMode.Create)
         Try
             formatter.Serialize(fs, PodaciAll)
@@ -48,6 +52,8 @@ Partial Public Class MDIParent1
                 formatter.Serialize(fs, PodaciAll)
             Catch ex As Exception
                 MsgBox(ex.Message)
+                fs.Close()
+                Exit Sub
             End Try
 
             fs.Close()
@@ -425,7 +431,7 @@ Partial Public Class MDIParent1
             If txt = "" Then Exit For
             out = out + txt + "\"
         Next
-        Clipboard.SetText(out)
+        If out <> "" Then Clipboard.SetText(out)
     End Sub
 
     Private Sub Button3D_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
