@@ -112,7 +112,7 @@ Module ModuleCDD
         CDDmatrix(7) = 364
         CDDmatrix(8) = 367
         CDDmatrix(9) = 221
-        CDDmatrix(10) = 82
+        CDDmatrix(10) = 81
         CDDmatrix(11) = 7
         CDDmatrix(12) = 0
     End Sub
@@ -216,7 +216,7 @@ Module ModuleCDD
         CDDmatrix(5) = 167
         CDDmatrix(6) = 277
         CDDmatrix(7) = 378
-        CDDmatrix(8) = 386
+        CDDmatrix(8) = 385
         CDDmatrix(9) = 236
         CDDmatrix(10) = 96
         CDDmatrix(11) = 11
@@ -346,7 +346,7 @@ Module ModuleCDD
         CDDmatrix(6) = 228
         CDDmatrix(7) = 318
         CDDmatrix(8) = 330
-        CDDmatrix(9) = 121
+        CDDmatrix(9) = 181
         CDDmatrix(10) = 61
         CDDmatrix(11) = 5
         CDDmatrix(12) = 0
