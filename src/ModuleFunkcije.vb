@@ -335,12 +335,14 @@ Module ModuleFunkcije
         ' The grid is resized to the record count, which is one less than the separator count.
         ' "{a}b}{c}d}{" has 3 separators and gives 2 rows.
         o.rowcount = BrojacRedova
+        ReDim Redovi(o.RowCount + 1)
 
         For r = 0 To BrojacRedova - 1
             Duzina = Pozicije(r + 1) - Pozicije(r)
             If Duzina > 0 Then Redovi(r) = Mid(s, Pozicije(r) + 1, Duzina - 1)
         Next
 
+        Pozicije(0) = 0
         Red = 0
         ' This writes RowCount - TargetsFirstRow records. In the all-columns branch, record
         ' Red goes to grid row TargetsFirstRow + Red.
@@ -372,7 +374,7 @@ Module ModuleFunkcije
                 Duzina = Pozicije(i + 1) - Pozicije(i)
                 If Duzina > 1 Then
                     Celije(i) = Mid(Redovi(Red), Pozicije(i) + 1, Duzina - 1)
-                    o.Item(i, TargetsFirstRow + Red - 1).Value = Celije(i)
+                    o.Item(i, TargetsFirstRow + Red).Value = Celije(i)
                 End If
             End If
 
@@ -433,6 +435,7 @@ Module ModuleFunkcije
             Case "FormRumunijaSlojevi"
                 FormRumunijaLin.DataGridView1.RowCount = BrojZapisa
         End Select
+        ReDim Redovi(o.RowCount + 1)
 
         For r = 1 To o.RowCount
             Duzina = Pozicije(r + 1) - Pozicije(r)
@@ -646,8 +649,7 @@ Module ModuleFunkcije
     ''' </summary>
     Public Sub SubConvertStringToDecimal(ByVal InputString As String)
 
-        ' If CDec fails, the error is skipped and ReturnDecimal keeps the value from the
-        ' previous call.
+        ' If CDec fails, the error is skipped and ReturnDecimal stays 0.
         On Error Resume Next
 
         ' An empty string or a single space gives 0, while any other whitespace is passed to
@@ -665,6 +667,7 @@ Module ModuleFunkcije
             InputString = Replace(InputString, ",", DecSeparator)
         End If
 
+        ReturnDecimal = 0
         ReturnDecimal = CDec(InputString)
 
     End Sub
@@ -914,6 +917,7 @@ Module ModuleFunkcije
         If BrojZapisa > 0 Then
             o2.rowcount = BrojZapisa + 1
             Kraj = BrojZapisa
+            If Kraj > o1.rowcount - 1 Then Kraj = o1.rowcount - 1
         Else
             Kraj = o2.rowcount - 1
         End If
