@@ -123,7 +123,7 @@ Partial Module ModulePodaci
         i = 23 : LokacijeMatrix(i, 1) = "Gornji Milanovac" : LokacijeMatrix(i, 2) = "Горњи Милановац" : LokacijeMatrix(i, 3) = "Gornji Milanovac" : LokacijeMatrix(i, 4) = "Gornji Milanovac" : LokacijeMatrix(i, 5) = "Горњи Милановац" : LokacijeMatrix(i, 7) = "Gornji Milanovac"
         WikipediaMatrix(i) = "https://en.wikipedia.org/wiki/Gornji_Milanovac"
         GMapsMatrix(i) = "https://www.google.rs/maps/place/Gornji+Milanovac/@44.0225484,20.4659843,10116m/data=!3m2!1e3!4b1!4m2!3m1!1s0x47576a659e384a67:0xdf422be0c46c9836"
-        i = 24 : LokacijeMatrix(i, 1) = "Vrnjačka Banja" : LokacijeMatrix(i, 2) = "Врњачка Бања" : LokacijeMatrix(i, 3) = "Vrnjacka Banja" : LokacijeMatrix(i, 4) = "Vrnjačka Banja" : LokacijeMatrix(i, 5) = "Врњачка Бања" : LokacijeMatrix(i, 7) = "Vrnjacka Banja'24"
+        i = 24 : LokacijeMatrix(i, 1) = "Vrnjačka Banja" : LokacijeMatrix(i, 2) = "Врњачка Бања" : LokacijeMatrix(i, 3) = "Vrnjacka Banja" : LokacijeMatrix(i, 4) = "Vrnjačka Banja" : LokacijeMatrix(i, 5) = "Врњачка Бања" : LokacijeMatrix(i, 7) = "Vrnjacka Banja"
         WikipediaMatrix(i) = "https://en.wikipedia.org/wiki/Vrnjacka_Banja"
         GMapsMatrix(i) = "https://www.google.rs/maps/place/Vrnja%C4%8Dka+Banja/@43.5943191,20.8852671,10188m/data=!3m2!1e3!4b1!4m2!3m1!1s0x47565788a91041e7:0x4220d2188040c675"
         i = 25 : LokacijeMatrix(i, 1) = "Divčibare" : LokacijeMatrix(i, 2) = "Дивчибаре" : LokacijeMatrix(i, 3) = "Divcibare" : LokacijeMatrix(i, 4) = "Divčibare" : LokacijeMatrix(i, 5) = "Дивчибаре" : LokacijeMatrix(i, 7) = "Divcibare"
