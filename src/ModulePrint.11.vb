@@ -99,6 +99,7 @@ Partial Module ModulePrint
         ' Moves back so each data row lines up with its label. Labels sit at rows 3.9 and 5.9; 5.9
         ' - 2.5 = 3.4, and values drawn at RBR + 0.5 land on 3.9, then 5.9 for the next grid row.
         RBR = RBR - 2.5
+        Dim FontVrednost As New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold)
         For j = 0 To DataGridView.rowcount - 1
             ' Column 0 is not printed. Grid column i is drawn at Xline(i + 1), so column 1 goes
             ' under the installed-power heading.
@@ -107,14 +108,14 @@ Partial Module ModulePrint
                 ' Values up to 30 characters print on one line. Values of 31 to 60 characters are
                 ' split into two lines one row apart. Longer values are not drawn.
                 If Len(Vrednost(i)) <= UkupnoVrednosti Then
-                    e.Graphics.DrawString(Vrednost(i), New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, Xline(i + 1), Ystart + f * (RBR + 0.5))
+                    e.Graphics.DrawString(Vrednost(i), FontVrednost, Brushes.Black, Xline(i + 1), Ystart + f * (RBR + 0.5))
                 End If
                 If Len(Vrednost(i)) > UkupnoVrednosti And Len(Vrednost(i)) <= UkupnoVrednosti * 2 Then
                     Vrednost1(1) = Mid(Vrednost(i), 1, UkupnoVrednosti)
                     Vrednost1(2) = Mid(Vrednost(i), UkupnoVrednosti + 1, UkupnoVrednosti)
-                    e.Graphics.DrawString(Vrednost1(1), New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, Xline(i + 1), Ystart + f * RBR)
+                    e.Graphics.DrawString(Vrednost1(1), FontVrednost, Brushes.Black, Xline(i + 1), Ystart + f * RBR)
                     RBR += 1
-                    e.Graphics.DrawString(Vrednost1(2), New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, Xline(i + 1), Ystart + f * RBR)
+                    e.Graphics.DrawString(Vrednost1(2), FontVrednost, Brushes.Black, Xline(i + 1), Ystart + f * RBR)
                     ' Restores RBR so the next column of the same grid row starts on the same row.
                     RBR -= 1
                 End If
@@ -123,6 +124,7 @@ Partial Module ModulePrint
             RBR = RBR + 2
 
         Next
+        FontVrednost.Dispose()
         Tekst = Komentar(FormIntro.Jezik)
         e.Graphics.DrawString(Tekst, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xline(1), Ystart + f * RBR)
         Tekst = FormInputCG.OpremaUredjajiCGopis
@@ -243,6 +245,7 @@ ErrorSubDrawCGopremaUredjajiZaZonu:
         Xmax = 100
         Dim Vrednost_prethodna As String = ""
         Dim Vrednost_sledeca As String = ""
+        Dim FontVrednost As New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold)
         For Redni = 0 To DataGridView.rowcount - 1
             ' Rows end at the first row whose column 1 value is 0. Val also gives 0 for empty or
             ' non-numeric text.
@@ -266,17 +269,17 @@ ErrorSubDrawCGopremaUredjajiZaZonu:
                     Vrednost(i) = DataGridView.Item(i, Redni).Value
                 End If
                 If Len(Vrednost(i)) <= UkupnoVrednosti Then
-                    e.Graphics.DrawString(Vrednost(i), New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, Xline(i), Ystart + f * RBR)
+                    e.Graphics.DrawString(Vrednost(i), FontVrednost, Brushes.Black, Xline(i), Ystart + f * RBR)
                 End If
                 If Len(Vrednost(i)) > UkupnoVrednosti And Len(Vrednost(i)) <= UkupnoVrednosti * 2 Then
                     Vrednost1(1) = Mid(Vrednost(i), 1, UkupnoVrednosti)
                     Vrednost1(2) = Mid(Vrednost(i), UkupnoVrednosti + 1, UkupnoVrednosti)
                     ' Two-line values are raised 10 pixels so both lines fit inside the row's
                     ' two-row band.
-                    e.Graphics.DrawString(Vrednost1(1), New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, Xline(i), Ystart + f * RBR - 10)
+                    e.Graphics.DrawString(Vrednost1(1), FontVrednost, Brushes.Black, Xline(i), Ystart + f * RBR - 10)
 
                     RBR += 1
-                    e.Graphics.DrawString(Vrednost1(2), New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, Xline(i), Ystart + f * RBR - 10)
+                    e.Graphics.DrawString(Vrednost1(2), FontVrednost, Brushes.Black, Xline(i), Ystart + f * RBR - 10)
                     RBR -= 1
                 End If
             Next
@@ -284,6 +287,7 @@ ErrorSubDrawCGopremaUredjajiZaZonu:
             g.DrawLine(Pens.Gray, Xline(1) - PrintLine, Ystart + f * RBR - PrintLine2, Xline(9) + PrintLine, Ystart + f * RBR - PrintLine2)
 
         Next
+        FontVrednost.Dispose()
         ' Vertical lines run from the last rule back up to row 2. Xline(2) is skipped because it
         ' only marks where the comment text starts. For i = 8 the sign flips, so the line moves
         ' right by PrintLine and meets the rules' right end at Xline(9) + PrintLine.
