@@ -252,15 +252,15 @@ Partial Public Class FormPrint
         SubDrawTabela2(sender, e, Xpos, Ypos, True, False, False)
 
         ' The sketch height is fixed at 200, and the scale maps the summed thickness of layers
-        ' 1..15 onto that height. For example, 0.40 gives a scale of 500. A zero total makes the
-        ' Decimal division throw.
+        ' 1..15 onto that height. For example, 0.40 gives a scale of 500. A zero total gives a
+        ' scale of 0.
         VisinaSlike = 200
         Dim ukupnaDebljina As Decimal = 0
         For i As Integer = 1 To 15
             ukupnaDebljina = ukupnaDebljina + SMatDeb(i)
         Next
 
-        Skala = Convert.ToSingle((VisinaSlike / ukupnaDebljina))
+        If ukupnaDebljina <> 0 Then Skala = Convert.ToSingle((VisinaSlike / ukupnaDebljina)) Else Skala = 0
         Xpos = 250
         Ypos = 650
         SirinaSlike = 450
@@ -296,7 +296,7 @@ Partial Public Class FormPrint
             VisinaSlike = 200
             ' Here the scale comes from the summed diffusion values of layers 1..15 rather than
             ' their thickness. Layers are therefore drawn in proportion to vapour diffusion, and a
-            ' zero total throws on the division below.
+            ' zero total gives a scale of 0.
             Dim ukupnaDebljina As Decimal = 0
             For i As Integer = 1 To 15
                 ukupnaDebljina = ukupnaDebljina + FormS2.SlojDifR(i)
@@ -309,7 +309,7 @@ Partial Public Class FormPrint
             Ypos = 150
             SubDrawTabela2(sender, e, Xpos, Ypos, False, True, False)
 
-            Skala = Convert.ToSingle((VisinaSlike / ukupnaDebljina))
+            If ukupnaDebljina <> 0 Then Skala = Convert.ToSingle((VisinaSlike / ukupnaDebljina)) Else Skala = 0
             ' Style 2 moves the sketch left and narrows it, leaving room to the right. Any other
             ' style keeps x at 200 and SirinaSlike at whatever value the previous page left.
             Select Case PrintStyle

@@ -171,7 +171,9 @@ Partial Module ModulePrint
                 ' to 36 characters it splits into two 18-character lines; for example, 25
                 ' characters print as 18 + 7. A longer cell is not printed.
                 If Len(str(i)) <= startT Then
-                    e.Graphics.DrawString(str(i), New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, Xpos1(i), Ystart + f * (Ypos + 0.5))
+                    Dim cellFont As New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold)
+                    e.Graphics.DrawString(str(i), cellFont, Brushes.Black, Xpos1(i), Ystart + f * (Ypos + 0.5))
+                    cellFont.Dispose()
                 End If
                 If Len(str(i)) > startT And Len(str(i)) <= startT * 2 Then
                     str1(1) = Mid(str(i), 1, startT)
@@ -362,6 +364,8 @@ ErrorSubDrawIlustraciju:
         Dim sft As New StringFormat(StringFormatFlags.LineLimit)
 
         e.Graphics.DrawString(Mid(FormS1.Text, 1), fod, Brushes.Black, 100, 70, sft)
+        fod.Dispose()
+        sft.Dispose()
         SubDrawHeaderLine(sender, e)
 
         Xstart = 200
@@ -406,9 +410,9 @@ ErrorSubDrawIlustraciju:
         Next i
 
         ' Scales the layer drawing so the whole stack is SirinaGrafa wide. For example, layers
-        ' totalling 0.25 give 100 / 0.25 = 400 units per unit of thickness. A zero total throws on
-        ' Decimal division, and this sub has no error handler.
-        Ipovrsina = SirinaGrafa / Debljine
+        ' totalling 0.25 give 100 / 0.25 = 400 units per unit of thickness. A zero total leaves the
+        ' scale at 0.
+        If Debljine <> 0 Then Ipovrsina = SirinaGrafa / Debljine
         BitanKriterijum = False
         Dim Ypos As Integer = 780
         SubDrawSklop(sender, e, tip, num, 100, Ypos, 300, Ipovrsina, BitanKriterijum, False, SirinaGrafa, OrijentacijaSklopa)
@@ -427,8 +431,8 @@ ErrorSubDrawIlustraciju:
 
             ' The second graph uses the same 100-unit width, but it is scaled by the summed
             ' diffusion resistance instead of thickness. It is drawn only when IspodNula is true,
-            ' which means construction types up to 19.
-            Ipovrsina = SirinaGrafa / DifRalR
+            ' which means construction types up to 19. A zero total leaves the scale at 0.
+            If DifRalR <> 0 Then Ipovrsina = SirinaGrafa / DifRalR Else Ipovrsina = 0
             ' Graf Sa difuzijom
             SubDrawSklop(sender, e, tip, num, 450, Ypos, 300, Ipovrsina, BitanKriterijum, True, SirinaGrafa, OrijentacijaSklopa)
             SubDrawZnackeAntene(sender, e, tip, num, 450, Ypos - 20, 100, Ipovrsina, 15, 3, 6)
