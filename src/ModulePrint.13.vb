@@ -101,8 +101,10 @@ Partial Module ModulePrint
                 Ystartnovi = Ystartnovi + 40
             End If
 
-            e.Graphics.DrawString(Orijentacija, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xorijentacija, Ystartnovi)
-            e.Graphics.DrawString(A & "m²", New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, XA, Ystartnovi)
+            Dim FontRed As New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular)
+            e.Graphics.DrawString(Orijentacija, FontRed, Brushes.Black, Xorijentacija, Ystartnovi)
+            e.Graphics.DrawString(A & "m²", FontRed, Brushes.Black, XA, Ystartnovi)
+            FontRed.Dispose()
 
         Next
         Exit Sub
@@ -353,8 +355,8 @@ Partial Module ModulePrint
         If im Is Nothing Then
             Exit Sub
         End If
-        Dim width As Integer = System.Drawing.Image.FromFile(s).Width
-        Dim height As Integer = System.Drawing.Image.FromFile(s).Height
+        Dim width As Integer = im.Width
+        Dim height As Integer = im.Height
 
 
         broj = width / height
@@ -365,6 +367,7 @@ Partial Module ModulePrint
             broj = 1.6
         End If
         e.Graphics.DrawImage(im, Xpositoncopy, Ystart, Xsize * broj, Ysize)
+        im.Dispose()
     End Sub
 
     Public Sub SubDrawOnlyImage(sender As Object, e As PrintPageEventArgs, ByVal s As String, ByVal Xstart As Integer, ByVal Ystart As Integer, ByVal Xsize As Integer, ByVal Ysize As Integer, ByVal A As Decimal, ByVal Kompas As String, ByVal Ash As Decimal)
@@ -386,8 +389,8 @@ Partial Module ModulePrint
         Dim Yplus As Integer
 
         im = System.Drawing.Image.FromFile(s)
-        Dim width As Integer = System.Drawing.Image.FromFile(s).Width
-        Dim height As Integer = System.Drawing.Image.FromFile(s).Height
+        Dim width As Integer = im.Width
+        Dim height As Integer = im.Height
 
         broj = width / height
         ' The cap here is 1.8, unlike 1.6 in SubDrawImage. Example: a 900 x 300 image gives 3,
@@ -420,6 +423,7 @@ Partial Module ModulePrint
                 brojacH3TehnickiOpisIzolacije = 120
         End Select
         e.Graphics.DrawImage(im, Xpositoncopy, Ystart, Xsize * broj, Ysize)
+        im.Dispose()
         Dim Ysize1Ash As Integer
         ' The shaded-area label is printed only in style 0, at x = Xsize + 100 and 20 below the
         ' image top. Example: Xsize 200 puts it at x 300.
@@ -443,11 +447,12 @@ Partial Module ModulePrint
         Dim broj As Decimal
 
         im = System.Drawing.Image.FromFile(s)
-        Dim width As Integer = System.Drawing.Image.FromFile(s).Width
-        Dim height As Integer = System.Drawing.Image.FromFile(s).Height
+        Dim width As Integer = im.Width
+        Dim height As Integer = im.Height
         ' The ratio is not capped here, so a wide image is drawn at its full proportional width.
         broj = width / height
         e.Graphics.DrawImage(im, Xstart, Ystart, Xsize * broj, Ysize)
+        im.Dispose()
 
         Exit Sub
 ' On any failure the error number is shown and nothing more is drawn for this image.
