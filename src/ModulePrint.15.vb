@@ -21,6 +21,8 @@ Module ModulePrint
         Dim Format2 As New StringFormat(StringFormatFlags.LineLimit)
         ' CurrentFont and the sizes must be refreshed before any of the New Font calls below.
         Call SubFont()
+        Dim FontRegular1 As New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular)
+        Dim FontRegular2 As New Font(CurrentFont, CurrentFontSize2, FontStyle.Regular)
         Dim redno As String
         Dim rederr As String
         Dim redno1 As String
@@ -31,7 +33,7 @@ Module ModulePrint
         redno = FormS1.LabelEta.Text
         rbr = rbr + 1
 
-        e.Graphics.DrawString((ProveraLetnjeStabilnosti(FormIntro.Jezik) + TextLine), New Font(CurrentFont, CurrentFontSize2, FontStyle.Regular), Brushes.Black, Xstart, Ystart + CurrentYdistance * rbr, Format2)
+        e.Graphics.DrawString((ProveraLetnjeStabilnosti(FormIntro.Jezik) + TextLine), FontRegular2, Brushes.Black, Xstart, Ystart + CurrentYdistance * rbr, Format2)
 
 
         If FormPrint.PrintStyle > 0 Then
@@ -48,9 +50,9 @@ Module ModulePrint
             ' With styles 1 and 2 the ν caption and value take rows 3 and 4, and the η ones rows 6
             ' and 7. Style 0 uses rows 2 and 3 instead.
             rbr = rbr + 2
-            e.Graphics.DrawString((tempFaktorPrigusenjaAPF), New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart, Ystart + CurrentYdistance * rbr, Format2)
+            e.Graphics.DrawString((tempFaktorPrigusenjaAPF), FontRegular1, Brushes.Black, Xstart, Ystart + CurrentYdistance * rbr, Format2)
             rbr = rbr + 1
-            e.Graphics.DrawString((rederr1), New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart, Ystart + CurrentYdistance * rbr, Format2)
+            e.Graphics.DrawString((rederr1), FontRegular1, Brushes.Black, Xstart, Ystart + CurrentYdistance * rbr, Format2)
 
 
             Dim FaktorKasnjenjaAPF As String = FaktorKasnjenjaAmplitudeOscilacijeTemperature(FormIntro.Jezik)
@@ -63,15 +65,15 @@ Module ModulePrint
             redno1 = Mid(redno, (Len(FaktorKasnjenjaAPF) + 1), Len(redno) - Len(FaktorKasnjenjaAPF))
 
             rbr = rbr + 2
-            e.Graphics.DrawString((tempFaktorKasnjenjaAPF), New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart, Ystart + CurrentYdistance * rbr, Format2)
+            e.Graphics.DrawString((tempFaktorKasnjenjaAPF), FontRegular1, Brushes.Black, Xstart, Ystart + CurrentYdistance * rbr, Format2)
             rbr = rbr + 1
-            e.Graphics.DrawString((redno1), New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart, Ystart + CurrentYdistance * rbr, Format2)
+            e.Graphics.DrawString((redno1), FontRegular1, Brushes.Black, Xstart, Ystart + CurrentYdistance * rbr, Format2)
         Else
             rbr = rbr + 1
-            e.Graphics.DrawString((FormS1.LabelNi.Text + TextLine), New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart, Ystart + CurrentYdistance * rbr, Format2)
+            e.Graphics.DrawString((FormS1.LabelNi.Text + TextLine), FontRegular1, Brushes.Black, Xstart, Ystart + CurrentYdistance * rbr, Format2)
             rbr = rbr + 1
             ' rbr is 3 at this point, so the fixed row 3 matches rbr.
-            e.Graphics.DrawString((FormS1.LabelEta.Text + TextLine), New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart, Ystart + CurrentYdistance * 3, Format2)
+            e.Graphics.DrawString((FormS1.LabelEta.Text + TextLine), FontRegular1, Brushes.Black, Xstart, Ystart + CurrentYdistance * 3, Format2)
         End If
 
 
@@ -86,6 +88,8 @@ Module ModulePrint
             FormS1.TabControl2.SelectedTab = FormS1.TabPageSklopovi
         End If
 
+        FontRegular1.Dispose()
+        FontRegular2.Dispose()
     End Sub
 
     ''' <summary>
@@ -350,14 +354,15 @@ Module ModulePrint
             ' Decimal.
             Dim proizvodAUF As Decimal = Format(CDec(FormE5.LabelAUF.Text), "0.00")
 
-            ' After a full data row rbr is 14, so 12 puts the total under the A*U*Fx column. If no
-            ' row was drawn, rbr is still 13 from the header and the total lands one column to the
-            ' left.
-            rbr = rbr - 2
+            ' Slot 12 puts the total under the A*U*Fx column, whether or not a data row was drawn.
+            rbr = 12
             oGr.DrawString((CStr(proizvodAUF) + ("W/K")), Myfont2B, Brushes.Black, Xstart + Hx + Hy * rbr, Ystart + HDy + PixelLine * (row - RecordNumber * RecordPage), Format2)
 
         End If
 
+        myFont.Dispose()
+        myFont10.Dispose()
+        myFont10B.Dispose()
 
     End Sub
 
