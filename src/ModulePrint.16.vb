@@ -260,7 +260,9 @@ Partial Module ModulePrint
                 e.Graphics.DrawString((i + 1), New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, (Xstart + colLeft + colWidth * Velicina), CInt(Ystart + colLeft1 + Korak * (i - OdBroja - BrojacElementa)), SFormat) : Velicina = Velicina + 1
             End If
 
-            e.Graphics.DrawString(str1(ID, i), New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, CSng(Xstart + colLeft + ((colWidth * Velicina) * 0.75)), CInt(Ystart + colLeft1 + Korak * (i - OdBroja - BrojacElementa)), SFormat) : Velicina = Velicina + 2
+            Using rowFont As New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular)
+                e.Graphics.DrawString(str1(ID, i), rowFont, Brushes.Black, CSng(Xstart + colLeft + ((colWidth * Velicina) * 0.75)), CInt(Ystart + colLeft1 + Korak * (i - OdBroja - BrojacElementa)), SFormat) : Velicina = Velicina + 2
+            End Using
 
             oneElementOpis = str1(Opis123, i)
 
@@ -319,13 +321,12 @@ Partial Module ModulePrint
                     ' cell empty but take the same 1.5 step, so g, Ff and α stay in one column
                     ' across rows.
                     If str1(Redoslijed2, i) = 5 Then
-                        Velicina = Velicina + 1.5
                         e.Graphics.DrawString(Format(CDec(str1(A_value, i)), "0.00"), New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, (Xstart + colLeft + (colWidth * Velicina)), CInt(Ystart + colLeft1 + Korak * (i - OdBroja - BrojacElementa)), SFormat)
+                        Velicina = Velicina + 1.5
                     Else
                         Velicina = Velicina + 1.5
                     End If
 
-                    Velicina = Velicina + 1.5
                     ' Empty g, Ff and α cells print as "-".
                     If str1(g_index, i) = "" Then
                         G_value = "-"
@@ -364,10 +365,10 @@ Prelazak:
                 CurrentY = CInt(Ystart + colLeft1 + Korak * (i - OdBroja - BrojacElementa))
 
             Case 2
-                ' The total is printed only when the loop left early on an empty ID below
+                ' The total is printed only when the loop left early on an empty ID at or below
                 ' OdBroja + BrSklopova. A page that runs through all its rows gets none, so
                 ' the total appears on the page where the data ends.
-                If i < OdBroja + BrSklopova Then
+                If i <= OdBroja + BrSklopova Then
 
                     szOpis = JezikNamespace.ModuleJezik.Ukupno(FormIntro.Jezik)
                     e.Graphics.DrawString(szOpis, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, CInt(Xstart + colLeft + colWidth * 0), CInt(Ystart + colLeft1 + Korak * (i - OdBroja - BrojacElementa)), SFormat)
