@@ -71,6 +71,9 @@ Partial Module ModulePrint
 
 
 
+        Dim NaslovFont As New Font(CurrentFont, NaslovFontSize, FontStyle.Bold)
+        Dim TabFont As New Font(CurrentFont, TabFontSize, FontStyle.Regular)
+
         ' This holds 13 columns and at most 251 grid rows.
         Dim myarray(20, 250) As String
         Dim arrayLegend(20) As String
@@ -168,18 +171,18 @@ Partial Module ModulePrint
             BrushRect = 20
             ' The first title is drawn only in this style. With PrintStyle 0, Naslov(1) stays
             ' empty.
-            e.Graphics.DrawString(Naslov(1), New Font(CurrentFont, NaslovFontSize, FontStyle.Bold), Brushes.Black, Xstart, Ystart)
+            e.Graphics.DrawString(Naslov(1), NaslovFont, Brushes.Black, Xstart, Ystart)
             Multiply30 = 2
             PRZero = 60
         End If
 
-        e.Graphics.DrawString(Naslov(2), New Font(CurrentFont, NaslovFontSize, FontStyle.Bold), Brushes.Black, Xstart, Ystart + Vshift)
+        e.Graphics.DrawString(Naslov(2), NaslovFont, Brushes.Black, Xstart, Ystart + Vshift)
         void = void + 3.5
 
         For Zaglavlje As Integer = 1 To 12
             ' The label column is 3.5 column widths wide, so month 1 starts at Xstart + 157.5.
             ' Month 12 starts at Xstart + 652.5.
-            e.Graphics.DrawString(MesecRimski(Zaglavlje), New Font(CurrentFont, TabFontSize, FontStyle.Regular), Brushes.Black, Convert.ToSingle((Xstart + Modul) + (Hwidth * void)), Ystart + Vshift + (BrushRect * Multiply30))
+            e.Graphics.DrawString(MesecRimski(Zaglavlje), TabFont, Brushes.Black, Convert.ToSingle((Xstart + Modul) + (Hwidth * void)), Ystart + Vshift + (BrushRect * Multiply30))
             void = void + 1
         Next
 
@@ -193,7 +196,7 @@ Partial Module ModulePrint
 
             For Kolona As Integer = 0 To 12
 
-                e.Graphics.DrawString(myarray(Kolona, Vrsta), New Font(CurrentFont, TabFontSize, FontStyle.Regular), Brushes.Black, Convert.ToSingle((Xstart + Modul) + (Hwidth * void)), Ystart + Vshift + (BrushRect * Vrsta), myStringFormat)
+                e.Graphics.DrawString(myarray(Kolona, Vrsta), TabFont, Brushes.Black, Convert.ToSingle((Xstart + Modul) + (Hwidth * void)), Ystart + Vshift + (BrushRect * Vrsta), myStringFormat)
 
                 If Kolona = 0 Then
                     void = void + 3.5
@@ -227,6 +230,9 @@ Partial Module ModulePrint
         For Bojenje As Integer = 4 To 12
             g.FillRectangle(uBojuj(Bojenje), (Xstart - 40), Ystart + Vshift + (BrushRect * Bojenje), 40, 12)
         Next ' PRINTANJE TABLICE
+
+        NaslovFont.Dispose()
+        TabFont.Dispose()
 
     End Sub 'SubDrawTabelaDD()
 #End Region 'SubDrawTabelaDD()
