@@ -143,7 +143,7 @@ Partial Module ModulePrint
             l = l + 4
             PathSlike = Path + Par(4, num)
             If Par(4, num) <> "" Then
-                SubDrawLinijskeVezeImage(sender, e, PathSlike, Xstart + Ydodatak1 + x * l * 1, Ystart + y + dodatakY * (laststep - 1), 80, 80)
+                SubDrawLinijskeVezeImage(sender, e, PathSlike, Xstart + Ydodatak1 + x * l * 1, Ystart + y + dodatakY * (laststep - 1) + 10, 80, 80)
                 e.Graphics.DrawString(Par(4, num) & CrLf, Myfont3, Brushes.Black, Xstart + Ydodatak1 + x * l * 1, Ystart + y + dodatakY * (laststep - 1), Format1)
             End If
 
@@ -187,6 +187,9 @@ Partial Module ModulePrint
         ' drawn.
         laststep = laststep + 1
         e.Graphics.DrawString(l_PsiUkupno & PsiUkupno & " W/K" & CrLf, Myfont2, Brushes.Black, Xstart + Ydodatak1 + x * l * 1, Ystart + y + xx * 0 + dodatakY * (laststep - 1), Format1)
+        Format1.Dispose()
+        FontN.Dispose()
+        FontB.Dispose()
 
     End Sub
 
@@ -231,6 +234,8 @@ Partial Module ModulePrint
 
         g = e.Graphics
         Call SubFont()
+        Dim FontR As New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular)
+        Dim FontM As New Font(CurrentFont, CurrentFontSize1 - 1, FontStyle.Regular)
         ' Styles 0 to 2 all override this; only another style keeps CurrentYdistance, and then Dx,
         ' Xres and Ydodatak stay 0.
         Dim Yvar2 As Integer = CurrentYdistance
@@ -298,20 +303,20 @@ Partial Module ModulePrint
             Naziv = "n."
         End If
 
-        e.Graphics.DrawString(Naziv, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * 0, Ystart + Ydodatak1, Format1)
-        e.Graphics.DrawString("d" & CrLf, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * 0.5, Ystart + Ydodatak1, Format1)
+        e.Graphics.DrawString(Naziv, FontR, Brushes.Black, Xstart + Ydodatak * 0, Ystart + Ydodatak1, Format1)
+        e.Graphics.DrawString("d" & CrLf, FontR, Brushes.Black, Xstart + Ydodatak * 0.5, Ystart + Ydodatak1, Format1)
         Naziv = JezikNamespace.ModuleJezik.Opis(FormIntro.Jezik)
         ' The description column sits at the fixed x Dx, not relative to Xstart.
-        e.Graphics.DrawString(Naziv & CrLf, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Dx, Ystart + Ydodatak1, Format1)
+        e.Graphics.DrawString(Naziv & CrLf, FontR, Brushes.Black, Dx, Ystart + Ydodatak1, Format1)
 
         ' Column x is Xstart + Ydodatak * (n + Kolonaadjust); style 0 puts ρ at Xstart + 44 * 6 =
         ' Xstart + 264.
-        e.Graphics.DrawString("ρ" & CrLf, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * (5 + Kolonaadjust), Ystart + Ydodatak1, Format1)
-        e.Graphics.DrawString("c" & CrLf, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * (6 + Kolonaadjust), Ystart + Ydodatak1, Format1)
-        e.Graphics.DrawString("λ" & CrLf, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * (7 + Kolonaadjust), Ystart + Ydodatak1, Format1)
-        e.Graphics.DrawString("μ" & CrLf, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * (8 + Kolonaadjust), Ystart + Ydodatak1, Format1)
+        e.Graphics.DrawString("ρ" & CrLf, FontR, Brushes.Black, Xstart + Ydodatak * (5 + Kolonaadjust), Ystart + Ydodatak1, Format1)
+        e.Graphics.DrawString("c" & CrLf, FontR, Brushes.Black, Xstart + Ydodatak * (6 + Kolonaadjust), Ystart + Ydodatak1, Format1)
+        e.Graphics.DrawString("λ" & CrLf, FontR, Brushes.Black, Xstart + Ydodatak * (7 + Kolonaadjust), Ystart + Ydodatak1, Format1)
+        e.Graphics.DrawString("μ" & CrLf, FontR, Brushes.Black, Xstart + Ydodatak * (8 + Kolonaadjust), Ystart + Ydodatak1, Format1)
         If FormPrint.PrintStyle = 2 Then
-            e.Graphics.DrawString("R" & CrLf, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * (9 + Kolonaadjust), Ystart + Ydodatak1, Format1)
+            e.Graphics.DrawString("R" & CrLf, FontR, Brushes.Black, Xstart + Ydodatak * (9 + Kolonaadjust), Ystart + Ydodatak1, Format1)
         End If
 
 
@@ -326,13 +331,13 @@ Partial Module ModulePrint
                 Ydodatak1 = Ydodatak1 + 17
         End Select
 
-        e.Graphics.DrawString("[cm]" & CrLf, New Font(CurrentFont, CurrentFontSize1 - 1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * 0.5, Ystart + Ydodatak1, Format1)
-        e.Graphics.DrawString("[kg/m³]" & CrLf, New Font(CurrentFont, CurrentFontSize1 - 1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * (5 + Kolonaadjust), Ystart + Ydodatak1, Format1)
-        e.Graphics.DrawString("[J/kgK]" & CrLf, New Font(CurrentFont, CurrentFontSize1 - 1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * (6 + Kolonaadjust), Ystart + Ydodatak1, Format1)
-        e.Graphics.DrawString("[W/mK]" & CrLf, New Font(CurrentFont, CurrentFontSize1 - 1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * (7 + Kolonaadjust), Ystart + Ydodatak1, Format1)
-        e.Graphics.DrawString("[-]" & CrLf, New Font(CurrentFont, CurrentFontSize1 - 1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * (8 + Kolonaadjust), Ystart + Ydodatak1, Format1)
+        e.Graphics.DrawString("[cm]" & CrLf, FontM, Brushes.Black, Xstart + Ydodatak * 0.5, Ystart + Ydodatak1, Format1)
+        e.Graphics.DrawString("[kg/m³]" & CrLf, FontM, Brushes.Black, Xstart + Ydodatak * (5 + Kolonaadjust), Ystart + Ydodatak1, Format1)
+        e.Graphics.DrawString("[J/kgK]" & CrLf, FontM, Brushes.Black, Xstart + Ydodatak * (6 + Kolonaadjust), Ystart + Ydodatak1, Format1)
+        e.Graphics.DrawString("[W/mK]" & CrLf, FontM, Brushes.Black, Xstart + Ydodatak * (7 + Kolonaadjust), Ystart + Ydodatak1, Format1)
+        e.Graphics.DrawString("[-]" & CrLf, FontM, Brushes.Black, Xstart + Ydodatak * (8 + Kolonaadjust), Ystart + Ydodatak1, Format1)
         If FormPrint.PrintStyle = 2 Then
-            e.Graphics.DrawString("[m2K/W]" & CrLf, New Font(CurrentFont, CurrentFontSize1 - 1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * (9 + Kolonaadjust), Ystart + Ydodatak1, Format1)
+            e.Graphics.DrawString("[m2K/W]" & CrLf, FontM, Brushes.Black, Xstart + Ydodatak * (9 + Kolonaadjust), Ystart + Ydodatak1, Format1)
         End If
 
         Select Case FormPrint.PrintStyle
@@ -351,11 +356,11 @@ Partial Module ModulePrint
         For i = 0 To 13
             Select Case FormPrint.PrintStyle
                 Case 0
-                    If Val(Par(2, i)) = 0.0 Then Exit Sub
+                    If Val(Par(2, i)) = 0.0 Then Exit For
                 Case 1
-                    If Val(Par(2, i)) = 0.0 Then Exit Sub
+                    If Val(Par(2, i)) = 0.0 Then Exit For
                 Case 2
-                    If Par2(i) = "" Then Exit Sub
+                    If Par2(i) = "" Then Exit For
             End Select
 
             If Val(Par(2, i)) = 0.0 Then
@@ -366,10 +371,10 @@ Partial Module ModulePrint
                 num3 = (i + 1 - NumSlojMeriladjust)
             End If
 
-            e.Graphics.DrawString(num3 & CrLf, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * 0, Ystart + Ydodatak1 + Yvar2 * i, Format1)
-            e.Graphics.DrawString(Naziv & CrLf, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * 0.5, Ystart + Ydodatak1 + Yvar2 * i, Format1)
+            e.Graphics.DrawString(num3 & CrLf, FontR, Brushes.Black, Xstart + Ydodatak * 0, Ystart + Ydodatak1 + Yvar2 * i, Format1)
+            e.Graphics.DrawString(Naziv & CrLf, FontR, Brushes.Black, Xstart + Ydodatak * 0.5, Ystart + Ydodatak1 + Yvar2 * i, Format1)
             ' The description is cut to DuzinaOpisa characters: 45, 50 or 26 by style.
-            e.Graphics.DrawString(Mid(Par2(i), 1, DuzinaOpisa) & CrLf, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Dx, Ystart + Ydodatak1 + Yvar2 * i, Format1)
+            e.Graphics.DrawString(Mid(Par2(i), 1, DuzinaOpisa) & CrLf, FontR, Brushes.Black, Dx, Ystart + Ydodatak1 + Yvar2 * i, Format1)
 
             ' Zero values print as blank, not as 0.0.
             If Val(Par(4, i)) = 0.0 Then
@@ -377,28 +382,28 @@ Partial Module ModulePrint
             Else
                 Naziv = Format(Par(4, i), "0.0")
             End If
-            e.Graphics.DrawString(Naziv, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * (5 + Kolonaadjust), Ystart + Ydodatak1 + Yvar2 * i, Format1)
+            e.Graphics.DrawString(Naziv, FontR, Brushes.Black, Xstart + Ydodatak * (5 + Kolonaadjust), Ystart + Ydodatak1 + Yvar2 * i, Format1)
 
             If Val(Par(5, i)) = 0.0 Then
                 Naziv = ""
             Else
                 Naziv = Format(Par(5, i), "0.0")
             End If
-            e.Graphics.DrawString(Naziv, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * (6 + Kolonaadjust), Ystart + Ydodatak1 + Yvar2 * i, Format1)
+            e.Graphics.DrawString(Naziv, FontR, Brushes.Black, Xstart + Ydodatak * (6 + Kolonaadjust), Ystart + Ydodatak1 + Yvar2 * i, Format1)
 
             If Val(Par(6, i)) = 0.0 Then
                 Naziv = ""
             Else
                 Naziv = Format(Par(6, i), "0.000")
             End If
-            e.Graphics.DrawString(Naziv, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * (7 + Kolonaadjust), Ystart + Ydodatak1 + Yvar2 * i, Format1)
+            e.Graphics.DrawString(Naziv, FontR, Brushes.Black, Xstart + Ydodatak * (7 + Kolonaadjust), Ystart + Ydodatak1 + Yvar2 * i, Format1)
 
             If Val(Par(7, i)) = 0.0 Then
                 Naziv = ""
             Else
                 Naziv = Format(Par(7, i), "0.0")
             End If
-            e.Graphics.DrawString(Naziv, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * (8 + Kolonaadjust), Ystart + Ydodatak1 + Yvar2 * i, Format1)
+            e.Graphics.DrawString(Naziv, FontR, Brushes.Black, Xstart + Ydodatak * (8 + Kolonaadjust), Ystart + Ydodatak1 + Yvar2 * i, Format1)
 
             If FormPrint.PrintStyle = 2 Then
                 If Val(Par(8, i)) = 0.0 Then
@@ -406,13 +411,15 @@ Partial Module ModulePrint
                 Else
                     Naziv = Format(Par(8, i), "0.000")
                 End If
-                e.Graphics.DrawString(Naziv, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Ydodatak * (9 + Kolonaadjust), Ystart + Ydodatak1 + Yvar2 * i, Format1)
+                e.Graphics.DrawString(Naziv, FontR, Brushes.Black, Xstart + Ydodatak * (9 + Kolonaadjust), Ystart + Ydodatak1 + Yvar2 * i, Format1)
             End If
 
 
             ' Each row gets a light rule one unit above its text.
             g.DrawLine(Pens.LightGray, 100, Ystart + Ydodatak1 + Yvar2 * i - 1, Xres, Ystart + Ydodatak1 + Yvar2 * i - 1)
         Next
+        FontR.Dispose()
+        FontM.Dispose()
 
     End Sub
 
