@@ -112,6 +112,7 @@ Partial Module ModulePrint
         If DrawTabelaTemperaturePoljeZaGrejanje = True And DrawTabelaZaDifuziju = True And DrawTabelaZaLetnjiRezim = False Then
             StartColl = 8
             EndColl = 16
+            ColNum = 1
         End If
 
         ' Copies grid columns 1..19 of rows 0..19. The grid therefore needs at least 20 columns
@@ -159,8 +160,8 @@ Partial Module ModulePrint
         End If
 
         ' For styles 1 and 2, the heating units use a fixed 9-point font at Ystart + 20. This
-        ' block tests StartColl only, so it also runs whenever column 8 starts the range.
-        If StartColl = 8 And FormPrint.PrintStyle > 0 Then
+        ' block runs only when heating is printed alone.
+        If StartColl = 8 And EndColl = 10 And FormPrint.PrintStyle > 0 Then
 
             e.Graphics.DrawString("R" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (ColNum + 4 + 6), Ystart + Yvected, Format)
             e.Graphics.DrawString("ΔΘ" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (ColNum + 5 + 6), Ystart + Yvected, Format)
@@ -200,9 +201,9 @@ Partial Module ModulePrint
             e.Graphics.DrawString("[W/m²K]" + NewLine, New System.Drawing.Font(CurrentFont, 9, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (ColNum - 1 + 4), Ystart + k, Format)
         End If
 
-        ' When all three tables are shown, the headings use fixed steps 7..18. These equal Xdamy -
-        ' ColNum with ColNum = 1.
-        If StartColl = 8 And EndColl = 19 Then
+        ' When heating and diffusion are shown, with or without summer, the headings use fixed
+        ' steps 7..18, the summer ones only with summer. These equal Xdamy - ColNum with ColNum = 1.
+        If StartColl = 8 And EndColl >= 16 Then
             e.Graphics.DrawString("R" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (7), Ystart + Yvected, Format)
             e.Graphics.DrawString("ΔΘ" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (8), Ystart + Yvected, Format)
             e.Graphics.DrawString("Θ" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (9), Ystart + Yvected, Format)
@@ -213,9 +214,11 @@ Partial Module ModulePrint
             e.Graphics.DrawString("p'" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (13), Ystart + Yvected, Format)
             e.Graphics.DrawString("p i/e" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (14), Ystart + Yvected, Format)
             e.Graphics.DrawString("r" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (15), Ystart + Yvected, Format)
-            e.Graphics.DrawString("S24" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (16), Ystart + Yvected, Format)
-            e.Graphics.DrawString("D" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (17), Ystart + Yvected, Format)
-            e.Graphics.DrawString("u24" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (18), Ystart + Yvected, Format)
+            If EndColl = 19 Then
+                e.Graphics.DrawString("S24" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (16), Ystart + Yvected, Format)
+                e.Graphics.DrawString("D" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (17), Ystart + Yvected, Format)
+                e.Graphics.DrawString("u24" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (18), Ystart + Yvected, Format)
+            End If
             k = 14
             e.Graphics.DrawString("[m²K/W]" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1 - 1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (7), Ystart + k, Format)
             e.Graphics.DrawString("[ºC]" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1 - 1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (8), Ystart + k, Format)
@@ -227,9 +230,11 @@ Partial Module ModulePrint
             e.Graphics.DrawString("[kPa]" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1 - 1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (13), Ystart + k, Format)
             e.Graphics.DrawString("[kPa]" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1 - 1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (14), Ystart + k, Format)
             e.Graphics.DrawString("[m]" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1 - 1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (15), Ystart + k, Format)
-            e.Graphics.DrawString("[W/m²K]" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1 - 1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (16), Ystart + k, Format)
-            e.Graphics.DrawString("[-]" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1 - 1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (17), Ystart + k, Format)
-            e.Graphics.DrawString("[W/m²K]" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1 - 1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (18), Ystart + k, Format)
+            If EndColl = 19 Then
+                e.Graphics.DrawString("[W/m²K]" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1 - 1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (16), Ystart + k, Format)
+                e.Graphics.DrawString("[-]" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1 - 1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (17), Ystart + k, Format)
+                e.Graphics.DrawString("[W/m²K]" + NewLine, New System.Drawing.Font(CurrentFont, CurrentFontSize1 - 1, FontStyle.Regular), Brushes.Black, Xstart + Xposition + XOffsetForRSI * (18), Ystart + k, Format)
+            End If
         End If
 
         ' Data rows start below the two-line header. That gap is 30 in style 0 and 40 in styles 1
