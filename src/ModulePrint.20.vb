@@ -249,6 +249,7 @@ difu:
         code = MDIParent1.PodaciAll.PodaciE3.CodeMatrix(tip, num)
         Call SubCodeRead(code)
         Call SubFont()
+        Dim FontZnak As New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular)
         For i = 1 To nSlojeva
             ' Markers step right cumulatively: with PomeranjeX 12, marker 3 sits at Xstart + 36.
             ' This keeps markers of thin neighbouring layers apart.
@@ -257,12 +258,14 @@ difu:
             DrawArea.FillRectangle(Brushes.Black, rec1)
             DrawArea.DrawLine(MyPen, rec1.X + (Dimenzija) / 2, rec1.Y, rec1.X + (Dimenzija) / 2, Ystart)
             DrawArea.DrawString(i.ToString(), _
-                     New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), _
+                     FontZnak, _
                      Brushes.Black, _
                      New PointF(rec1.X - Dimenzija, _
                      Ystart - Fsize * 2))
 
         Next i
+        FontZnak.Dispose()
+        MyPen.Dispose()
     End Sub
 
     ''' <summary>
@@ -459,10 +462,11 @@ difu:
                     New PointF(recTi.X - 30, _
                     recTi.Y - 20 * ori_znak + StartPrim))
 
+            Dim FontT As New Font(CurrentFont, 6, FontStyle.Regular)
             For i = 0 To FormS2.nSlojeva
                 g.DrawEllipse(System.Drawing.Pens.Magenta, recT(i).X - d, recT(i).Y - d + StartPrim, 2 * d, 2 * d)
                 g.DrawString(Format(FormS2.SlojT(i), "0.00"), _
-                    New Font(CurrentFont, 6, FontStyle.Regular), _
+                    FontT, _
                     Brushes.Blue, _
                     New PointF(recT(i).X - 20 * ori_znak, _
                     recT(i).Y - 10 + StartPrim))
@@ -473,6 +477,7 @@ difu:
                     g.DrawLine(FC0, ptT(i), ptT(i + 1))
                 End If
             Next i
+            FontT.Dispose()
             g.DrawEllipse(System.Drawing.Pens.Magenta, recTe.X - d, recTe.Y - d + ori_znak * 10 + StartPrim, 2 * d, 2 * d)
             g.DrawString(Format(FormS2.Te, "0.00") + NewLine, _
                     New Font(CurrentFont, 6, FontStyle.Regular), _
@@ -481,17 +486,18 @@ difu:
                     recTe.Y + 20 * ori_znak + StartPrim))
         End If
         If Difuzija Then
+            Dim FontP As New Font(CurrentFont, 6, FontStyle.Regular)
             For i = 0 To FormS2.nSlojeva
                 g.DrawEllipse(System.Drawing.Pens.Magenta, recPprim(i).X - d, recPprim(i).Y - d, 2 * d, 2 * d)
                 g.DrawEllipse(System.Drawing.Pens.Green, recPie(i).X - d, recPie(i).Y - d, 2 * d, 2 * d)
 
                 g.DrawString(Format(FormS2.SlojPie(i), "0.00") & NewLine, _
-                      New Font(CurrentFont, 6, FontStyle.Regular), _
+                      FontP, _
                       Brushes.Green, _
                       New PointF(recPie(i).X - 35, _
                       recPie(i).Y - 10))
                 g.DrawString(Format(FormS2.SlojPprim(i), "0.00") & NewLine, _
-                    New Font(CurrentFont, 6, FontStyle.Regular), _
+                    FontP, _
                     Brushes.Blue, _
                     New PointF(recPprim(i).X + 10, _
                     recPprim(i).Y - 10))
@@ -503,6 +509,7 @@ difu:
                 g.DrawLine(FC0, ptPprim(i), ptPprim(i + 1))
 
             Next i
+            FontP.Dispose()
         End If
         ' Only the two chart pens are disposed here.
         FC0.Dispose()
