@@ -95,7 +95,7 @@ Partial Module ModulePrint
                 'po zonama u slucaju da se npr. radi o zgradi sa vise stanova, pa svaki stan ima posebno vode organizovano grualje i hlagjenje 
                 PrintQvolumen = FormE5.EnergijaVentilacijaZona
         End Select
-        e.Graphics.DrawString("Qv = " + Format((PrintQvolumen), "0.00") + sor + " " + "kWh", New Font(CurrentFont, FontCaption, FontStyle.Bold), Brushes.Black, (aXpoc(2)), (Ystart + f * j))
+        e.Graphics.DrawString("Qv = " + Format((PrintQvolumen), "0.00") + " " + "kWh" + sor, New Font(CurrentFont, FontCaption, FontStyle.Bold), Brushes.Black, (aXpoc(2)), (Ystart + f * j))
         j = j + 1
 
         Headline = SolarniDobiciVELIKAslova(FormIntro.Jezik)
