@@ -85,6 +85,8 @@ Partial Module ModulePrint
         i = i + 1
         ' Printed as stored. The value is not derived here from Qt and Ag.
         e.Graphics.DrawString("Qt/Ag = " & VB.Format(MDIParent1.PodaciAll.PodaciE3.EnergijePoM2, "0.00") & " kWh/m²" & Nl, CurrentFont, Brushes.Black, Xstart, Ystart + f * i)
+        CurrentFont.Dispose()
+        CurrentFontBold.Dispose()
 
 
     End Sub
@@ -175,6 +177,8 @@ Partial Module ModulePrint
 
 
         End Select
+        CurrentFont.Dispose()
+        CurrentFontBold.Dispose()
 
 
     End Sub
