@@ -17,6 +17,7 @@ Partial Module ModulePrint
         Dim Str2 As String
         Dim BrojReda As Integer
         Dim Xstav(5) As Integer, broj As Integer
+        Dim FontR As Font = Nothing, FontB As Font = Nothing
         Xstav(0) = 100
         ' Columns sit at x = 100, 640 and 710. Xstav(3) is 650 in style 0 or 570 otherwise.
         Xstav(1) = Xstav(0) + 540
@@ -38,7 +39,9 @@ Partial Module ModulePrint
             End If
             R1 = Str1 & JezikNamespace.InterniDobici(FormIntro.Jezik)
         End If
-        e.Graphics.DrawString(R1, New Font(CurrentFont, BrojFonta, FontStyle.Bold), Brushes.Black, Xstart, Ystart)
+        FontR = New Font(CurrentFont, BrojFonta, FontStyle.Regular)
+        FontB = New Font(CurrentFont, BrojFonta, FontStyle.Bold)
+        e.Graphics.DrawString(R1, FontB, Brushes.Black, Xstart, Ystart)
 
         ' A heading in style 0 takes one line; any other style leaves a blank line after it.
         If FormPrint.PrintStyle = 0 Then
@@ -49,11 +52,11 @@ Partial Module ModulePrint
         BrojReda = 200
         '//////////////////////
         R1 = JezikNamespace.Naziv(FormIntro.Jezik)
-        e.Graphics.DrawString(R1, New Font(CurrentFont, BrojFonta, FontStyle.Regular), Brushes.Black, Xstav(0), Ystart + f * broj)
+        e.Graphics.DrawString(R1, FontR, Brushes.Black, Xstav(0), Ystart + f * broj)
         R1 = JezikNamespace.Vrednost(FormIntro.Jezik)
-        e.Graphics.DrawString(R1, New Font(CurrentFont, BrojFonta, FontStyle.Regular), Brushes.Black, Xstav(1), Ystart + f * broj)
+        e.Graphics.DrawString(R1, FontR, Brushes.Black, Xstav(1), Ystart + f * broj)
         R1 = JezikNamespace.Jedinica(FormIntro.Jezik)
-        e.Graphics.DrawString(R1, New Font(CurrentFont, BrojFonta, FontStyle.Regular), Brushes.Black, Xstav(2), Ystart + f * broj)
+        e.Graphics.DrawString(R1, FontR, Brushes.Black, Xstav(2), Ystart + f * broj)
         '//////////////////////////
         broj += 1
         For j = 0 To 2
@@ -75,7 +78,7 @@ Partial Module ModulePrint
                     R1 = FormE5.DataGridViewInterniDobici(j, i).Value.ToString
                 End If
                 If j = 4 Then j = 2
-                e.Graphics.DrawString(R1, New Font(CurrentFont, BrojFonta, FontStyle.Regular), Brushes.Black, Xstav(j), Ystart + f * (broj + i))
+                e.Graphics.DrawString(R1, FontR, Brushes.Black, Xstav(j), Ystart + f * (broj + i))
             Next i
         Next j
 
@@ -92,7 +95,7 @@ Partial Module ModulePrint
         Str2 = Enter(1) & Format(FormE5.DobiciOdLjudiReferentno, "0.00") & Enter(2) _
                       & MDIParent1.PodaciAll.PodaciE3.AgrejanoKorisno & "m² "
         Str2 = Str2 & Enter(3) & FormE5.PrisutnostReferentno & Enter(4)
-        e.Graphics.DrawString(Str2 & Enter1, New Font(CurrentFont, BrojFonta, FontStyle.Regular), Brushes.Black, Xstav(0), Ystart + f * broj)
+        e.Graphics.DrawString(Str2 & Enter1, FontR, Brushes.Black, Xstav(0), Ystart + f * broj)
         broj += 1
         Enter(1) = JezikNamespace.ZaBrojDanaGrejanja(FormIntro.Jezik) & " " & "HD" & " ="
         Enter(2) = JezikNamespace.RezultujeEnergijom(FormIntro.Jezik) & " " & "Qp" & " ="
@@ -101,12 +104,12 @@ Partial Module ModulePrint
 
         Str2 = Enter(1) & MDIParent1.PodaciAll.PodaciL1.BrojDanaGrejanja _
                         & Enter(2) & Format(FormE5.EnergijaOdLjudskihDobitaka, "0.0") & " " & "kWh"
-        e.Graphics.DrawString(Str2 & Enter1, New Font(CurrentFont, BrojFonta, FontStyle.Regular), Brushes.Black, Xstav(0), Ystart + f * broj)
+        e.Graphics.DrawString(Str2 & Enter1, FontR, Brushes.Black, Xstav(0), Ystart + f * broj)
 
         ' In styles other than 0, the bold total goes on its own line. In style 0 it shares the
         ' sentence's line at Xstav(3).
         If FormPrint.PrintStyle > 0 Then broj += 1
-        e.Graphics.DrawString("Qp = " & Format(FormE5.EnergijaOdLjudskihDobitaka, "0.00") & " " & "kWh" & Enter1, New Font(CurrentFont, BrojFonta, FontStyle.Bold), Brushes.Black, Xstav(3), Ystart + f * broj)
+        e.Graphics.DrawString("Qp = " & Format(FormE5.EnergijaOdLjudskihDobitaka, "0.00") & " " & "kWh" & Enter1, FontB, Brushes.Black, Xstav(3), Ystart + f * broj)
         '///////////////////////////
         broj += 2
         Enter(1) = JezikNamespace.OdavanjeToploteElektrUredjajaOd(FormIntro.Jezik)
@@ -115,7 +118,7 @@ Partial Module ModulePrint
         Enter(4) = ""
         Str2 = Enter(1) & FormE5.DobiciOdElEnegrijePoJediniciPovrsineReferentno _
                         & Enter(2) & MDIParent1.PodaciAll.PodaciE3.AgrejanoKorisno & "m² "
-        e.Graphics.DrawString(Str2 & Enter1, New Font(CurrentFont, BrojFonta, FontStyle.Regular), Brushes.Black, Xstav(0), Ystart + f * broj)
+        e.Graphics.DrawString(Str2 & Enter1, FontR, Brushes.Black, Xstav(0), Ystart + f * broj)
         broj += 1
         Enter(1) = JezikNamespace.ZaBrojDanaGrejanja(FormIntro.Jezik) & " " & "HD" & " = "
         Enter(2) = JezikNamespace.RezultujeEnergijom(FormIntro.Jezik) & " " & "Q" & "." & "el" & " ="
@@ -123,13 +126,17 @@ Partial Module ModulePrint
         Enter(4) = ""
         Str2 = Enter(1) & MDIParent1.PodaciAll.PodaciL1.BrojDanaGrejanja _
                         & Enter(2) & Format(FormE5.EnergijaOdElektricnihUredjaja, "0.0") & " " & "kWh"
-        e.Graphics.DrawString(Str2 & Enter1, New Font(CurrentFont, BrojFonta, FontStyle.Regular), Brushes.Black, Xstav(0), Ystart + f * broj)
+        e.Graphics.DrawString(Str2 & Enter1, FontR, Brushes.Black, Xstav(0), Ystart + f * broj)
         If FormPrint.PrintStyle > 0 Then broj += 1
-        e.Graphics.DrawString("Qel = " & Format(FormE5.EnergijaOdElektricnihUredjaja, "0.00") & " " & "kWh" & Enter1, New Font(CurrentFont, BrojFonta, FontStyle.Bold), Brushes.Black, Xstav(3), Ystart + f * broj)
+        e.Graphics.DrawString("Qel = " & Format(FormE5.EnergijaOdElektricnihUredjaja, "0.00") & " " & "kWh" & Enter1, FontB, Brushes.Black, Xstav(3), Ystart + f * broj)
 
+        FontR.Dispose()
+        FontB.Dispose()
         Exit Sub
 GreskaU:
         MsgBox("ErrorSubDrawInterni   " & Err.Number)
+        If FontR IsNot Nothing Then FontR.Dispose()
+        If FontB IsNot Nothing Then FontB.Dispose()
 
     End Sub
 End Module
