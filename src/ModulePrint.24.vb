@@ -423,10 +423,18 @@ Partial Module ModulePrint
         rect.Height = 20
         gr.DrawRectangle(Pens.Black, rect)
 
+        SubDisposePasosStr1OLD(FontCharLitle, FontCharAvg, FontCharBold1, FontCharBold2, FontCharBold3, FontCharBold4, vStringFormat)
         ' This exit keeps normal completion from falling into the error message below.
         Exit Sub
 L0:
         MsgBox("ErrorSubDrawPasosMakStr1  " & Err.Number)
+        SubDisposePasosStr1OLD(FontCharLitle, FontCharAvg, FontCharBold1, FontCharBold2, FontCharBold3, FontCharBold4, vStringFormat)
+    End Sub
+
+    Private Sub SubDisposePasosStr1OLD(ByVal ParamArray items() As IDisposable)
+        For Each item As IDisposable In items
+            If item IsNot Nothing Then item.Dispose()
+        Next
     End Sub
 
 End Module
