@@ -78,6 +78,7 @@ Partial Module ModulePrint
         m2 = 2
 
 
+        pf.Dispose()
         pf = pf11
 
 
@@ -169,13 +170,13 @@ Partial Module ModulePrint
                 e.Graphics.DrawString(FormMakPasos.DataGridViewSklopovi.Item("ColID", i - 1).Value, pf, Brushes.Black, k1, Ystart + (f * m2))
                 k1 = k1 + 60
                 e.Graphics.DrawString(FormMakPasos.DataGridViewSklopovi.Item("ColU", i - 1).Value, pf, Brushes.Black, k1, Ystart + (f * m2))
-                k1 = k1 + 50
+                k1 = k1 + 40
                 e.Graphics.DrawString(FormMakPasos.DataGridViewSklopovi.Item("ColUmax", i - 1).Value, pf, Brushes.Black, k1, Ystart + (f * m2))
                 k1 = k1 + 40
                 e.Graphics.DrawString(FormMakPasos.DataGridViewSklopovi.Item("ColZadovoljava", i - 1).Value, pf, Brushes.Black, k1, Ystart + (f * m2))
-                k1 = k1 + 30
-                e.Graphics.DrawString(FormMakPasos.DataGridViewSklopovi.Item("ColA", i - 1).Value, pf, Brushes.Black, k1, Ystart + (f * m2))
                 k1 = k1 + 50
+                e.Graphics.DrawString(FormMakPasos.DataGridViewSklopovi.Item("ColA", i - 1).Value, pf, Brushes.Black, k1, Ystart + (f * m2))
+                k1 = k1 + 40
                 e.Graphics.DrawString(FormMakPasos.DataGridViewSklopovi.Item("ColAeast", i - 1).Value, pf, Brushes.Black, k1, Ystart + (f * m2))
                 k1 = k1 + 50
                 e.Graphics.DrawString(FormMakPasos.DataGridViewSklopovi.Item("ColAsouth", i - 1).Value, pf, Brushes.Black, k1, Ystart + (f * m2))
@@ -187,11 +188,19 @@ Partial Module ModulePrint
                 e.Graphics.DrawString(FormMakPasos.DataGridViewSklopovi.Item("ColG", i - 1).Value, pf, Brushes.Black, k1, Ystart + (f * m2))
 
             Else
+                pf9.Dispose()
+                pf1.Dispose()
+                pf10.Dispose()
+                pf11.Dispose()
                 Exit Sub
             End If
 
         Next i
 
+        pf9.Dispose()
+        pf1.Dispose()
+        pf10.Dispose()
+        pf11.Dispose()
     End Sub
 
     ''' <summary>
@@ -261,6 +270,7 @@ Partial Module ModulePrint
         Ystart = Ystart + (f * 2)
 
         e.Graphics.DrawString(FormMakPasos.LabelBilans1.Text, pf, Brushes.Black, Xstart, Ystart)
+        pf.Dispose()
 
         p.FillRectangle(Brushes.LightGray, Xstart, Ystart + f * 2, sirina, f * 1)
 
@@ -360,10 +370,11 @@ Partial Module ModulePrint
 
         'Bilans 2
 
-        m2 = m2 + 2
+        m2 = Max(m2, 11) + 2
 
-        ' The next table starts below the last data row plus two spare rows. With 5 rows in the
-        ' first table, m2 = 3 + 5 + 2 = 10, so Ystart moves down 220.
+        ' The next table starts below the later of the grid's last row (m2 = 11) and the last data
+        ' row, plus two spare rows. With 5 rows in the first table, m2 = 11 + 2 = 13, so Ystart
+        ' moves down 286.
         Ystart = Ystart + (f * m2)
         pf = ptb
 
@@ -432,9 +443,9 @@ Partial Module ModulePrint
 
         'Bilans3
 
-        m2 = m2 + 2
+        m2 = Max(m2, 11) + 2
 
-        ' The same advance applies: the last data row's m2 plus 2 rows.
+        ' The same advance applies: the later of the grid's last row and the last data row, plus 2 rows.
         Ystart = Ystart + (f * m2)
 
         ' pf is ptb here on every path. It comes from the last loop pass, or from the header setup
@@ -506,6 +517,11 @@ Partial Module ModulePrint
             End If
 
         Next
+        pt.Dispose()
+        pf1.Dispose()
+        pf10.Dispose()
+        pf11.Dispose()
+        ptb.Dispose()
     End Sub
 
     ''' <summary>
@@ -544,6 +560,9 @@ Partial Module ModulePrint
 
         e.HasMorePages = False
         l = 0
+
+        FormatText.Dispose()
+        pf.Dispose()
 
     End Sub
 
