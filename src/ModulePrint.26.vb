@@ -57,8 +57,8 @@ Partial Module ModulePrint
         End If
         ColorImage = System.Drawing.Image.FromFile(Path)
 
-        k = System.Drawing.Image.FromFile(Path).Width
-        ImageHeight = System.Drawing.Image.FromFile(Path).Height
+        k = ColorImage.Width
+        ImageHeight = ColorImage.Height
         ' faktori is width over height, e.g. 800x600 gives 1.333, so the 140-wide photo is drawn
         ' 105 high and keeps its proportions.
         If k >= ImageHeight Then
@@ -68,6 +68,7 @@ Partial Module ModulePrint
         End If
 
         e.Graphics.DrawImage(ColorImage, X, Ystart + 100, width2, width2 / faktori)
+        ColorImage.Dispose()
 
         '**********************************************Marker*******************************************************
         g = e.Graphics
@@ -242,6 +243,10 @@ Partial Module ModulePrint
         e.Graphics.DrawString(FormEnPasos.TextBoxValDatumIzdavanja.Text, font, System.Drawing.Brushes.Black, SirinaKorona(2), Ystart + f * iStr)
         ' Važi do
         e.Graphics.DrawString(FormEnPasos.TextBoxValRokVazenja.Text, font, System.Drawing.Brushes.Black, SirinaKorona(3), Ystart + f * iStr)
+
+        font.Dispose()
+        MyFontBold.Dispose()
+        myFontBigBold.Dispose()
 
         ' This stops normal completion from reaching the message below.
         Exit Sub
