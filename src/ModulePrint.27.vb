@@ -183,6 +183,9 @@ Partial Module ModulePrint
             End If
         Next
 
+        FontMain.Dispose()
+        FontMainBold.Dispose()
+
     End Sub
 
 End Module
