@@ -130,6 +130,7 @@ Partial Module ModulePrint
         e.Graphics.DrawString(FormEnPasos.TextBoxGodisnjaIzmerenaElektricnaEnergija.Text, OneChars, Brushes.Black, VarTab2(1), Ystart + f * IP2)
         e.Graphics.DrawString(FormEnPasos.TextBoxVal1GodisnjaIzmerenaElektricnaEnergija.Text, OneChars, Brushes.Black, VarTab2(1) + Dist1, Ystart + f * IP2)
         e.Graphics.DrawString(FormEnPasos.TextBoxVal2GodisnjaIzmerenaElektricnaEnergija.Text, OneChars, Brushes.Black, VarTab2(1) + Dist2, Ystart + f * IP2)
+        OneChars.Dispose() : OneCharsBold.Dispose()
 
     End Sub
 
@@ -178,6 +179,7 @@ Partial Module ModulePrint
             ' The description is offset 40 units to the right of the number.
             e.Graphics.DrawString(FirstChars, OneChars, Brushes.Black, VarTab2(1) + 40, Ystart + f * IP2) : IP2 += 1
         Next
+        OneChars.Dispose() : OneCharsBold.Dispose()
     End Sub
 
 
@@ -256,6 +258,7 @@ Partial Module ModulePrint
             ' stepping IP2 afterwards starts the next entry below it.
             g.DrawLine(Pens.Black, Xstart, Ystart + f + f * IP2, Xstart + IpCol, Ystart + f + f * IP2) : IP2 += 1
         Next
+        OneChars.Dispose() : OneCharsBold.Dispose() : OneCharsItalic.Dispose()
     End Sub
 
 End Module
