@@ -68,83 +68,85 @@ Partial Module ModulePrint
         '================================================================================
 
         SubFontCG(FormPrint.PrintStyle, CurrentFont)
+        Dim fontRegular As New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular)
+        Dim fontBold As New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Bold)
 
         ttt = VrsteEnergijeEnergentaZaGrijanjeHladjenjeVentilacijuSTV(FormIntro.Jezik)
-        e.Graphics.DrawString("1.2  " & ttt, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, Xstart, (Ystart + f * br))
+        e.Graphics.DrawString("1.2  " & ttt, fontBold, Brushes.Black, Xstart, (Ystart + f * br))
         br = br + 2
 
         ttt = Grijanje(FormIntro.Jezik)
-        e.Graphics.DrawString(ttt, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(2), (Ystart + f * br))
+        e.Graphics.DrawString(ttt, fontRegular, Brushes.Black, Columns(2), (Ystart + f * br))
         ' The 0.55 shifts put both Ventilacija headings at row 1.45, above the others at row 2.
         ' With the second lines at row 2.4, they form two-line headings for Columns(3) and
         ' Columns(5).
         br = br - 0.55
 
         ttt = Ventilacija(FormIntro.Jezik)
-        e.Graphics.DrawString(ttt, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(3), (Ystart + f * br))
+        e.Graphics.DrawString(ttt, fontRegular, Brushes.Black, Columns(3), (Ystart + f * br))
         br = br + 0.55
 
         ttt = Hladjenje(FormIntro.Jezik)
-        e.Graphics.DrawString(ttt, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(4), (Ystart + f * br))
+        e.Graphics.DrawString(ttt, fontRegular, Brushes.Black, Columns(4), (Ystart + f * br))
         br = br - 0.55
 
         ttt = Ventilacija(FormIntro.Jezik)
-        e.Graphics.DrawString(ttt, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(5), (Ystart + f * br))
+        e.Graphics.DrawString(ttt, fontRegular, Brushes.Black, Columns(5), (Ystart + f * br))
         br = br + 0.55
 
         ttt = STV(FormIntro.Jezik)
-        e.Graphics.DrawString(ttt, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(6), (Ystart + f * br))
+        e.Graphics.DrawString(ttt, fontRegular, Brushes.Black, Columns(6), (Ystart + f * br))
         br = br + 0.4
         ttt = Grijanje(FormIntro.Jezik)
-        e.Graphics.DrawString(ttt, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(3), (Ystart + f * br))
+        e.Graphics.DrawString(ttt, fontRegular, Brushes.Black, Columns(3), (Ystart + f * br))
 
         ttt = Hladjenje(FormIntro.Jezik)
-        e.Graphics.DrawString(ttt, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(5), (Ystart + f * br))
+        e.Graphics.DrawString(ttt, fontRegular, Brushes.Black, Columns(5), (Ystart + f * br))
         ' 2.4 + 1.7 = 4.1 is the first source row. The names then step by 2 to row 14.1, and the
         ' electricity and district heating pairs use 1-row steps from 15.5.
         br = br + 1.7
 
         ttt = LozUlje(FormIntro.Jezik)
-        e.Graphics.DrawString(ttt, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(1), (Ystart + f * br))
+        e.Graphics.DrawString(ttt, fontRegular, Brushes.Black, Columns(1), (Ystart + f * br))
         br = br + 2
 
         ttt = Mazut(FormIntro.Jezik)
-        e.Graphics.DrawString(ttt, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(1), (Ystart + f * br))
+        e.Graphics.DrawString(ttt, fontRegular, Brushes.Black, Columns(1), (Ystart + f * br))
         br = br + 2
         ttt = TNG(FormIntro.Jezik)
-        e.Graphics.DrawString(ttt, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(1), (Ystart + f * br))
+        e.Graphics.DrawString(ttt, fontRegular, Brushes.Black, Columns(1), (Ystart + f * br))
         br = br + 2
 
         ttt = Ugalj(FormIntro.Jezik)
-        e.Graphics.DrawString(ttt, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(1), (Ystart + f * br))
+        e.Graphics.DrawString(ttt, fontRegular, Brushes.Black, Columns(1), (Ystart + f * br))
         br = br + 2
 
         ttt = Drvo(FormIntro.Jezik)
-        e.Graphics.DrawString(ttt, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(1), (Ystart + f * br))
+        e.Graphics.DrawString(ttt, fontRegular, Brushes.Black, Columns(1), (Ystart + f * br))
         br = br + 2
 
         ttt = ToplotnaPumpa(FormIntro.Jezik)
-        e.Graphics.DrawString(ttt, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(1), (Ystart + f * br))
+        e.Graphics.DrawString(ttt, fontRegular, Brushes.Black, Columns(1), (Ystart + f * br))
         br = br + 1.4
 
         ttt = ElektricnaEnergija(FormIntro.Jezik)
-        e.Graphics.DrawString(ttt, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(1), (Ystart + f * br))
+        e.Graphics.DrawString(ttt, fontRegular, Brushes.Black, Columns(1), (Ystart + f * br))
         br = br + 1
         ttt = DirektnaUpotreba(FormIntro.Jezik)
-        e.Graphics.DrawString("(" & ttt & ")", New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(1), (Ystart + f * br))
+        e.Graphics.DrawString("(" & ttt & ")", fontRegular, Brushes.Black, Columns(1), (Ystart + f * br))
         br = br + 1
 
         ttt = DaljinskoGrijanje(FormIntro.Jezik)
-        e.Graphics.DrawString(ttt, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(1), (Ystart + f * br))
+        e.Graphics.DrawString(ttt, fontRegular, Brushes.Black, Columns(1), (Ystart + f * br))
         br = br + 1
         ttt = Kogeneracija(FormIntro.Jezik)
-        e.Graphics.DrawString("(" & ttt & ")", New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(1), (Ystart + f * br))
+        e.Graphics.DrawString("(" & ttt & ")", fontRegular, Brushes.Black, Columns(1), (Ystart + f * br))
         br = br + 1
         ttt = DaljinskoGrijanje(FormIntro.Jezik)
-        e.Graphics.DrawString(ttt, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(1), (Ystart + f * br))
+        e.Graphics.DrawString(ttt, fontRegular, Brushes.Black, Columns(1), (Ystart + f * br))
         br = br + 1
         ttt = Toplana(FormIntro.Jezik)
-        e.Graphics.DrawString("(" & ttt & ")", New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(1), (Ystart + f * br))
+        e.Graphics.DrawString("(" & ttt & ")", fontRegular, Brushes.Black, Columns(1), (Ystart + f * br))
 
         n = 18
         j = 100
@@ -160,14 +162,14 @@ Partial Module ModulePrint
                 ' Values of 19 to 36 split into two 18-character lines. Longer values print
                 ' nothing.
                 If Len(TekstSub(h)) <= n Then
-                    e.Graphics.DrawString(TekstSub(h), New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, Columns((h) + 1), (Ystart + f * (br + 0.5)))
+                    e.Graphics.DrawString(TekstSub(h), fontBold, Brushes.Black, Columns((h) + 1), (Ystart + f * (br + 0.5)))
 
                 ElseIf Len(TekstSub(h)) > n And Len(TekstSub(h)) <= n * 2 Then
                     TekstSub1(1) = Mid(TekstSub(h), 1, n)
                     TekstSub1(2) = Mid(TekstSub(h), n + 1, n)
-                    e.Graphics.DrawString(TekstSub1(1), New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, Columns((h) + 1), (Ystart + f * br))
+                    e.Graphics.DrawString(TekstSub1(1), fontBold, Brushes.Black, Columns((h) + 1), (Ystart + f * br))
                     br = br + 1
-                    e.Graphics.DrawString(TekstSub1(2), New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, Columns((h) + 1), (Ystart + f * br))
+                    e.Graphics.DrawString(TekstSub1(2), fontBold, Brushes.Black, Columns((h) + 1), (Ystart + f * br))
                     ' Restores br so the next column starts on the same row.
                     br = br - 1
                 End If
@@ -180,7 +182,7 @@ Partial Module ModulePrint
         ' inner grid line.
         br = br + 1 / 2
         ttt = ModuleJezik.KratakKomentar(FormIntro.Jezik)
-        e.Graphics.DrawString(ttt, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Columns(1), (Ystart + f * br))
+        e.Graphics.DrawString(ttt, fontRegular, Brushes.Black, Columns(1), (Ystart + f * br))
 
 
         nazivT = FormInputCG.EnergijaCGopis
@@ -188,14 +190,14 @@ Partial Module ModulePrint
         ' Up to 100 characters print on one line without moving br. Longer descriptions wrap at
         ' 100 characters per line, up to four lines.
         If Len(nazivT) <= j Then
-            e.Graphics.DrawString(nazivT, New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, Columns(2), (Ystart + f * br))
+            e.Graphics.DrawString(nazivT, fontBold, Brushes.Black, Columns(2), (Ystart + f * br))
 
         ElseIf Len(nazivT) > j And Len(nazivT) <= j * 2 Then
 
             TekstSub(1) = Mid(nazivT, 1, j)
             TekstSub(2) = Mid(nazivT, j + 1, Len(nazivT) - j)
             For h As Integer = 1 To 2
-                e.Graphics.DrawString(TekstSub(h), New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, Columns(2), (Ystart + f * br))
+                e.Graphics.DrawString(TekstSub(h), fontBold, Brushes.Black, Columns(2), (Ystart + f * br))
                 br = br + 1
             Next h
         End If
@@ -205,7 +207,7 @@ Partial Module ModulePrint
             TekstSub(2) = Mid(nazivT, j + 1, j)
             TekstSub(3) = Mid(nazivT, j * 2 + 1, Len(nazivT) - j)
             For h As Integer = 1 To 3
-                e.Graphics.DrawString(TekstSub(h), New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, Columns(2), (Ystart + f * br))
+                e.Graphics.DrawString(TekstSub(h), fontBold, Brushes.Black, Columns(2), (Ystart + f * br))
                 br = br + 1
             Next h
         ElseIf Len(nazivT) > j * 3 And Len(nazivT) <= j * 4 Then
@@ -214,10 +216,12 @@ Partial Module ModulePrint
             TekstSub(3) = Mid(nazivT, j * 2 + 1, j)
             TekstSub(4) = Mid(nazivT, j * 3 + 1, Len(nazivT) - j)
             For h As Integer = 1 To 4
-                e.Graphics.DrawString(TekstSub(h), New System.Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, Columns(2), (Ystart + f * br))
+                e.Graphics.DrawString(TekstSub(h), fontBold, Brushes.Black, Columns(2), (Ystart + f * br))
                 br = br + 1
             Next h
         End If
+        fontRegular.Dispose()
+        fontBold.Dispose()
 
         ' The header and page number are drawn after the table, on the same e.Graphics.
         Call SubDrawObvivelHeader(sender, e)
