@@ -27,6 +27,8 @@ Partial Module ModulePrint
         Dim broj As Integer
         ' Only indices 0 to 8 are set, so pozicija(9) and pozicija(10) stay 0.
         Dim pozicija(10) As Integer
+        Dim fontRegular As Drawing.Font = Nothing
+        Dim fontBold As Drawing.Font = Nothing
         '************************************************************************************************
         pozicija(0) = 10
         pozicija(1) = 100
@@ -88,76 +90,78 @@ Partial Module ModulePrint
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
 
         SubFontCG(FormPrint.PrintStyle, CurrentFont)   '  promenljivost tipa Slova
+        fontRegular = New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular)
+        fontBold = New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Bold)
 
         Jezik = JezikNamespace.ModuleJezik.ObnovljiviIzvoriEnergije(FormIntro.Jezik)
 
-        e.Graphics.DrawString(("1.3  " & Jezik), New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, Xstart, (Ystart + (f * sumakWm2K)))
+        e.Graphics.DrawString(("1.3  " & Jezik), fontBold, Brushes.Black, Xstart, (Ystart + (f * sumakWm2K)))
         sumakWm2K = sumakWm2K + 2
 
         '**************************Header*****************************************************+*
 
         Jezik = JezikNamespace.ModuleJezik.Grijanje(FormIntro.Jezik)
-        e.Graphics.DrawString(Jezik, New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, pozicija(2), (Ystart + (f * sumakWm2K)))
+        e.Graphics.DrawString(Jezik, fontRegular, Brushes.Black, pozicija(2), (Ystart + (f * sumakWm2K)))
         ' Neighbouring header labels alternate 0.45 rows up and down so long words don't collide.
         ' Heating prints at row 2 and ventilation at 1.55.
         sumakWm2K = sumakWm2K - oXwm2K
         Jezik = JezikNamespace.ModuleJezik.Ventilacija(FormIntro.Jezik)
-        e.Graphics.DrawString(Jezik, New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, pozicija(3), (Ystart + (f * sumakWm2K)))
+        e.Graphics.DrawString(Jezik, fontRegular, Brushes.Black, pozicija(3), (Ystart + (f * sumakWm2K)))
         sumakWm2K = sumakWm2K + oXwm2K
 
         Jezik = JezikNamespace.ModuleJezik.Hladjenje(FormIntro.Jezik)
-        e.Graphics.DrawString(Jezik, New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, pozicija(4), (Ystart + (f * sumakWm2K)))
+        e.Graphics.DrawString(Jezik, fontRegular, Brushes.Black, pozicija(4), (Ystart + (f * sumakWm2K)))
         sumakWm2K = sumakWm2K - oXwm2K
         Jezik = JezikNamespace.ModuleJezik.Ventilacija(FormIntro.Jezik)
-        e.Graphics.DrawString(Jezik, New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, pozicija(5), (Ystart + (f * sumakWm2K)))
+        e.Graphics.DrawString(Jezik, fontRegular, Brushes.Black, pozicija(5), (Ystart + (f * sumakWm2K)))
         sumakWm2K = sumakWm2K + oXwm2K
 
         Jezik = JezikNamespace.ModuleJezik.STV(FormIntro.Jezik)
-        e.Graphics.DrawString(Jezik, New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, pozicija(6), (Ystart + (f * sumakWm2K)))
+        e.Graphics.DrawString(Jezik, fontRegular, Brushes.Black, pozicija(6), (Ystart + (f * sumakWm2K)))
         sumakWm2K = sumakWm2K - oXwm2K
         Jezik = JezikNamespace.ModuleJezik.Elektricna(FormIntro.Jezik)
-        e.Graphics.DrawString(Jezik, New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, pozicija(7), (Ystart + (f * sumakWm2K)))
+        e.Graphics.DrawString(Jezik, fontRegular, Brushes.Black, pozicija(7), (Ystart + (f * sumakWm2K)))
         ' From 1.55 this moves to row 2.55 for the second header line.
         sumakWm2K = sumakWm2K + 1
 
         '************************************************
 
         Jezik = JezikNamespace.ModuleJezik.Grijanje(FormIntro.Jezik)
-        e.Graphics.DrawString(Jezik, New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, pozicija(3), (Ystart + (f * sumakWm2K)))
+        e.Graphics.DrawString(Jezik, fontRegular, Brushes.Black, pozicija(3), (Ystart + (f * sumakWm2K)))
 
         Jezik = JezikNamespace.ModuleJezik.Hladjenje(FormIntro.Jezik)
-        e.Graphics.DrawString(Jezik, New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, pozicija(5), (Ystart + (f * sumakWm2K)))
+        e.Graphics.DrawString(Jezik, fontRegular, Brushes.Black, pozicija(5), (Ystart + (f * sumakWm2K)))
 
         Jezik = JezikNamespace.ModuleJezik.energija(FormIntro.Jezik)
-        e.Graphics.DrawString(Jezik, New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, pozicija(7), (Ystart + (f * sumakWm2K)))
+        e.Graphics.DrawString(Jezik, fontRegular, Brushes.Black, pozicija(7), (Ystart + (f * sumakWm2K)))
 
         '************************************
         sumakWm2K = sumakWm2K + 2 - oXwm2K
         ' 2.55 + 2 - 0.45 = 4.1, so the source labels sit at rows 4.1, 6.1, 8.1, 10.1, 11.6 and
         ' 12.6.
         Jezik = JezikNamespace.ModuleJezik.SolarnaTermalna(FormIntro.Jezik)
-        e.Graphics.DrawString(Jezik, New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, pozicija(1), (Ystart + (f * sumakWm2K)))
+        e.Graphics.DrawString(Jezik, fontRegular, Brushes.Black, pozicija(1), (Ystart + (f * sumakWm2K)))
 
         sumakWm2K = sumakWm2K + 2
 
         Jezik = JezikNamespace.ModuleJezik.Biomasa(FormIntro.Jezik)
-        e.Graphics.DrawString(Jezik, New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, pozicija(1), (Ystart + (f * sumakWm2K)))
+        e.Graphics.DrawString(Jezik, fontRegular, Brushes.Black, pozicija(1), (Ystart + (f * sumakWm2K)))
 
         sumakWm2K = sumakWm2K + 2
         Jezik = JezikNamespace.ModuleJezik.Geotermalna(FormIntro.Jezik)
-        e.Graphics.DrawString(Jezik, New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, pozicija(1), (Ystart + (f * sumakWm2K)))
+        e.Graphics.DrawString(Jezik, fontRegular, Brushes.Black, pozicija(1), (Ystart + (f * sumakWm2K)))
 
         sumakWm2K = sumakWm2K + 2
         Jezik = JezikNamespace.ModuleJezik.Vjetar(FormIntro.Jezik)
-        e.Graphics.DrawString(Jezik, New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, pozicija(1), (Ystart + (f * sumakWm2K)))
+        e.Graphics.DrawString(Jezik, fontRegular, Brushes.Black, pozicija(1), (Ystart + (f * sumakWm2K)))
 
         sumakWm2K = sumakWm2K + 1.5
         Jezik = JezikNamespace.ModuleJezik.Fotonaponski(FormIntro.Jezik)
-        e.Graphics.DrawString(Jezik, New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, pozicija(1), (Ystart + (f * sumakWm2K)))
+        e.Graphics.DrawString(Jezik, fontRegular, Brushes.Black, pozicija(1), (Ystart + (f * sumakWm2K)))
 
         sumakWm2K = sumakWm2K + 1
         Jezik = JezikNamespace.ModuleJezik.Sistemi(FormIntro.Jezik)
-        e.Graphics.DrawString(Jezik, New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, pozicija(1), (Ystart + (f * sumakWm2K)))
+        e.Graphics.DrawString(Jezik, fontRegular, Brushes.Black, pozicija(1), (Ystart + (f * sumakWm2K)))
 
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
 
@@ -179,7 +183,7 @@ Partial Module ModulePrint
                 ' A cell of 16 characters or fewer prints on one line, 0.4 rows down, to centre it
                 ' in the 2-row band.
                 If Len(ss(i)) <= columncount Then
-                    e.Graphics.DrawString(ss(i), New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, pozicija(i + 1), (Ystart + (f * (sumakWm2K + 0.4))))
+                    e.Graphics.DrawString(ss(i), fontBold, Brushes.Black, pozicija(i + 1), (Ystart + (f * (sumakWm2K + 0.4))))
                 End If
 
                 ' A cell of 17 to 32 characters prints as two 16-character lines, at offsets 0 and
@@ -191,10 +195,10 @@ Partial Module ModulePrint
                     xx(2) = Microsoft.VisualBasic.Mid(ss(i), columncount + 1, columncount)
 
 
-                    e.Graphics.DrawString(xx(1), New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, pozicija(i + 1), (Ystart + (f * sumakWm2K)))
+                    e.Graphics.DrawString(xx(1), fontBold, Brushes.Black, pozicija(i + 1), (Ystart + (f * sumakWm2K)))
 
                     sumakWm2K = sumakWm2K + 0.9
-                    e.Graphics.DrawString(xx(2), New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, pozicija(i + 1), (Ystart + (f * sumakWm2K)))
+                    e.Graphics.DrawString(xx(2), fontBold, Brushes.Black, pozicija(i + 1), (Ystart + (f * sumakWm2K)))
                     ' The row is restored so the split doesn't shift the other cells in the same
                     ' row.
                     sumakWm2K = sumakWm2K - 0.9
@@ -207,13 +211,13 @@ Partial Module ModulePrint
         Next
         sumakWm2K = sumakWm2K + 0.5
         Jezik = JezikNamespace.ModuleJezik.KratakKomentar(FormIntro.Jezik)
-        e.Graphics.DrawString(Jezik, New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, pozicija(1), (Ystart + (f * sumakWm2K)))
+        e.Graphics.DrawString(Jezik, fontRegular, Brushes.Black, pozicija(1), (Ystart + (f * sumakWm2K)))
 
         Jezik = FormInputCG.OIEcgOpis
 
         ' A comment of up to 90 characters prints on one line and does not advance the row.
         If Len(Jezik) <= broj Then
-            e.Graphics.DrawString(Jezik, New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, pozicija(2), (Ystart + (f * sumakWm2K)))
+            e.Graphics.DrawString(Jezik, fontBold, Brushes.Black, pozicija(2), (Ystart + (f * sumakWm2K)))
 
         End If
         ' For 91 to 180 characters, each 90-character chunk takes its own line and moves down 1
@@ -223,7 +227,7 @@ Partial Module ModulePrint
             ss(2) = Microsoft.VisualBasic.Mid(Jezik, broj + 1, Len(Jezik) - broj)
 
             For i = 1 To 2
-                e.Graphics.DrawString(ss(i), New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, pozicija(2), (Ystart + (f * sumakWm2K)))
+                e.Graphics.DrawString(ss(i), fontBold, Brushes.Black, pozicija(2), (Ystart + (f * sumakWm2K)))
                 sumakWm2K = sumakWm2K + 1
             Next
         End If
@@ -235,7 +239,7 @@ Partial Module ModulePrint
             ss(3) = Microsoft.VisualBasic.Mid(Jezik, (broj * 2) + 1, Len(Jezik) - broj)
 
             For i = 1 To 3
-                e.Graphics.DrawString(ss(i), New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, pozicija(2), (Ystart + (f * sumakWm2K)))
+                e.Graphics.DrawString(ss(i), fontBold, Brushes.Black, pozicija(2), (Ystart + (f * sumakWm2K)))
                 sumakWm2K = sumakWm2K + 1
             Next
         End If
@@ -247,15 +251,19 @@ Partial Module ModulePrint
             ss(3) = Microsoft.VisualBasic.Mid(Jezik, (broj * 2) + 1, broj)
             ss(4) = Microsoft.VisualBasic.Mid(Jezik, (broj * 3) + 1, Len(Jezik) - broj)
             For i = 1 To 4
-                e.Graphics.DrawString(ss(i), New Drawing.Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, pozicija(2), (Ystart + (f * sumakWm2K)))
+                e.Graphics.DrawString(ss(i), fontBold, Brushes.Black, pozicija(2), (Ystart + (f * sumakWm2K)))
                 sumakWm2K = sumakWm2K + 1
             Next
         End If
 
+        fontRegular.Dispose()
+        fontBold.Dispose()
         Exit Sub
 
 ErrorSubDrawCGoieZaZonu:
         MsgBox("ErrorSubDrawCGoieZaZonu  " & Err.Number)
+        If fontRegular IsNot Nothing Then fontRegular.Dispose()
+        If fontBold IsNot Nothing Then fontBold.Dispose()
 
     End Sub
 
