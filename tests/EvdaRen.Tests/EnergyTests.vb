@@ -238,6 +238,20 @@ Public Class EnergyTests
         Assert.Equal(10720.08D, Math.Round(e5.QhL, 2))            ' Qt + Qv
     End Sub
 
+    ''' <summary>FormE5's heating-need grid (ClassEnergijaZaGrejanje): the sums read first, as the grid reads them.</summary>
+    <Fact>
+    Public Sub EnergyZaGrejanjeZbiroviUTabeli()
+        MesecniBilans()
+        Dim e5 = Forms.FormE5
+        Dim q As New ClassEnergijaZaGrejanje
+        Assert.Equal(Format(e5.EnergijaTransmisije + e5.Qv, "0.000"), q.PropQhL)
+        Assert.Equal(e5.EnergijaTransmisije + e5.Qv, q.QhL)
+        Dim gn As Decimal = e5.EnergijaOdSolarnihDobitaka + e5.EnergijaOdLjudskihDobitaka + e5.EnergijaOdElektricnihUredjaja
+        Assert.True(gn > 0)
+        Assert.Equal(Format(gn, "0.000"), q.PropQhGn)
+        Assert.Equal(Format(e5.EnergijaTransmisije + e5.Qv - gn, "0.000"), q.PropQhNd)
+    End Sub
+
     <Fact>
     Public Sub EnergyVentilacijaViseZona()
         MesecniBilans()
