@@ -313,6 +313,22 @@ Public Class TloTests
     End Sub
 
     <Fact>
+    Public Sub ANegativeSurfaceResistanceCountsAsZero()
+        NewProject()
+        Slab()
+        Dim t = Forms.FormTlo
+        Dim p = Forms.MDIParent1.PodaciNew.PodaciPodNaTlu
+        ' Rsi -0.1 is taken as 0: dt = 0.3 + 2·(0 + 0.04) = 0.38.
+        p.PropRsi = -0.1D
+        Assert.Equal(0D, t.Rsi)
+        Assert.Equal(0.38D, t.Dt)
+        ' Rse -0.1 likewise: dt = 0.3 + 2·(0.17 + 0) = 0.64.
+        p.PropRsi = 0.17D : p.PropRse = -0.1D
+        Assert.Equal(0D, t.Rse)
+        Assert.Equal(0.64D, t.Dt)
+    End Sub
+
+    <Fact>
     Public Sub EdgeAndFloorInsulationChangeTheSlabU()
         NewProject()
         Slab()
