@@ -143,6 +143,31 @@ Public Class BridgeTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The element's U is 0 while FormE5 still shows the U of its last selection: the increase dU
+    ''' is not computed (no division by U = 0) and the label keeps the previous percentage.
+    ''' </summary>
+    <Fact>
+    Public Sub AnElementWithoutUGetsNoIncrease()
+        NewProject()
+        Dim e3 = Forms.MDIParent1.PodaciAll.PodaciE3
+        Dim e5 = Forms.FormE5
+        Dim u As Decimal = e3.UMatrix(1, 1), u6 As Decimal = e3.Rezerva6DecimalMatrix(1, 1)
+        Dim su As Decimal = e5.SelectedSklopU
+        Try
+            ClearBridges()
+            e3.UMatrix(1, 1) = 0D
+            e5.SelectedSklopU = 0.5D
+            e5.SubSelectLV(1, 1)
+            Assert.Equal("dU =" & Format(e5.SelectedSklopUprirastProcenata, "0.00") & "%", e5.LabelSelectedSklopUprirast.Text)
+        Finally
+            e3.UMatrix(1, 1) = u
+            e3.Rezerva6DecimalMatrix(1, 1) = u6
+            e5.SelectedSklopU = su
+            ClearBridges()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ASavedProjectKeepsItsBridges()
         NewProject()

@@ -418,6 +418,17 @@ Public Class EnergyTests
         End Try
     End Sub
 
+    ''' <summary>Copying the DD table with no cell selected copies nothing and throws nothing.</summary>
+    <Fact>
+    Public Sub EnergyMesecniBilansDDKopijaBezIzbora()
+        MesecniBilans()
+        Dim e5 = Forms.FormE5
+        e5.TabControl1.SelectedTab = e5.TabPageHD
+        e5.DataGridDD.ClearSelection()
+        e5.ButtonCopyToClipboard1.PerformClick()
+        Assert.Empty(e5.DataGridDD.SelectedCells)
+    End Sub
+
     <Fact>
     Public Sub EnergyGrejanjeQhSysFin()
         MesecniBilans()

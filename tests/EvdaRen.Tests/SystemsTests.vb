@@ -410,6 +410,15 @@ Public Class SystemsCalculatorTests
             Assert.Equal(0.53D, e3.FxMatrix(t, r))
             Assert.Equal(5D, e3.TiMatrix(t, r))
 
+            ' A new outdoor temperature after Tlokal: Fx = (5 + 10) / (20 + 10) = 0.50.
+            Forms.MDIParent1.FxToolStripMenuItem.PerformClick()
+            x = Forms.FormFx
+            x.TextBoxTe.Text = "-12"
+            x.TextBoxTi.Text = "20"
+            x.TextBoxTlokal.Text = "5"
+            x.TextBoxTe.Text = "-10"
+            Assert.Equal("Fx = 0.50", x.LabelFx.Text)
+
             Forms.MDIParent1.StaklenikToolStripMenuItem.PerformClick()
             Forms.MDIParent1.FxToolStripMenuItem.PerformClick()
             x = Forms.FormFx
