@@ -503,4 +503,25 @@ Public Class AssemblyTests
             Next
         End Try
     End Sub
+
+    ''' <summary>An empty area field of the pasted table counts as 0: 10 + 0 + 0 + 2 + 1 = 13.</summary>
+    <Fact>
+    Public Sub ImportAssembliesTakesAnEmptyAreaAsZero()
+        Const Tip As Integer = 25
+        Clipboard.SetText("Nr" & vbTab & "Tip" & vbTab & "X" & vbTab & "ID" & vbTab & "E" & vbTab & "S" & vbTab & "W" & vbTab & "N" & vbTab & "Ost" & vbLf &
+                          "1" & vbTab & Tip & vbTab & "x" & vbTab & "I1" & vbTab & "10" & vbTab & "" & vbTab & "0" & vbTab & "2" & vbTab & "1" & vbLf)
+        Try
+            Forms.MDIParent1.ImportAsebliesToolStripMenuItem.PerformClick()
+            Assert.Equal("I1", E3.IDMatrix(Tip, 1))
+            Assert.Equal(0D, E3.AMatrix_S(Tip, 1))
+            Assert.Equal(13D, E3.AMatrix(Tip, 1))
+        Finally
+            Forms.FormImportModel.Close()
+            E3.IDMatrix(Tip, 1) = Nothing : E3.OmotacBooleanMatrix(Tip, 1) = False
+            For Each a As Decimal(,) In {E3.AMatrix, E3.AMatrix_E, E3.AMatrix_S, E3.AMatrix_W, E3.AMatrix_N, E3.Rezerva7DecimalMatrix,
+                                         E3.UmaxMatrix, E3.FxMatrix, E3.RsiMatrix, E3.RseMatrix}
+                a(Tip, 1) = 0
+            Next
+        End Try
+    End Sub
 End Class
