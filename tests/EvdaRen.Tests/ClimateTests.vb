@@ -164,6 +164,9 @@ Public Class ClimateTests
             Forms.FormE5.ButtonDDgraph.PerformClick()
             Assert.True(Forms.FormPicDD.Visible)
             Assert.Equal(1.4D, Forms.FormPicDD.Te(1))
+            ' The HDD bars take the degree days (row 1 of FormE5.DataGridDD), not the heating days (row 2).
+            Assert.Equal(CDec(Forms.FormE5.DataGridDD.Item(1, 1).Value), Forms.FormPicDD.HDD(1))
+            Assert.Equal(577.324D, Forms.FormPicDD.HDD(1))
 
             ' Albania: choosing Tirane shows FormSolMatrix; the grid lists the towns with Tirane's
             ' row (ID 35) selected.
