@@ -512,7 +512,9 @@ Public Class ProjectFormL1Tests
         Dim vetar As Integer = L1.ComboBoxIzlozenostVetru.SelectedIndex
         Dim tipZgrade As Integer = L1.ComboBoxTipZgradeVetar.SelectedIndex
         Dim fasade As Integer = L1.ComboBoxBrojFasadaIzlozenihVetru.SelectedIndex
+        Dim zapremina As Decimal = e3.ZapreminaGrejanogProstora, hvFormula As Integer = Forms.FormE5.HvFormula
         Try
+            e3.ZapreminaGrejanogProstora = 100D : Forms.FormE5.HvFormula = 1
             intro.PropisiSelected = 0
             e3.SelectedZaptivenostProzora = 1
             Pick(L1.ComboBoxTipZgradeVetar, 0)
@@ -524,12 +526,15 @@ Public Class ProjectFormL1Tests
             Assert.Equal(1.2D, e3.BrojIzmenaVazduha)
             Pick(L1.ComboBoxBrojFasadaIzlozenihVetru, 0)     ' one facade
             Assert.Equal(1D, e3.BrojIzmenaVazduha)
+            ' The ventilation loss follows: 0.33 · V · n with V = 100 m³ and n = 1.
+            Assert.Equal(33D, Forms.FormE5.KoeficijenatVentilacionogGubitka)
 
             ' Montenegro has its own table of exposure and window tightness.
             intro.PropisiSelected = 2
             Pick(L1.ComboBoxIzlozenostVetru, 2)
             Assert.Equal(0.55D, e3.BrojIzmenaVazduha)
         Finally
+            e3.ZapreminaGrejanogProstora = zapremina : Forms.FormE5.HvFormula = hvFormula
             intro.PropisiSelected = propisi
             e3.SelectedZaptivenostProzora = zaptivenost
             If tipZgrade >= 0 Then Pick(L1.ComboBoxTipZgradeVetar, tipZgrade)
