@@ -533,6 +533,37 @@ Public Class SystemsCalculatorTests
     End Sub
 
     ''' <summary>
+    ''' A key released in the Fs table recomputes the row of the current cell, with an Fc of 0 taken as 1
+    ''' as for g: 2 · (1 − 0.2) · 0.8 · 1 · 0.9 · 0.6 = 0.691. FormFs's row stays the one chosen before.
+    ''' </summary>
+    <Fact>
+    Public Sub AKeyInThePositionTableRecomputesTheEditedRow()
+        NewProject()
+        Dim e3 = Forms.MDIParent1.PodaciAll.PodaciE3
+        Dim old = e3.Rezerva4StringMatrix(e3.TipKonstrukcije, e3.SelRow)
+        Dim p = Forms.FormPosFs
+        Try
+            p.Show()
+            p.SubLoadA()
+            Dim g = p.DataGridViewPos
+            g.Item("ColumnAosuncano", 2).Value = 2
+            g.Item("ColumnFrameFactor", 2).Value = 0.2D
+            g.Item("ColumnFs", 2).Value = 0.8D
+            g.Item("ColumnFc", 2).Value = 0
+            g.Item("ColumnFw", 2).Value = 0.9D
+            g.Item("ColumnG", 2).Value = 0.6D
+            p.SelectedRow = 4
+            g.CurrentCell = g.Item("ColumnFc", 2)
+            GetType(FormPosFs).GetMethod("DataGridViewPos_KeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p, {g, New KeyEventArgs(Keys.Enter)})
+            Assert.Equal("0.691", Convert.ToString(g.Item("ColumnAred", 2).Value))
+            Assert.Equal(4, p.SelectedRow)
+            Assert.Equal(p.FormPosFsCode, e3.Rezerva4StringMatrix(e3.TipKonstrukcije, e3.SelRow))
+        Finally
+            e3.Rezerva4StringMatrix(e3.TipKonstrukcije, e3.SelRow) = old
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Tehnicki opis zone CG, g.tot = fw·fc·g: (0.9·0.8·0.6 = 0.432 on 2 m², 0.9·0.5·0.6 = 0.27 on 3 m²),
     ''' area average 0.335; fc 0.8 comes from the shading-device form.
     ''' </summary>
@@ -562,6 +593,40 @@ Public Class SystemsCalculatorTests
         Assert.Equal("0.27", Convert.ToString(g.Item("ColumnGtot", 1).Value))
         Assert.Equal(0.335D, c.GtotProsekCGvalue)
         Assert.Equal(c.TextBoxGtotCGcode.Text, Forms.MDIParent1.PodaciAll.PodaciE3.Rezerva1StringMatrix(13, 25))
+    End Sub
+
+    ''' <summary>
+    ''' Importing the windows into g.tot after a longer table leaves none of its rows in the average: one
+    ''' window, fw 0.9 · fc 0.5 · g 0.6 = 0.27 on 2 m², averages 0.27.
+    ''' </summary>
+    <Fact>
+    Public Sub ZoneDescriptionCGImportsTheWindowsIntoGtot()
+        NewProject()
+        Dim e3 = Forms.MDIParent1.PodaciAll.PodaciE3
+        Dim oldId = {e3.IDMatrix(10, 1), e3.IDMatrix(10, 2)}, oldG = e3.FaktorGMatrix(10, 1), oldA = e3.AMatrix(10, 1)
+        Dim oldFw = e3.FactorNeupravno, oldFc = e3.FactorZastite
+        Try
+            Forms.MDIParent1.EnergijaCGToolStripMenuItem.PerformClick()
+            Dim c = Forms.FormInputCG
+            c.TabControlInputCG.SelectedTab = c.TabPageZahtjeviZaZastituOdSunca
+            Dim g = c.DataGridViewGtotCG
+            For r = 0 To 2
+                g.Item("ColumnFw", r).Value = "0.9"
+                g.Item("ColumnFc", r).Value = "1"
+                g.Item("ColumnG", r).Value = "0.8"
+                g.Item("ColumnA", r).Value = "3"
+            Next
+            e3.IDMatrix(10, 1) = "P1" : e3.FaktorGMatrix(10, 1) = 0.6D : e3.AMatrix(10, 1) = 2D
+            e3.IDMatrix(10, 2) = ""
+            e3.FactorNeupravno = 0.9D : e3.FactorZastite = 0.5D
+            c.ButtonImportGtotData.PerformClick()
+            Assert.Equal("P1", Convert.ToString(g.Item("ColumnID", 0).Value))
+            Assert.Equal("0.27", Convert.ToString(g.Item("ColumnGtot", 0).Value))
+            Assert.Equal(0.27D, c.GtotProsekCGvalue)
+        Finally
+            e3.IDMatrix(10, 1) = oldId(0) : e3.IDMatrix(10, 2) = oldId(1) : e3.FaktorGMatrix(10, 1) = oldG : e3.AMatrix(10, 1) = oldA
+            e3.FactorNeupravno = oldFw : e3.FactorZastite = oldFc
+        End Try
     End Sub
 
     ''' <summary>Hospitals: Ti 21 °C, 24 h a day, 7 days; (21 − 5) · 180 days = 2880 degree-days.</summary>
