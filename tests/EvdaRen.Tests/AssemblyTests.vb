@@ -524,4 +524,50 @@ Public Class AssemblyTests
             Next
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Fourteen layers, as many as the table and the layer list offer: seven times 1 cm mortar (R
+    ''' 0.01/0.87 = 0.011) and 5 cm brick (0.05/0.76 = 0.066). Layer 14 is calculated, Rse follows it,
+    ''' and a thickness change keeps layer 14 in the assembly's code.
+    ''' </summary>
+    <Fact>
+    Public Sub FourteenLayersAreCalculatedAndKeptInTheCode()
+        Dim f = Forms.FormS1
+        Dim s2 = Forms.FormS2
+        Dim code As String = ""
+        For n As Integer = 1 To 14
+            code &= "[" & n & "=^" & If(n Mod 2 = 1, "Mc#1", "Ob#5") & "]"
+        Next
+        Ucitaj(39, code)
+        Assert.Equal(14, s2.nSlojeva)
+        Assert.Equal(0.066D, s2.SlojR(14))
+        Assert.Equal(0.04D, s2.SlojR(15))
+        Assert.Equal("Ob", CStr(f.DataGridView1("ColumnSifra", 13).Value))
+
+        f.SubSelectSlojButton(1)             ' as a click on layer 1
+        f.TextBoxMatDeb.Text = "2"
+        Assert.Equal(code.Replace("[1=^Mc#1]", "[1=^Mc#2]"), E3.CodeMatrix(Zid, 39))
+        Assert.Equal("5", CStr(f.DataGridView1("ColumnD", 13).Value))
+
+        ' The Romanian rules give every row of the Slojevi tab its R.
+        Forms.FormIntro.PropisiSelected = 4
+        f.TabControl2.SelectedIndex = 1
+        f.SubTabControl2Click()
+        Assert.Equal("0.066", CStr(f.DataGridView1("ColumnRbasic", 13).Value).Replace(",", "."))
+    End Sub
+
+    ''' <summary>
+    ''' The d,p' column is the drop of the saturation pressure across each layer of the wall just
+    ''' calculated, not of the one before it.
+    ''' </summary>
+    <Fact>
+    Public Sub ThePressureDropColumnFollowsTheWallJustCalculated()
+        Dim s2 = Forms.FormS2
+        Ucitaj(38, Opeka)
+        Ucitaj(39, "[1=^Ље#10][2=^Ob#25]")
+        For i As Integer = 1 To 3
+            Assert.Equal(Format(s2.SlojPprim(i - 1) - s2.SlojPprim(i), "0.000"), CStr(s2.DataGridView1.Item("ColumndPprim", i + 1).Value))
+        Next
+        Assert.Equal(Format(s2.PinternoPrim - s2.SlojPprim(0), "0.000"), CStr(s2.DataGridView1.Item("ColumndPprim", 1).Value))
+    End Sub
 End Class

@@ -484,6 +484,36 @@ Public Class SystemsCalculatorTests
     End Sub
 
     ''' <summary>
+    ''' The windows' code as SubWriteCode writes it ("!n" and 31 fields, each after "_"): a single record
+    ''' fills one row, and a record whose last field holds text is followed by the next record.
+    ''' </summary>
+    <Fact>
+    Public Sub ProzorCodeGivesOneRowPerRecord()
+        NewProject()
+        Forms.MDIParent1.ProzorToolStripMenuItem.PerformClick()
+        Dim w = Forms.FormProzori
+        Dim g = w.DataGridView1
+        Dim zapis = Function(n As Integer, sirina As String, poslednje As String) As String
+                        Dim r As String = "!" & n & "_1_" & sirina & "_140"
+                        For k As Integer = 4 To 30 : r &= "_" : Next
+                        Return r & "_" & poslednje
+                    End Function
+        For Each red As Integer In {0, 1}
+            g.Item("ColumnSirinaProzora", red).Value = Nothing
+        Next
+        w.TextBoxProzoriCode.Text = zapis(1, "100", "")
+        w.SubReadCode()
+        Assert.Equal(100D, CDec(g.Item("ColumnSirinaProzora", 0).Value))
+        Assert.Equal("", Convert.ToString(g.Item("ColumnSirinaProzora", 1).Value))
+
+        w.TextBoxProzoriCode.Text = zapis(1, "120", "x") & zapis(2, "90", "")
+        w.SubReadCode()
+        Assert.Equal(120D, CDec(g.Item("ColumnSirinaProzora", 0).Value))
+        Assert.Equal("x", Convert.ToString(g.Item("ColumnPom8", 0).Value))
+        Assert.Equal(90D, CDec(g.Item("ColumnSirinaProzora", 1).Value))
+    End Sub
+
+    ''' <summary>
     ''' South, overhang 30°, left fin 30°, horizon 10°: Fs = 0.9·0.94·1·0.97 = 0.82; shading device 0.75;
     ''' Ared = 2·0.82·0.75·0.9·0.6 = 0.664.
     ''' </summary>
