@@ -149,6 +149,47 @@ Public Class SystemsTests
         Assert.Equal("24750.00", C(g, "ColumnVentQvePrim", 0))
         Assert.Equal("9900.00", C(s.DataGridViewBilans, "ColumnAutoSum", s.BilansRowVentilacija))
         Assert.Equal("24750.00", C(s.DataGridViewBilans, "ColumnAutoPrim", s.BilansRowVentilacija))
+        Try
+            g.Item("ColumnVentFc", 0).Value = "2,4"                    ' a decimal comma: 9900 · 2.4, not 9900 · 2
+            s.SubCalculateDataGridViewVentilacija()
+            Assert.Equal("23760.00", C(g, "ColumnVentQvePrim", 0))
+        Finally
+            s.SubVentilacijaEnergentOK()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Down (or Enter) on the last row of the ventilation, hot-water and lighting tables: the table
+    ''' does not move, and neither does the row the form follows.
+    ''' </summary>
+    <Fact>
+    Public Sub DownOnTheLastTableRowStaysOnIt()
+        Dim s = OpenSistemi()
+        Dim keyUp = Sub(handler As String, grid As DataGridView, key As Keys)
+                        GetType(FormSistemi).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(s, {grid, New KeyEventArgs(key)})
+                    End Sub
+        s.TabControl1.SelectedTab = s.TabPageVetrenje
+        Dim last = s.DataGridViewVentilacija.RowCount - 1
+        For Each k In {Keys.Down, Keys.Enter}
+            s.GridVentilacijaSelRow = last
+            keyUp("DataGridViewVentilacija_KeyUp", s.DataGridViewVentilacija, k)
+            Assert.Equal(last, s.GridVentilacijaSelRow)
+        Next
+        s.TabControl1.SelectedTab = s.TabPageToplaVoda
+        last = s.DataGridViewSTV.RowCount - 1
+        For Each k In {Keys.Down, Keys.Enter}
+            s.GridSTVselRow = last
+            keyUp("DataGridViewSTV_KeyUp", s.DataGridViewSTV, k)
+            Assert.Equal(last, s.GridSTVselRow)
+        Next
+        s.TabControl1.SelectedTab = s.TabPageOsvetljenje
+        last = s.DataGridViewOsvetljenje.RowCount - 1
+        For Each k In {Keys.Down, Keys.Enter}
+            s.GridOsvetljenjeSelectedRow = last
+            keyUp("DataGridViewOsvetljenje_KeyUp", s.DataGridViewOsvetljenje, k)
+            Assert.Equal(last, s.GridOsvetljenjeSelectedRow)
+        Next
+        s.GridVentilacijaSelRow = 0 : s.GridSTVselRow = 0 : s.GridOsvetljenjeSelectedRow = 0
     End Sub
 
     ''' <summary>Family houses 35 kWh/m² on 100 m² = 3500; η 0.7 gives 5000; electricity 2.5 gives 12500.</summary>
@@ -212,6 +253,28 @@ Public Class SystemsTests
         ' FormE2's systems tab: its auxiliary-energy bar.
         Forms.FormE2.SubDrawSistemi(Forms.FormE2.PictureBoxSistemi, Nothing)
         Assert.Equal("W.a=1000.00kWh", Forms.FormE2.ButtonSistemiPomocnaEnergija.Text)
+    End Sub
+
+    ''' <summary>Mono-Si, free-standing, south, first tilt: April 13.6 kWh/m², 125.56 kWh/m² a year; 10 m² give 1255.6 kWh.</summary>
+    <Fact>
+    Public Sub PhotovoltaicFirstTiltCountsAprilInFull()
+        Dim s = OpenSistemi()
+        s.TabControl1.SelectedTab = s.TabPageFotonaponski
+        Dim g = s.DataGridViewFotonaponski
+        s.GridFotonaponskiSelRow = 0
+        s.ComboBoxFotonaponskiTipCelije.SelectedIndex = 0
+        s.ComboBoxFotonaponskiNacinUgradnje.SelectedIndex = 0
+        s.ComboBoxFotonaponskiOrijentacija.SelectedIndex = 1
+        s.ComboBoxFotonaponskiNagib.SelectedIndex = 0
+        Try
+            g.Item("FotonaponskiColA", 0).Value = 10
+            s.SubFotonaponskiTransferSelected()
+            Assert.Equal(136D, CDec(g.Item("FotonaponskiColE4", 0).Value))
+            Assert.Equal("1255.60", C(g, "ColumnFotonaponskiNd", 0))
+        Finally
+            g.Item("FotonaponskiColA", 0).Value = 0
+            s.SubFotonaponskiTransferSelected()
+        End Try
     End Sub
 
     ''' <summary>
@@ -345,6 +408,22 @@ Public Class SystemsSunspaceTests
             Assert.Equal(qOff + season, e5.EnergijaOdSolarnihDobitaka)
             Assert.Equal(row11 + CDbl(season), Val(e5.DataGridViewSolarniDobiciNew.Item("Column13", 13).Value), 2)
         Finally
+            RemoveSunspace(k)
+        End Try
+    End Sub
+
+    ''' <summary>Rse typed as text that is no number (a letter) is refused: Rse and the gains stay as they were.</summary>
+    <Fact>
+    Public Sub RseThatIsNoNumberIsRefused()
+        Dim k = OpenSunspace()
+        Try
+            k.TextBoxRse.Text = "0.04"
+            Dim jan = k.DataGridViewFi.Item("DataGridViewFiDobici", 0).Value
+            k.TextBoxRse.Text = "x"
+            Assert.Equal(0.04D, k.Rse)
+            Assert.Equal(jan, k.DataGridViewFi.Item("DataGridViewFiDobici", 0).Value)
+        Finally
+            k.TextBoxRse.Text = "0.04"
             RemoveSunspace(k)
         End Try
     End Sub
