@@ -369,6 +369,28 @@ Public Class TloTests
         End Try
     End Sub
 
+    ''' <summary>Floor insulation Rf 2.50, its thickness cleared, then "no insulation": Rf drops to 0.</summary>
+    <Fact>
+    Public Sub NoFloorInsulationDropsRf()
+        NewProject()
+        Slab()
+        Dim t = Forms.FormTlo
+        Dim floor = Forms.MDIParent1.PodaciNew.PodaciPodnaIzolacija
+        Try
+            t.ComboBoxPodnaIzolacijaCase.SelectedIndex = 1
+            floor.PropLambdaPodneIzolacije = 0.04D
+            floor.PropDebljinaPodneIzolacije = 0.1D
+            Assert.Equal(2.5D, t.Rf)
+            floor.PropDebljinaPodneIzolacije = 0
+            t.ComboBoxPodnaIzolacijaCase.SelectedIndex = 0
+            Assert.Equal(0D, t.Rf)
+            Assert.Equal(0D, Forms.MDIParent1.PodaciNew.PodaciPodNaTlu.Rf)
+        Finally
+            t.ComboBoxPodnaIzolacijaCase.SelectedIndex = 0
+            Forms.MDIParent1.PodaciNew.PodaciPodNaTlu.PropRf = 0
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ABasementGivesItsFloorAndWallU()
         NewProject()
