@@ -197,6 +197,30 @@ Public Class EnergyTests
     End Sub
 
     <Fact>
+    Public Sub AnEmptyEnvelopeListCopiesNothingToTheClipboard()
+        NewProject()
+        Dim e5 = Forms.FormE5
+        Dim g = e5.DataGridView2
+        Dim keepId As Object = g("ColID", 0).Value
+        Dim keepText As String = e5.RichTextBox1.Text
+        Dim b = Forms.MDIParent1.ButtonListOfID
+        Dim keepVisible As Boolean = b.Visible
+        Try
+            b.Visible = True                ' the button of licence type 0
+            g("ColID", 0).Value = ""
+            Clipboard.SetText("prije")
+            ' The list of IDs (main window) and the table for T-studio (FormE5) of an empty list.
+            b.PerformClick()
+            e5.SubTabelaForTstudio()
+            Assert.Equal("prije", Clipboard.GetText())
+        Finally
+            g("ColID", 0).Value = keepId
+            e5.RichTextBox1.Text = keepText
+            b.Visible = keepVisible
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub EnergyTermickiMostoviPoNacinuObracuna()
         MaliObjekat()
         Dim e5 = Forms.FormE5
