@@ -183,6 +183,13 @@ Public Class RomaniaTests
             Assert.Equal(2, lin.DataGridView1.RowCount)
             Assert.Equal(0.6D, lin.SumaPsiL)
             Assert.Equal(10D, CDec(lin.DataGridView1("ColumnL", 0).Value))
+
+            ' An assembly's stored code of four bridges read into the grid of one bridge.
+            s.CodeRumunijaLin = "{1}a}0.1}1}0.1}{2}a}0.1}2}0.2}{3}a}0.1}3}0.3}{4}a}0.1}4}0.4}{"
+            s.ButtonLin.PerformClick()
+            Assert.Equal(5, lin.DataGridView1.RowCount)
+            Assert.Equal(4D, CDec(lin.DataGridView1("ColumnL", 3).Value))
+            Assert.Equal(1D, lin.SumaPsiL)
         Finally
             e3.RsiMatrix(tip, row) = keep(0) : e3.RseMatrix(tip, row) = keep(1)
             e3.AMatrix(tip, row) = keep(2) : e3.UmaxMatrix(tip, row) = keep(3)
@@ -253,6 +260,11 @@ Public Class RomaniaTests
             f.TextBoxGN.Text = "0.35"
             Assert.Contains(">", f.LabelOcena.Text)
             Assert.Equal(Drawing.Color.Red, f.LabelOcena.ForeColor)
+            ' A GN that is no number is no GN: nothing is judged against the one typed before.
+            f.TextBoxGN.Text = "0.5"
+            f.TextBoxGN.Text = "x"
+            Assert.Equal(0D, f.GN)
+            Assert.Equal("", f.LabelOcena.Text)
 
             ' Without a volume there is no G, and nothing is judged.
             e3.ZapreminaGrejanogProstora = 0
