@@ -258,6 +258,18 @@ Public Class PrintReportTests
         Assert.True(Pages(p.PrintDocument2) >= 1)
         Izaberi(p, 1, p.RadioButtonBilans)
         Assert.True(Pages(p.PrintDocument2) >= 1)
+
+        ' The balance block (its last page) prints Qv with its unit on Qv's own row, as Qt and Qel.
+        Izaberi(p, 0, p.RadioButtonBilans)
+        Dim e5 = Forms.FormE5
+        Dim qv = If(e5.ComboBoxNacinProracunaZapremina.SelectedIndex = 1, e5.EnergijaVentilacijaZona, e5.Qv)
+        Dim bilans As New PrintDocument()
+        ' Drawn at 7/10 size: Mono's printed text lies at 100/72 of its place, and the value column would fall off the page.
+        AddHandler bilans.PrintPage, Sub(s, e)
+                                         e.Graphics.ScaleTransform(0.7F, 0.7F)
+                                         ModulePrint.SubDrawBilans(s, e, 100, 70, 16)
+                                     End Sub
+        Assert.Contains("Qv = " & Format(qv, "0.00") & " kWh", PageText(bilans))
     End Sub
 
     <Fact>
