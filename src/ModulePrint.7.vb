@@ -6,6 +6,7 @@ Partial Module ModulePrint
         Dim i, j, x, Y As Integer
         Dim X1(0 To 10) As Integer
         Dim g As Graphics
+        Dim FontRegular, FontBold As Font
         X1(0) = 10 'total Xstart
         X1(1) = 100
         X1(2) = 170
@@ -73,31 +74,33 @@ Partial Module ModulePrint
         ' This must run first, because every Font below is built from CurrentFont and
         ' CurrentFontSize1.
         SubFontCG(FormPrint.PrintStyle, CurrentFont)
+        FontRegular = New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular)
+        FontBold = New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold)
         RazvodRegulacijaCGopisS = JezikNamespace.ModuleJezik.Razvod(FormIntro.Jezik) & ", " & JezikNamespace.ModuleJezik.Regulacija(FormIntro.Jezik) & ", TUZ/TM "
-        e.Graphics.DrawString(RazvodRegulacijaCGopisS, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, Xstart, Ystart + f * RedniBroj)
+        e.Graphics.DrawString(RazvodRegulacijaCGopisS, FontRegular, Brushes.Black, Xstart, Ystart + f * RedniBroj)
         RedniBroj = RedniBroj + 1.9
         RazvodRegulacijaCGopisS = JezikNamespace.ModuleJezik.Razvod(FormIntro.Jezik)
-        e.Graphics.DrawString(RazvodRegulacijaCGopisS, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, X1(3), Ystart + f * RedniBroj)
+        e.Graphics.DrawString(RazvodRegulacijaCGopisS, FontRegular, Brushes.Black, X1(3), Ystart + f * RedniBroj)
         RazvodRegulacijaCGopisS = JezikNamespace.ModuleJezik.Regulacija(FormIntro.Jezik)
-        e.Graphics.DrawString(RazvodRegulacijaCGopisS, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, X1(4), Ystart + f * RedniBroj)
+        e.Graphics.DrawString(RazvodRegulacijaCGopisS, FontRegular, Brushes.Black, X1(4), Ystart + f * RedniBroj)
         RazvodRegulacijaCGopisS = "TUZ/TM"
-        e.Graphics.DrawString(RazvodRegulacijaCGopisS, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, X1(5), Ystart + f * RedniBroj)
+        e.Graphics.DrawString(RazvodRegulacijaCGopisS, FontRegular, Brushes.Black, X1(5), Ystart + f * RedniBroj)
         RedniBroj = RedniBroj + 2
 
         RazvodRegulacijaCGopisS = JezikNamespace.ModuleJezik.Grijanje(FormIntro.Jezik)
-        e.Graphics.DrawString(RazvodRegulacijaCGopisS, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, X1(1), Ystart + f * RedniBroj)
+        e.Graphics.DrawString(RazvodRegulacijaCGopisS, FontRegular, Brushes.Black, X1(1), Ystart + f * RedniBroj)
         RedniBroj = RedniBroj + 4
         RazvodRegulacijaCGopisS = JezikNamespace.ModuleJezik.Ventilacija(FormIntro.Jezik)
-        e.Graphics.DrawString(RazvodRegulacijaCGopisS, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, X1(1), Ystart + f * RedniBroj)
+        e.Graphics.DrawString(RazvodRegulacijaCGopisS, FontRegular, Brushes.Black, X1(1), Ystart + f * RedniBroj)
         RedniBroj = RedniBroj + 4
         RazvodRegulacijaCGopisS = JezikNamespace.ModuleJezik.Hladjenje(FormIntro.Jezik)
-        e.Graphics.DrawString(RazvodRegulacijaCGopisS, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, X1(1), Ystart + f * RedniBroj)
+        e.Graphics.DrawString(RazvodRegulacijaCGopisS, FontRegular, Brushes.Black, X1(1), Ystart + f * RedniBroj)
         RedniBroj = RedniBroj + 4
         RazvodRegulacijaCGopisS = JezikNamespace.ModuleJezik.Ventilacija(FormIntro.Jezik)
-        e.Graphics.DrawString(RazvodRegulacijaCGopisS, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, X1(1), Ystart + f * RedniBroj)
+        e.Graphics.DrawString(RazvodRegulacijaCGopisS, FontRegular, Brushes.Black, X1(1), Ystart + f * RedniBroj)
         RedniBroj = RedniBroj + 4
         RazvodRegulacijaCGopisS = JezikNamespace.ModuleJezik.STV(FormIntro.Jezik)
-        e.Graphics.DrawString(RazvodRegulacijaCGopisS, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, X1(1), Ystart + f * RedniBroj)
+        e.Graphics.DrawString(RazvodRegulacijaCGopisS, FontRegular, Brushes.Black, X1(1), Ystart + f * RedniBroj)
 
         ' The system labels ended at 19.9. Going back 18 to 1.9 lets each pass of the loop add 2
         ' twice: Tip at 3.9, 7.9 … 19.9 and Efikasnost at 5.9 … 21.9.
@@ -105,10 +108,10 @@ Partial Module ModulePrint
         For j = 1 To 5
             RedniBroj = RedniBroj + 2
             RazvodRegulacijaCGopisS = JezikNamespace.ModuleJezik.Tip(FormIntro.Jezik)
-            e.Graphics.DrawString(RazvodRegulacijaCGopisS, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, X1(2), Ystart + f * RedniBroj)
+            e.Graphics.DrawString(RazvodRegulacijaCGopisS, FontRegular, Brushes.Black, X1(2), Ystart + f * RedniBroj)
             RedniBroj = RedniBroj + 2
             RazvodRegulacijaCGopisS = JezikNamespace.ModuleJezik.Efikasnost(FormIntro.Jezik)
-            e.Graphics.DrawString(RazvodRegulacijaCGopisS, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, X1(2), Ystart + f * RedniBroj)
+            e.Graphics.DrawString(RazvodRegulacijaCGopisS, FontRegular, Brushes.Black, X1(2), Ystart + f * RedniBroj)
         Next j
 
         Dim N1 As Integer = 28 'Maximum slova za X2
@@ -123,7 +126,7 @@ Partial Module ModulePrint
             For j = 2 To DataGridViewCGgradjevinskiL.ColumnCount - 1
                 X2(j) = DataGridViewCGgradjevinskiL.Item(j, y).Value
                 If Len(X2(j)) <= N1 Then
-                    e.Graphics.DrawString(X2(j), New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, X1(j + 1), Ystart + f * (RedniBroj + 0.5))
+                    e.Graphics.DrawString(X2(j), FontBold, Brushes.Black, X1(j + 1), Ystart + f * (RedniBroj + 0.5))
                 End If
                 If Len(X2(j)) > N1 And Len(X2(j)) <= N1 * 2 Then
                     X2b(1) = Mid(X2(j), 1, N1)
@@ -131,9 +134,9 @@ Partial Module ModulePrint
                     ' A value of 29 to 56 characters is split into two 28-character lines, drawn
                     ' half a row above and half a row below where a single line would go. Longer
                     ' values are not printed.
-                    e.Graphics.DrawString(X2b(1), New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, X1(j + 1), Ystart + f * (RedniBroj))
+                    e.Graphics.DrawString(X2b(1), FontBold, Brushes.Black, X1(j + 1), Ystart + f * (RedniBroj))
                     RedniBroj = RedniBroj + 1
-                    e.Graphics.DrawString(X2b(2), New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, X1(j + 1), Ystart + f * (RedniBroj))
+                    e.Graphics.DrawString(X2b(2), FontBold, Brushes.Black, X1(j + 1), Ystart + f * (RedniBroj))
                     ' Undo the extra line so the per-row step of 2 stays the same for every row.
                     RedniBroj = RedniBroj - 1
                 End If
@@ -145,11 +148,11 @@ Partial Module ModulePrint
         ' high.
         RedniBroj = RedniBroj + 0.5
         RazvodRegulacijaCGopisS = JezikNamespace.ModuleJezik.Komentar(FormIntro.Jezik)
-        e.Graphics.DrawString(RazvodRegulacijaCGopisS, New Font(CurrentFont, CurrentFontSize1, FontStyle.Regular), Brushes.Black, X1(1), Ystart + f * RedniBroj)
+        e.Graphics.DrawString(RazvodRegulacijaCGopisS, FontRegular, Brushes.Black, X1(1), Ystart + f * RedniBroj)
 
         RazvodRegulacijaCGopisS = FormInputCG.RazvodRegulacijaCGopis
         If Len(RazvodRegulacijaCGopisS) <= N2 Then
-            e.Graphics.DrawString(RazvodRegulacijaCGopisS, New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, X1(2), Ystart + f * RedniBroj)
+            e.Graphics.DrawString(RazvodRegulacijaCGopisS, FontBold, Brushes.Black, X1(2), Ystart + f * RedniBroj)
         End If
 
         If Len(RazvodRegulacijaCGopisS) > N2 And Len(RazvodRegulacijaCGopisS) <= N2 * 2 Then
@@ -159,7 +162,7 @@ Partial Module ModulePrint
             ' 50.
             X2(2) = Mid(RazvodRegulacijaCGopisS, N2 + 1, Len(RazvodRegulacijaCGopisS) - N2)
             For j = 1 To 2
-                e.Graphics.DrawString(X2(j), New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, X1(2), Ystart + f * (RedniBroj))
+                e.Graphics.DrawString(X2(j), FontBold, Brushes.Black, X1(2), Ystart + f * (RedniBroj))
                 RedniBroj = RedniBroj + 1
             Next j
         End If
@@ -169,7 +172,7 @@ Partial Module ModulePrint
             X2(2) = Mid(RazvodRegulacijaCGopisS, N2 + 1, N2)
             X2(3) = Mid(RazvodRegulacijaCGopisS, N2 * 2 + 1, Len(RazvodRegulacijaCGopisS) - N2)
             For j = 1 To 3
-                e.Graphics.DrawString(X2(j), New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, X1(2), Ystart + f * (RedniBroj))
+                e.Graphics.DrawString(X2(j), FontBold, Brushes.Black, X1(2), Ystart + f * (RedniBroj))
                 RedniBroj = RedniBroj + 1
             Next j
         End If
@@ -181,16 +184,20 @@ Partial Module ModulePrint
             X2(3) = Mid(RazvodRegulacijaCGopisS, N2 * 2 + 1, N2)
             X2(4) = Mid(RazvodRegulacijaCGopisS, N2 * 3 + 1, Len(RazvodRegulacijaCGopisS) - N2)
             For j = 1 To 4
-                e.Graphics.DrawString(X2(j), New Font(CurrentFont, CurrentFontSize1, FontStyle.Bold), Brushes.Black, X1(2), Ystart + f * (RedniBroj))
+                e.Graphics.DrawString(X2(j), FontBold, Brushes.Black, X1(2), Ystart + f * (RedniBroj))
                 RedniBroj = RedniBroj + 1
             Next j
         End If
 
 
+        FontRegular.Dispose()
+        FontBold.Dispose()
         Exit Sub
 ' Any error stops the rest of the section. Whatever was already drawn stays on the page, and only
 ' the error number is shown.
 L0:
+        If Not FontRegular Is Nothing Then FontRegular.Dispose()
+        If Not FontBold Is Nothing Then FontBold.Dispose()
         MsgBox("ErrorSubDrawCGRazvodRegulacijaZaZonu  " & Err.Number)
     End Sub
 
