@@ -28,6 +28,7 @@ Partial Module ModulePrint
         Dim RowNumberLimit As Integer
         Dim BasicString, TabString As String
         Dim MyCell As Object
+        Dim BoldFont, RegularFont As Font
 
         Dim DatagridItem As Decimal
         Dim DatagridStep As Decimal
@@ -95,42 +96,44 @@ Partial Module ModulePrint
         ' Runs before any text is drawn, because every font below is built from CurrentFont and
         ' CurrentFontSize1.
         SubFontCG(FormPrint.PrintStyle, CurrentFont)
+        BoldFont = New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Bold)
+        RegularFont = New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Regular)
 
         'reading tab;
         BasicString = VentilacijaInfiltracija(FormIntro.Jezik)
-        e.Graphics.DrawString(BasicString, New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Bold), Brushes.Black, CSng(Xstart), CSng(Ystart + (f * (DatagridItem))))
+        e.Graphics.DrawString(BasicString, BoldFont, Brushes.Black, CSng(Xstart), CSng(Ystart + (f * (DatagridItem))))
         ' DatagridItem counts rows in units of f. The title takes 1.4 rows before the column
         ' headings start.
         DatagridItem = DatagridItem + 1.4
 
         BasicString = Infiltracija(FormIntro.Jezik)
-        e.Graphics.DrawString(BasicString, New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Regular), Brushes.Black, CSng(x(1)), CSng(Ystart + (f * (DatagridItem))))
+        e.Graphics.DrawString(BasicString, RegularFont, Brushes.Black, CSng(x(1)), CSng(Ystart + (f * (DatagridItem))))
 
         ' The same operating-mode heading goes above each of the four rate columns. The unit line
         ' follows one row lower.
         BasicString = RadniRezim(FormIntro.Jezik)
-        e.Graphics.DrawString(BasicString, New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Regular), Brushes.Black, CSng(x(2)), CSng(Ystart + (f * (DatagridItem))))
+        e.Graphics.DrawString(BasicString, RegularFont, Brushes.Black, CSng(x(2)), CSng(Ystart + (f * (DatagridItem))))
         BasicString = RadniRezim(FormIntro.Jezik)
-        e.Graphics.DrawString(BasicString, New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Regular), Brushes.Black, CSng(x(3)), CSng(Ystart + (f * (DatagridItem))))
+        e.Graphics.DrawString(BasicString, RegularFont, Brushes.Black, CSng(x(3)), CSng(Ystart + (f * (DatagridItem))))
         BasicString = RadniRezim(FormIntro.Jezik)
-        e.Graphics.DrawString(BasicString, New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Regular), Brushes.Black, CSng(x(4)), CSng(Ystart + (f * (DatagridItem))))
+        e.Graphics.DrawString(BasicString, RegularFont, Brushes.Black, CSng(x(4)), CSng(Ystart + (f * (DatagridItem))))
         BasicString = RadniRezim(FormIntro.Jezik)
-        e.Graphics.DrawString(BasicString, New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Regular), Brushes.Black, CSng(x(5)), CSng(Ystart + (f * (DatagridItem))))
+        e.Graphics.DrawString(BasicString, RegularFont, Brushes.Black, CSng(x(5)), CSng(Ystart + (f * (DatagridItem))))
 
         DatagridItem = DatagridItem + 1
 
         BasicString = " [izm/h]"
 
-        e.Graphics.DrawString(BasicString, New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Regular), Brushes.Black, CSng(x(1)), CSng(Ystart + (f * (DatagridItem))))
+        e.Graphics.DrawString(BasicString, RegularFont, Brushes.Black, CSng(x(1)), CSng(Ystart + (f * (DatagridItem))))
 
         BasicString = PrirodnaVentilacija(FormIntro.Jezik) + " [izm/h]"
-        e.Graphics.DrawString(BasicString, New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Regular), Brushes.Black, CSng(x(2)), CSng(Ystart + (f * (DatagridItem))))
+        e.Graphics.DrawString(BasicString, RegularFont, Brushes.Black, CSng(x(2)), CSng(Ystart + (f * (DatagridItem))))
         BasicString = MasinVentilacija(FormIntro.Jezik) + " [izm/h]"
-        e.Graphics.DrawString(BasicString, New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Regular), Brushes.Black, CSng(x(3)), CSng(Ystart + (f * (DatagridItem))))
+        e.Graphics.DrawString(BasicString, RegularFont, Brushes.Black, CSng(x(3)), CSng(Ystart + (f * (DatagridItem))))
         BasicString = Protok(FormIntro.Jezik) + " [izm/h]"
-        e.Graphics.DrawString(BasicString, New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Regular), Brushes.Black, CSng(x(4)), CSng(Ystart + (f * (DatagridItem))))
+        e.Graphics.DrawString(BasicString, RegularFont, Brushes.Black, CSng(x(4)), CSng(Ystart + (f * (DatagridItem))))
         BasicString = Rekuperacija(FormIntro.Jezik) + " [%]"
-        e.Graphics.DrawString(BasicString, New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Regular), Brushes.Black, CSng(x(5)), CSng(Ystart + (f * (DatagridItem))))
+        e.Graphics.DrawString(BasicString, RegularFont, Brushes.Black, CSng(x(5)), CSng(Ystart + (f * (DatagridItem))))
         DatagridItem = DatagridItem + 1
 
         ' Each cell prints at most 18 characters per line. Values of 19 to 36 characters are split
@@ -150,7 +153,7 @@ Partial Module ModulePrint
 
                 ' A single-line value is drawn half a row lower so it sits centred against
                 ' two-line values in neighbouring columns.
-                e.Graphics.DrawString(StringData(LineCounter), New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Bold), Brushes.Black, CSng(x(LineCounter)), CSng(Ystart + (f * (DatagridItem + 0.5))))
+                e.Graphics.DrawString(StringData(LineCounter), BoldFont, Brushes.Black, CSng(x(LineCounter)), CSng(Ystart + (f * (DatagridItem + 0.5))))
             End If
 
             If Len(StringData(LineCounter)) > Mother And Len(StringData(LineCounter)) <= Mother * 2 Then
@@ -158,9 +161,9 @@ Partial Module ModulePrint
                 LineFragment(1) = Mid(StringData(LineCounter), 1, Mother)
                 LineFragment(2) = Mid(StringData(LineCounter), Mother + 1, Mother)
 
-                e.Graphics.DrawString(LineFragment(1), New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Bold), Brushes.Black, CSng(x(LineCounter)), CSng(Ystart + (f * (DatagridItem))))
+                e.Graphics.DrawString(LineFragment(1), BoldFont, Brushes.Black, CSng(x(LineCounter)), CSng(Ystart + (f * (DatagridItem))))
                 DatagridItem = DatagridItem + 1
-                e.Graphics.DrawString(LineFragment(2), New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Bold), Brushes.Black, CSng(x(LineCounter)), CSng(Ystart + (f * (DatagridItem))))
+                e.Graphics.DrawString(LineFragment(2), BoldFont, Brushes.Black, CSng(x(LineCounter)), CSng(Ystart + (f * (DatagridItem))))
                 ' Step back to the starting row so the next column begins on the same row as this
                 ' one.
                 DatagridItem = DatagridItem - 1
@@ -172,12 +175,12 @@ Partial Module ModulePrint
 
         '********************************************************************Komentar Reading tab;
         BasicString = Komentar(FormIntro.Jezik)
-        e.Graphics.DrawString(BasicString, New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Regular), Brushes.Black, CSng(x(1)), CSng(Ystart + (f * (DatagridItem))))
+        e.Graphics.DrawString(BasicString, RegularFont, Brushes.Black, CSng(x(1)), CSng(Ystart + (f * (DatagridItem))))
         BasicString = FormInputCG.VentilacijaInfiltracijaCGopis
         ' ColumnHeader is the comment width, 100 characters per line, for up to four lines. A
         ' comment longer than 400 characters is not drawn.
         If Len(BasicString) <= (ColumnHeader) Then
-            e.Graphics.DrawString(BasicString, New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Bold), Brushes.Black, CSng(x(2)), CSng(Ystart + (f * (DatagridItem))))
+            e.Graphics.DrawString(BasicString, BoldFont, Brushes.Black, CSng(x(2)), CSng(Ystart + (f * (DatagridItem))))
         End If
 
         If Len(BasicString) > ColumnHeader And Len(BasicString) <= ColumnHeader * 2 Then
@@ -187,7 +190,7 @@ Partial Module ModulePrint
 
             For LineCounter = 1 To 2
 
-                e.Graphics.DrawString(StringData(LineCounter), New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Bold), Brushes.Black, CSng(x(2)), CSng(Ystart + (f * DatagridItem)))
+                e.Graphics.DrawString(StringData(LineCounter), BoldFont, Brushes.Black, CSng(x(2)), CSng(Ystart + (f * DatagridItem)))
                 DatagridItem = DatagridItem + 1
             Next
 
@@ -204,7 +207,7 @@ Partial Module ModulePrint
 
             For LineCounter = 1 To 3
 
-                e.Graphics.DrawString(StringData(LineCounter), New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Bold), Brushes.Black, CSng(x(2)), CSng(Ystart + (f * DatagridItem)))
+                e.Graphics.DrawString(StringData(LineCounter), BoldFont, Brushes.Black, CSng(x(2)), CSng(Ystart + (f * DatagridItem)))
                 DatagridItem = DatagridItem + 1
             Next
 
@@ -220,7 +223,7 @@ Partial Module ModulePrint
 
             'print table>2 lines
             For LineCounter = 1 To 4
-                e.Graphics.DrawString(StringData(LineCounter), New Font(CurrentFont, CSng(CurrentFontSize1), FontStyle.Bold), Brushes.Black, CSng(x(2)), CSng(Ystart + (f * DatagridItem)))
+                e.Graphics.DrawString(StringData(LineCounter), BoldFont, Brushes.Black, CSng(x(2)), CSng(Ystart + (f * DatagridItem)))
                 DatagridItem = DatagridItem + 1
             Next
 
@@ -229,10 +232,14 @@ Partial Module ModulePrint
         ' The company header and the page number are drawn last, after the table and the comment.
         SubDrawObvivelHeader(sender, e)
         SubDrawPageNumber(sender, e)
+        BoldFont.Dispose()
+        RegularFont.Dispose()
         Exit Sub
 
 ErrorHandler:
         MsgBox("ErrorSubDrawCGventilacijaInfiltracijaZaZonu  " & Err.Number)
+        If BoldFont IsNot Nothing Then BoldFont.Dispose()
+        If RegularFont IsNot Nothing Then RegularFont.Dispose()
 
 
     End Sub
