@@ -182,7 +182,7 @@ Partial Module ModuleTemperature
         DanaGrajanjaPoMesecima(7) = 0
         DanaGrajanjaPoMesecima(8) = 0
         DanaGrajanjaPoMesecima(9) = 0
-        DanaGrajanjaPoMesecima(10) = 22
+        DanaGrajanjaPoMesecima(10) = 23
         DanaGrajanjaPoMesecima(11) = 30
         DanaGrajanjaPoMesecima(12) = 31
 
