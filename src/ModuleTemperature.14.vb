@@ -483,7 +483,7 @@ Partial Module ModuleTemperature
         DanaGrajanjaPoMesecima(6) = 0
         DanaGrajanjaPoMesecima(7) = 0
         DanaGrajanjaPoMesecima(8) = 0
-        DanaGrajanjaPoMesecima(9) = 20
+        DanaGrajanjaPoMesecima(9) = 21
         DanaGrajanjaPoMesecima(10) = 31
         DanaGrajanjaPoMesecima(11) = 30
         DanaGrajanjaPoMesecima(12) = 31
