@@ -67,8 +67,8 @@ Partial Module ModuleTemperature
     End Sub
     Public Sub SubTemperatureVeles()
         Mesto = "Велес" : BrojDanaGrejanja = 158 : StartGrejanje = 300 : EndGrejanje = 92 : ProsecnaSpoljnaTempGrejneSezone = 5.424 : BrojStepenDana = 2303
-        DanaGrajanjaPoMesecima(1) = 31 : DanaGrajanjaPoMesecima(2) = 28 : DanaGrajanjaPoMesecima(3) = 31 : DanaGrajanjaPoMesecima(4) = 5 : DanaGrajanjaPoMesecima(5) = 0 : DanaGrajanjaPoMesecima(6) = 0
-        DanaGrajanjaPoMesecima(7) = 0 : DanaGrajanjaPoMesecima(8) = 0 : DanaGrajanjaPoMesecima(9) = 0 : DanaGrajanjaPoMesecima(10) = 2 : DanaGrajanjaPoMesecima(11) = 30 : DanaGrajanjaPoMesecima(12) = 31
+        DanaGrajanjaPoMesecima(1) = 31 : DanaGrajanjaPoMesecima(2) = 28 : DanaGrajanjaPoMesecima(3) = 31 : DanaGrajanjaPoMesecima(4) = 2 : DanaGrajanjaPoMesecima(5) = 0 : DanaGrajanjaPoMesecima(6) = 0
+        DanaGrajanjaPoMesecima(7) = 0 : DanaGrajanjaPoMesecima(8) = 0 : DanaGrajanjaPoMesecima(9) = 0 : DanaGrajanjaPoMesecima(10) = 5 : DanaGrajanjaPoMesecima(11) = 30 : DanaGrajanjaPoMesecima(12) = 31
         Tkor = 0.5031
         Call SubBeogradTMatrix()
     End Sub
