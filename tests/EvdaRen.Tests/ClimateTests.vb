@@ -250,8 +250,8 @@ Public Class ClimateTests
     End Sub
 
     ''' <summary>
-    ''' The new loaders: Skopje's season shares (April 9/30, October 9/31) come from its
-    ''' temperature routine; an ID outside the list keeps the town before and clears the shares;
+    ''' The new loaders: Skopje's season shares (April 9/30, October 9/31) and Veles's come from
+    ''' their temperature routines; an ID outside the list keeps the town before and clears the shares;
     ''' a Romanian town without a monthly split (Alba Iulia, D12 = 210, N12 = 3460) takes its
     ''' mean from C107, 20 - 3460 / 210 = 3.524, and keeps all shares at 0.
     ''' </summary>
@@ -263,6 +263,10 @@ Public Class ClimateTests
             Dim L1 = Forms.MDIParent1.PodaciAll.PodaciL1
             L1.TProjektnaUnutrasnja = 20
             SubLokacijeMakedonija()
+            ' Veles: day 300 to 92 gives October 5/31 and April 2/30.
+            SubLokacijeMakedonijaData(3)
+            Assert.Equal({CDec(2 / 30), CDec(5 / 31)}, {udeo(4), udeo(10)})
+
             SubLokacijeMakedonijaData(14)
             Assert.Equal(169, L1.BrojDanaGrejanja)
             Assert.Equal(1D, udeo(1))
