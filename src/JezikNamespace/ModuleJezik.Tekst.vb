@@ -5,8 +5,8 @@ Partial Public Module ModuleJezik
     ''' The module's shared constructor fills every table before the first read.
     ''' </summary>
     Sub New()
-        Tekst1()
-        Tekst2()
+        TekstoviAdoK()
+        TekstoviLdoZ()
     End Sub
 
     ''' <summary>

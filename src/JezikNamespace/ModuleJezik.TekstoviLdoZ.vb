@@ -6,7 +6,7 @@ Partial Public Module ModuleJezik
     ''' the texts in the order sr (Latin), sr (Cyrillic), en, mk (Latin), mk (Cyrillic), sq, ro; T
     ''' stores them at the language indices 0..8 of FormIntro.Jezik.
     ''' </summary>
-    Private Sub Tekst2()
+    Private Sub TekstoviLdoZ()
         T(LakaIndustrija, "Laka industrija", "Лака индустрија", "Light industry", "Lesna industrija", "Лесна индустрија", "Industria e lehtë", "Industrie ușoară")
         T(LakaKrovnaKonstrukcija, "Laka krovna konstrukcija", "Лака кровна конструкција", "Lightweight roof structure", "Lesna pokrivna konstrukcija", "Лесна покривна конструкција", "Konstruksion i lehtë i çatisë", "Structură ușoară de acoperiș")
         T(LakoMontaznaTavanica, "Lako montažna tavanica", "Лако монтажна таваница", "Lightweight prefabricated ceiling", "Lesno montažna tavanica", "Лесно монтажна таваница", "Tavan i lehtë i parafabrikuar", "Planșeu ușor prefabricat")

@@ -10,7 +10,7 @@ Partial Public Module ModuleJezik
     ''' <summary>
     ''' Fills every text table read by the program whose name starts with A..K (index 0..8, see T).
     ''' </summary>
-    Private Sub Tekst1()
+    Private Sub TekstoviAdoK()
         T(Adresa, "Adresa", "Адреса", "Address", "Adresa", "Адреса", "Adresa", "Adresa")
         T(AIzracunatiPojednostavljenimPostupkom, "; a izračunati pojednostavljenim postupkom", "; а израчунати поједностављеним поступком", "; calculated by the simplified procedure", "; a presmetani so uprosten postapka", "; а пресметани со упростен постапка", "; ndërsa të llogaritura me procedurën e thjeshtuar", "; iar calculate prin procedura simplificată")
         T(AkoJeProvodljivostSponeIliNjenogDelaManjaOd, "ako je provodljivost spone ili njenog dela manja od", "ако је проводљивост споне или њеног дела мања од", "if the thermal conductivity of the fastener or of part of it is less than", "ako sprovodlivosta na sponata ili na nejzin del e pomala od", "ако спроводливоста на споната или на нејзин дел е помала од", "nëse përçueshmëria termike e lidhëses ose e një pjese të saj është më e vogël se", "dacă conductivitatea termică a elementului de fixare sau a unei părți a acestuia este mai mică de")
