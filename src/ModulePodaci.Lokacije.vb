@@ -21,7 +21,7 @@ Partial Module ModulePodaci
 
     ''' <summary>
     ''' Fills the Montenegrin town list; the row number is the ID given to SubLokacijeCrneGoreData
-    ''' (ModulePodaci.4.vb), so the order follows its Cases 1 to 21. Columns as in
+    ''' (ModulePodaci.CrnaGora.vb), so the order follows its Cases 1 to 21. Columns as in
     ''' SubLokacijeBugarska: 1 Latin, 2 Cyrillic, 3 without diacritics, 4 Latin, 5 Cyrillic, 7 Latin.
     ''' </summary>
     Public Sub SubLokacijeCrneGore()

@@ -12,7 +12,7 @@ Partial Module ModulePodaci
     Public GMapsMatrix(100) As String
     ''' <summary>
     ''' Shared module-wide state for the chosen location. This file assigns none of these;
-    ''' Ycoord, Xcoord and the design values stand in ModulePodaci.3.vb and ModulePodaci.6.vb.
+    ''' Ycoord, Xcoord and the design values stand in ModulePodaci.Bugarska.vb and ModulePodaci.Albanija.vb.
     ''' </summary>
     Public Lokacija As String, TprosecnaGodisnja As Decimal
     ''' <summary>
