@@ -1,7 +1,7 @@
 Namespace JezikNamespace
 Partial Public Module ModuleJezik
 
-    ' Tables that FormProzori.2.vb reads for its frame and glazing captions.
+    ' Tables that FormProzori.LoadJezik.vb reads for its frame and glazing captions.
     Public KoeficijentiProlazaToploteZaDrveneOkvire() As String
     Public KoeficijentiProlazaToploteZaPVCokvire() As String
     Public KoeficijentiProlazaToploteZaMetalneOkvire() As String
