@@ -199,7 +199,7 @@ Partial Public Class FormE5
 
         ' The ventilation zone mode kept with the project (Rezerva1StringMatrix(5, 3), written by
         ' SubNacinProracunaZapremina): 1 all zones, otherwise, as in a new project, one zone.
-        If CStr(MDIParent1.PodaciAll.PodaciE3.Rezerva1StringMatrix(5, 3)) = "1" Then
+        If MDIParent1.PodaciAll.PodaciE3.Rezerva1StringMatrix(5, 3) = "1" Then
             ComboBoxNacinProracunaZapremina.SelectedIndex = 1
         Else
             ComboBoxNacinProracunaZapremina.SelectedIndex = 0

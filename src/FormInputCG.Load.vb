@@ -436,7 +436,7 @@ Partial Public Class FormInputCG
 
         ' CDbl converts with the current culture and throws if FaktorZastakljenja is not numeric.
         ' A value of exactly 0.4 takes the ≥ branch.
-        If CDbl(FormE5.FaktorZastakljenja) < 0.4 Then
+        If FormE5.FaktorZastakljenja < 0.4 Then
 
             MyString = MyString & " < 0.4 "
 
