@@ -283,13 +283,11 @@ Partial Public Class FormS1
     End Sub
 
     Private Sub ButtonCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCopy.Click
-        ' SslojSelectedPom is set before the empty check, so a refused copy still changes which
-        ' Pom slot a later paste reads.
-        SslojSelectedPom = SslojSelected
         If SMatID(SslojSelected) = "" Then
             MsgBox(JezikNamespace.PrazanSlojSeNeMozeKopirati(FormIntro.Jezik))
             Return
         End If
+        SslojSelectedPom = SslojSelected
         SubCopySloj(SslojSelected)
     End Sub
 

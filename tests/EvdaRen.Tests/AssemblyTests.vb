@@ -570,4 +570,32 @@ Public Class AssemblyTests
         Next
         Assert.Equal(Format(s2.PinternoPrim - s2.SlojPprim(0), "0.000"), CStr(s2.DataGridView1.Item("ColumndPprim", 1).Value))
     End Sub
+
+    ''' <summary>
+    ''' A copy of an empty layer is refused (its message box is answered as it opens) and leaves the
+    ''' layer copied before it to be pasted.
+    ''' </summary>
+    <Fact>
+    Public Sub ARefusedCopyOfAnEmptyLayerKeepsTheLayerCopiedBefore()
+        Dim f = Forms.FormS1
+        Ucitaj(37, Opeka)
+        f.SubSelectSlojButton(1)
+        Klik(f.ButtonCopy)
+        f.SubSelectSlojButton(3)
+        Dim poruka As String = Nothing
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.Modal)
+                                   If box Is Nothing Then Exit Sub
+                                   t.Stop()
+                                   poruka = box.Text
+                                   box.DialogResult = DialogResult.OK
+                               End Sub
+            t.Start()
+            Klik(f.ButtonCopy)
+        End Using
+        Assert.NotNull(poruka)
+        Klik(f.ButtonPaste)
+        Assert.Equal(Opeka & "[3=^Ob#25]", E3.CodeMatrix(Zid, 37))
+    End Sub
 End Class
