@@ -1243,7 +1243,7 @@ Module ModuleS1
         oriX1 = 0
         ' Called for its side effects on oriA, oriB, oriSt, oriXstart and oriYStart; the return
         ' value is discarded.
-        FunOrijentacija(sender, OrijentacijaSklopa, 0, 0, 0)
+        FunOrijentacija(sender, OrijentacijaSklopa, 0, 1, 0)
         rectF1.X = oriXstart
         rectF1.Y = oriYStart
         oriX = 50

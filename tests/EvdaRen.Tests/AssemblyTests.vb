@@ -598,4 +598,23 @@ Public Class AssemblyTests
         Klik(f.ButtonPaste)
         Assert.Equal(Opeka & "[3=^Ob#25]", E3.CodeMatrix(Zid, 37))
     End Sub
+
+    ''' <summary>The layer sketch in a free orientation draws a wall laid from the inside (orientation 1).</summary>
+    <Fact>
+    Public Sub TheOrientedSketchDrawsAWallLaidFromTheInside()
+        Dim pb = Forms.FormS1.PictureBoxSklop
+        Dim orijentacija As Integer = ModuleS1.OrijentacijaSklopa
+        Ucitaj(36, Opeka)
+        ModuleS1.SubOrijentacija(Zid)
+        Try
+            Assert.Equal(1, ModuleS1.OrijentacijaSklopa)
+            Using bm As New Bitmap(pb.Width, pb.Height), g As Graphics = Graphics.FromImage(bm)
+                ModuleS1.SubDraw2(pb, New PaintEventArgs(g, New Rectangle(0, 0, bm.Width, bm.Height)), True, 1)
+                ' Layer 1's outline runs along y = 30, where the walk starts.
+                Assert.Equal(Color.Black.ToArgb(), bm.GetPixel(bm.Width \ 2, 30).ToArgb())
+            End Using
+        Finally
+            ModuleS1.OrijentacijaSklopa = orijentacija
+        End Try
+    End Sub
 End Class
