@@ -142,7 +142,7 @@ Partial Public Class FormEN13788
         If Te >= 0 Then
             Pi = 0.6107 * (1 + Ti / 109.8) ^ 8.02 * (FiI / 100)
         Else
-            Pi = 0.6107 * (1 + Ti / 149) ^ 12.03 * (FiI / 100)
+            Pi = 0.6107 * (1 + Ti / 149) ^ 12.3 * (FiI / 100)
         End If
     End Sub
 
@@ -153,7 +153,7 @@ Partial Public Class FormEN13788
         If Ti >= 0 Then
             Pe = 0.6107 * (1 + Te / 109.8) ^ 8.02 * (FiE / 100)
         Else
-            Pe = 0.6107 * (1 + Te / 149) ^ 12.03 * (FiE / 100)
+            Pe = 0.6107 * (1 + Te / 149) ^ 12.3 * (FiE / 100)
         End If
     End Sub
 
