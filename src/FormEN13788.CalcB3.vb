@@ -139,7 +139,7 @@ Partial Public Class FormEN13788
     End Sub
 
     Public Sub SubPi(ByVal Te As Decimal, ByVal Ti As Decimal, ByVal FiI As Decimal)
-        If Te >= 0 Then
+        If Ti >= 0 Then
             Pi = 0.6107 * (1 + Ti / 109.8) ^ 8.02 * (FiI / 100)
         Else
             Pi = 0.6107 * (1 + Ti / 149) ^ 12.3 * (FiI / 100)
@@ -150,7 +150,7 @@ Partial Public Class FormEN13788
     ''' FiE is a percentage. The result is in kPa.
     ''' </summary>
     Public Sub SubPe(ByVal Te As Decimal, ByVal Ti As Decimal, ByVal FiE As Decimal)
-        If Ti >= 0 Then
+        If Te >= 0 Then
             Pe = 0.6107 * (1 + Te / 109.8) ^ 8.02 * (FiE / 100)
         Else
             Pe = 0.6107 * (1 + Te / 149) ^ 12.3 * (FiE / 100)

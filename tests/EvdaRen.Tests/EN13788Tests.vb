@@ -61,6 +61,21 @@ Public Class EN13788Tests
     End Sub
 
     <Fact>
+    Public Sub AFrostyMonthTakesIceOutdoorsAndWaterIndoors()
+        NewProject()
+        Forms.MDIParent1.EN13788ToolStripMenuItem1.PerformClick()
+        Dim f = Forms.FormEN13788
+        ' Te -10 °C outdoors, over ice: pe = 0.6107·(1 - 10/149)^12.3·0.80 = 0.208 kPa
+        f.DataGridB1("ColB1Te", 0).Value = -10 : f.DataGridB1("ColB1Ti", 0).Value = 20 : f.DataGridB1("ColB1FiE", 0).Value = 80
+        f.SubCalcB1()
+        Assert.Equal(0.208D, CDec(f.DataGridB1("ColB1Pe", 0).Value))
+        ' Ti 20 °C indoors, over water: pi = 0.6107·(1 + 20/109.8)^8.02·0.60 = 1.402 kPa
+        f.DataGridB2("ColTe", 0).Value = -10 : f.DataGridB2("ColTi", 0).Value = 20 : f.DataGridB2("ColFiI", 0).Value = 60
+        f.SubCalcB2()
+        Assert.Equal(1.402D, CDec(f.DataGridB2("ColPi", 0).Value))
+    End Sub
+
+    <Fact>
     Public Sub TableB3SkipsMonthsWithoutHeatingAndNeverDividesByAZeroAirChange()
         NewProject()
         Forms.MDIParent1.EN13788ToolStripMenuItem1.PerformClick()
