@@ -272,10 +272,10 @@ Partial Public Class FormTlo
 
     Public Sub SubText1()
 
-        ' All 30 entries are cleared first. The optional insulation blocks change how many lines
+        ' All 31 entries are cleared first. The optional insulation blocks change how many lines
         ' are written, so a shorter report must not keep lines from an earlier one.
         Dim i As Integer = 0
-        For i = 0 To 29
+        For i = 0 To 30
             PrintPodNaTlu(i) = ""
         Next
 
@@ -385,7 +385,7 @@ Partial Public Class FormTlo
         i = i + 1
         PrintPodNaTlu(i) = LabelLs.Text
 
-        For i = 0 To 29
+        For i = 0 To 30
             ' Each line ends with a carriage return only, with no line feed.
             tekst = tekst + PrintPodNaTlu(i) & Chr(13)
         Next

@@ -396,6 +396,24 @@ Public Class TloTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub TheSlabReportWithFloorAndEdgeInsulationEndsWithLs()
+        NewProject()
+        Slab()
+        Dim t = Forms.FormTlo
+        Try
+            ' Both kinds of insulation make the report 31 lines long; its last is Ls.
+            t.ComboBoxPodnaIzolacijaCase.SelectedIndex = 1
+            t.ComboBoxIvicnaIzolacijaCase.SelectedIndex = 1
+            Forms.MDIParent1.PodaciNew.PodaciIvicnaIzolacija.PropLambdaIvicneIzolacije = 0.04D
+            Assert.EndsWith(Chr(13) & t.LabelLs.Text & Chr(13), t.TextPodNaTlu)
+        Finally
+            t.ComboBoxIvicnaIzolacijaCase.SelectedIndex = 0
+            t.ComboBoxPodnaIzolacijaCase.SelectedIndex = 0
+            Forms.MDIParent1.PodaciNew.PodaciPodNaTlu.PropRf = 0
+        End Try
+    End Sub
+
     ''' <summary>Floor insulation Rf 2.50, its thickness cleared, then "no insulation": Rf drops to 0.</summary>
     <Fact>
     Public Sub NoFloorInsulationDropsRf()
