@@ -128,7 +128,9 @@ ErrorSubHvZona:
 
         ' CStr wrote the numbers with the decimal separator of the machine that made the code.
         ' Both separators are mapped to the local one before the Decimal conversions below, so a
-        ' code made under another culture still parses.
+        ' code made under another culture still parses. The zone and file names are read from
+        ' Imena, the code as written; the mapping keeps every position.
+        Dim Imena As String = s
         Select Case DecSeparator
             Case ","
                 s = Replace(s, ".", ",")
@@ -207,9 +209,9 @@ ErrorSubHvZona:
                 ' Field k lies between separator k and separator k+1, so it starts one past
                 ' separator k and its length is the gap minus one. Example: separators at 4 and 9
                 ' give Mid(s, 5, 4). The zone number before the first "_" is skipped.
-                ZonaTekst(count) = Mid(s, ij(count, 1 + iR) + 1, ij(count, 2 + iR) - ij(count, 1 + iR) - 1)
+                ZonaTekst(count) = Mid(Imena, ij(count, 1 + iR) + 1, ij(count, 2 + iR) - ij(count, 1 + iR) - 1)
                 iR = iR + 1
-                ZonaImageFIle(count) = Mid(s, ij(count, 1 + iR) + 1, ij(count, 2 + iR) - ij(count, 1 + iR) - 1)
+                ZonaImageFIle(count) = Mid(Imena, ij(count, 1 + iR) + 1, ij(count, 2 + iR) - ij(count, 1 + iR) - 1)
                 iR = iR + 1
                 ZonaPovrsina(count) = Mid(s, ij(count, 1 + iR) + 1, ij(count, 2 + iR) - ij(count, 1 + iR) - 1)
                 iR = iR + 1
@@ -319,14 +321,13 @@ ErrorSubReadVentCode:
             PathNoName = Mid(MySelectedFile, 1, ii)
             FileName = Mid(MySelectedFile, ii + 1, FileTitleSizeInteger - ii)
 
-            ' The stored value is marked with a leading "!". With UsePutanjaBoolean off, the full
-            ' path is stored and its folder copied to the path box; otherwise only the file name
-            ' is stored.
+            ' With UsePutanjaBoolean off, the full path is stored and its folder copied to the path
+            ' box; otherwise only the file name is stored.
             If MDIParent1.PodaciAll.PodaciL1.UsePutanjaBoolean = False Then
                 FormL1.TextBoxPutanja.Text = PathNoName
-                DataGridViewVentilacioniGubici.Item("ColImageFile", VentSelRow - 1).Value = "!" + openFileDialog1.FileName
+                DataGridViewVentilacioniGubici.Item("ColImageFile", VentSelRow - 1).Value = openFileDialog1.FileName
             Else
-                DataGridViewVentilacioniGubici.Item("ColImageFile", VentSelRow - 1).Value = "!" + FileName
+                DataGridViewVentilacioniGubici.Item("ColImageFile", VentSelRow - 1).Value = FileName
             End If
 
 
