@@ -230,9 +230,9 @@ Partial Public Class FormE5
         Next br
         HDD = HDD * 1
         For br = 1 To 12
-            ' 24 hours times the coefficient times the month's degree-days, over 1000. For
-            ' example, 24 × 250 × 400 / 1000 = 2400.
-            DD_Qt(br) = 24 * KoeficijenatTransmisionogGubitkaUkupni * DataGridDD.Item(br, 1).Value / 1000
+            ' 24 hours times the coefficient times the month's degree-days, over 1000, times the
+            ' correction kor (1 unless it is in use). For example, 24 × 250 × 400 / 1000 = 2400.
+            DD_Qt(br) = 24 * KoeficijenatTransmisionogGubitkaUkupni * DataGridDD.Item(br, 1).Value / 1000 * kor
             DataGridDD.Rows.Item(DDredGubiciTransmisioni).DefaultCellStyle.ForeColor = Color.Magenta
             DataGridDD.Item(br, DDredGubiciTransmisioni).Value = Format(DD_Qt(br), "0.00")
             SumaQt = SumaQt + DD_Qt(br)
@@ -243,7 +243,7 @@ Partial Public Class FormE5
             Select Case OblikParametra
                 Case 0
                     Hvz = DataGridDD.Item(br, 1).Value
-                    DD_Qv(br) = 24 * KoeficijenatVentilacionog * Hvz / 1000
+                    DD_Qv(br) = 24 * KoeficijenatVentilacionog * Hvz / 1000 * kor
                 Case 1
                     Dim Hvz_celiObjekat As Decimal
                     Hvz_celiObjekat = DataGridDD.Item(br, 3).Value
@@ -259,7 +259,7 @@ Partial Public Class FormE5
                         Hvz = 0
                     End If
 
-                    DD_Qv(br) = Hvz
+                    DD_Qv(br) = Hvz * kor
             End Select
             DataGridDD.Rows.Item(DDredGubiciVentilacioni).DefaultCellStyle.ForeColor = Color.Green
             DataGridDD.Item(br, DDredGubiciVentilacioni).Value = Format(DD_Qv(br), "0.00")

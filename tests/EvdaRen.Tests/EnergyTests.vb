@@ -515,6 +515,28 @@ Public Class EnergyTests
         Assert.Empty(e5.DataGridDD.SelectedCells)
     End Sub
 
+    ''' <summary>
+    ''' The correction y · et · eb (0.6 · 0.9 · 1 = 0.54), when switched on, scales the monthly losses: Jan
+    ''' Qt 988.8 · 0.54 = 533.95, Qnd 1701.6 · 0.54 - 120.28 = 798.58, Feb 425.4 · 0.54 - 108.64 = 121.08,
+    ''' Mar -19.4: ΣQnd = 900.26 kWh.
+    ''' </summary>
+    <Fact>
+    Public Sub EnergyMesecniBilansSaKorekcijom()
+        MesecniBilans()
+        Dim e5 = Forms.FormE5
+        Dim dd = e5.DataGridDD
+        e5.TextBoxDD_y.Text = "0.6" : e5.TextBoxDD_et.Text = "0.9" : e5.TextBoxDD_eb.Text = "1"
+        e5.CheckBoxUseKorekciju.Checked = True
+        Try
+            Assert.Equal("533.95", dd(1, e5.DDredGubiciTransmisioni).Value)
+            Assert.Equal("384.91", dd(1, e5.DDredGubiciVentilacioni).Value)
+            Assert.Equal("798.58", dd(1, e5.DDredPotrebnaEnergija).Value)
+            Assert.Equal(900.26D, e5.DDenergijaPotrebnaZaGrejanje)
+        Finally
+            e5.CheckBoxUseKorekciju.Checked = False
+        End Try
+    End Sub
+
     <Fact>
     Public Sub EnergyGrejanjeQhSysFin()
         MesecniBilans()
