@@ -39,9 +39,9 @@ Partial Public Class FormS1
         oriY1 = 0
         oriX1 = 0
 
-        ' Called with zeros before the loop because the loop bounds oriA, oriB, oriSt and
+        ' Called at layer 1 before the loop because the loop bounds oriA, oriB, oriSt and
         ' oriXstart are read right after it.
-        Call FunOrijentacija(o, OrijentacijaSklopa, 0, 0, 0)
+        Call FunOrijentacija(o, OrijentacijaSklopa, 0, 1, 0)
 
         Rect.X = oriXstart
         Rect.Y = 60
