@@ -173,7 +173,7 @@ Partial Module ModulePrint
         Dim SimultaniOff As Integer
 
         
-        For SimultaniOff = 0 To 29
+        For SimultaniOff = 0 To 30
             If (tip = 20) Then
                 If (FormTlo.PrintZidUTlu(SimultaniOff) = "") Then
                     NumViaSkip = NumViaSkip + 1
