@@ -377,6 +377,7 @@ Partial Public Class MDIParent1
         openFileDialog1.Filter = "EvdaRen|*.kt2"
         If (openFileDialog1.ShowDialog() = DialogResult.OK) Then
             Dim binaryFormatter As System.Runtime.Serialization.Formatters.Binary.BinaryFormatter = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
+            binaryFormatter.Binder = New ProjectFileBinder()
             Dim fs As System.IO.FileStream = New System.IO.FileStream(openFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
             Try
                 PodaciAll = CType(binaryFormatter.Deserialize(fs), ClassAll)
@@ -572,4 +573,22 @@ Partial Public Class MDIParent1
         If i >= 0 And i < c.Items.Count Then c.SelectedIndex = i
     End Sub
 
+End Class
+
+''' <summary>
+''' Lets an opened project file name only the classes a saved project holds: ClassAll and its parts (their
+''' fields' numbers, texts and arrays are written without a type name). A file naming any other type is
+''' refused as unreadable.
+''' </summary>
+Public Class ProjectFileBinder
+    Inherits System.Runtime.Serialization.SerializationBinder
+
+    Private Shared ReadOnly Dozvoljeni As Type() = {GetType(ClassAll), GetType(ClassL1), GetType(ClassE3), GetType(ClassG), GetType(ClassG2), GetType(ClassLV)}
+
+    Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+        For Each t As Type In Dozvoljeni
+            If t.FullName = typeName Then Return t
+        Next
+        Throw New System.Runtime.Serialization.SerializationException("Unable to load type " & typeName & " required for deserialization.")
+    End Function
 End Class

@@ -101,8 +101,35 @@ Public Class ProjectIntroTests
     End Sub
 End Class
 
-''' <summary>Project files (.kt2): File > Save, and opening what was saved (SubOpen after its dialog).</summary>
+''' <summary>Project files (.kt2): File > Save, and File > Open through its dialog.</summary>
 Public Class ProjectFileTests
+
+    ''' <summary>
+    ''' File > Open: the file is typed into the dialog's file name and Open pressed; a message box the open
+    ''' then shows is answered and its text returned (Nothing when none shows).
+    ''' </summary>
+    Private Shared Function OpenWithTheDialog(ByVal file As String) As String
+        Dim poruka As String = Nothing
+        Dim dijalog As Form = Nothing
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim d As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
+                                   If d Is Nothing OrElse d Is dijalog Then Exit Sub
+                                   Dim ime = d.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+                                   If ime IsNot Nothing Then
+                                       dijalog = d
+                                       ime.Text = file
+                                       d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                                   Else
+                                       poruka = CStr(d.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d))
+                                       d.DialogResult = DialogResult.OK
+                                   End If
+                               End Sub
+            t.Start()
+            Forms.MDIParent1.SubOpen()
+        End Using
+        Return poruka
+    End Function
 
     <Fact>
     Public Sub ASavedProjectOpensAgainWithTheSameData()
@@ -136,15 +163,8 @@ Public Class ProjectFileTests
             L1.TextBoxSlika1.Text = ""
             g("ColumnUseInput", 5).Value = False
 
-            ' SubOpen after its file dialog.
-            Using fs As New IO.FileStream(file, IO.FileMode.Open)
-                m.PodaciAll = CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(fs), ClassAll)
-            End Using
-            m.FileOpened = True
-            m.FileName = file
-            m.SubDetectFilePath(file)
-            L1.TextBoxFileName.Text = file
-            m.SubAfterOpen()
+            Assert.Null(OpenWithTheDialog(file))
+            Assert.True(m.FileOpened)
 
             Dim p = m.PodaciAll.PodaciL1
             Assert.Equal(1, p.NamenaZgrade)
@@ -201,6 +221,28 @@ Public Class ProjectFileTests
             Assert.True(e5.DDenergijaPotrebnaZaGrejanje > 0)
         Finally
             Forms.FormL1.ComboBoxNamenaZgrade.SelectedIndex = 0
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A .kt2 that holds another framework object (a Hashtable) is refused before the object is made, as an
+    ''' unreadable file: its message names the type, and the project stays the one that was open.
+    ''' </summary>
+    <Fact>
+    Public Sub AFileHoldingAnotherTypeIsRefused()
+        NewProject()
+        Dim m = Forms.MDIParent1
+        Dim podaci = m.PodaciAll
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "ProjectTests_" & Guid.NewGuid().ToString("N") & ".kt2")
+        Try
+            Using fs As New IO.FileStream(file, IO.FileMode.Create)
+                Call New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(fs, New Hashtable From {{"a", 1}})
+            End Using
+            Assert.Equal("Unable to load type System.Collections.Hashtable required for deserialization.", OpenWithTheDialog(file))
+            Assert.False(m.FileOpened)
+            Assert.Same(podaci, m.PodaciAll)
+        Finally
+            IO.File.Delete(file)
         End Try
     End Sub
 

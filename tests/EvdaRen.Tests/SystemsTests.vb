@@ -26,7 +26,7 @@ Public Class SystemsTests
             m.SaveToolStripMenuItem.PerformClick()
             change()
             Using fs As New IO.FileStream(file, IO.FileMode.Open)
-                m.PodaciAll = CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(fs), ClassAll)
+                m.PodaciAll = CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter() With {.Binder = New ProjectFileBinder()}.Deserialize(fs), ClassAll)
             End Using
             m.SubAfterOpen()
         Finally
