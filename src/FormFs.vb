@@ -486,9 +486,10 @@ Public Class FormFs
             Case 60
                 IndexUf = 3
         End Select
-        ' When the index changes, this raises ComboBoxFo_SelectedIndexChanged, which updates Fo,
-        ' its label, Fs and the sketch.
-        ComboBoxFo.SelectedIndex = IndexUf
+        ' Setting the index raises ComboBoxFo_SelectedIndexChanged, which updates Fo, its label, Fs
+        ' and the sketch; an unchanged index raises nothing, so the handler is called for the new
+        ' orientation.
+        If ComboBoxFo.SelectedIndex = IndexUf Then ComboBoxFo_SelectedIndexChanged(ComboBoxFo, EventArgs.Empty) Else ComboBoxFo.SelectedIndex = IndexUf
         Select Case UgaoFf
             Case 0
                 IndexUff = 0
@@ -499,7 +500,7 @@ Public Class FormFs
             Case 60
                 IndexUff = 3
         End Select
-        ComboBoxFf.SelectedIndex = IndexUff
+        If ComboBoxFf.SelectedIndex = IndexUff Then ComboBoxFf_SelectedIndexChanged(ComboBoxFf, EventArgs.Empty) Else ComboBoxFf.SelectedIndex = IndexUff
         Select Case UgaoFfR
             Case 0
                 IndexUfR = 0
@@ -510,7 +511,7 @@ Public Class FormFs
             Case 60
                 IndexUfR = 3
         End Select
-        ComboBoxFfR.SelectedIndex = IndexUfR
+        If ComboBoxFfR.SelectedIndex = IndexUfR Then ComboBoxFfR_SelectedIndexChanged(ComboBoxFfR, EventArgs.Empty) Else ComboBoxFfR.SelectedIndex = IndexUfR
         Select Case UgaoFh
             Case 0
                 IndexUfh = 0
@@ -523,7 +524,7 @@ Public Class FormFs
             Case 40
                 IndexUfh = 4
         End Select
-        ComboBoxFh.SelectedIndex = IndexUfh
+        If ComboBoxFh.SelectedIndex = IndexUfh Then ComboBoxFh_SelectedIndexChanged(ComboBoxFh, EventArgs.Empty) Else ComboBoxFh.SelectedIndex = IndexUfh
     End Sub
     ''' <summary>
     ''' Writes angles, factors and Fs into the form named by SourceForm and triggers its

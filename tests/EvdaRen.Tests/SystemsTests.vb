@@ -642,6 +642,39 @@ Public Class SystemsCalculatorTests
     End Sub
 
     ''' <summary>
+    ''' The Fs calculator still open, East after South with the same angles (overhang 30°, left fin 30°, horizon
+    ''' 10°): Fs = 0.89·0.92·1·0.95 = 0.78 from East's factors, not South's 0.82, and 0.78 is written back.
+    ''' </summary>
+    <Fact>
+    Public Sub FsTakesTheNewOrientationsFactorsForTheSameAngles()
+        NewProject()
+        Dim e3 = Forms.MDIParent1.PodaciAll.PodaciE3
+        Dim old = e3.Rezerva4StringMatrix(e3.TipKonstrukcije, e3.SelRow)
+        Try
+            Dim p = Forms.FormPosFs
+            p.Show()
+            p.SubLoadA()
+            Dim g = p.DataGridViewPos
+            For Each r In {1, 2}
+                g.Item("ColumnUgaoFo", r).Value = 30
+                g.Item("ColumnUgaoFf", r).Value = 30
+                g.Item("ColumnUgaoFfR", r).Value = 0
+                g.Item("ColumnUgaoFh", r).Value = 10
+            Next
+            p.ButtonSouth.PerformClick()
+            Dim f = Forms.FormFs
+            Assert.Equal(0.82D, f.Fs)
+            p.ButtonEast.PerformClick()
+            Assert.Equal(2, f.OrijentacijaInteger)
+            Assert.Equal({0.89D, 0.92D, 1D, 0.95D, 0.78D}, {f.Fo, f.Ff, f.FfR, f.Fh, f.Fs})
+            f.ButtonOK.PerformClick()
+            Assert.Equal(0.78D, CDec(g.Item("ColumnFs", 1).Value))
+        Finally
+            e3.Rezerva4StringMatrix(e3.TipKonstrukcije, e3.SelRow) = old
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' A key released in the Fs table recomputes the row of the current cell, with an Fc of 0 taken as 1
     ''' as for g: 2 · (1 − 0.2) · 0.8 · 1 · 0.9 · 0.6 = 0.691. FormFs's row stays the one chosen before.
     ''' </summary>
