@@ -10,7 +10,7 @@ Public Class FormTi
     Public CgSatiGrejanjaDnevno(20) As Decimal
     Public CgDanaGrejanjaNedeljno(20) As Decimal
 
-    Public CgCaseSelected As Integer '1 to 13
+    Public CgCaseSelected As Integer = 1 '1 to 13; the first row, shown selected, until another is clicked
 
     Private Sub FormTi_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = MDIParent1
@@ -122,15 +122,15 @@ Public Class FormTi
     End Sub
 
     Private Sub DataGridView1_CellMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseClick
-        ' A column-header click gives RowIndex -1, so this becomes 0. Rows past the thirteenth
-        ' point at unfilled slots.
+        ' A column-header click (RowIndex -1) and the empty rows past the thirteenth keep the selection.
+        If e.RowIndex < 0 Or e.RowIndex > 12 Then Exit Sub
         CgCaseSelected = e.RowIndex + 1
         LabelIndex.Text = CgCaseSelected
     End Sub
 
 
     ''' <summary>
-    ''' If no row was clicked, CgCaseSelected is 0 and slot 0 values are copied.
+    ''' If no row was clicked, the first entry is copied.
     ''' </summary>
     Public Sub SubTransfer()
         MDIParent1.PodaciAll.PodaciL1.TProjektnaUnutrasnja = CgGrejanjeTi(CgCaseSelected)

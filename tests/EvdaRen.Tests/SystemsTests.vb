@@ -771,7 +771,11 @@ Public Class SystemsCalculatorTests
         End Try
     End Sub
 
-    ''' <summary>Hospitals: Ti 21 °C, 24 h a day, 7 days; (21 − 5) · 180 days = 2880 degree-days.</summary>
+    ''' <summary>
+    ''' Hospitals: Ti 21 °C, 24 h a day, 7 days; (21 − 5) · 180 days = 2880 degree-days. Clicks on the column
+    ''' header and on the empty rows below the thirteenth keep that choice; with no row clicked the first
+    ''' (family houses: 19 °C, 16 h, 7 days) is sent.
+    ''' </summary>
     <Fact>
     Public Sub TiTableSendsTheBuildingTypeToTheProject()
         NewProject()
@@ -784,12 +788,19 @@ Public Class SystemsCalculatorTests
             Dim t = Forms.FormTi
             t.Show()
             Assert.Equal(JezikNamespace.ModuleJezik.Bolnice(Forms.FormIntro.Jezik), Convert.ToString(t.DataGridView1.Item("ColumnNamena", 6).Value))
-            t.CgCaseSelected = 7
+            For Each red In {6, -1, 13, 14}
+                GetType(FormTi).GetMethod("DataGridView1_CellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(t, {t.DataGridView1, New DataGridViewCellMouseEventArgs(0, red, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+            Next
             t.ButtonTransfer.PerformClick()
             Assert.Equal(21.0, l1.TProjektnaUnutrasnja)
             Assert.Equal(2880, l1.BrojStepenDanaGrejanja)
             Assert.Equal("24", Forms.FormL1.ComboBoxBrojSatiGrejanjaDnevno.Text)
             Assert.Equal("7", Forms.FormL1.ComboBoxBrojaDanaGrejanjaNedeljno.Text)
+
+            Forms.FormTi.Show()
+            Forms.FormTi.ButtonTransfer.PerformClick()
+            Assert.Equal(19.0, l1.TProjektnaUnutrasnja)
+            Assert.Equal("16", Forms.FormL1.ComboBoxBrojSatiGrejanjaDnevno.Text)
         Finally
             l1.TProjektnaUnutrasnja = oldTi : l1.TprosecnaGrejnogPerioda = oldTm : l1.BrojDanaGrejanja = oldD : l1.BrojStepenDanaGrejanja = oldSD
             Forms.FormL1.ComboBoxBrojSatiGrejanjaDnevno.Text = oldH
