@@ -47,7 +47,7 @@ Partial Public Class FormProzori
 
         DataGridViewPsi.Columns("ColumnPsiOkvir").HeaderText = ModuleJezik.Okvir(FormIntro.Jezik)
         DataGridViewPsi.Columns("ColumnPsi1").HeaderText = "ψ [W/mK], " & ModuleJezik.DvostrukoIvisestrukoStakloBezSlojaZaPoboljsanje(FormIntro.Jezik)
-        DataGridViewPsi.Columns("ColumnPsi2").HeaderText = "ψ [W/mK], " & ModuleJezik.DvostrukoIvisestrukoStakloBezSlojaZaPoboljsanje(FormIntro.Jezik)
+        DataGridViewPsi.Columns("ColumnPsi2").HeaderText = "ψ [W/mK], " & ModuleJezik.DvostrukoIvisestrukoStakloSaSlojemZaPoboljsanje(FormIntro.Jezik)
 
         ' The frame type names fill the first column of rows 0 to 2 of the ψ table, so that table
         ' needs at least three rows.

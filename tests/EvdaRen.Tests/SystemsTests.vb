@@ -560,6 +560,10 @@ Public Class SystemsCalculatorTests
         Assert.Equal("0.286", Convert.ToString(g.Item("ColumnFrameFactor", 0).Value))
         Assert.Equal("1.343", Convert.ToString(g.Item("ColumnUw", 0).Value))
         Assert.Equal(w.TextBoxProzoriCode.Text, Forms.MDIParent1.PodaciAll.PodaciE3.Rezerva1StringMatrix(6, 1))
+        ' The ψ table's two glazing columns: without and with a coating.
+        Dim psi = w.DataGridViewPsi.Columns
+        Assert.Equal("ψ [W/mK], " & JezikNamespace.ModuleJezik.DvostrukoIvisestrukoStakloSaSlojemZaPoboljsanje(Forms.FormIntro.Jezik), psi("ColumnPsi2").HeaderText)
+        Assert.NotEqual(psi("ColumnPsi1").HeaderText, psi("ColumnPsi2").HeaderText)
     End Sub
 
     ''' <summary>
