@@ -98,6 +98,7 @@ Partial Public Class FormPrint
                         PrintPreviewDialog1.Document = PrintDocument9
 
                     Case 2
+                        PrintPreviewDialog1.Document = PrintDocument9
 
                 End Select
 
@@ -110,10 +111,8 @@ Partial Public Class FormPrint
             End If
 
             If PrintStakleniciBoolean = True Then
-                If PrintStyle = 1 Then
-                    PrintPreviewDialog1.Document = PrintDocument10
-
-                End If
+                ' Sunspaces have one layout, the same in every style.
+                PrintPreviewDialog1.Document = PrintDocument10
 
                 PrintPreviewDialog1.ShowDialog()
             End If

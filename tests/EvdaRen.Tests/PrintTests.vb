@@ -272,6 +272,34 @@ Public Class PrintReportTests
         Assert.Contains("Qv = " & Format(qv, "0.00") & " kWh", PageText(bilans))
     End Sub
 
+    ''' <summary>
+    ''' The Print button hands the preview the chosen report's document: all assemblies, still ticked when
+    ''' the CG style is picked, and sunspaces in KT2 style (the one sunspace document).
+    ''' </summary>
+    <Fact>
+    Public Sub PrintButtonPreviewsTheChosenReport()
+        ProjekatSaZidom()
+        Try
+            Propisi(2)
+            Dim p = OtvoriPrint()
+            ' Each preview closes as soon as it shows.
+            AddHandler p.PrintPreviewDialog1.VisibleChanged, Sub(s, e) If p.PrintPreviewDialog1.Visible Then p.PrintPreviewDialog1.Close()
+            p.PrintPreviewDialog1.Document = Nothing
+            Izaberi(p, 0, p.RadioButtonSveSklopove)
+            p.ComboBoxStyle.SelectedIndex = 2
+            p.ButtonPrint.PerformClick()
+            Assert.Same(p.PrintDocument9, p.PrintPreviewDialog1.Document)
+
+            p.RadioButtonSveSklopove.Checked = False
+            Izaberi(p, 0, p.RadioButtonStaklenici)
+            p.ButtonPrint.PerformClick()
+            Assert.Same(p.PrintDocument10, p.PrintPreviewDialog1.Document)
+            p.RadioButtonStaklenici.Checked = False
+        Finally
+            Propisi(3)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub PrintElaborat()
         ProjekatSaZidom()
