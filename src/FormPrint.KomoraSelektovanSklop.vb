@@ -167,20 +167,22 @@ Partial Public Class FormPrint
         num = SelectedNum
         Call FormL1.SubSelectTipKonstrukcije(tip, "")
         Call SubSelectRed(tip, num)
-        ' Two list entries share each page: this one, then the next one, drawn with 500 in place
-        ' of 0.
+        ' Two list entries share each page: this one, then the next one, if the list has it, drawn
+        ' with 500 in place of 0.
         Call SubPrintCGsklop(sender, e, tip, num, Xpos, 0, Ypos)
 
         'staklenik
-        SelectedTip = KomoraPrintTip(KomoraBrojac + 1)
-        SelectedNum = KomoraPrintNum(KomoraBrojac + 1)
-        Call FormL1.SubSelectTipKonstrukcije(SelectedTip, "")
-        Call SubSelectRed(SelectedTip, SelectedNum)
-        Call SubPrintCGsklop(sender, e, SelectedTip, SelectedNum, Xpos, 500, Ypos)
+        If KomoraBrojac + 1 < KomoraBrojSklopovaZaPrint Then
+            SelectedTip = KomoraPrintTip(KomoraBrojac + 1)
+            SelectedNum = KomoraPrintNum(KomoraBrojac + 1)
+            Call FormL1.SubSelectTipKonstrukcije(SelectedTip, "")
+            Call SubSelectRed(SelectedTip, SelectedNum)
+            Call SubPrintCGsklop(sender, e, SelectedTip, SelectedNum, Xpos, 500, Ypos)
+        End If
 
         ' The counter steps by two per page. It goes back to 0 when the job ends, so the next job
         ' starts at the first entry.
-        If KomoraBrojac + 1 >= KomoraBrojSklopovaZaPrint Then
+        If KomoraBrojac + 2 >= KomoraBrojSklopovaZaPrint Then
             e.HasMorePages = False
             KomoraBrojac = 0
         Else

@@ -300,6 +300,32 @@ Public Class PrintReportTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' CG style, selected assemblies: two to a page. Wall and roof fill one page; the wall alone prints
+    ''' alone and stays the selected assembly.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintSelectedConstructionsInPairsInCgStyle()
+        ProjekatSaZidom()
+        Dim e3 = Forms.MDIParent1.PodaciAll.PodaciE3
+        Try
+            NoviSklop(5, 1, "K1", 5103, 100)
+            Propisi(2)
+            Dim p = OtvoriPrint()
+            Izaberi(p, 2, p.RadioButtonSelektovanSklop)
+            p.CheckBoxAllSklopovi1.Checked = True
+            Assert.Equal(1, Pages(p.PrintDocument11))
+
+            p.DataGridViewNetransparentniKontaktSaVazduhom.Item("ColumnPrint1", 1).Value = False
+            Assert.Equal(1, Pages(p.PrintDocument11))
+            Assert.Equal(1, e3.TipKonstrukcije)
+            Assert.Equal(1, e3.SelRow)
+        Finally
+            Propisi(3)
+            e3.IDMatrix(5, 1) = "" : e3.AMatrix(5, 1) = 0 : e3.UMatrix(5, 1) = 0
+        End Try
+    End Sub
+
     <Fact>
     Public Sub PrintElaborat()
         ProjekatSaZidom()
