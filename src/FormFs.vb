@@ -240,7 +240,7 @@ Public Class FormFs
     Private Sub DataGridViewFo_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridViewFo.CellMouseClick
     End Sub
 
-    Private Sub ComboBoxFo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxFo.SelectedIndexChanged
+    Friend Sub ComboBoxFo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxFo.SelectedIndexChanged
         ' Val reads the leading number of the text, so a non-numeric text gives angle 0.
         UgaoFo = Val(sender.text)
         ' The combo text is converted and used directly as the angle index, so only the listed
@@ -252,14 +252,14 @@ Public Class FormFs
         PictureBoxFo.Refresh()
     End Sub
 
-    Private Sub ComboBoxFf_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxFf.SelectedIndexChanged
+    Friend Sub ComboBoxFf_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxFf.SelectedIndexChanged
         UgaoFf = Val(sender.text)
         Ff = FfArray(OrijentacijaInteger, ComboBoxFf.Text)
         LabelFfValue.Text = "Ff = " & Ff
         SubCalculateFs()
         PictureBoxFf.Refresh()
     End Sub
-    Private Sub ComboBoxFh_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxFh.SelectedIndexChanged
+    Friend Sub ComboBoxFh_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxFh.SelectedIndexChanged
         UgaoFh = Val(sender.text)
         Fh = FhArray(OrijentacijaInteger, ComboBoxFh.Text)
         LabelFhValue.Text = "Fh = " & Fh
@@ -625,7 +625,7 @@ Public Class FormFs
         SubOK()
     End Sub
 
-    Private Sub ComboBoxFfR_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxFfR.SelectedIndexChanged
+    Friend Sub ComboBoxFfR_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxFfR.SelectedIndexChanged
         UgaoFfR = Val(sender.text)
         ' The right fin uses the same FfArray table as the left fin, and Fs multiplies both.
         FfR = FfArray(OrijentacijaInteger, ComboBoxFfR.Text)

@@ -466,7 +466,7 @@ Partial Public Class FormStaklenik1
 			Case Is = 60
 				UgaoF0 = 3
 		End Select
-		FormFs.ComboBoxFo.SelectedIndex = UgaoF0
+		If FormFs.ComboBoxFo.SelectedIndex = UgaoF0 Then FormFs.ComboBoxFo_SelectedIndexChanged(FormFs.ComboBoxFo, EventArgs.Empty) Else FormFs.ComboBoxFo.SelectedIndex = UgaoF0
 
 		Select Case UgaoFf
 			Case Is = 0
@@ -478,7 +478,7 @@ Partial Public Class FormStaklenik1
 			Case Is = 60
 				UgaoFf1 = 3
 		End Select
-		FormFs.ComboBoxFf.SelectedIndex = UgaoFf1
+		If FormFs.ComboBoxFf.SelectedIndex = UgaoFf1 Then FormFs.ComboBoxFf_SelectedIndexChanged(FormFs.ComboBoxFf, EventArgs.Empty) Else FormFs.ComboBoxFf.SelectedIndex = UgaoFf1
 
 		Select Case UgaoFfR
 			Case Is = 0
@@ -490,7 +490,7 @@ Partial Public Class FormStaklenik1
 			Case Is = 60
 				UgaoFf2 = 3
 		End Select
-		FormFs.ComboBoxFfR.SelectedIndex = UgaoFf2
+		If FormFs.ComboBoxFfR.SelectedIndex = UgaoFf2 Then FormFs.ComboBoxFfR_SelectedIndexChanged(FormFs.ComboBoxFfR, EventArgs.Empty) Else FormFs.ComboBoxFfR.SelectedIndex = UgaoFf2
 
 		' Fh uses steps of 10 degrees, so 0 to 40 map to positions 0 to 4.
 		Select Case UgaoFh
@@ -505,7 +505,7 @@ Partial Public Class FormStaklenik1
 			Case Is = 40
 				UgaoFh1 = 4
 		End Select
-		FormFs.ComboBoxFh.SelectedIndex = UgaoFh1
+		If FormFs.ComboBoxFh.SelectedIndex = UgaoFh1 Then FormFs.ComboBoxFh_SelectedIndexChanged(FormFs.ComboBoxFh, EventArgs.Empty) Else FormFs.ComboBoxFh.SelectedIndex = UgaoFh1
 
 	End Sub					'ButtonFs_Click
 

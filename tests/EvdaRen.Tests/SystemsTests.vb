@@ -678,6 +678,31 @@ Public Class SystemsCalculatorTests
         End Try
     End Sub
 
+    ''' <summary>The same through the sunspace's Fs button: South, then East with the same angles gives East's 0.78.</summary>
+    <Fact>
+    Public Sub SunspaceFsTakesTheNewOrientationsFactorsForTheSameAngles()
+        NewProject()
+        Forms.MDIParent1.StaklenikToolStripMenuItem.PerformClick()
+        Dim k = Forms.FormStaklenik1
+        Dim p = Forms.MDIParent1.PodaciNew.PodaciStaklenik1
+        Dim t = {k.TextBoxUgaoFo, k.TextBoxUgaoFf, k.TextBoxUgaoFfR, k.TextBoxUgaoFh}
+        Dim old = t.Select(Function(b) b.Text).ToArray()
+        Try
+            For i = 0 To 3 : t(i).Text = {"30", "30", "0", "10"}(i) : Next
+            p.PropOrijentacija = ClassStaklenik1.OrijentacijaID.S
+            k.ButtonFs.PerformClick()
+            Assert.Equal(0.82D, Forms.FormFs.Fs)
+            p.PropOrijentacija = ClassStaklenik1.OrijentacijaID.E
+            k.ButtonFs.PerformClick()
+            Dim f = Forms.FormFs
+            Assert.Equal({0.89D, 0.92D, 1D, 0.95D, 0.78D}, {f.Fo, f.Ff, f.FfR, f.Fh, f.Fs})
+        Finally
+            Forms.FormFs.Close()
+            p.PropOrijentacija = ClassStaklenik1.OrijentacijaID.S
+            For i = 0 To 3 : t(i).Text = old(i) : Next
+        End Try
+    End Sub
+
     ''' <summary>
     ''' A key released in the Fs table recomputes the row of the current cell, with an Fc of 0 taken as 1
     ''' as for g: 2 · (1 − 0.2) · 0.8 · 1 · 0.9 · 0.6 = 0.691. FormFs's row stays the one chosen before.
