@@ -151,6 +151,44 @@ Public Class PrintReportTests
         Assert.True(Pages(p.PrintDocument8) >= 1)
     End Sub
 
+    ''' <summary>
+    ''' A floor on the ground with its U via the ground, floor and edge insulation: the selected assembly's
+    ''' page carries the ground report down to its last line, Ls.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintSlabOnGroundReportEndsWithLs()
+        ProjekatSaZidom()
+        Dim e3 = Forms.MDIParent1.PodaciAll.PodaciE3
+        Dim t = Forms.FormTlo
+        Try
+            e3.IDMatrix(21, 1) = "P1" : e3.AMatrix(21, 1) = 100
+            Forms.FormS1.SubSelectedSklop(21, 1)
+            e3.PropNacinProracunaU = ClassE3.NacinProracunaU.via_ground_EN13370
+            Forms.MDIParent1.PrenosToplotePrekoTlaToolStripMenuItem.PerformClick()
+            ' Area and perimeter first, then the wall: each missing one is asked for in a message box.
+            t.A = 100 : t.O = 40
+            Dim pod = Forms.MDIParent1.PodaciNew.PodaciPodNaTlu
+            pod.PropDebljinaZida = 0.3D : pod.PropRsi = 0.17D : pod.PropRse = 0.04D
+            t.ComboBoxVrsteTla.SelectedIndex = 1
+            t.ComboBoxPodnaIzolacijaCase.SelectedIndex = 1
+            t.ComboBoxIvicnaIzolacijaCase.SelectedIndex = 1
+            Forms.MDIParent1.PodaciNew.PodaciIvicnaIzolacija.PropLambdaIvicneIzolacije = 0.04D
+            t.ButtonOK.PerformClick()
+            Dim p = OtvoriPrint()
+            Izaberi(p, 0, p.RadioButtonSelektovanSklop)
+            ' Mono's printed text lies at 100/72 of its place: on a taller sheet the last lines stay on the page.
+            p.PrintDocument3.DefaultPageSettings.PaperSize = New PaperSize("Tall", 850, 1600)
+            Assert.Contains(t.LabelLs.Text, PageText(p.PrintDocument3))
+        Finally
+            t.ComboBoxIvicnaIzolacijaCase.SelectedIndex = 0
+            t.ComboBoxPodnaIzolacijaCase.SelectedIndex = 0
+            Forms.MDIParent1.PodaciNew.PodaciPodNaTlu.PropRf = 0
+            e3.Rezerva2DecimalMatrix(21, 1) = 0
+            e3.IDMatrix(21, 1) = "" : e3.AMatrix(21, 1) = 0 : e3.UMatrix(21, 1) = 0 : e3.Rezerva3StringMatrix(21, 1) = ""
+            Forms.FormS1.SubSelectedSklop(1, 1)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub PrintGroupOfConstructions()
         ProjekatSaZidom()
