@@ -389,23 +389,9 @@ Public Class TloTests
             Assert.Equal(2.5D, t.Rf)
             Assert.Equal(5.72D, t.Dt)
             Assert.Equal(0.24984D, Math.Round(t.Uo, 5))
-        Finally
-            t.ComboBoxIvicnaIzolacijaCase.SelectedIndex = 0
-            t.ComboBoxPodnaIzolacijaCase.SelectedIndex = 0
-            Forms.MDIParent1.PodaciNew.PodaciPodNaTlu.PropRf = 0
-        End Try
-    End Sub
 
-    <Fact>
-    Public Sub TheSlabReportWithFloorAndEdgeInsulationEndsWithLs()
-        NewProject()
-        Slab()
-        Dim t = Forms.FormTlo
-        Try
-            ' Both kinds of insulation make the report 31 lines long; its last is Ls.
-            t.ComboBoxPodnaIzolacijaCase.SelectedIndex = 1
+            ' With edge insulation too the report is 31 lines long; its last is Ls.
             t.ComboBoxIvicnaIzolacijaCase.SelectedIndex = 1
-            Forms.MDIParent1.PodaciNew.PodaciIvicnaIzolacija.PropLambdaIvicneIzolacije = 0.04D
             Assert.EndsWith(Chr(13) & t.LabelLs.Text & Chr(13), t.TextPodNaTlu)
         Finally
             t.ComboBoxIvicnaIzolacijaCase.SelectedIndex = 0
