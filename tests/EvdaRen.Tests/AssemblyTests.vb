@@ -582,19 +582,7 @@ Public Class AssemblyTests
         f.SubSelectSlojButton(1)
         Klik(f.ButtonCopy)
         f.SubSelectSlojButton(3)
-        Dim poruka As String = Nothing
-        Using t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.Modal)
-                                   If box Is Nothing Then Exit Sub
-                                   t.Stop()
-                                   poruka = box.Text
-                                   box.DialogResult = DialogResult.OK
-                               End Sub
-            t.Start()
-            Klik(f.ButtonCopy)
-        End Using
-        Assert.NotNull(poruka)
+        Assert.NotNull(AnswerBox(Sub() Klik(f.ButtonCopy), DialogResult.OK))
         Klik(f.ButtonPaste)
         Assert.Equal(Opeka & "[3=^Ob#25]", E3.CodeMatrix(Zid, 37))
     End Sub

@@ -131,18 +131,6 @@ Public Class LanguageTests
     <Fact>
     Public Sub TheAssemblyDeleteConfirmationAsksInShqip()
         NewProject()
-        Dim naslov As String = Nothing
-        Using t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
-                                   If box Is Nothing Then Exit Sub
-                                   t.Stop()
-                                   naslov = box.Text
-                                   box.DialogResult = DialogResult.Cancel
-                               End Sub
-            t.Start()
-            Forms.MDIParent1.DeleteToolStripMenuItem.PerformClick()
-        End Using
-        Assert.Equal("Fshirja", naslov)
+        Assert.Equal("Fshirja", AnswerBox(Sub() Forms.MDIParent1.DeleteToolStripMenuItem.PerformClick(), DialogResult.Cancel))
     End Sub
 End Class

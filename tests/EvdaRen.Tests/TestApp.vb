@@ -32,6 +32,26 @@ Friend Module TestApp
         GC.WaitForPendingFinalizers()
     End Sub
 
+    ''' <summary>
+    ''' Runs the action while a timer answers the first modal box it opens with the given result; returns the
+    ''' box's title (Nothing when none opened).
+    ''' </summary>
+    Public Function AnswerBox(ByVal action As Action, ByVal answer As DialogResult) As String
+        Dim title As String = Nothing
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                                   If box Is Nothing Then Exit Sub
+                                   t.Stop()
+                                   title = box.Text
+                                   box.DialogResult = answer
+                               End Sub
+            t.Start()
+            action()
+        End Using
+        Return title
+    End Function
+
     Public ReadOnly Property Forms As MyProject.MyForms
         Get
             Return MyProject.Forms
