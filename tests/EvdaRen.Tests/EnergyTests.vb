@@ -309,11 +309,6 @@ Public Class EnergyTests
         End Try
     End Sub
 
-    ''' <summary>The controls of a form and of all its containers.</summary>
-    Private Shared Function Kontrole(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(k) {k}.Concat(Kontrole(k)))
-    End Function
-
     ''' <summary>
     ''' The zones' code (VentCode, kept in the project) read back as FormE5's Read button reads it gives the
     ''' zones as they were: a zone named with a comma, and a picture picked for it through the grid's "..."
@@ -336,34 +331,18 @@ Public Class EnergyTests
         g("ColZona", 0).Value = "Stan 1, prizemlje"
         g("ColPovrsina", 0).Value = 120D : g("ColZapremina", 0).Value = 300D : g("ColBrojIzmena", 0).Value = 0.5D
         g("ColPovrsina", 1).Value = 40D : g("ColZapremina", 1).Value = 100D : g("ColBrojIzmena", 1).Value = 1D : g("ColTi", 1).Value = 22D
-        Dim poruka As Boolean = False
-        Using t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
-                                   If f Is Nothing Then Exit Sub
-                                   Dim ime = Kontrole(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
-                                   If ime Is Nothing Then
-                                       poruka = True
-                                       f.DialogResult = DialogResult.OK
-                                   Else
-                                       ime.Text = slika
-                                       Kontrole(f).OfType(Of Button)().First(Function(b) b.Text.Contains("Open")).PerformClick()
-                                   End If
-                               End Sub
-            t.Start()
-            Try
-                g.CurrentCell = g("ColTriTacke", 0)                ' the "..." cell of zone 1
-                Assert.EndsWith("zona1.png", CStr(g("ColImageFile", 0).Value))
-                Dim kod As String = e5.VentCode
-                prazno()
-                e5.SubReadVentCode(kod)
-                e5.SubHvZona()
-            Finally
-                t.Stop()
-                IO.File.Delete(slika)
-            End Try
-        End Using
-        Assert.False(poruka)
+        Try
+            Assert.Null(ChooseFile(slika, Sub()
+                                              g.CurrentCell = g("ColTriTacke", 0)                ' the "..." cell of zone 1
+                                              Assert.EndsWith("zona1.png", CStr(g("ColImageFile", 0).Value))
+                                              Dim kod As String = e5.VentCode
+                                              prazno()
+                                              e5.SubReadVentCode(kod)
+                                              e5.SubHvZona()
+                                          End Sub))
+        Finally
+            IO.File.Delete(slika)
+        End Try
         Assert.Equal("Stan 1, prizemlje", g("ColZona", 0).Value)
         Assert.Equal(slika, CStr(g("ColImageFile", 0).Value))
         Assert.Equal({300D, 0.5D, 100D, 22D}, {CDec(g("ColZapremina", 0).Value), CDec(g("ColBrojIzmena", 0).Value), CDec(g("ColZapremina", 1).Value), CDec(g("ColTi", 1).Value)})

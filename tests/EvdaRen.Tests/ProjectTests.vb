@@ -104,33 +104,6 @@ End Class
 ''' <summary>Project files (.kt2): File > Save, and File > Open through its dialog.</summary>
 Public Class ProjectFileTests
 
-    ''' <summary>
-    ''' File > Open: the file is typed into the dialog's file name and Open pressed; a message box the open
-    ''' then shows is answered and its text returned (Nothing when none shows).
-    ''' </summary>
-    Private Shared Function OpenWithTheDialog(ByVal file As String) As String
-        Dim poruka As String = Nothing
-        Dim dijalog As Form = Nothing
-        Using t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   Dim d As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
-                                   If d Is Nothing OrElse d Is dijalog Then Exit Sub
-                                   Dim ime = d.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
-                                   If ime IsNot Nothing Then
-                                       dijalog = d
-                                       ime.Text = file
-                                       d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-                                   Else
-                                       poruka = CStr(d.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d))
-                                       d.DialogResult = DialogResult.OK
-                                   End If
-                               End Sub
-            t.Start()
-            Forms.MDIParent1.SubOpen()
-        End Using
-        Return poruka
-    End Function
-
     <Fact>
     Public Sub ASavedProjectOpensAgainWithTheSameData()
         NewProject()
@@ -163,7 +136,7 @@ Public Class ProjectFileTests
             L1.TextBoxSlika1.Text = ""
             g("ColumnUseInput", 5).Value = False
 
-            Assert.Null(OpenWithTheDialog(file))
+            Assert.Null(ChooseFile(file, Sub() Forms.MDIParent1.SubOpen()))
             Assert.True(m.FileOpened)
 
             Dim p = m.PodaciAll.PodaciL1
@@ -238,7 +211,7 @@ Public Class ProjectFileTests
             Using fs As New IO.FileStream(file, IO.FileMode.Create)
                 Call New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(fs, New Hashtable From {{"a", 1}})
             End Using
-            Assert.Equal("Unable to load type System.Collections.Hashtable required for deserialization.", OpenWithTheDialog(file))
+            Assert.Equal("Unable to load type System.Collections.Hashtable required for deserialization.", ChooseFile(file, Sub() Forms.MDIParent1.SubOpen()))
             Assert.False(m.FileOpened)
             Assert.Same(podaci, m.PodaciAll)
         Finally
