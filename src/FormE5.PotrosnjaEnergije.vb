@@ -425,6 +425,7 @@ Partial Public Class FormE5
                 x(7) = 20
                 x(8) = 0.7
                 x(9) = 10
+                x(10) = 10
             Case 11
                 x(1) = 18
                 x(2) = 26

@@ -42,6 +42,7 @@ Partial Class FormOptions
         'RadioButton0
         '
         Me.RadioButton0.AutoSize = True
+        Me.RadioButton0.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RadioButton0.Checked = True
         Me.RadioButton0.Location = New System.Drawing.Point(39, 22)
         Me.RadioButton0.Name = "RadioButton0"

@@ -289,10 +289,11 @@ L0:
 
         Dim s As String = ""
         Select Case SelectedRow
-            ' Row 0 leaves Orijentacija and OrijentacijaID as they were set by the previous
-            ' selection.
+            ' Row 0 is the horizontal roof: it has no azimuth, so SubSelectFs keeps its South column.
             Case 0
                 s = Image_H
+                Orijentacija = "H"
+                OrijentacijaID = -1
             Case 1
                 s = Image_E
                 Orijentacija = "E"                               'dodjeljuje se string Orijentacija

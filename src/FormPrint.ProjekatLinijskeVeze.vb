@@ -392,7 +392,8 @@ Partial Public Class FormPrint
             Stranica(3) = True
         End If
 
-        If BrojLinijskihVeza > 20 And BrojLinijskihVeza < 31 Then
+        ' Three pages hold 30 bridges; a longer list prints its first 30.
+        If BrojLinijskihVeza > 20 Then
             ' Page 3 is reached through this line and not through Stranica(3), which is False
             ' here.
             LinijskeVezeStrana(3) = True

@@ -156,21 +156,24 @@ Partial Module ModulePrint
                     LienOporiiOI = "l,e = " & Par(8, num) & " [m]"
                     Psi = "ψ,e = " & Par(11, num) & " [W/mK]"
                     Lr_Lr2D_E_PsiE = "l,e * ψ,e = " & Par(14, num) & " [W/K]"
-                    ' Val accepts only a period as decimal point, stops at the first character it
-                    ' cannot read and gives 0 for text with no leading number.
-                    PsiUkupno = PsiUkupno + Val(Par(14, num))
+                    ' The cell text follows the culture's decimal separator, which
+                    ' SubConvertStringToDecimal reads either way; an empty cell gives 0.
+                    SubConvertStringToDecimal(Par(14, num))
+                    PsiUkupno = PsiUkupno + ReturnDecimal
                     l_PsiUkupno = "Σ(l,e * ψ,e) = "
                 Case 1
                     LienOporiiOI = "l,oi = " & Par(9, num) & " [m]"
                     Psi = "ψ,oi = " & Par(12, num) & " [W/mK]"
                     Lr_Lr2D_E_PsiE = "l,oi * ψ,oi = " & Par(15, num) & " [W/K]"
-                    PsiUkupno = PsiUkupno + Val(Par(15, num))
+                    SubConvertStringToDecimal(Par(15, num))
+                    PsiUkupno = PsiUkupno + ReturnDecimal
                     l_PsiUkupno = "Σ(l,oi * ψ,oi) = "
                 Case 2
                     LienOporiiOI = "l,i = " & Par(7, num) & " [m]"
                     Psi = "ψ,i = " & Par(10, num) & " [W/mK]"
                     Lr_Lr2D_E_PsiE = "l,i * ψ,i = " & Par(16, num) & " [W/K]"
-                    PsiUkupno = PsiUkupno + Val(Par(16, num))
+                    SubConvertStringToDecimal(Par(16, num))
+                    PsiUkupno = PsiUkupno + ReturnDecimal
                     l_PsiUkupno = "Σ(l,i * ψ,i) = "
             End Select
 

@@ -1060,8 +1060,12 @@ Module ModuleS1
                 End If
             End If
 
-            ' Continue For here also skips the dy step at the end of the loop.
-            If Not AnteneBoolean Then Continue For
+            ' Without markers only the dy step at the end of the loop is taken, so the highlight
+            ' frame of the next layer starts below this one.
+            If Not AnteneBoolean Then
+                dy += If(Difuzija, FormS2.SlojDifR(i + ori_prirast), SMatDeb(i + ori_prirast)) * skala * ori_znak
+                Continue For
+            End If
             If orijentacijaHor Then
                 ' Markers sit 20 px apart starting at oriX + 20. oriX is module-level and SubDraw
                 ' resets it to 50, so the first marker lands at 70 and the second at 90.
