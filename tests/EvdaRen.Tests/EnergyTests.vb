@@ -409,6 +409,9 @@ Public Class EnergyTests
             Assert.Equal(Math.Round(4000D * 175D / 365D, 4), Math.Round(e5.EnergijaOdElektricnihUredjaja, 4))
             Assert.Equal(JezikNamespace.ModuleJezik.PrisutnostTokomDana(Forms.FormIntro.Jezik), g("ColumnNaziv", 5).Value)
             Assert.Equal(6D, g("ColumnVrednost", 5).Value)
+            ' The last purpose (type 10, other buildings that use energy) has its hot water per m² as well.
+            l1.ComboBoxNamenaZgradeZaEnergetskiRazred.SelectedIndex = 7
+            Assert.Equal(10D, g("ColumnVrednost", 9).Value)
         Finally
             l1.ComboBoxNamenaZgrade.SelectedIndex = 0
             l1.ComboBoxNamenaZgradeZaEnergetskiRazred.SelectedIndex = 0
