@@ -703,6 +703,23 @@ Public Class SystemsCalculatorTests
         End Try
     End Sub
 
+    ''' <summary>The roof row clicked after the South row opens the calculator on H, not on the South it kept.</summary>
+    <Fact>
+    Public Sub TheRoofRowAfterSouthOpensTheCalculatorOnH()
+        NewProject()
+        Dim p = Forms.FormPosFs
+        Try
+            p.Show()
+            p.SubLoadA()
+            For Each red In {2, 0}
+                GetType(FormPosFs).GetMethod("DataGridViewPos_CellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p, {p.DataGridViewPos, New DataGridViewCellMouseEventArgs(0, red, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+            Next
+            Assert.Equal("H", Forms.FormFs.TextBoxOrientation.Text)
+        Finally
+            Forms.FormFs.Close()
+        End Try
+    End Sub
+
     ''' <summary>
     ''' A key released in the Fs table recomputes the row of the current cell, with an Fc of 0 taken as 1
     ''' as for g: 2 · (1 − 0.2) · 0.8 · 1 · 0.9 · 0.6 = 0.691. FormFs's row stays the one chosen before.
