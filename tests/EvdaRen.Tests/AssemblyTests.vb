@@ -605,4 +605,31 @@ Public Class AssemblyTests
             ModuleS1.OrijentacijaSklopa = orijentacija
         End Try
     End Sub
+
+    ''' <summary>
+    ''' With the markers off and the highlight on, the magenta frame of the selected layer 2 lies below
+    ''' layer 1, not on the top of the build-up where layer 1 starts.
+    ''' </summary>
+    <Fact>
+    Public Sub WithoutMarkersTheHighlightFramesTheSelectedLayer()
+        Dim f = Forms.FormS1
+        Dim pb = f.PictureBoxSklop
+        Dim isticanje As Boolean = f.CheckBoxHighlightSelected.Checked
+        Ucitaj(35, Opeka)
+        Try
+            f.CheckBoxAntene.Checked = False
+            f.CheckBoxHighlightSelected.Checked = True
+            f.SubSelectSlojButton(2)             ' as a click on layer 2's row
+            Using bm As New Bitmap(pb.Width, pb.Height)
+                pb.DrawToBitmap(bm, New Rectangle(0, 0, bm.Width, bm.Height))
+                Dim roza = Enumerable.Range(0, bm.Height).Where(Function(y) bm.GetPixel(bm.Width \ 2, y).ToArgb() = Color.Magenta.ToArgb()).ToList()
+                ' The paint leaves dy on the top of layer 1; the frame's 3 px pen reaches 1 px above its edge.
+                Assert.NotEmpty(roza)
+                Assert.True(roza.Min() > ModuleS1.dy + 2, "frame from y " & roza.Min() & ", layer 1 from y " & ModuleS1.dy)
+            End Using
+        Finally
+            f.CheckBoxHighlightSelected.Checked = isticanje
+            f.CheckBoxAntene.Checked = True
+        End Try
+    End Sub
 End Class
