@@ -265,12 +265,70 @@ Public Class PrintReportTests
         End Try
     End Sub
 
+    ''' <summary>Ten bridges to a page: 31 bridges print three pages (the first 30).</summary>
     <Fact>
     Public Sub PrintThermalBridges()
         ProjekatSaZidom()
         Dim p = OtvoriPrint()
         Izaberi(p, 0, p.RadioButtonLinijskeVeze)
         Assert.Equal(1, Pages(p.PrintDocument7))
+        Dim lv = Forms.MDIParent1.PodaciAll.PodaciLV
+        Try
+            Veze(New ClassLV)
+            For i = 1 To 31
+                TypeCell("ColumnID", i, "LV" & i)
+            Next
+            Assert.Equal(3, Pages(p.PrintDocument7))
+        Finally
+            Veze(lv)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Under a culture that writes a decimal comma (SubDecSeparator as at the program's start) the
+    ''' page's sum adds the products with their fractions: 3 · 0,5 + 2 · 0,5 = 2,5 W/K.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintThermalBridgesSumUnderADecimalComma()
+        ProjekatSaZidom()
+        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Dim lv = Forms.MDIParent1.PodaciAll.PodaciLV
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            ModuleFunkcije.SubDecSeparator()
+            Veze(New ClassLV)
+            Forms.FormLV.RadioButtonLe.Checked = True
+            For i = 1 To 2
+                TypeCell("ColumnID", i, "LV" & i)
+                TypeCell("ColumnPsiE", i, "0,5")
+                TypeCell("ColumnLe", i, CStr(4 - i))
+            Next
+            Dim p = OtvoriPrint()
+            Izaberi(p, 0, p.RadioButtonLinijskeVeze)
+            ' Mono's printed text lies at 100/72 of its place: on a wider sheet the value column stays on the page.
+            p.PrintDocument7.DefaultPageSettings.PaperSize = New PaperSize("Wide", 1600, 1100)
+            Assert.Contains("Σ(l,e * ψ,e) = 2,5 W/K", PageText(p.PrintDocument7))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = kultura
+            ModuleFunkcije.SubDecSeparator()
+            Veze(lv)
+        End Try
+    End Sub
+
+    ''' <summary>The project's saved bridges, read into FormLV and summed as after opening it.</summary>
+    Private Shared Sub Veze(lv As ClassLV)
+        Forms.MDIParent1.PodaciAll.PodaciLV = lv
+        Forms.FormLV.SubReadCodeLV()
+        Forms.FormLV.SubCalc()
+    End Sub
+
+    ''' <summary>Types text into cell (column, bridge - 1) of FormLV's grid as the user does.</summary>
+    Private Shared Sub TypeCell(column As String, bridge As Integer, text As String)
+        Dim g As DataGridView = Forms.FormLV.DataGridView1
+        g.CurrentCell = g(column, bridge - 1)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        g.EndEdit()
     End Sub
 
     <Fact>
