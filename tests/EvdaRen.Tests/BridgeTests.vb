@@ -13,7 +13,7 @@ Public Class BridgeTests
     End Sub
 
     ''' <summary>Types text into cell (column, bridge - 1) of FormLV's grid as the user does.</summary>
-    Private Shared Sub TypeCell(column As String, bridge As Integer, text As String)
+    Friend Shared Sub TypeCell(column As String, bridge As Integer, text As String)
         Dim g As DataGridView = Forms.FormLV.DataGridView1
         g.CurrentCell = g(column, bridge - 1)
         g.BeginEdit(True)

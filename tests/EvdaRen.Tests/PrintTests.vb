@@ -276,7 +276,7 @@ Public Class PrintReportTests
         Try
             Veze(New ClassLV)
             For i = 1 To 31
-                TypeCell("ColumnID", i, "LV" & i)
+                BridgeTests.TypeCell("ColumnID", i, "LV" & i)
             Next
             Assert.Equal(3, Pages(p.PrintDocument7))
         Finally
@@ -299,9 +299,9 @@ Public Class PrintReportTests
             Veze(New ClassLV)
             Forms.FormLV.RadioButtonLe.Checked = True
             For i = 1 To 2
-                TypeCell("ColumnID", i, "LV" & i)
-                TypeCell("ColumnPsiE", i, "0,5")
-                TypeCell("ColumnLe", i, CStr(4 - i))
+                BridgeTests.TypeCell("ColumnID", i, "LV" & i)
+                BridgeTests.TypeCell("ColumnPsiE", i, "0,5")
+                BridgeTests.TypeCell("ColumnLe", i, CStr(4 - i))
             Next
             Dim p = OtvoriPrint()
             Izaberi(p, 0, p.RadioButtonLinijskeVeze)
@@ -320,15 +320,6 @@ Public Class PrintReportTests
         Forms.MDIParent1.PodaciAll.PodaciLV = lv
         Forms.FormLV.SubReadCodeLV()
         Forms.FormLV.SubCalc()
-    End Sub
-
-    ''' <summary>Types text into cell (column, bridge - 1) of FormLV's grid as the user does.</summary>
-    Private Shared Sub TypeCell(column As String, bridge As Integer, text As String)
-        Dim g As DataGridView = Forms.FormLV.DataGridView1
-        g.CurrentCell = g(column, bridge - 1)
-        g.BeginEdit(True)
-        g.EditingControl.Text = text
-        g.EndEdit()
     End Sub
 
     <Fact>
