@@ -703,6 +703,11 @@ Public Class SystemsCalculatorTests
         End Try
     End Sub
 
+    ''' <summary>A left click on row red of a grid, raised through the form's own CellMouseClick handler.</summary>
+    Private Shared Sub KlikNaRed(forma As Form, handler As String, grid As DataGridView, red As Integer)
+        forma.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(forma, {grid, New DataGridViewCellMouseEventArgs(0, red, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+    End Sub
+
     ''' <summary>The roof row clicked after the South row opens the calculator on H, not on the South it kept.</summary>
     <Fact>
     Public Sub TheRoofRowAfterSouthOpensTheCalculatorOnH()
@@ -712,7 +717,7 @@ Public Class SystemsCalculatorTests
             p.Show()
             p.SubLoadA()
             For Each red In {2, 0}
-                GetType(FormPosFs).GetMethod("DataGridViewPos_CellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p, {p.DataGridViewPos, New DataGridViewCellMouseEventArgs(0, red, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+                KlikNaRed(p, "DataGridViewPos_CellMouseClick", p.DataGridViewPos, red)
             Next
             Assert.Equal("H", Forms.FormFs.TextBoxOrientation.Text)
         Finally
@@ -835,7 +840,7 @@ Public Class SystemsCalculatorTests
             t.Show()
             Assert.Equal(JezikNamespace.ModuleJezik.Bolnice(Forms.FormIntro.Jezik), Convert.ToString(t.DataGridView1.Item("ColumnNamena", 6).Value))
             For Each red In {6, -1, 13, 14}
-                GetType(FormTi).GetMethod("DataGridView1_CellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(t, {t.DataGridView1, New DataGridViewCellMouseEventArgs(0, red, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+                KlikNaRed(t, "DataGridView1_CellMouseClick", t.DataGridView1, red)
             Next
             t.ButtonTransfer.PerformClick()
             Assert.Equal(21.0, l1.TProjektnaUnutrasnja)
